@@ -1,0 +1,220 @@
+Partial Public Class Frm_实时1_9120
+    Inherits System.Windows.Forms.Form
+
+    Public ActionStr(,) As String
+    Friend WithEvents ListBox5 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents ListBox2 As System.Windows.Forms.ListBox
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents ListBox3 As System.Windows.Forms.ListBox
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents ListBox4 As System.Windows.Forms.ListBox
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+
+    ''' <summary>
+    ''' Refreshes the five alarm lists and their headers from the controller's alarm bits. Each call
+    ''' advances the blink by one step, so headers flash at the rate this method is called.
+    ''' </summary>
+    Public Sub AlarmsDisplay()
+        Dim TempAction(5, 50) As String
+        Dim AlarmNum(5) As Byte
+        Dim BitData(543) As String
+        Dim i As UShort
+        Dim j As UShort
+        ' On a communication or data error, every list and header is hidden. List contents and
+        ' ActionStr are left as they were.
+        If NorleNix.Common.ComData_Err Or NorleNix.Common.Com_Err Then
+            ListBox1.Visible = False
+            ListBox2.Visible = False
+            ListBox3.Visible = False
+            ListBox4.Visible = False
+            ListBox5.Visible = False
+            Label43.Visible = False
+            Label44.Visible = False
+            Label45.Visible = False
+            Label46.Visible = False
+            Label47.Visible = False
+        Else
+            ' BitData(i) holds the name for alarm bit i, which is looked up at index 16 + i.
+            For i = 0 To UBound(BitData)
+                BitData(i) = GetActionName(16 + i)
+            Next
+            For i = 0 To 543
+                ' Bit i is read from word i \ 16 + 1 at position i Mod 16. For example, i = 37
+                ' reads word 3, bit 5, and the 544 bits span words 1 to 34.
+                If Common.BitDataN(i \ 16 + 1, i Mod 16) Then
+                    ' ActionType(i) picks the category row. Active alarms fill that row in bit
+                    ' order, and AlarmNum counts them.
+                    TempAction(ActionType(i), AlarmNum(ActionType(i))) = BitData(i)
+                    AlarmNum(ActionType(i)) = AlarmNum(ActionType(i)) + 1
+                End If
+            Next
+            ' Only the first 20 slots are compared with the previous pass. On the first difference
+            ' the list is cleared and refilled once; otherwise it is left untouched.
+            For i = 0 To 19
+                If ActionStr(0, i) <> TempAction(0, i) Then
+                    ListBox1.Items.Clear()
+                    ' With no alarms in this category nothing is added, and the list is hidden
+                    ' further down.
+                    For j = 1 To AlarmNum(0)
+                        ListBox1.Items.Add(TempAction(0, j - 1))
+                    Next
+                    Exit For
+                End If
+            Next
+            For i = 0 To 19
+                If ActionStr(1, i) <> TempAction(1, i) Then
+                    ListBox2.Items.Clear()
+                    For j = 1 To AlarmNum(1)
+                        ListBox2.Items.Add(TempAction(1, j - 1))
+                    Next
+                    Exit For
+                End If
+            Next
+            For i = 0 To 19
+                If ActionStr(2, i) <> TempAction(2, i) Then
+                    ListBox3.Items.Clear()
+                    For j = 1 To AlarmNum(2)
+                        ListBox3.Items.Add(TempAction(2, j - 1))
+                    Next
+                    Exit For
+                End If
+            Next
+            For i = 0 To 19
+                If ActionStr(3, i) <> TempAction(3, i) Then
+                    ListBox4.Items.Clear()
+                    For j = 1 To AlarmNum(3)
+                        ListBox4.Items.Add(TempAction(3, j - 1))
+                    Next
+                    Exit For
+                End If
+            Next
+            For i = 0 To 19
+                If ActionStr(4, i) <> TempAction(4, i) Then
+                    ListBox5.Items.Clear()
+                    For j = 1 To AlarmNum(4)
+                        ListBox5.Items.Add(TempAction(4, j - 1))
+                    Next
+                    Exit For
+                End If
+            Next
+            ' This pass's lists become the reference for the next call's comparison.
+            ActionStr = TempAction
+            If ListBox1.Items.Count = 0 Then
+                Label43.Visible = False
+                ListBox1.Visible = False
+            Else
+                ' InitValue(1) selects the language: 0 is Simplified Chinese, 2 is Traditional
+                ' Chinese, and 1 is English without the count. Any other value leaves the header
+                ' text as it was.
+                If InitValue(1) = 0 Then
+                    Label43.Text = "停机报警" & " (" & CStr(ListBox1.Items.Count) & ")"
+                ElseIf InitValue(1) = 2 Then
+                    Label43.Text = "停機報警" & " (" & CStr(ListBox1.Items.Count) & ")"
+                ElseIf InitValue(1) = 1 Then
+                    Label43.Text = "Shutdown"
+                End If
+                Label43.Visible = True
+                ' Swapping the two colours on every call makes the header blink. A header that is
+                ' not already red is filled red first.
+                If Label43.BackColor = Color.Red Then
+                    Label43.BackColor = Color.White
+                    Label43.ForeColor = Color.Red
+                Else
+                    Label43.BackColor = Color.Red
+                    Label43.ForeColor = Color.White
+                End If
+                ListBox1.Visible = True
+            End If
+            If ListBox2.Items.Count = 0 Then
+                Label44.Visible = False
+                ListBox2.Visible = False
+            Else
+                If InitValue(1) = 0 Then
+                    Label44.Text = "跳闸停机" & " (" & CStr(ListBox2.Items.Count) & ")"
+                ElseIf InitValue(1) = 2 Then
+                    Label44.Text = "跳閘停機" & " (" & CStr(ListBox2.Items.Count) & ")"
+                ElseIf InitValue(1) = 1 Then
+                    Label44.Text = "Trip and Stop"
+                End If
+                Label44.Visible = True
+                If Label44.BackColor = Color.Purple Then
+                    Label44.BackColor = Color.White
+                    Label44.ForeColor = Color.Purple
+                Else
+                    Label44.BackColor = Color.Purple
+                    Label44.ForeColor = Color.White
+                End If
+                ListBox2.Visible = True
+            End If
+            If ListBox3.Items.Count = 0 Then
+                Label45.Visible = False
+                ListBox3.Visible = False
+            Else
+                If InitValue(1) = 0 Then
+                    Label45.Text = "分闸报警" & " (" & CStr(ListBox3.Items.Count) & ")"
+                ElseIf InitValue(1) = 2 Then
+                    Label45.Text = "分閘報警" & " (" & CStr(ListBox3.Items.Count) & ")"
+                ElseIf InitValue(1) = 1 Then
+                    Label45.Text = "Trip"
+                End If
+                Label45.Visible = True
+                If Label45.BackColor = Color.Olive Then
+                    Label45.BackColor = Color.White
+                    Label45.ForeColor = Color.Olive
+                Else
+                    Label45.BackColor = Color.Olive
+                    Label45.ForeColor = Color.White
+                End If
+                ListBox3.Visible = True
+            End If
+            If ListBox4.Items.Count = 0 Then
+                Label46.Visible = False
+                ListBox4.Visible = False
+            Else
+                If InitValue(1) = 0 Then
+                    Label46.Text = "警告" & " (" & CStr(ListBox4.Items.Count) & ")"
+                ElseIf InitValue(1) = 2 Then
+                    Label46.Text = "警告" & " (" & CStr(ListBox4.Items.Count) & ")"
+                ElseIf InitValue(1) = 1 Then
+                    Label46.Text = "Warn"
+                End If
+                Label46.Visible = True
+                ' The foreground stays black in both states, so only the background swaps between
+                ' yellow and white.
+                If Label46.BackColor = Color.Yellow Then
+                    Label46.BackColor = Color.White
+                    Label46.ForeColor = Color.Black
+                Else
+                    Label46.BackColor = Color.Yellow
+                    Label46.ForeColor = Color.Black
+                End If
+                ListBox4.Visible = True
+            End If
+            If ListBox5.Items.Count = 0 Then
+                Label47.Visible = False
+                ListBox5.Visible = False
+            Else
+                If InitValue(1) = 0 Then
+                    Label47.Text = "指示" & " (" & CStr(ListBox5.Items.Count) & ")"
+                ElseIf InitValue(1) = 2 Then
+                    Label47.Text = "指示" & " (" & CStr(ListBox5.Items.Count) & ")"
+                ElseIf InitValue(1) = 1 Then
+                    Label47.Text = "Indication"
+                End If
+                Label47.Visible = True
+                If Label47.BackColor = Color.LimeGreen Then
+                    Label47.BackColor = Color.White
+                    Label47.ForeColor = Color.LimeGreen
+                Else
+                    Label47.BackColor = Color.LimeGreen
+                    Label47.ForeColor = Color.White
+                End If
+                ListBox5.Visible = True
+            End If
+        End If
+    End Sub
+
+End Class
