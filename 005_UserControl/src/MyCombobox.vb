@@ -1,0 +1,1 @@
+' The program's own controls (namespace UserControl).

@@ -1,0 +1,4 @@
+Module Program
+    Sub Main(args As String())
+    End Sub
+End Module

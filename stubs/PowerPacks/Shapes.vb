@@ -1,0 +1,1 @@
+' Stand-in for Microsoft.VisualBasic.PowerPacks: shapes drawn on a ShapeContainer.

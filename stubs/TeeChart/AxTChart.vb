@@ -1,0 +1,1 @@
+' Stand-in for the TeeChart ActiveX chart (AxTeeChart.AxTChart, TeeChart.ISeries).
