@@ -1,0 +1,1 @@
+' The controller class HPM6_PPU (written by the 002 work).

@@ -1,0 +1,1 @@
+' The controller class HPM6 (written by the 003 work).
