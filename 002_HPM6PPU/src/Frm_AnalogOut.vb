@@ -187,7 +187,7 @@ Public Class Frm_AnalogOut
     ''' value falls to English.
     ''' </summary>
     Public Sub Linguister()
-        If Language = _Language.中文 Then
+        If Language = _Language.简体中文 Then
             CheckBox2.Text = "技术员"
             CheckBox4.Text = "技术员"
             CheckBox6.Text = "技术员"

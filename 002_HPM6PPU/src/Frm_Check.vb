@@ -137,7 +137,7 @@ Public Class Frm_Check
     ''' than the two Chinese ones.
     ''' </summary>
     Public Sub Linguister()
-        If Common.Language = Common._Language.Chinese Then
+        If Common.Language = Common._Language.简体中文 Then
             CheckBox2.Text = "技术员"
             CheckBox4.Text = "技术员"
             CheckBox6.Text = "技术员"
@@ -166,7 +166,7 @@ Public Class Frm_Check
             EditConfig_7.CName = "相位补偿"
             EditConfig_6.CName = "同步失败时间"
             Label1.Text = "同步失败动作"
-        ElseIf Common.Language = Common._Language.TraditionalChinese Then
+        ElseIf Common.Language = Common._Language.繁体中文 Then
             CheckBox2.Text = "技術員"
             CheckBox4.Text = "技術員"
             CheckBox6.Text = "技術員"

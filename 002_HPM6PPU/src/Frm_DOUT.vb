@@ -11,7 +11,7 @@ Partial Public Class Frm_DOUT
     ''' </summary>
     Public Sub getContent(ByVal com As ComboBox, ByVal index As Integer, ByVal Item As UShort, ByVal RadioButtonL As RadioButton, ByVal RadioButtonR As RadioButton)
         '取得项内容
-        If Language = _Language.Chinese Then
+        If Language = _Language.简体中文 Then
             If index >= 500 Then
                 RadioButtonL.Checked = False
                 RadioButtonR.Checked = True
@@ -30,7 +30,7 @@ Partial Public Class Frm_DOUT
                 com.SelectedIndex = ThisConfig.ConfigList(1 + 4 * Item).IndataValue
             End If
 
-        ElseIf Language = _Language.Taiwanese Then
+        ElseIf Language = _Language.繁体中文 Then
             If index >= 500 Then
                 RadioButtonL.Checked = False
                 RadioButtonR.Checked = True
@@ -233,13 +233,13 @@ Partial Public Class Frm_DOUT
     ''' unchanged; otherwise 500 is added. For example, item 3 of the Output list is stored as 503.
     ''' </summary>
     Public Sub setContent(ByVal com As ComboBox, ByVal Item As UShort, ByVal RadioButtonL As RadioButton, ByVal RadioButtonR As RadioButton)
-        If Language = _Language.Chinese Then
+        If Language = _Language.简体中文 Then
             If RadioButtonL.Checked Then
                 ThisConfig.ConfigList(1 + 4 * Item).IndataValue = com.SelectedIndex
             Else
                 ThisConfig.ConfigList(1 + 4 * Item).IndataValue = com.SelectedIndex + 500
             End If
-        ElseIf Language = _Language.Taiwanese Then
+        ElseIf Language = _Language.繁体中文 Then
 
         Else
 

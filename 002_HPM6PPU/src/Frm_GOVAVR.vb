@@ -218,7 +218,7 @@ Public Class Frm_GOVAVR
     End Sub
     Public Sub Linguister() '多语言函数
         ' Any language other than CHINESE or FANTI falls back to English.
-        If Language = Common._Language.CHINESE Then
+        If Language = Common._Language.简体中文 Then
             User1_CB1.Text = "技术员"
             User1_CB2.Text = "技术员"
             User1_CB3.Text = "技术员"
@@ -239,7 +239,7 @@ Public Class Frm_GOVAVR
             GroupBox6.Text = "范围(SW2)"                     '范围(SW2)
             Button3.Text = "设置" '设置
             Button4.Text = "设置" '设置
-        ElseIf Language = Common._Language.FANTI Then
+        ElseIf Language = Common._Language.繁体中文 Then
             User1_CB1.Text = "技術員"
             User1_CB2.Text = "技術員"
             User1_CB3.Text = "技術員"

@@ -38,7 +38,7 @@ Partial Public Class Frm_Gen
     Sub Linguister()
 
         Select Case (NorleNix.Common.Language)
-            Case NorleNix.Common._Language.Chinese
+            Case NorleNix.Common._Language.简体中文
                 ' There are twenty Technician boxes and twenty Operator boxes, one
                 ' Technician/Operator pair per setting. Every branch must list the same forty
                 ' controls.
@@ -174,7 +174,7 @@ Partial Public Class Frm_Gen
             ' This branch must name the same controls as the Simplified Chinese and English
             ' branches. A control left out of one branch keeps whatever caption it had from the
             ' designer or from an earlier call.
-            Case NorleNix.Common._Language.TradChinese
+            Case NorleNix.Common._Language.繁体中文
                 CheckBox20.Text = "技術員"
                 CheckBox16.Text = "技術員"
                 CheckBox18.Text = "技術員"

@@ -6,7 +6,7 @@ Partial Friend Class Frm_Input
     ''' traditional Chinese falls through to English.
     ''' </summary>
     Public Sub Linguister()
-        If NorleNix.Common.Language = NorleNix.Common._Language.Chinese Then
+        If NorleNix.Common.Language = NorleNix.Common._Language.简体中文 Then
             'Input 技术员和操作员
             Me.CheckBox21.Text = "技术员"
             Me.CheckBox24.Text = "技术员"
@@ -98,7 +98,7 @@ Partial Friend Class Frm_Input
             Me.Label41.Text = "中文"
             Me.Label50.Text = "English"
 
-        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.TraditionalChinese Then
+        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
             'Input 技术员和操作员
             Me.CheckBox21.Text = "技術員"
             Me.CheckBox24.Text = "技術員"

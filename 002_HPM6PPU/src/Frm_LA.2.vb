@@ -154,7 +154,7 @@ Partial Public Class Frm_LA
     ''' </summary>
     Public Sub getContent(ByVal com As ComboBox, ByVal index As Integer, ByVal Item As UInt16, ByVal RadioButtonL As RadioButton, ByVal RadioButtonR As RadioButton)
         ' The three language branches share the same index test and the same offset of 500.
-        If NorleNix.Common.Language = NorleNix.Common._Language.CN Then
+        If NorleNix.Common.Language = NorleNix.Common._Language.简体中文 Then
 
             ' Values above 500 select the right-hand radio and the output list. Exactly 500 falls
             ' to the left-hand alarm branch.
@@ -181,7 +181,7 @@ Partial Public Class Frm_LA
                 com.SelectedIndex = ThisConfig.ConfigList(1 + 4 * Item).IndataValue
             End If
 
-        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.TW Then
+        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
             If (index > 500) Then
                 RadioButtonL.Checked = False
                 RadioButtonR.Checked = True

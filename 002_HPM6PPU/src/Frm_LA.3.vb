@@ -32,7 +32,7 @@ Partial Public Class Frm_LA
         ' All three branches set the same controls in the same way. A control added to one branch
         ' must be added to the other two, or it keeps its previous caption after a language
         ' change.
-        If (Common.Language = Common._Language.中文) Then
+        If (Common.Language = Common._Language.简体中文) Then
             CheckBox1.Text = "技术员"
             CheckBox4.Text = "技术员"
             CheckBox6.Text = "技术员"

@@ -136,7 +136,7 @@ Partial Public Class Frm_Load
     ''' a switch.
     ''' </summary>
     Public Sub Linguister()
-        If Common.Language = Common._Language.Chinese Then
+        If Common.Language = Common._Language.简体中文 Then
             ' These 25 boxes all take the Technician caption and the 25 from CheckBox20 onward
             ' take Operator. The same two sets are repeated in each branch.
             CheckBox21.Text = "技术员"
@@ -272,7 +272,7 @@ Partial Public Class Frm_Load
             EditConfig_20.CName = "延时值"
             Label8.Text = "报警类型"
             Label7.Text = "有限范围"
-        ElseIf Common.Language = Common._Language.Taiwan Then
+        ElseIf Common.Language = Common._Language.繁体中文 Then
             ' Traditional Chinese set. It must list the same controls as the Simplified branch
             ' above.
             CheckBox21.Text = "技術員"

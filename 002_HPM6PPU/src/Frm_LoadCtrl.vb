@@ -127,7 +127,7 @@ Public Class Frm_LoadCtrl
     Public Sub Linguister()
         ' Any language other than simplified or traditional Chinese falls through to English. The
         ' button texts set here replace the designer default.
-        If NorleNix.Common.Language = NorleNix.Common._Language.zh_CN Then
+        If NorleNix.Common.Language = NorleNix.Common._Language.简体中文 Then
             '如果是中文
             CheckBox4.Text = ("技术员")
             CheckBox6.Text = ("技术员")
@@ -176,7 +176,7 @@ Public Class Frm_LoadCtrl
             MyConAdjust12.CName = ("不工作区")
             MyConAdjust12.CBtnText = ("设置")
 
-        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.zh_TW Then
+        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
             '如果是繁体
 
             CheckBox4.Text = "技術員"

@@ -157,7 +157,7 @@ Partial Public Class Frm_Net
 
         ' Any Language value other than the two Chinese ones falls through to the English
         ' captions.
-        If Language = _Language.Chinese Then
+        If Language = _Language.简体中文 Then
 
             CheckBox24.Text = "技术员"
             CheckBox23.Text = "操作员"
@@ -233,7 +233,7 @@ Partial Public Class Frm_Net
             CheckBox22.Text = "操作员"
 
 
-        ElseIf Language = _Language.Tranditional Then
+        ElseIf Language = _Language.繁体中文 Then
             CheckBox24.Text = "技術員"
             CheckBox23.Text = "操作員"
 

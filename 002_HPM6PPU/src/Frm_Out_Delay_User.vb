@@ -63,9 +63,9 @@ Public Class Frm_Out_Delay_User
                 Me.RadioButton1.Checked = False
                 Me.RadioButton2.Checked = True
                 Me.ComboBox51.Items.Clear()
-                If Language = _Language.Chinese Then
+                If Language = _Language.简体中文 Then
                     Me.ComboBox51.Items.AddRange(Output_C)
-                ElseIf Language = _Language.Trad_Chinese Then
+                ElseIf Language = _Language.繁体中文 Then
                     Me.ComboBox51.Items.AddRange(Output_TW)
                 Else
                     Me.ComboBox51.Items.AddRange(Output_E)
@@ -77,9 +77,9 @@ Public Class Frm_Out_Delay_User
                 Me.RadioButton1.Checked = True
                 Me.RadioButton2.Checked = False
                 Me.ComboBox51.Items.Clear()
-                If Language = _Language.Chinese Then
+                If Language = _Language.简体中文 Then
                     Me.ComboBox51.Items.AddRange(OutputAlarm_C)
-                ElseIf Language = _Language.Trad_Chinese Then
+                ElseIf Language = _Language.繁体中文 Then
                     Me.ComboBox51.Items.AddRange(OutputAlarm_TW)
                 Else
                     Me.ComboBox51.Items.AddRange(OutputAlarm_E)
@@ -171,7 +171,7 @@ Public Class Frm_Out_Delay_User
 
     Public Sub Linguister()
 
-        If Language = _Language.Chinese Then
+        If Language = _Language.简体中文 Then
             CheckBox12.Text = "技术员"
             CheckBox13.Text = "操作员"
 
@@ -195,7 +195,7 @@ Public Class Frm_Out_Delay_User
 
             RadioButton1.Text = "报警"
             RadioButton2.Text = "功能"
-        ElseIf Language = _Language.Trad_Chinese Then
+        ElseIf Language = _Language.繁体中文 Then
 
             CheckBox12.Text = "技術員"
             CheckBox13.Text = "操作員"

@@ -92,7 +92,7 @@ Partial Public Class Frm_Output
     Sub getContent(ByVal com As ComboBox, ByVal index As Integer, ByVal Item As UShort, _
                    ByVal RadioButtonL As RadioButton, ByVal RadioButtonR As RadioButton, ByVal itemCount As Integer)
 
-        If Global.NorleNix.Common.Language = Global.NorleNix.Common._Language.Chinese Then
+        If Global.NorleNix.Common.Language = Global.NorleNix.Common._Language.简体中文 Then
             ' The branch tests the passed value, but the selection re-reads ConfigList(1 + 4 *
             ' Item + PYindex). Callers must pass that same entry, or the list shown and the index
             ' set will not match.
@@ -113,7 +113,7 @@ Partial Public Class Frm_Output
                 com.SelectedIndex = BigConfig_1950.ConfigList(1 + 4 * Item + PYindex).IndataValue
             End If
 
-        ElseIf Global.NorleNix.Common.Language = Global.NorleNix.Common._Language.Taiwanese Then
+        ElseIf Global.NorleNix.Common.Language = Global.NorleNix.Common._Language.繁体中文 Then
             If (index >= 500) Then
                 RadioButtonL.Checked = False
                 RadioButtonR.Checked = True

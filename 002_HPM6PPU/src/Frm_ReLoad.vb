@@ -311,7 +311,7 @@ Public Class Frm_ReLoad
     ''' same in every branch.
     ''' </summary>
     Public Sub Linguister()
-        If NorleNix.Common.Language = NorleNix.Common._Language.Chinese Then
+        If NorleNix.Common.Language = NorleNix.Common._Language.简体中文 Then
             '技术员
             CheckBox20.Text = "技术员"
             CheckBox2.Text = "技术员"
@@ -394,7 +394,7 @@ Public Class Frm_ReLoad
             Label20.Text = "中文"
             Label19.Text = "English"
 
-        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.Taiwan Then
+        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
             '技术员
             CheckBox20.Text = "技術員"
             CheckBox2.Text = "技術員"

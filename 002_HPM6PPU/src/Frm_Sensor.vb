@@ -282,7 +282,7 @@ Public Class Frm_Sensor
     ''' </summary>
     Public Sub Linguister()
         ' Any language other than the two Chinese settings falls through to English.
-        If NorleNix.Common.Language = NorleNix.Common._Language.中文 Then
+        If NorleNix.Common.Language = NorleNix.Common._Language.简体中文 Then
             '中文
             If Define_HPM6_PPU.SensorNum = 0 Then
                 GroupBox3.Text = "模拟输入口AI1"
@@ -341,7 +341,7 @@ Public Class Frm_Sensor
             EditConfig_19.CName = "调整电压"
             EditConfig_18.CName = "调整无功功率"
 
-        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体 Then
+        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
             '繁体
             If Define_HPM6_PPU.SensorNum = 0 Then
                 GroupBox3.Text = "模擬輸入口AI1"

@@ -59,7 +59,7 @@ Public Class Frm_Side
         End Try
     End Sub
     Public Sub Linguister()
-        If NorleNix.Common.Language = NorleNix.Common._Language.C Then
+        If NorleNix.Common.Language = NorleNix.Common._Language.简体中文 Then
             CheckBox1.Text = "技术员"
             CheckBox2.Text = "操作员"
             GroupBox3.Text = "发动机设置"
@@ -70,7 +70,7 @@ Public Class Frm_Side
             EditConfig_23.CName = "延时"
             Label10.Text = "报警类型"
             Label9.Text = "有效范围"
-        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.TW Then
+        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
             CheckBox1.Text = "技術員"
             CheckBox2.Text = "操作員"
             GroupBox3.Text = "發動機設置"

@@ -184,7 +184,7 @@ Public Class Frm_SyncCtrl
     ''' each. Any language other than zh_CN or zh_TW gets the English texts.
     ''' </summary>
     Public Sub Linguister()
-        If Language = _Language.zh_CN Then
+        If Language = _Language.简体中文 Then
             CheckBox2.Text = "技术员"
             CheckBox4.Text = "技术员"
             CheckBox6.Text = "技术员"
@@ -263,7 +263,7 @@ Public Class Frm_SyncCtrl
             MyConAdjust17.CBtnText = "设置"
             MyConAdjust16.CName = "不工作区"
             MyConAdjust16.CBtnText = "设置"
-        ElseIf Language = _Language.zh_TW Then
+        ElseIf Language = _Language.繁体中文 Then
             CheckBox2.Text = "技術員"
             CheckBox4.Text = "技術員"
             CheckBox6.Text = "技術員"

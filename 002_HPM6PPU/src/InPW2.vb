@@ -66,7 +66,7 @@ Public Class InPW2
     End Sub
 
     Private Sub Linguister()
-        If (NorleNix.Common.Language = NorleNix.Common._Language.中文) Then
+        If (NorleNix.Common.Language = NorleNix.Common._Language.简体中文) Then
             Me.PasswordLabel.Text = "输入密码"
             Me.OK.Text = "确定(&O)"
             Me.Cancel.Text = "取消(&C)"
@@ -79,7 +79,7 @@ Public Class InPW2
                 Case Else
                     Me.UsernameLabel.Text = "当前身份为：操作员"
             End Select
-        ElseIf (NorleNix.Common.Language = NorleNix.Common._Language.繁体) Then
+        ElseIf (NorleNix.Common.Language = NorleNix.Common._Language.繁体中文) Then
             Me.PasswordLabel.Text = "輸入密碼"
             Me.OK.Text = "確定(&O)"
             Me.Cancel.Text = "取消(&C)"

@@ -267,17 +267,17 @@ Module Mod_PLCReadWrite
                 ' Sources from 500 upward index the output labels from 0, so 503 shows
                 ' Output_*(3). Lower sources index the alarm labels directly.
                 If tempNode.Source >= 500 Then
-                    If Language = _Language.C_Language Then
+                    If Language = _Language.简体中文 Then
                         tempNode.LblTop.Text = Output_C(tempNode.Source - 500)
-                    ElseIf Language = _Language.TW_Language Then
+                    ElseIf Language = _Language.繁体中文 Then
                         tempNode.LblTop.Text = Output_TW(tempNode.Source - 500)
                     Else
                         tempNode.LblTop.Text = Output_E(tempNode.Source - 500)
                     End If
                 Else
-                    If Language = _Language.C_Language Then
+                    If Language = _Language.简体中文 Then
                         tempNode.LblTop.Text = OutputAlarm_C(tempNode.Source)
-                    ElseIf Language = _Language.TW_Language Then
+                    ElseIf Language = _Language.繁体中文 Then
                         tempNode.LblTop.Text = OutputAlarm_TW(tempNode.Source)
                     Else
                         tempNode.LblTop.Text = OutputAlarm_E(tempNode.Source)
@@ -547,10 +547,10 @@ Module Mod_PLCReadWrite
     Private Function GetDisplayStr(ByVal value As UInt32, ByVal Str_C() As String, ByVal Str_E() As String, ByVal Str_TW() As String) As String
         Dim tempDisplayedStr() As String
 
-        If Language = _Language.C_Language Then
+        If Language = _Language.简体中文 Then
             If value = 0 Then Return "未使用"
             tempDisplayedStr = Str_C
-        ElseIf Language = _Language.TW_Language Then
+        ElseIf Language = _Language.繁体中文 Then
             If value = 0 Then Return "未使用"
             tempDisplayedStr = Str_TW
         Else
@@ -574,9 +574,9 @@ Module Mod_PLCReadWrite
     ''' RestoreNode passes Traditional before English.
     ''' </summary>
     Private Function GetLanStr(ByVal Str_C As String, ByVal Str_E As String, ByVal Str_TW As String) As String
-        If Language = _Language.C_Language Then
+        If Language = _Language.简体中文 Then
             Return Str_C
-        ElseIf Language = _Language.TW_Language Then
+        ElseIf Language = _Language.繁体中文 Then
             Return Str_TW
         Else
             Return Str_E

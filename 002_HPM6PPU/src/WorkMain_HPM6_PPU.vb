@@ -61,7 +61,7 @@ Friend Module WorkMain_HPM6_PPU
                 ' build 11 those checks refuse while it holds -1.
                 NorleNix.Common.UserQX = -1
                 NorleNix.Common.ComCmd.WritePicture = False
-                NorleNix.Common.AlarmType = NorleNix.Common._AlarmType.NoAlarm
+                NorleNix.Common.AlarmType = NorleNix.Common._AlarmType.无报警
                 NorleNix.Common.ProgressBar.Visible = False
                 NorleNix.Common.ProgressBar.Value = 0
                 If NorleNix.Common.Com_Err = False Then NorleNix.Common.Com_Refresh = True
@@ -133,21 +133,21 @@ Friend Module WorkMain_HPM6_PPU
                     ' Alarm therefore outranks every later type, and Warning applies only when
                     ' none of the earlier tests hit.
                     If NorleNix.SharedFun.BitUshortN(RealTimeByteData(0), 9) Then
-                        AlarmType = NorleNix.Common._AlarmType.Alarm
+                        AlarmType = NorleNix.Common._AlarmType.跳闸停机报警
                     ElseIf NorleNix.SharedFun.BitUshortN(RealTimeByteData(0), 10) Then
-                        AlarmType = NorleNix.Common._AlarmType.Alarm_Conn
+                        AlarmType = NorleNix.Common._AlarmType.跳闸报警
                     ElseIf NorleNix.SharedFun.BitUshortN(RealTimeByteData(0), 11) Then
-                        AlarmType = NorleNix.Common._AlarmType.Alarm_Shutdown
+                        AlarmType = NorleNix.Common._AlarmType.安全跳闸停机报警
                     ElseIf NorleNix.SharedFun.BitUshortN(RealTimeByteData(0), 12) Then
-                        AlarmType = NorleNix.Common._AlarmType.Alarm_Trip
+                        AlarmType = NorleNix.Common._AlarmType.安全跳闸报警
                     ElseIf NorleNix.SharedFun.BitUshortN(RealTimeByteData(0), 13) Then
-                        AlarmType = NorleNix.Common._AlarmType.Alarm_BreakOff
+                        AlarmType = NorleNix.Common._AlarmType.闭锁
                     ElseIf NorleNix.SharedFun.BitUshortN(RealTimeByteData(0), 14) Then
-                        AlarmType = NorleNix.Common._AlarmType.Alarm_TripAndStop
+                        AlarmType = NorleNix.Common._AlarmType.警告
                     ElseIf NorleNix.SharedFun.BitUshortN(RealTimeByteData(0), 15) Then
-                        AlarmType = NorleNix.Common._AlarmType.Warning
+                        AlarmType = NorleNix.Common._AlarmType.指示
                     Else
-                        AlarmType = NorleNix.Common._AlarmType.NoAlarm
+                        AlarmType = NorleNix.Common._AlarmType.无报警
                     End If
                     ' Monitor-only mode. A successful read sets WorkNum 1, so the next call
                     ' repeats Case 2 and skips the password reads, the other monitor groups and
