@@ -1,10 +1,8 @@
 Imports System.Runtime.InteropServices
 
-Module NativeMethods
+Public Module NativeMethods
 
-    'dll 函数 声明
-    Public Declare Ansi Sub encode_fun Lib "sm4-x86.dll" (ByVal len As UInt16, ByVal key As Byte(), ByVal input As Byte(), ByVal output As Byte())
-    Public Declare Ansi Sub decode_fun Lib "sm4-x86.dll" (ByVal len As UInt16, ByVal key As Byte(), ByVal input As Byte(), ByVal output As Byte())
+    'SM4 加解密函数 encode_fun/decode_fun 由 stubs/Sm4 的 Sm4 模块提供（代替 sm4-x86.dll）
 
     Public keyStr As String = "YOUR_SM4_KEY_16B"
     '秘钥
