@@ -15,7 +15,7 @@ Public Class Common
 
     Public Shared TCPClient As ModbusTCP       '主机通讯TCP模块
     Public Shared TCPClientShow As ModbusTCP   '显示器通讯TCP模块
-    Public Shared TCPCloudClient As TCPClient  '云服务器通讯TCP模块
+    Public Shared TCPCloudClient As ModbusTCP  '云服务器通讯TCP模块
 
 #Region "全局变量"
 

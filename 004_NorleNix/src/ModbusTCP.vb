@@ -308,6 +308,46 @@ Public Class ModbusTCP
         End If
     End Sub
 
+    ''' <summary>
+    ''' 写异步操作（原始数据，不加 Modbus 报文头，用于云服务器通讯）。
+    ''' 应答与请求等长，收到后放入 ReadData，ReadSuccess 置 True；等待应答期间 ReadData 为全 0。
+    ''' </summary>
+    ''' <param name="dataBuf"></param>
+    ''' <remarks></remarks>
+    Public Sub WriteAsyncData(ByVal dataBuf() As Byte)
+        ReadSuccess = False
+        If Not (tcpAsyCl Is Nothing) AndAlso tcpAsyCl.Connected Then
+            Try
+                While tcpAsyCl.Available <> 0 '将接收缓冲区的历史数据进行剔除
+                    Dim poll(tcpAsyCl.Available - 1) As Byte
+                    tcpAsyCl.Receive(poll)
+                End While
+                ReDim ReadData(dataBuf.Length - 1)
+                ReDim tcpSyncClBuffer(dataBuf.Length - 1)
+                tcpAsyCl.BeginSend(dataBuf, 0, dataBuf.Length, SocketFlags.None, New AsyncCallback(AddressOf OnSend), Nothing)
+                tcpAsyCl.BeginReceive(tcpSyncClBuffer, 0, tcpSyncClBuffer.Length, SocketFlags.None, AddressOf OnReceiveRaw, tcpAsyCl)
+            Catch ex As Exception
+                CallReturnInfo(&HFF, &HFF, 4)
+            End Try
+        End If
+    End Sub
+
+    Private Sub OnReceiveRaw(result As IAsyncResult)
+        Try
+            Dim client As Socket = DirectCast(result.AsyncState, Socket)
+            Dim n As Integer = client.EndReceive(result)
+            If n > 0 Then
+                Dim data(n - 1) As Byte
+                Array.Copy(tcpSyncClBuffer, data, n)
+                ReadData = data
+                ReadSuccess = True
+            End If
+        Catch ex As Exception
+            ReadSuccess = False
+            CallReturnInfo(&HFF, &HFF, 5)
+        End Try
+    End Sub
+
     Private Sub OnSend(result As IAsyncResult)
         If Not result.IsCompleted Then
             CallReturnInfo(&HFF, &HFF, 4)

@@ -181,6 +181,30 @@ Namespace My
                 Me("纠错率") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>  _
+        Public Property CloudIP() As String
+            Get
+                Return CType(Me("CloudIP"),String)
+            End Get
+            Set
+                Me("CloudIP") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("6000")>  _
+        Public Property CloudPort() As UShort
+            Get
+                Return CType(Me("CloudPort"),UShort)
+            End Get
+            Set
+                Me("CloudPort") = value
+            End Set
+        End Property
     End Class
 End Namespace
 
