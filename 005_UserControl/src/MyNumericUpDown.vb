@@ -1,0 +1,3 @@
+Public Class MyNumericUpDown
+    Inherits NumericUpDown
+End Class

@@ -1,0 +1,3 @@
+Public Class MyTrackBar
+    Inherits TrackBar
+End Class
