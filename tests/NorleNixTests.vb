@@ -1,0 +1,117 @@
+Imports System.IO
+Imports System.Reflection
+Imports NorleNix
+
+''' <summary>
+''' The shared library NorleNix: SharedFun's register conversions, the SM4 frame cipher behind
+''' NativeMethods, the cloud permission exchange over ModbusTCP, and the alarm pop-up.
+''' </summary>
+Public Class NorleNixTests
+
+    <Fact>
+    Public Sub SignedAndUnsignedConversionsFollowTwosComplement()
+        Assert.Equal(CShort(-1), SharedFun.Cint16(65535))
+        Assert.Equal(CShort(-32768), SharedFun.Cint16(32768))
+        Assert.Equal(CShort(32767), SharedFun.Cint16(32767))
+        Assert.Equal(CUShort(65535), SharedFun.Cuint16(-1))
+        Assert.Equal(CUShort(100), SharedFun.Cuint16(100))
+        Assert.Equal(-1, SharedFun.Cint32(4294967295UI))
+        Assert.Equal(2147483647, SharedFun.Cint32(2147483647UI))
+        Assert.Equal(4294967294UI, SharedFun.CUint32(-2))
+        Assert.True(SharedFun.BitUshortN(&H200, 9))
+        Assert.False(SharedFun.BitUshortN(&H200, 10))
+    End Sub
+
+    <Fact>
+    Public Sub CU16toInt32JoinsHighAndLowWords()
+        ' Two arguments (001's callers): signed.
+        Assert.Equal(-2, SharedFun.CU16toInt32(&HFFFF, &HFFFE))
+        Assert.Equal(65538, SharedFun.CU16toInt32(1, 2))
+        ' Three arguments (002/003): False is the signed reading, True the unsigned one (voltages).
+        Assert.Equal(-2, SharedFun.CU16toInt32(&HFFFF, &HFFFE, False))
+        Assert.Equal(65538, SharedFun.CU16toInt32(1, 2, True))
+        Assert.Equal(2147483647, SharedFun.CU16toInt32(&H7FFF, &HFFFF, True))
+        Assert.Equal(4294967294UI, SharedFun.CU16toUInt32(&HFFFF, &HFFFE))
+    End Sub
+
+    <Fact>
+    Public Sub GetDoubleNumCutsOrRounds()
+        Assert.Equal("195.5", SharedFun.GetDoubleNum(195.56, 1, SharedFun.Add_Cut.Cut))
+        Assert.Equal("195.5", SharedFun.GetDoubleNum(195.56, 1, SharedFun.Add_Cut.截去))
+        Assert.Equal("195.6", SharedFun.GetDoubleNum(195.56, 1, SharedFun.Add_Cut.Add_Value))
+        ' 0.3 * 3 is 0.8999999999999999 in binary; the cut must not lose the last digit.
+        Assert.Equal("0.9", SharedFun.GetDoubleNum(0.3 * 3, 1, SharedFun.Add_Cut.Cut))
+        Assert.Equal("-1.2", SharedFun.GetDoubleNum(-1.25, 1, SharedFun.Add_Cut.Cut))
+        Assert.Equal("47.50", SharedFun.GetDoubleNum(50.0 * 950 / 1000, 2, SharedFun.Add_Cut.Add_Value))
+        Assert.Equal("75", SharedFun.GetDoubleNum(75.9, 0, SharedFun.Add_Cut.Cut))
+    End Sub
+
+    <Fact>
+    Public Sub Sm4EncodeIsTurnedBackByDecode()
+        ' A read request (function 3, 10 registers from 200) and a frame of exactly one block.
+        For Each frame As Byte() In {New Byte() {0, 3, 0, 0, 0, 6, 1, 3, 0, 200, 0, 10},
+                                     New Byte() {1, 3, 20, 0, 1, 2, 3, 4, 5, 6, 7, 8, 9, 10, 11, 12, 13}.Take(16).ToArray()}
+            Dim coded() As Byte = NativeMethods.encode(frame)
+            Assert.Equal((frame.Length \ 16 + 1) * 16, coded.Length)
+            Assert.NotEqual(frame, coded.Take(frame.Length).ToArray())
+            Assert.Equal(frame, NativeMethods.decode(coded, frame.Length))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub CloudGrantsUpToTheLevelInItsSettingsFile()
+        Dim settings As String = Path.GetTempFileName()
+        File.WriteAllText(settings, "1" & vbLf)
+        Dim port As Integer = 47000 + Process.GetCurrentProcess().Id Mod 1000
+        Dim dir As String = Path.GetDirectoryName(New Uri(GetType(NorleNixTests).Assembly.CodeBase).LocalPath)
+        Dim cloud As Process = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(dir, "Cloud.exe") & """ " & port & " """ & settings & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim client As New ModbusTCP("127.0.0.1", port)
+        Try
+            Assert.Contains("listening", cloud.StandardOutput.ReadLine())
+            client.Connect()
+            Assert.True(WaitFor(Function() client.Connected))
+            ' _QXLX: 0 read config, 1 write config, 2 control.
+            For Each item In {({0, 1}), ({1, 1}), ({2, 0})}
+                client.WriteAsyncData(New Byte() {254, CByte(item(0))})
+                Assert.True(WaitFor(Function() client.ReadSuccess))
+                Assert.Equal(New Byte() {254, CByte(item(1))}, client.ReadData)
+            Next
+        Finally
+            client.DisConnect()
+            cloud.Kill()
+            cloud.WaitForExit(3000)
+            File.Delete(settings)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub WarningShowsTheAlarmAndHidesWhenItClears()
+        Dim saved As Common._Language = Common.Language
+        Dim f As New FrmWarning
+        Try
+            Common.Language = Common._Language.英文
+            Common.AlarmType = Common._AlarmType.警告
+            f.Show()
+            Assert.True(Common.warnFrmShow)
+            Assert.Contains(f.Controls.Cast(Of Control)(), Function(c) c.Text = "Warning")
+            Common.AlarmType = Common._AlarmType.无报警
+            Assert.True(WaitFor(Function() Not f.Visible))
+            Assert.False(Common.warnFrmShow)
+        Finally
+            Common.Language = saved
+            f.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>Pumps messages until the condition holds, for at most 3 s.</summary>
+    Private Shared Function WaitFor(ByVal condition As Func(Of Boolean)) As Boolean
+        Dim start As DateTime = DateTime.Now
+        While Not condition()
+            If DateTime.Now.Subtract(start).TotalSeconds > 3 Then Return False
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+        Return True
+    End Function
+
+End Class
