@@ -25,30 +25,30 @@ Partial Class Frm_PLC_Function
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Frm_PLC_Function))
         Me.TabControl1 = New System.Windows.Forms.TabControl
         Me.TabPage1 = New System.Windows.Forms.TabPage
-        Me.UC_PLC_Function4 = New HGM9X00.UC_PLC_Function
-        Me.UC_PLC_Function3 = New HGM9X00.UC_PLC_Function
-        Me.UC_PLC_Function2 = New HGM9X00.UC_PLC_Function
-        Me.UC_PLC_Function1 = New HGM9X00.UC_PLC_Function
+        Me.UC_PLC_Function4 = New UC_PLC_Function
+        Me.UC_PLC_Function3 = New UC_PLC_Function
+        Me.UC_PLC_Function2 = New UC_PLC_Function
+        Me.UC_PLC_Function1 = New UC_PLC_Function
         Me.TabPage2 = New System.Windows.Forms.TabPage
-        Me.UC_PLC_Function8 = New HGM9X00.UC_PLC_Function
-        Me.UC_PLC_Function7 = New HGM9X00.UC_PLC_Function
-        Me.UC_PLC_Function6 = New HGM9X00.UC_PLC_Function
-        Me.UC_PLC_Function5 = New HGM9X00.UC_PLC_Function
+        Me.UC_PLC_Function8 = New UC_PLC_Function
+        Me.UC_PLC_Function7 = New UC_PLC_Function
+        Me.UC_PLC_Function6 = New UC_PLC_Function
+        Me.UC_PLC_Function5 = New UC_PLC_Function
         Me.TabPage3 = New System.Windows.Forms.TabPage
-        Me.UC_PLC_Function12 = New HGM9X00.UC_PLC_Function
-        Me.UC_PLC_Function11 = New HGM9X00.UC_PLC_Function
-        Me.UC_PLC_Function10 = New HGM9X00.UC_PLC_Function
-        Me.UC_PLC_Function9 = New HGM9X00.UC_PLC_Function
+        Me.UC_PLC_Function12 = New UC_PLC_Function
+        Me.UC_PLC_Function11 = New UC_PLC_Function
+        Me.UC_PLC_Function10 = New UC_PLC_Function
+        Me.UC_PLC_Function9 = New UC_PLC_Function
         Me.TabPage4 = New System.Windows.Forms.TabPage
-        Me.UC_PLC_Function16 = New HGM9X00.UC_PLC_Function
-        Me.UC_PLC_Function15 = New HGM9X00.UC_PLC_Function
-        Me.UC_PLC_Function14 = New HGM9X00.UC_PLC_Function
-        Me.UC_PLC_Function13 = New HGM9X00.UC_PLC_Function
+        Me.UC_PLC_Function16 = New UC_PLC_Function
+        Me.UC_PLC_Function15 = New UC_PLC_Function
+        Me.UC_PLC_Function14 = New UC_PLC_Function
+        Me.UC_PLC_Function13 = New UC_PLC_Function
         Me.TabPage5 = New System.Windows.Forms.TabPage
-        Me.UC_PLC_Function20 = New HGM9X00.UC_PLC_Function
-        Me.UC_PLC_Function19 = New HGM9X00.UC_PLC_Function
-        Me.UC_PLC_Function18 = New HGM9X00.UC_PLC_Function
-        Me.UC_PLC_Function17 = New HGM9X00.UC_PLC_Function
+        Me.UC_PLC_Function20 = New UC_PLC_Function
+        Me.UC_PLC_Function19 = New UC_PLC_Function
+        Me.UC_PLC_Function18 = New UC_PLC_Function
+        Me.UC_PLC_Function17 = New UC_PLC_Function
         Me.Button1 = New System.Windows.Forms.Button
         Me.Button2 = New System.Windows.Forms.Button
         Me.TabControl1.SuspendLayout()
@@ -352,26 +352,26 @@ Partial Class Frm_PLC_Function
     Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
     Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
     Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
-    Friend WithEvents UC_PLC_Function1 As HGM9X00.UC_PLC_Function
-    Friend WithEvents UC_PLC_Function4 As HGM9X00.UC_PLC_Function
-    Friend WithEvents UC_PLC_Function3 As HGM9X00.UC_PLC_Function
-    Friend WithEvents UC_PLC_Function2 As HGM9X00.UC_PLC_Function
+    Friend WithEvents UC_PLC_Function1 As UC_PLC_Function
+    Friend WithEvents UC_PLC_Function4 As UC_PLC_Function
+    Friend WithEvents UC_PLC_Function3 As UC_PLC_Function
+    Friend WithEvents UC_PLC_Function2 As UC_PLC_Function
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Button2 As System.Windows.Forms.Button
-    Friend WithEvents UC_PLC_Function8 As HGM9X00.UC_PLC_Function
-    Friend WithEvents UC_PLC_Function7 As HGM9X00.UC_PLC_Function
-    Friend WithEvents UC_PLC_Function6 As HGM9X00.UC_PLC_Function
-    Friend WithEvents UC_PLC_Function5 As HGM9X00.UC_PLC_Function
-    Friend WithEvents UC_PLC_Function12 As HGM9X00.UC_PLC_Function
-    Friend WithEvents UC_PLC_Function11 As HGM9X00.UC_PLC_Function
-    Friend WithEvents UC_PLC_Function10 As HGM9X00.UC_PLC_Function
-    Friend WithEvents UC_PLC_Function9 As HGM9X00.UC_PLC_Function
-    Friend WithEvents UC_PLC_Function16 As HGM9X00.UC_PLC_Function
-    Friend WithEvents UC_PLC_Function15 As HGM9X00.UC_PLC_Function
-    Friend WithEvents UC_PLC_Function14 As HGM9X00.UC_PLC_Function
-    Friend WithEvents UC_PLC_Function13 As HGM9X00.UC_PLC_Function
-    Friend WithEvents UC_PLC_Function20 As HGM9X00.UC_PLC_Function
-    Friend WithEvents UC_PLC_Function19 As HGM9X00.UC_PLC_Function
-    Friend WithEvents UC_PLC_Function18 As HGM9X00.UC_PLC_Function
-    Friend WithEvents UC_PLC_Function17 As HGM9X00.UC_PLC_Function
+    Friend WithEvents UC_PLC_Function8 As UC_PLC_Function
+    Friend WithEvents UC_PLC_Function7 As UC_PLC_Function
+    Friend WithEvents UC_PLC_Function6 As UC_PLC_Function
+    Friend WithEvents UC_PLC_Function5 As UC_PLC_Function
+    Friend WithEvents UC_PLC_Function12 As UC_PLC_Function
+    Friend WithEvents UC_PLC_Function11 As UC_PLC_Function
+    Friend WithEvents UC_PLC_Function10 As UC_PLC_Function
+    Friend WithEvents UC_PLC_Function9 As UC_PLC_Function
+    Friend WithEvents UC_PLC_Function16 As UC_PLC_Function
+    Friend WithEvents UC_PLC_Function15 As UC_PLC_Function
+    Friend WithEvents UC_PLC_Function14 As UC_PLC_Function
+    Friend WithEvents UC_PLC_Function13 As UC_PLC_Function
+    Friend WithEvents UC_PLC_Function20 As UC_PLC_Function
+    Friend WithEvents UC_PLC_Function19 As UC_PLC_Function
+    Friend WithEvents UC_PLC_Function18 As UC_PLC_Function
+    Friend WithEvents UC_PLC_Function17 As UC_PLC_Function
 End Class

@@ -20,19 +20,19 @@ Public Class Frm_PLC_Function
         UC_Funs = New UC_PLC_Function(19) {UC_PLC_Function1, UC_PLC_Function2, UC_PLC_Function3, UC_PLC_Function4, UC_PLC_Function5, UC_PLC_Function6, UC_PLC_Function7, UC_PLC_Function8, UC_PLC_Function9, UC_PLC_Function10, UC_PLC_Function11, UC_PLC_Function12, UC_PLC_Function13, UC_PLC_Function14, UC_PLC_Function15, UC_PLC_Function16, UC_PLC_Function17, UC_PLC_Function18, UC_PLC_Function19, UC_PLC_Function20}
 
         For Each uc As UC_PLC_Function In UC_Funs
-            ' InitValue(1) picks the language: 0 gives Simplified Chinese, 2 gives Traditional
+            ' NorleNix.Common.Language picks the language: 0 gives Simplified Chinese, 2 gives Traditional
             ' Chinese, and any other value gives English. The same test is repeated below for the
             ' form captions, so both places must change together.
-            If (InitValue(1) = 0) Then
+            If (NorleNix.Common.Language = 0) Then
                 'Chinese
                 uc.ComboBox1.Items.Clear()
-                uc.ComboBox1.Items.AddRange(ConfigControl.Input_C)
+                uc.ComboBox1.Items.AddRange(ParaSet_HPM6.Input_C)
                 uc.ComboBox2.Items.Clear()
                 uc.ComboBox2.Items.AddRange(InputAv_C)
                 uc.ComboBox3.Items.Clear()
-                uc.ComboBox3.Items.AddRange(Action_C)
+                uc.ComboBox3.Items.AddRange(ActionAlarm_C)
                 uc.ComboBox4.Items.Clear()
-                uc.ComboBox4.Items.AddRange(InputRanage_C)
+                uc.ComboBox4.Items.AddRange(ActionAlarmRange_C)
 
                 uc.Label1.Text = "功能"
                 uc.Label2.Text = "极性"
@@ -40,16 +40,16 @@ Public Class Frm_PLC_Function
                 uc.Label4.Text = "报警"
                 uc.Label5.Text = "显示内容"
                 uc.Label6.Text = "延时"
-            ElseIf (InitValue(1) = 2) Then
+            ElseIf (NorleNix.Common.Language = 2) Then
                 'Chinese
                 uc.ComboBox1.Items.Clear()
-                uc.ComboBox1.Items.AddRange(ConfigControl.Input_TW)
+                uc.ComboBox1.Items.AddRange(ParaSet_HPM6.Input_TW)
                 uc.ComboBox2.Items.Clear()
                 uc.ComboBox2.Items.AddRange(InputAv_TW)
                 uc.ComboBox3.Items.Clear()
-                uc.ComboBox3.Items.AddRange(Action_TW)
+                uc.ComboBox3.Items.AddRange(ActionAlarm_TW)
                 uc.ComboBox4.Items.Clear()
-                uc.ComboBox4.Items.AddRange(InputRanage_TW)
+                uc.ComboBox4.Items.AddRange(ActionAlarmRange_TW)
 
                 uc.Label1.Text = "功能"
                 uc.Label2.Text = "極性"
@@ -60,13 +60,13 @@ Public Class Frm_PLC_Function
             Else
                 'Eng
                 uc.ComboBox1.Items.Clear()
-                uc.ComboBox1.Items.AddRange(ConfigControl.Input_E)
+                uc.ComboBox1.Items.AddRange(ParaSet_HPM6.Input_E)
                 uc.ComboBox2.Items.Clear()
                 uc.ComboBox2.Items.AddRange(InputAv_E)
                 uc.ComboBox3.Items.Clear()
-                uc.ComboBox3.Items.AddRange(Action_E)
+                uc.ComboBox3.Items.AddRange(ActionAlarm_E)
                 uc.ComboBox4.Items.Clear()
-                uc.ComboBox4.Items.AddRange(InputRanage_E)
+                uc.ComboBox4.Items.AddRange(ActionAlarmRange_E)
 
                 uc.Label1.Text = "Function"
                 uc.Label2.Text = "Polarity"
@@ -80,7 +80,7 @@ Public Class Frm_PLC_Function
 
 
 
-        If (InitValue(1) = 0) Then
+        If (NorleNix.Common.Language = 0) Then
             'Chinese
 
             Me.Text = "功能函数"
@@ -94,7 +94,7 @@ Public Class Frm_PLC_Function
             Me.Button1.Text = "确定"
             Me.Button2.Text = "取消"
 
-        ElseIf (InitValue(1) = 2) Then
+        ElseIf (NorleNix.Common.Language = 2) Then
             'Chinese
 
             Me.Text = "功能函數"

@@ -44,6 +44,28 @@ Public Enum Enum_NodeConditionType As Byte '叶子节点的类型
     Parameter
     CycleTimer
     CommRT
+    ' The same codes under the names 003's files use.
+    输出标签 = Flag
+    计数器 = Counter
+    定时器 = Timer
+    实时仪表值 = Instrument
+    变量 = Variable
+    时间段 = Time
+    星期 = DayOfWeek
+    月份中的日期 = DayOfMonth
+    月份中的周数 = WeekInMonth
+    一年中的月份 = Month
+    一年中的年份 = Year
+    按键 = ButtonPress
+    参数设置 = Parameter
+    周期定时器 = CycleTimer
+    实时通讯 = CommRT
+    ' ... and those of 001's Mod_PLCReadWrite.
+    DIN = Flag
+    MiddleVariable = Variable
+    Week = DayOfWeek
+    Day = DayOfMonth
+    Buttons = ButtonPress
 End Enum
 
 
@@ -76,6 +98,34 @@ Public Enum Enum_OutType As Byte
     Parameter
     CycleTimer
     CommRT
+    ' The same codes under the names of the row encoder (Frm_PLC.WriteValue) ...
+    Flag_Out = SetFlag
+    Flag_h_Out = ResetFlag
+    Flag_l_Out = ToggleFlag
+    Flag_p_Out = DriveFlag
+    Count_Reset_Out = IncrementCounter
+    Count_Add_Lose_Out = DecrementCounter
+    Count_Flip_Filp_Out = ResetCounter
+    Timer_Out = TimerDelay
+    Function_Out = TriggerFunction
+    Alarm_Code_Out = ResetAlarm
+    Write_ParaBuffer = Parameter
+    CycleTimer_Out = CycleTimer
+    Hpm6_Fun = CommRT
+    ' ... and of PLC_User_Head.OUTNodetoArr.
+    Output = SetFlag
+    Memory = ResetFlag
+    Alarm = ToggleFlag
+    Warning = DriveFlag
+    RuningCounter = IncrementCounter
+    PowerOnCounter = DecrementCounter
+    OnOffCounter = ResetCounter
+    Timer = TimerDelay
+    [Function] = TriggerFunction
+    Alarm_Shutdown = ResetAlarm
+    ParaWrite = Parameter
+    ClearOut = CycleTimer
+    ClearCounter = CommRT
 End Enum
 
 ''' <summary>

@@ -60,7 +60,7 @@ Partial Class Frm_PLC_Condition
         Me.DPT_Duration = New System.Windows.Forms.DateTimePicker()
         Me.DTP_Start = New System.Windows.Forms.DateTimePicker()
         Me.Pnl_Day = New System.Windows.Forms.Panel()
-        Me.CboChkList1 = New HPM6_PPU.CboChkList()
+        Me.CboChkList1 = New CboChkList()
         Me.Lbl_Day = New System.Windows.Forms.Label()
         Me.Panel4 = New System.Windows.Forms.Panel()
         Me.Btn_Cancel = New System.Windows.Forms.Button()
@@ -453,7 +453,7 @@ Partial Class Frm_PLC_Condition
     Friend WithEvents DPT_Duration As System.Windows.Forms.DateTimePicker
     Friend WithEvents Pnl_Day As System.Windows.Forms.Panel
     Friend WithEvents Lbl_Day As System.Windows.Forms.Label
-    Friend WithEvents CboChkList1 As HPM6_PPU.CboChkList
+    Friend WithEvents CboChkList1 As CboChkList
     Friend WithEvents Panel4 As System.Windows.Forms.Panel
     Friend WithEvents Btn_Cancel As System.Windows.Forms.Button
     Friend WithEvents Btn_OK As System.Windows.Forms.Button

@@ -73,13 +73,13 @@ Public Class Frm_PLC_Condition
                 If EditNode.Source >= 500 Then
                     If Common.Language = 0 Then
                         Lbl_Source.Text = "输出口"
-                        Cbo_Source.Items.AddRange(ParaSet_HPM6_PPU.Output_C)
+                        Cbo_Source.Items.AddRange(ParaSet_HPM6.Output_C)
                     ElseIf Common.Language = 2 Then
                         Lbl_Source.Text = "輸出口"
-                        Cbo_Source.Items.AddRange(ParaSet_HPM6_PPU.Output_TW)
+                        Cbo_Source.Items.AddRange(ParaSet_HPM6.Output_TW)
                     Else
                         Lbl_Source.Text = "Source"
-                        Cbo_Source.Items.AddRange(ParaSet_HPM6_PPU.Output_E)
+                        Cbo_Source.Items.AddRange(ParaSet_HPM6.Output_E)
                     End If
                     ' Setting Checked raises CheckedChanged only when the state actually changes.
                     ' That handler reloads Cbo_Source and selects index 0. This makes two rules:
@@ -97,13 +97,13 @@ Public Class Frm_PLC_Condition
                 Else
                     If Common.Language = 0 Then
                         Lbl_Source.Text = "输出口"
-                        Cbo_Source.Items.AddRange(ParaSet_HPM6_PPU.OutputAlarm_C)
+                        Cbo_Source.Items.AddRange(ParaSet_HPM6.OutputAlarm_C)
                     ElseIf Common.Language = 2 Then
                         Lbl_Source.Text = "輸出口"
-                        Cbo_Source.Items.AddRange(ParaSet_HPM6_PPU.OutputAlarm_TW)
+                        Cbo_Source.Items.AddRange(ParaSet_HPM6.OutputAlarm_TW)
                     Else
                         Lbl_Source.Text = "Source"
-                        Cbo_Source.Items.AddRange(ParaSet_HPM6_PPU.OutputAlarm_E)
+                        Cbo_Source.Items.AddRange(ParaSet_HPM6.OutputAlarm_E)
                     End If
                     ' As in the function branch, this can reload the alarm list and select 0, so
                     ' the saved index is applied after it.
@@ -157,7 +157,7 @@ Public Class Frm_PLC_Condition
                 Pnl_Instrumentation.Visible = True
                 Pnl_Test.Visible = True
                 Pnl_Value.Visible = True
-                Common_HPM6_PPU.AddComboItem(Cbo_Instrumentation, _
+                Common_HPM6.AddComboItem(Cbo_Instrumentation, _
                 PLC_Define.Str_Instrument_HGM9420N_C, _
                 PLC_Define.Str_Instrument_HGM9420N_TW, _
                 PLC_Define.Str_Instrument_HGM9420N_E)
@@ -208,7 +208,7 @@ Public Class Frm_PLC_Condition
                             ' value of 1 or 2 means one decimal place, with a factor of 10. A
                             ' value of 3, 4 or anything else means whole numbers. The branches in
                             ' Btn_OK_Click and in the instrument handler test the same entry.
-                            If Define_HPM6_PPU.BigConfig_1650.ConfigList(0).IndataValue = 1 Or Define_HPM6_PPU.BigConfig_1650.ConfigList(0).IndataValue = 2 Then
+                            If Define_HPM6.BigConfig_1650.ConfigList(0).IndataValue = 1 Or Define_HPM6.BigConfig_1650.ConfigList(0).IndataValue = 2 Then
                                 '功率小数点
                                 Nud_Value1.DecimalPlaces = 1
                                 Nud_Value1.Increment = 0.1
@@ -216,7 +216,7 @@ Public Class Frm_PLC_Condition
                                 Nud_Value2.Increment = 0.1
                                 Nud_Value1.Value = EditNode.Operator_Value1 / 10
                                 Nud_Value2.Value = EditNode.Operator_Value2 / 10
-                            ElseIf Define_HPM6_PPU.BigConfig_1650.ConfigList(0).IndataValue = 3 Or Define_HPM6_PPU.BigConfig_1650.ConfigList(0).IndataValue = 4 Then
+                            ElseIf Define_HPM6.BigConfig_1650.ConfigList(0).IndataValue = 3 Or Define_HPM6.BigConfig_1650.ConfigList(0).IndataValue = 4 Then
                                 '功率小数点
                                 Nud_Value1.DecimalPlaces = 0
                                 Nud_Value1.Increment = 1
@@ -235,7 +235,7 @@ Public Class Frm_PLC_Condition
                         Case 64
                             ' This is the same rule as index 63, but it reads configuration entry
                             ' 43 instead of entry 0.
-                            If Define_HPM6_PPU.BigConfig_1650.ConfigList(43).IndataValue = 1 Or Define_HPM6_PPU.BigConfig_1650.ConfigList(43).IndataValue = 2 Then
+                            If Define_HPM6.BigConfig_1650.ConfigList(43).IndataValue = 1 Or Define_HPM6.BigConfig_1650.ConfigList(43).IndataValue = 2 Then
                                 '功率小数点
                                 Nud_Value1.DecimalPlaces = 1
                                 Nud_Value1.Increment = 0.1
@@ -243,7 +243,7 @@ Public Class Frm_PLC_Condition
                                 Nud_Value2.Increment = 0.1
                                 Nud_Value1.Value = EditNode.Operator_Value1 / 10
                                 Nud_Value2.Value = EditNode.Operator_Value2 / 10
-                            ElseIf Define_HPM6_PPU.BigConfig_1650.ConfigList(43).IndataValue = 3 Or Define_HPM6_PPU.BigConfig_1650.ConfigList(43).IndataValue = 4 Then
+                            ElseIf Define_HPM6.BigConfig_1650.ConfigList(43).IndataValue = 3 Or Define_HPM6.BigConfig_1650.ConfigList(43).IndataValue = 4 Then
                                 '功率小数点
                                 Nud_Value1.DecimalPlaces = 0
                                 Nud_Value1.Increment = 1
@@ -632,21 +632,21 @@ Public Class Frm_PLC_Condition
                     If Common.Language = 0 Then
                         ' The label is looked up before any offset is added, so the index here is
                         ' a direct position in the alarm list.
-                        EditNode.LblTop.Text = ParaSet_HPM6_PPU.OutputAlarm_C(EditNode.Source)
+                        EditNode.LblTop.Text = ParaSet_HPM6.OutputAlarm_C(EditNode.Source)
                     ElseIf Common.Language = 2 Then
-                        EditNode.LblTop.Text = ParaSet_HPM6_PPU.OutputAlarm_TW(EditNode.Source)
+                        EditNode.LblTop.Text = ParaSet_HPM6.OutputAlarm_TW(EditNode.Source)
                     Else
-                        EditNode.LblTop.Text = ParaSet_HPM6_PPU.OutputAlarm_E(EditNode.Source)
+                        EditNode.LblTop.Text = ParaSet_HPM6.OutputAlarm_E(EditNode.Source)
                     End If
                     EditNode.LblBottom.Visible = False
                 ElseIf RadioButton2.Checked Then
                     EditNode.Source = Cbo_Source.SelectedIndex
                     If Common.Language = 0 Then
-                        EditNode.LblTop.Text = ParaSet_HPM6_PPU.Output_C(EditNode.Source)
+                        EditNode.LblTop.Text = ParaSet_HPM6.Output_C(EditNode.Source)
                     ElseIf Common.Language = 2 Then
-                        EditNode.LblTop.Text = ParaSet_HPM6_PPU.Output_TW(EditNode.Source)
+                        EditNode.LblTop.Text = ParaSet_HPM6.Output_TW(EditNode.Source)
                     Else
-                        EditNode.LblTop.Text = ParaSet_HPM6_PPU.Output_E(EditNode.Source)
+                        EditNode.LblTop.Text = ParaSet_HPM6.Output_E(EditNode.Source)
                     End If
                     ' The label above was looked up with the raw index. Only now is 500 added,
                     ' which marks the source as a function output rather than an alarm output.
@@ -689,10 +689,10 @@ Public Class Frm_PLC_Condition
                             EditNode.Operator_Value1 = Nud_Value1.Value * 100
                             EditNode.Operator_Value2 = Nud_Value2.Value * 100
                         Case 63
-                            If Define_HPM6_PPU.BigConfig_1650.ConfigList(0).IndataValue = 1 Or Define_HPM6_PPU.BigConfig_1650.ConfigList(0).IndataValue = 2 Then
+                            If Define_HPM6.BigConfig_1650.ConfigList(0).IndataValue = 1 Or Define_HPM6.BigConfig_1650.ConfigList(0).IndataValue = 2 Then
                                 EditNode.Operator_Value1 = Nud_Value1.Value * 10
                                 EditNode.Operator_Value2 = Nud_Value2.Value * 10
-                            ElseIf Define_HPM6_PPU.BigConfig_1650.ConfigList(0).IndataValue = 3 Or Define_HPM6_PPU.BigConfig_1650.ConfigList(0).IndataValue = 4 Then
+                            ElseIf Define_HPM6.BigConfig_1650.ConfigList(0).IndataValue = 3 Or Define_HPM6.BigConfig_1650.ConfigList(0).IndataValue = 4 Then
                                 EditNode.Operator_Value1 = Nud_Value1.Value
                                 EditNode.Operator_Value2 = Nud_Value2.Value
                             Else
@@ -700,10 +700,10 @@ Public Class Frm_PLC_Condition
                                 EditNode.Operator_Value2 = Nud_Value2.Value
                             End If
                         Case 64
-                            If Define_HPM6_PPU.BigConfig_1650.ConfigList(43).IndataValue = 1 Or Define_HPM6_PPU.BigConfig_1650.ConfigList(43).IndataValue = 2 Then
+                            If Define_HPM6.BigConfig_1650.ConfigList(43).IndataValue = 1 Or Define_HPM6.BigConfig_1650.ConfigList(43).IndataValue = 2 Then
                                 EditNode.Operator_Value1 = Nud_Value1.Value * 10
                                 EditNode.Operator_Value2 = Nud_Value2.Value * 10
-                            ElseIf Define_HPM6_PPU.BigConfig_1650.ConfigList(43).IndataValue = 3 Or Define_HPM6_PPU.BigConfig_1650.ConfigList(43).IndataValue = 4 Then
+                            ElseIf Define_HPM6.BigConfig_1650.ConfigList(43).IndataValue = 3 Or Define_HPM6.BigConfig_1650.ConfigList(43).IndataValue = 4 Then
                                 EditNode.Operator_Value1 = Nud_Value1.Value
                                 EditNode.Operator_Value2 = Nud_Value2.Value
                             Else
@@ -1284,7 +1284,7 @@ Public Class Frm_PLC_Condition
                 Lbl_Value2_View.Text = Nud_Value2.Value
 
                 '按配置决定小数位和单位
-                If Define_HPM6_PPU.BigConfig_1650.ConfigList(0).IndataValue = 1 Then
+                If Define_HPM6.BigConfig_1650.ConfigList(0).IndataValue = 1 Then
                     Nud_Value1.DecimalPlaces = 1
                     Nud_Value1.Increment = 0.1
 
@@ -1293,7 +1293,7 @@ Public Class Frm_PLC_Condition
 
                     Lbl_Value1_View.Text = Nud_Value1.Value & "kW"
                     Lbl_Value2_View.Text = Nud_Value2.Value & "kW"
-                ElseIf Define_HPM6_PPU.BigConfig_1650.ConfigList(0).IndataValue = 2 Then
+                ElseIf Define_HPM6.BigConfig_1650.ConfigList(0).IndataValue = 2 Then
                     Nud_Value1.DecimalPlaces = 1
                     Nud_Value1.Increment = 0.1
 
@@ -1302,10 +1302,10 @@ Public Class Frm_PLC_Condition
 
                     Lbl_Value1_View.Text = Nud_Value1.Value & "kvar"
                     Lbl_Value2_View.Text = Nud_Value2.Value & "kvar"
-                ElseIf Define_HPM6_PPU.BigConfig_1650.ConfigList(0).IndataValue = 3 Then
+                ElseIf Define_HPM6.BigConfig_1650.ConfigList(0).IndataValue = 3 Then
                     Lbl_Value1_View.Text = Nud_Value1.Value & "kW/kVA"
                     Lbl_Value2_View.Text = Nud_Value2.Value & "kW/kVA"
-                ElseIf Define_HPM6_PPU.BigConfig_1650.ConfigList(0).IndataValue = 4 Then
+                ElseIf Define_HPM6.BigConfig_1650.ConfigList(0).IndataValue = 4 Then
                     Lbl_Value1_View.Text = Nud_Value1.Value & "℃"
                     Lbl_Value2_View.Text = Nud_Value2.Value & "℃"
                 End If
@@ -1327,7 +1327,7 @@ Public Class Frm_PLC_Condition
                 Lbl_Value2_View.Text = Nud_Value2.Value
 
                 '按配置决定小数位和单位
-                If Define_HPM6_PPU.BigConfig_1650.ConfigList(43).IndataValue = 1 Then
+                If Define_HPM6.BigConfig_1650.ConfigList(43).IndataValue = 1 Then
                     Nud_Value1.DecimalPlaces = 1
                     Nud_Value1.Increment = 0.1
 
@@ -1336,7 +1336,7 @@ Public Class Frm_PLC_Condition
 
                     Lbl_Value1_View.Text = Nud_Value1.Value & "kW"
                     Lbl_Value2_View.Text = Nud_Value2.Value & "kW"
-                ElseIf Define_HPM6_PPU.BigConfig_1650.ConfigList(43).IndataValue = 2 Then
+                ElseIf Define_HPM6.BigConfig_1650.ConfigList(43).IndataValue = 2 Then
                     Nud_Value1.DecimalPlaces = 1
                     Nud_Value1.Increment = 0.1
 
@@ -1345,10 +1345,10 @@ Public Class Frm_PLC_Condition
 
                     Lbl_Value1_View.Text = Nud_Value1.Value & "kvar"
                     Lbl_Value2_View.Text = Nud_Value2.Value & "kvar"
-                ElseIf Define_HPM6_PPU.BigConfig_1650.ConfigList(43).IndataValue = 3 Then
+                ElseIf Define_HPM6.BigConfig_1650.ConfigList(43).IndataValue = 3 Then
                     Lbl_Value1_View.Text = Nud_Value1.Value & "kW/kVA"
                     Lbl_Value2_View.Text = Nud_Value2.Value & "kW/kVA"
-                ElseIf Define_HPM6_PPU.BigConfig_1650.ConfigList(43).IndataValue = 4 Then
+                ElseIf Define_HPM6.BigConfig_1650.ConfigList(43).IndataValue = 4 Then
                     Lbl_Value1_View.Text = Nud_Value1.Value & "℃"
                     Lbl_Value2_View.Text = Nud_Value2.Value & "℃"
                 End If
@@ -1368,8 +1368,8 @@ Public Class Frm_PLC_Condition
 
                 ' States are shown as the number followed by a name looked up by that number in
                 ' the language's state list. The Maximum of 10 limits that lookup index.
-                Lbl_Value1_View.Text = Format(Nud_Value1.Value, "0") & " " & Common_HPM6_PPU.GetLanString(CInt(Nud_Value1.Value), ParaSet_HPM6_PPU.GB1State_C, ParaSet_HPM6_PPU.GB1State_TW, ParaSet_HPM6_PPU.GB1State_E)
-                Lbl_Value2_View.Text = Format(Nud_Value2.Value, "0") & " " & Common_HPM6_PPU.GetLanString(CInt(Nud_Value2.Value), ParaSet_HPM6_PPU.GB1State_C, ParaSet_HPM6_PPU.GB1State_TW, ParaSet_HPM6_PPU.GB1State_E)
+                Lbl_Value1_View.Text = Format(Nud_Value1.Value, "0") & " " & Common_HPM6.GetLanString(CInt(Nud_Value1.Value), ParaSet_HPM6.GB1State_C, ParaSet_HPM6.GB1State_TW, ParaSet_HPM6.GB1State_E)
+                Lbl_Value2_View.Text = Format(Nud_Value2.Value, "0") & " " & Common_HPM6.GetLanString(CInt(Nud_Value2.Value), ParaSet_HPM6.GB1State_C, ParaSet_HPM6.GB1State_TW, ParaSet_HPM6.GB1State_E)
 
             Case 39 '断路器状态
 
@@ -1387,8 +1387,8 @@ Public Class Frm_PLC_Condition
                 Nud_Value2.Maximum = Nud_Value1.Maximum
 
 
-                Lbl_Value1_View.Text = Format(Nud_Value1.Value, "0") & " " & Common_HPM6_PPU.GetLanString(CInt(Nud_Value1.Value), ParaSet_HPM6_PPU.SystemState_C, ParaSet_HPM6_PPU.SystemState_TW, ParaSet_HPM6_PPU.SystemState_E)
-                Lbl_Value2_View.Text = Format(Nud_Value2.Value, "0") & " " & Common_HPM6_PPU.GetLanString(CInt(Nud_Value2.Value), ParaSet_HPM6_PPU.SystemState_C, ParaSet_HPM6_PPU.SystemState_TW, ParaSet_HPM6_PPU.SystemState_E)
+                Lbl_Value1_View.Text = Format(Nud_Value1.Value, "0") & " " & Common_HPM6.GetLanString(CInt(Nud_Value1.Value), ParaSet_HPM6.SystemState_C, ParaSet_HPM6.SystemState_TW, ParaSet_HPM6.SystemState_E)
+                Lbl_Value2_View.Text = Format(Nud_Value2.Value, "0") & " " & Common_HPM6.GetLanString(CInt(Nud_Value2.Value), ParaSet_HPM6.SystemState_C, ParaSet_HPM6.SystemState_TW, ParaSet_HPM6.SystemState_E)
         End Select
     End Sub
 
@@ -1414,12 +1414,12 @@ Public Class Frm_PLC_Condition
         ' overwritten with the state name.
         If Cbo_Instrumentation.SelectedIndex = 38 Then
             '系统状态
-            Lbl_Value1_View.Text = Format(Nud_Value1.Value, "0") & " " & Common_HPM6_PPU.GetLanString(CInt(Nud_Value1.Value), ParaSet_HPM6_PPU.GB1State_C, ParaSet_HPM6_PPU.GB1State_TW, ParaSet_HPM6_PPU.GB1State_E)
-            Lbl_Value2_View.Text = Format(Nud_Value2.Value, "0") & " " & Common_HPM6_PPU.GetLanString(CInt(Nud_Value2.Value), ParaSet_HPM6_PPU.GB1State_C, ParaSet_HPM6_PPU.GB1State_TW, ParaSet_HPM6_PPU.GB1State_E)
+            Lbl_Value1_View.Text = Format(Nud_Value1.Value, "0") & " " & Common_HPM6.GetLanString(CInt(Nud_Value1.Value), ParaSet_HPM6.GB1State_C, ParaSet_HPM6.GB1State_TW, ParaSet_HPM6.GB1State_E)
+            Lbl_Value2_View.Text = Format(Nud_Value2.Value, "0") & " " & Common_HPM6.GetLanString(CInt(Nud_Value2.Value), ParaSet_HPM6.GB1State_C, ParaSet_HPM6.GB1State_TW, ParaSet_HPM6.GB1State_E)
         ElseIf Cbo_Instrumentation.SelectedIndex = 39 Then
             '断路器状态
-            Lbl_Value1_View.Text = Format(Nud_Value1.Value, "0") & " " & Common_HPM6_PPU.GetLanString(CInt(Nud_Value1.Value), ParaSet_HPM6_PPU.SystemState_C, ParaSet_HPM6_PPU.SystemState_TW, ParaSet_HPM6_PPU.SystemState_E)
-            Lbl_Value2_View.Text = Format(Nud_Value2.Value, "0") & " " & Common_HPM6_PPU.GetLanString(CInt(Nud_Value2.Value), ParaSet_HPM6_PPU.SystemState_C, ParaSet_HPM6_PPU.SystemState_TW, ParaSet_HPM6_PPU.SystemState_E)
+            Lbl_Value1_View.Text = Format(Nud_Value1.Value, "0") & " " & Common_HPM6.GetLanString(CInt(Nud_Value1.Value), ParaSet_HPM6.SystemState_C, ParaSet_HPM6.SystemState_TW, ParaSet_HPM6.SystemState_E)
+            Lbl_Value2_View.Text = Format(Nud_Value2.Value, "0") & " " & Common_HPM6.GetLanString(CInt(Nud_Value2.Value), ParaSet_HPM6.SystemState_C, ParaSet_HPM6.SystemState_TW, ParaSet_HPM6.SystemState_E)
         End If
 
     End Sub
@@ -1442,12 +1442,12 @@ Public Class Frm_PLC_Condition
 
         If Cbo_Instrumentation.SelectedIndex = 38 Then
             '系统状态
-            Lbl_Value1_View.Text = Format(Nud_Value1.Value, "0") & " " & Common_HPM6_PPU.GetLanString(CInt(Nud_Value1.Value), ParaSet_HPM6_PPU.GB1State_C, ParaSet_HPM6_PPU.GB1State_TW, ParaSet_HPM6_PPU.GB1State_E)
-            Lbl_Value2_View.Text = Format(Nud_Value2.Value, "0") & " " & Common_HPM6_PPU.GetLanString(CInt(Nud_Value2.Value), ParaSet_HPM6_PPU.GB1State_C, ParaSet_HPM6_PPU.GB1State_TW, ParaSet_HPM6_PPU.GB1State_E)
+            Lbl_Value1_View.Text = Format(Nud_Value1.Value, "0") & " " & Common_HPM6.GetLanString(CInt(Nud_Value1.Value), ParaSet_HPM6.GB1State_C, ParaSet_HPM6.GB1State_TW, ParaSet_HPM6.GB1State_E)
+            Lbl_Value2_View.Text = Format(Nud_Value2.Value, "0") & " " & Common_HPM6.GetLanString(CInt(Nud_Value2.Value), ParaSet_HPM6.GB1State_C, ParaSet_HPM6.GB1State_TW, ParaSet_HPM6.GB1State_E)
         ElseIf Cbo_Instrumentation.SelectedIndex = 39 Then
             '断路器状态
-            Lbl_Value1_View.Text = Format(Nud_Value1.Value, "0") & " " & Common_HPM6_PPU.GetLanString(CInt(Nud_Value1.Value), ParaSet_HPM6_PPU.SystemState_C, ParaSet_HPM6_PPU.SystemState_TW, ParaSet_HPM6_PPU.SystemState_E)
-            Lbl_Value2_View.Text = Format(Nud_Value2.Value, "0") & " " & Common_HPM6_PPU.GetLanString(CInt(Nud_Value2.Value), ParaSet_HPM6_PPU.SystemState_C, ParaSet_HPM6_PPU.SystemState_TW, ParaSet_HPM6_PPU.SystemState_E)
+            Lbl_Value1_View.Text = Format(Nud_Value1.Value, "0") & " " & Common_HPM6.GetLanString(CInt(Nud_Value1.Value), ParaSet_HPM6.SystemState_C, ParaSet_HPM6.SystemState_TW, ParaSet_HPM6.SystemState_E)
+            Lbl_Value2_View.Text = Format(Nud_Value2.Value, "0") & " " & Common_HPM6.GetLanString(CInt(Nud_Value2.Value), ParaSet_HPM6.SystemState_C, ParaSet_HPM6.SystemState_TW, ParaSet_HPM6.SystemState_E)
         End If
  
  
@@ -1623,13 +1623,13 @@ Public Class Frm_PLC_Condition
         Cbo_Source.Items.Clear()
         If Common.Language = 0 Then
             Lbl_Source.Text = "输出口"
-            Cbo_Source.Items.AddRange(ParaSet_HPM6_PPU.OutputAlarm_C)
+            Cbo_Source.Items.AddRange(ParaSet_HPM6.OutputAlarm_C)
         ElseIf Common.Language = 2 Then
             Lbl_Source.Text = "輸出口"
-            Cbo_Source.Items.AddRange(ParaSet_HPM6_PPU.OutputAlarm_TW)
+            Cbo_Source.Items.AddRange(ParaSet_HPM6.OutputAlarm_TW)
         Else
             Lbl_Source.Text = "Source"
-            Cbo_Source.Items.AddRange(ParaSet_HPM6_PPU.OutputAlarm_E)
+            Cbo_Source.Items.AddRange(ParaSet_HPM6.OutputAlarm_E)
         End If
         Cbo_Source.SelectedIndex = 0
  
@@ -1643,13 +1643,13 @@ Public Class Frm_PLC_Condition
         Cbo_Source.Items.Clear()
         If Common.Language = 0 Then
             Lbl_Source.Text = "输出口"
-            Cbo_Source.Items.AddRange(ParaSet_HPM6_PPU.Output_C)
+            Cbo_Source.Items.AddRange(ParaSet_HPM6.Output_C)
         ElseIf Common.Language = 2 Then
             Lbl_Source.Text = "輸出口"
-            Cbo_Source.Items.AddRange(ParaSet_HPM6_PPU.Output_TW)
+            Cbo_Source.Items.AddRange(ParaSet_HPM6.Output_TW)
         Else
             Lbl_Source.Text = "Source"
-            Cbo_Source.Items.AddRange(ParaSet_HPM6_PPU.Output_E)
+            Cbo_Source.Items.AddRange(ParaSet_HPM6.Output_E)
         End If
         Cbo_Source.SelectedIndex = 0
     End Sub

@@ -11,7 +11,7 @@ Public Class Frm_PLC_OUT
     Public EditNode As PLC_OUT_Node
     Private Sub Frm_PLC_OUT_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Cbo_ActionType.Items.Clear()
-        If Common.Language = Common._Language.Chinese Then
+        If Common.Language = Common._Language.简体中文 Then
             Cbo_ActionType.Items.AddRange(PLC_Define.Str_OUTType_C)
             Me.Text = "结果"
             Lbl_ConditionType.Text = "结果类型"
@@ -26,7 +26,7 @@ Public Class Frm_PLC_OUT
             TSPBlock.Text = "闭锁"
             TSPWarning.Text = "警告"
             Label1.Text = "值"
-        ElseIf Common.Language = Common._Language.Taiwan Then
+        ElseIf Common.Language = Common._Language.繁体中文 Then
             Cbo_ActionType.Items.AddRange(PLC_Define.Str_OUTType_TW)
             Me.Text = "結果"
             Lbl_ConditionType.Text = "結果類型"
@@ -158,9 +158,9 @@ Public Class Frm_PLC_OUT
                 Nud_Counter.Maximum = 40
                 Pnl_Counter.Visible = True
                 Panel2.Visible = False
-                If Common.Language = Common._Language.Chinese Then
+                If Common.Language = Common._Language.简体中文 Then
                     Lbl_Counter.Text = "标志"
-                ElseIf Common.Language = Common._Language.Taiwan Then
+                ElseIf Common.Language = Common._Language.繁体中文 Then
                     Lbl_Counter.Text = "標誌"
                 Else
                     Lbl_Counter.Text = "Flag#"
@@ -174,9 +174,9 @@ Public Class Frm_PLC_OUT
                 Nud_Counter.Maximum = 40
                 Pnl_Counter.Visible = True
                 Panel2.Visible = False
-                If Common.Language = Common._Language.Chinese Then
+                If Common.Language = Common._Language.简体中文 Then
                     Lbl_Counter.Text = "标志"
-                ElseIf Common.Language = Common._Language.Taiwan Then
+                ElseIf Common.Language = Common._Language.繁体中文 Then
                     Lbl_Counter.Text = "標誌"
                 Else
                     Lbl_Counter.Text = "Flag#"
@@ -188,9 +188,9 @@ Public Class Frm_PLC_OUT
                 Nud_Counter.Maximum = 40
                 Pnl_Counter.Visible = True
                 Panel2.Visible = False
-                If Common.Language = Common._Language.Chinese Then
+                If Common.Language = Common._Language.简体中文 Then
                     Lbl_Counter.Text = "标志"
-                ElseIf Common.Language = Common._Language.Taiwan Then
+                ElseIf Common.Language = Common._Language.繁体中文 Then
                     Lbl_Counter.Text = "標誌"
                 Else
                     Lbl_Counter.Text = "Flag#"
@@ -203,9 +203,9 @@ Public Class Frm_PLC_OUT
                 Pnl_Counter.Visible = True
                 Panel2.Visible = False
 
-                If Common.Language = Common._Language.Chinese Then
+                If Common.Language = Common._Language.简体中文 Then
                     Lbl_Counter.Text = "标志"
-                ElseIf Common.Language = Common._Language.Taiwan Then
+                ElseIf Common.Language = Common._Language.繁体中文 Then
                     Lbl_Counter.Text = "標誌"
                 Else
                     Lbl_Counter.Text = "Flag#"
@@ -219,9 +219,9 @@ Public Class Frm_PLC_OUT
                 Pnl_Counter.Visible = True
                 Panel2.Visible = False
 
-                If Common.Language = Common._Language.Chinese Then
+                If Common.Language = Common._Language.简体中文 Then
                     Lbl_Counter.Text = "计数器"
-                ElseIf Common.Language = Common._Language.Taiwan Then
+                ElseIf Common.Language = Common._Language.繁体中文 Then
                     Lbl_Counter.Text = "計數器"
                 Else
                     Lbl_Counter.Text = "Counter#"
@@ -234,9 +234,9 @@ Public Class Frm_PLC_OUT
                 Pnl_Counter.Visible = True
                 Panel2.Visible = False
 
-                If Common.Language = Common._Language.Chinese Then
+                If Common.Language = Common._Language.简体中文 Then
                     Lbl_Counter.Text = "计数器"
-                ElseIf Common.Language = Common._Language.Taiwan Then
+                ElseIf Common.Language = Common._Language.繁体中文 Then
                     Lbl_Counter.Text = "計數器"
                 Else
                     Lbl_Counter.Text = "Counter#"
@@ -249,9 +249,9 @@ Public Class Frm_PLC_OUT
                 Pnl_Counter.Visible = True
                 Panel2.Visible = False
 
-                If Common.Language = Common._Language.Chinese Then
+                If Common.Language = Common._Language.简体中文 Then
                     Lbl_Counter.Text = "计数器"
-                ElseIf Common.Language = Common._Language.Taiwan Then
+                ElseIf Common.Language = Common._Language.繁体中文 Then
                     Lbl_Counter.Text = "計數器"
                 Else
                     Lbl_Counter.Text = "Counter#"
@@ -263,9 +263,9 @@ Public Class Frm_PLC_OUT
                 Nud_Counter.Maximum = 20
                 Pnl_Counter.Visible = True
                 Panel2.Visible = False
-                If Common.Language = Common._Language.Chinese Then
+                If Common.Language = Common._Language.简体中文 Then
                     Lbl_Counter.Text = "定时器"
-                ElseIf Common.Language = Common._Language.Taiwan Then
+                ElseIf Common.Language = Common._Language.繁体中文 Then
                     Lbl_Counter.Text = "定時器"
                 Else
                     Lbl_Counter.Text = "Timer#"
@@ -278,9 +278,9 @@ Public Class Frm_PLC_OUT
                 Pnl_Counter.Visible = True
                 Panel2.Visible = False
 
-                If Common.Language = Common._Language.Chinese Then
+                If Common.Language = Common._Language.简体中文 Then
                     Lbl_Counter.Text = "功能函数"
-                ElseIf Common.Language = Common._Language.Taiwan Then
+                ElseIf Common.Language = Common._Language.繁体中文 Then
                     Lbl_Counter.Text = "功能函數"
                 Else
                     Lbl_Counter.Text = "Function#"
@@ -308,9 +308,9 @@ Public Class Frm_PLC_OUT
                 Pnl_Counter.Visible = True
                 Panel2.Visible = False
                 Panel1.Visible = True
-                If Common.Language = Common._Language.Chinese Then
+                If Common.Language = Common._Language.简体中文 Then
                     Lbl_Counter.Text = "地址"
-                ElseIf Common.Language = Common._Language.Taiwan Then
+                ElseIf Common.Language = Common._Language.繁体中文 Then
                     Lbl_Counter.Text = "地址"
                 Else
                     Lbl_Counter.Text = "Address"
@@ -323,9 +323,9 @@ Public Class Frm_PLC_OUT
                 Nud_Counter.Maximum = 20
                 Pnl_Counter.Visible = True
                 Panel2.Visible = False
-                If Common.Language = Common._Language.Chinese Then
+                If Common.Language = Common._Language.简体中文 Then
                     Lbl_Counter.Text = "周期定时器"
-                ElseIf Common.Language = Common._Language.Taiwan Then
+                ElseIf Common.Language = Common._Language.繁体中文 Then
                     Lbl_Counter.Text = "周期定時器"
                 Else
                     Lbl_Counter.Text = "Cycle Timer#"
@@ -339,9 +339,9 @@ Public Class Frm_PLC_OUT
                 Nud_Counter.Maximum = 20
                 Pnl_Counter.Visible = True
                 Panel2.Visible = False
-                If Common.Language = Common._Language.Chinese Then
+                If Common.Language = Common._Language.简体中文 Then
                     Lbl_Counter.Text = "发送参数(T)"
-                ElseIf Common.Language = Common._Language.Taiwan Then
+                ElseIf Common.Language = Common._Language.繁体中文 Then
                     Lbl_Counter.Text = "發送參數(T)"
                 Else
                     Lbl_Counter.Text = "Parameter(T)"

@@ -373,7 +373,7 @@ Public Class Frm_Variable
     ''' traditional Chinese gets English.
     ''' </summary>
     Private Sub Linguister()
-        If Language = _Language.Language_Chinese Then
+        If Language = _Language.简体中文 Then
             Me.Text = "变量"
             Me.Label1.Text = "变量名称(Z)"
             Me.Label3.Text = "变量名称(x)"
@@ -382,7 +382,7 @@ Public Class Frm_Variable
             Me.Btn_OK.Text = "确定"
             Me.Btn_Cancel.Text = "取消"
 
-        ElseIf Language = _Language.Language_TaiWan Then
+        ElseIf Language = _Language.繁体中文 Then
             Me.Text = "變量"
             Me.Label1.Text = "變量名稱(Z)"
             Me.Label3.Text = "變量名稱(x)"

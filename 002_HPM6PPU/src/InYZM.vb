@@ -30,13 +30,13 @@ Public Class InYZM
     End Sub
 
     Private Sub Linguister()
-        If (NorleNix.Common.Language = NorleNix.Common._Language.中文) Then
+        If (NorleNix.Common.Language = NorleNix.Common._Language.简体中文) Then
             Me.PasswordLabel.Text = "输入验证码(点击图片可刷新)："
             Me.OK.Text = "确定(&O)"
             Me.Cancel.Text = "取消(&C)"
             Me.Text = "输入密码"
             Me.Label1.Text = "请重新输入！"
-        ElseIf (NorleNix.Common.Language = NorleNix.Common._Language.繁体) Then
+        ElseIf (NorleNix.Common.Language = NorleNix.Common._Language.繁体中文) Then
             Me.PasswordLabel.Text = "輸入驗證碼(點擊圖片可刷縣)："
             Me.OK.Text = "確定(&O)"
             Me.Cancel.Text = "取消(&C)"

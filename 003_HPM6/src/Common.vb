@@ -22,6 +22,12 @@ Public Enum Variable_Operator As Byte
     或
     与
     非
+    移位
+    ' The same codes under the names Frm_Variable uses.
+    相加 = 加号
+    相减 = 减号
+    相乘 = 乘号
+    取反 = 非
 End Enum
 
 ''' <summary>
@@ -34,6 +40,23 @@ Public Enum Variable_Type As Byte
     测量量
     配置量
     通信量
+    ' The same codes under the names PLC_Variable uses.
+    Variable_Var = 变量
+    Variable_Const = 常量
+    Variable_Measure = 测量量
+    Variable_Parameter = 配置量
+    Variable_CommRT = 通信量
+End Enum
+
+''' <summary>
+''' The operand kinds of a formula row as Frm_PLC.WriteValue names them (the codes of Variable_Type).
+''' </summary>
+Public Enum Enum_VarType As Byte
+    var_Varible = Variable_Type.变量
+    var_Const = Variable_Type.常量
+    var_InputBoard = Variable_Type.测量量
+    var_ParamSet = Variable_Type.配置量
+    var_CommRt = Variable_Type.通信量
 End Enum
 
 Public Enum LogicType

@@ -66,6 +66,26 @@ Public Module Define_HPM6
     Public ReadValueFlag As Boolean = False
     Public Structure _Config_string
         Dim GSM站点信息 As String
+        Dim 函数1显示字符串 As String
+        Dim 函数2显示字符串 As String
+        Dim 函数3显示字符串 As String
+        Dim 函数4显示字符串 As String
+        Dim 函数5显示字符串 As String
+        Dim 函数6显示字符串 As String
+        Dim 函数7显示字符串 As String
+        Dim 函数8显示字符串 As String
+        Dim 函数9显示字符串 As String
+        Dim 函数10显示字符串 As String
+        Dim 函数11显示字符串 As String
+        Dim 函数12显示字符串 As String
+        Dim 函数13显示字符串 As String
+        Dim 函数14显示字符串 As String
+        Dim 函数15显示字符串 As String
+        Dim 函数16显示字符串 As String
+        Dim 函数17显示字符串 As String
+        Dim 函数18显示字符串 As String
+        Dim 函数19显示字符串 As String
+        Dim 函数20显示字符串 As String
     End Structure
     Public Config_string As _Config_string
 

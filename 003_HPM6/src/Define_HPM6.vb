@@ -358,7 +358,7 @@ Public Class BigConfig
             ' Reached only by unchanged or written entries, because every Continue For skips it.
             ' For example, AvgBar 20 over 100 entries gives 0.2 per entry, so i = 50 shows
             ' BarValue + 10.
-            ProgressBar.Value = BarValue + Int(i * AvgBar1)
+            NorleNix.Common.ProgressBar.Value = BarValue + Int(i * AvgBar1)
         Next
         If QXflag Then
             ' Shown once after the loop, however many entries were skipped for lack of rights.

@@ -623,4 +623,59 @@ Partial Class Frm_PLC
         Me.ResumeLayout(False)
 
     End Sub
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents ToolStrip3 As System.Windows.Forms.ToolStrip
+    Friend WithEvents TSBOpen As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TSBSearch As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PLC_NewLabel As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PLC_NewVariable As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TSBTimer As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TSBCounter As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TSBFun As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TSB_CycleTimer As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TSB_CommRT As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TSB_CustomDis As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStrip2 As System.Windows.Forms.ToolStrip
+    Friend WithEvents SetFlag As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ResetFlag As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToggleFlag As System.Windows.Forms.ToolStripButton
+    Friend WithEvents DriveFlag As System.Windows.Forms.ToolStripButton
+    Friend WithEvents IncrementCounter As System.Windows.Forms.ToolStripButton
+    Friend WithEvents DecrementCounter As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ResetCounter As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Delay As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TriggerFunction As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ResetAlarm As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Out_Parameter As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Out_CycleTimer As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Out_CommRT As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents PLC_FlagTest As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PLC_Counter As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PLC_Timer As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PLC_Instrument As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PLC_Time As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PLC_DayOfWeek As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PLC_DayOfMonth As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PLC_Week As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PLC_Month As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PLC_Year As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PLC_Button As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PLC_Parameter As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PLC_CycleTimer As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PLC_CommRT As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents btnAddPage As System.Windows.Forms.Button
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents PicLine As System.Windows.Forms.PictureBox
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Public WithEvents ListBox2 As System.Windows.Forms.ListBox
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
 End Class

@@ -45,9 +45,9 @@ Partial Public Class Frm_PLC
         WriteValue()
         Mod_PLC_Page.CheckPLCNodeNum()
 
-        ' The m_PLC_Test2 backing field is tested because reading My.Forms.PLC_Test2 would create
+        ' The m_Frm_PLC_Monitor backing field is tested because reading My.Forms.Frm_PLC_Monitor would create
         ' a new instance just to close it.
-        If My.Forms.m_PLC_Test2 IsNot Nothing Then My.Forms.PLC_Test2.Close()
+        If My.Forms.m_Frm_PLC_Monitor IsNot Nothing Then My.Forms.Frm_PLC_Monitor.Close()
         ' Must detach exactly the handlers Load attached. Every item in both tool strips is cast
         ' to ToolStripButton, so any other item type there throws.
         For Each PLC_label As ToolStripButton In ToolStrip1.Items

@@ -105,7 +105,7 @@ Public Class Frm_PLC_Monitor
             DGVCounter.Item(1, i).Tag = 0
         Next
 
-        If Language = _Language.Chinese Then
+        If Language = _Language.简体中文 Then
             Me.Text = "调试"
             Label1.Text = "标志"
             Label2.Text = "计数器"
@@ -113,7 +113,7 @@ Public Class Frm_PLC_Monitor
             Label4.Text = "变量"
             Label5.Text = "延时"
             Label6.Text = "输出"
-        ElseIf Language = _Language.TChinese Then
+        ElseIf Language = _Language.繁体中文 Then
             Me.Text = "調試"
             Label1.Text = "標誌"
             Label2.Text = "計數器"

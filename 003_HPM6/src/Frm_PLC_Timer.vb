@@ -57,13 +57,13 @@ Partial Public Class Frm_PLC_Timer
     ''' 根据语言设置不同语言显示
     ''' </summary>
     Private Sub Linguister()
-        If NorleNix.Common.Language = NorleNix.Common._Language.Chinese Then
+        If NorleNix.Common.Language = NorleNix.Common._Language.简体中文 Then
             Me.Text = "定时器"
             Button1.Text = "确定"
             Button2.Text = "取消"
             Label61.Text = "延时时间"
             Label62.Text = "输出时间"
-        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.Taiwanese Then
+        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
             Me.Text = "定時器"
             Button1.Text = "確定"
             Button2.Text = "取消"
@@ -83,10 +83,10 @@ Partial Public Class Frm_PLC_Timer
     ''' </summary>
     Private Sub setLblText()
         For i As Integer = 0 To 19
-            If NorleNix.Common.Language = NorleNix.Common._Language.Chinese Then
+            If NorleNix.Common.Language = NorleNix.Common._Language.简体中文 Then
                 ' Numbering follows the page: page 1 row 0 is timer 21.
                 lblNames(i).Text = "定时器" & TabControl1.SelectedIndex * 20 + i + 1
-            ElseIf NorleNix.Common.Language = NorleNix.Common._Language.Taiwanese Then
+            ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
                 lblNames(i).Text = "定時器" & TabControl1.SelectedIndex * 20 + i + 1
             Else
                 lblNames(i).Text = "Timer limit " & TabControl1.SelectedIndex * 20 + i + 1

@@ -42,4 +42,32 @@ Friend Module Generate
             pens(i).Dispose()
         Next
     End Sub
+    ''' <summary>
+    ''' The picture of a captcha: code drawn in dark letters, each slightly turned, over a light
+    ''' background crossed by a few random lines.
+    ''' </summary>
+    Public Function GenerateCaptchaImage(ByVal code As String) As Bitmap
+        Dim r As New Random
+        Dim bmp As New Bitmap(Math.Max(1, code.Length) * 22 + 10, 34)
+        Using g As Graphics = Graphics.FromImage(bmp)
+            g.Clear(Color.FromArgb(240, 244, 250))
+            For i As Integer = 0 To 4
+                Using pen As New Pen(Color.FromArgb(r.Next(120, 220), r.Next(120, 220), r.Next(120, 220)))
+                    g.DrawLine(pen, r.Next(bmp.Width), r.Next(bmp.Height), r.Next(bmp.Width), r.Next(bmp.Height))
+                End Using
+            Next
+            Using f As New Font(FontFamily.GenericSansSerif, 16, FontStyle.Bold)
+                For i As Integer = 0 To code.Length - 1
+                    Dim st = g.Save()
+                    g.TranslateTransform(8 + i * 22, 4)
+                    g.RotateTransform(r.Next(-15, 16))
+                    Using b As New SolidBrush(Color.FromArgb(r.Next(0, 100), r.Next(0, 100), r.Next(0, 120)))
+                        g.DrawString(code(i), f, b, 0, 0)
+                    End Using
+                    g.Restore(st)
+                Next
+            End Using
+        End Using
+        Return bmp
+    End Function
 End Module

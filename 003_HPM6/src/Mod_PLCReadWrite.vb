@@ -413,6 +413,168 @@ Public Module Mod_PLCReadWrite
     End Function
 
     ''' <summary>
+    ''' Rebuilds program items from Rows 16-byte rows and puts them into Frm_PLC.FLPMain from
+    ''' position Index on: label rows (byte 2 = 0, byte 3 the label's row count, six UTF-16
+    ''' characters high byte first), formula rows (byte 2 = 2) and rungs (byte 2 = 1). A rung's
+    ''' instruction rows (byte 3: LD/LDNOT, AND/ANDNOT, OR/ORNOT, ANDLD, ORLD) rebuild its condition
+    ''' tree with a stack, each leaf through RestoreNode; output rows (8) become its outputs and the
+    ''' end row (9) closes it.
+    ''' </summary>
+    Public Sub DrawLadder(ByVal Data(,) As Byte, ByVal Rows As Integer, ByVal Index As Integer)
+        Dim items As New List(Of Control)
+        Dim stack As New Stack(Of PLC_Condition_Node)
+        Dim outs As New List(Of PLC_OUT_Node)
+        Dim i As Integer = 0
+        Rows = Math.Min(Rows, Data.GetLength(0))
+        While i < Rows
+            Select Case Data(i, 2)
+                Case 0
+                    Dim n As Integer = Math.Max(1, CInt(Data(i, 3)))
+                    Dim txt As String = ""
+                    For j As Integer = i To Math.Min(i + n, Rows) - 1
+                        For k As Integer = 0 To 5
+                            txt &= ChrW(CInt(Data(j, 4 + k * 2)) * 256 + Data(j, 5 + k * 2))
+                        Next
+                    Next
+                    Dim lbl As New PLC_Label
+                    lbl.LblText = txt.TrimEnd(" "c, ChrW(0))
+                    items.Add(lbl)
+                    i += n
+                Case 2
+                    items.Add(RestoreVariable(Data, i))
+                    i += 1
+                Case 1
+                    Dim code As LogicType = Data(i, 3)
+                    Select Case code
+                        Case LogicType.LD To LogicType.ORNOT
+                            Dim leaf As New PLC_Condition_Node
+                            RestoreNode(leaf, i, Data)
+                            leaf.LblBottom.Visible = leaf.LblBottom.Text <> ""
+                            If code = LogicType.LDNOT Or code = LogicType.ANDNOT Or code = LogicType.ORNOT Then leaf.NodePolarity = Enum_NodePolarity.NormallyClosed
+                            If code = LogicType.LD Or code = LogicType.LDNOT Or stack.Count = 0 Then
+                                stack.Push(leaf)
+                            Else
+                                Dim kind = If(code = LogicType.AND_ Or code = LogicType.ANDNOT, Enum_NodeType.AND_S, Enum_NodeType.OR_P)
+                                stack.Push(PLC_Condition_Node.Combine(stack.Pop(), leaf, kind))
+                            End If
+                        Case LogicType.ANDLD, LogicType.ORLD
+                            If stack.Count >= 2 Then
+                                Dim b = stack.Pop()
+                                stack.Push(PLC_Condition_Node.Combine(stack.Pop(), b, If(code = LogicType.ANDLD, Enum_NodeType.AND_S, Enum_NodeType.OR_P)))
+                            End If
+                        Case LogicType.OUT
+                            Dim o As New PLC_OUT_Node
+                            o.FromRow(Data, i)
+                            outs.Add(o)
+                        Case LogicType.END_
+                            If stack.Count > 0 Then
+                                Dim root = stack.Pop()
+                                While stack.Count > 0
+                                    root = PLC_Condition_Node.Combine(stack.Pop(), root, Enum_NodeType.AND_S)
+                                End While
+                                items.Add(CreateRung(root, outs))
+                            End If
+                            outs = New List(Of PLC_OUT_Node)
+                    End Select
+                    i += 1
+                Case Else
+                    i += 1
+            End Select
+        End While
+        Dim flp As FlowLayoutPanel = Frm_PLC.FLPMain
+        flp.SuspendLayout()
+        For Each c In items
+            flp.Controls.Add(c)
+            flp.Controls.SetChildIndex(c, Math.Min(Index, flp.Controls.Count - 1))
+            PLC_ObjList.Add(c)
+            Index += 1
+        Next
+        flp.ResumeLayout()
+    End Sub
+
+    ''' <summary>A formula row: byte 4 the variable, 5 and 6-9 the X operand, 10 the operator, 11 and 12-15 Y.</summary>
+    Private Function RestoreVariable(ByVal d(,) As Byte, ByVal i As Integer) As PLC_Variable
+        Dim pv As New PLC_Variable
+        pv.VarIndex = d(i, 4)
+        pv.VarName = "X" & (d(i, 4) + 1)
+        pv.VarOperate = d(i, 10)
+        Dim x As UInteger = CUInt(d(i, 6)) Or CUInt(d(i, 7)) << 8 Or CUInt(d(i, 8)) << 16 Or CUInt(d(i, 9)) << 24
+        Dim y As UInteger = CUInt(d(i, 12)) Or CUInt(d(i, 13)) << 8 Or CUInt(d(i, 14)) << 16 Or CUInt(d(i, 15)) << 24
+        pv.VarXType = d(i, 5)
+        Select Case pv.VarXType
+            Case Variable_Type.变量 : pv.VarXVarIndex = CByte(x And &HFF)
+            Case Variable_Type.常量 : pv.VarXConstValue = x
+            Case Variable_Type.测量量 : pv.VarXMeasureIndex = CInt(x)
+            Case Variable_Type.配置量 : pv.VarXParameterAddress = CUShort(x And &HFFFF)
+            Case Variable_Type.通信量 : pv.VarXCommRTIndex = CUShort(x And &HFFFF)
+        End Select
+        pv.VarYType = d(i, 11)
+        Select Case pv.VarYType
+            Case Variable_Type.变量 : pv.VarYVarIndex = CByte(y And &HFF)
+            Case Variable_Type.常量 : pv.VarYConstValue = y
+            Case Variable_Type.测量量 : pv.VarYMeasureIndex = CInt(y)
+            Case Variable_Type.配置量 : pv.VarYParameterAddress = CUShort(y And &HFFFF)
+            Case Variable_Type.通信量 : pv.VarYCommRTIndex = CUShort(y And &HFFFF)
+        End Select
+        pv.Label2.Text = pv.VarName & " = " & OperandText(pv.VarXType, x) & " " & PLC_Define.Str_Variable_Operator_C(Math.Min(CInt(pv.VarOperate), PLC_Define.Str_Variable_Operator_C.Length - 1)) & " " & OperandText(pv.VarYType, y)
+        Return pv
+    End Function
+
+    Private Function OperandText(ByVal t As Variable_Type, ByVal v As UInteger) As String
+        Select Case t
+            Case Variable_Type.变量 : Return "X" & ((v And &HFF) + 1)
+            Case Variable_Type.配置量 : Return "P" & (v And &HFFFF)
+            Case Variable_Type.测量量 : Return GetLanString(CInt(v), Str_Instrument_HGM9420N_C, Str_Instrument_HGM9420N_TW, Str_Instrument_HGM9420N_E)
+            Case Variable_Type.通信量 : Return If(v < Str_CommRT.Length, Str_CommRT(v), CStr(v))
+            Case Else : Return CStr(v)
+        End Select
+    End Function
+
+    ''' <summary>
+    ''' A rung: a panel holding its head (PLC_User_Head), the leaves of Root and its outputs, with
+    ''' its PLC_Information in Tag. Outputs and conditions dropped on it join the rung.
+    ''' </summary>
+    Public Function CreateRung(ByVal Root As PLC_Condition_Node, ByVal Outs As List(Of PLC_OUT_Node)) As Panel
+        Dim pnl As New Panel With {.Margin = New Padding(0, 2, 0, 2), .AllowDrop = True, .BackColor = Color.Transparent}
+        Dim info As New PLC_Information With {.ParentPNL = pnl}
+        pnl.Tag = info
+        PLC_Information.PLC_InfoList.Add(info)
+        Dim head As New PLC_User_Head
+        head.InfoClass = info
+        head.Location = New Point(0, 0)
+        pnl.Controls.Add(head)
+        info.PLC_OUT_NodeList.AddRange(Outs)
+        AddHandler pnl.DragEnter, AddressOf Rung_DragEnter
+        AddHandler pnl.DragDrop, AddressOf Rung_DragDrop
+        PLC_Condition_Node.DrawRung(info, Root)
+        Return pnl
+    End Function
+
+    Private Sub Rung_DragEnter(ByVal sender As Object, ByVal e As DragEventArgs)
+        If e.Data.GetDataPresent(GetType(PLC_OUT_Node)) Or e.Data.GetDataPresent(GetType(PLC_Condition_Node)) Then
+            e.Effect = DragDropEffects.Copy
+        Else
+            e.Effect = DragDropEffects.None
+        End If
+    End Sub
+
+    ''' <summary>An output joins the rung's outputs; a condition goes in series at the end of the rung.</summary>
+    Private Sub Rung_DragDrop(ByVal sender As Object, ByVal e As DragEventArgs)
+        Dim pnl As Panel = sender
+        Dim info = PLC_Information.FindInfoClass(pnl)
+        If PLC_Define.MarkLine IsNot Nothing Then PLC_Define.MarkLine.Visible = False
+        Dim first = info.FirstLeafNode
+        If first Is Nothing Then Exit Sub
+        Dim root = first.RootNode
+        If e.Data.GetDataPresent(GetType(PLC_OUT_Node)) Then
+            info.InsertToOUTList(e.Data.GetData(GetType(PLC_OUT_Node)), info.PLC_OUT_NodeList.Count)
+        ElseIf e.Data.GetDataPresent(GetType(PLC_Condition_Node)) Then
+            root = PLC_Condition_Node.Combine(root, e.Data.GetData(GetType(PLC_Condition_Node)), Enum_NodeType.AND_S)
+        End If
+        PLC_Condition_Node.DrawRung(info, root)
+    End Sub
+
+    ''' <summary>
     ''' Rebuilds a leaf node from row i of a 16-byte record. Byte 4 is the condition type, bytes 5-6
     ''' the source or index (low byte first) and byte 7 the operator ID. Bytes 8-11 and 12-15 hold
     ''' two 32-bit values, low byte first. Bytes 0-3 are not read here, and labels follow the
@@ -429,17 +591,17 @@ Public Module Mod_PLCReadWrite
                 ' Sources of 500 and up index the Output tables from 0, so 503 gives entry 3.
                 ' Lower sources index the OutputAlarm tables directly.
                 If tempNode.Source >= 500 Then
-                    If Language = _Language.CSimplified Then
+                    If Language = _Language.简体中文 Then
                         tempNode.LblTop.Text = Output_C(tempNode.Source - 500)
-                    ElseIf Language = _Language.CTraditional Then
+                    ElseIf Language = _Language.繁体中文 Then
                         tempNode.LblTop.Text = Output_TW(tempNode.Source - 500)
                     Else
                         tempNode.LblTop.Text = Output_E(tempNode.Source - 500)
                     End If
                 Else
-                    If Language = _Language.CSimplified Then
+                    If Language = _Language.简体中文 Then
                         tempNode.LblTop.Text = OutputAlarm_C(tempNode.Source)
-                    ElseIf Language = _Language.CTraditional Then
+                    ElseIf Language = _Language.繁体中文 Then
                         tempNode.LblTop.Text = OutputAlarm_TW(tempNode.Source)
                     Else
                         tempNode.LblTop.Text = OutputAlarm_E(tempNode.Source)
@@ -715,10 +877,10 @@ Public Module Mod_PLCReadWrite
     Private Function GetDisplayStr(ByVal value As UInteger, ByVal Str_C() As String, ByVal Str_E() As String, ByVal Str_TW() As String) As String
         Dim i As Integer
         Dim Str() As String
-        If Language = _Language.CSimplified Then
+        If Language = _Language.简体中文 Then
             If value = 0 Then Return "未使用"
             Str = Str_C
-        ElseIf Language = _Language.CTraditional Then
+        ElseIf Language = _Language.繁体中文 Then
             If value = 0 Then Return "未使用"
             Str = Str_TW
         Else
@@ -739,9 +901,9 @@ Public Module Mod_PLCReadWrite
     ''' gets English.
     ''' </summary>
     Private Function GetLanStr(ByVal Str_C As String, ByVal Str_E As String, ByVal Str_TW As String) As String
-        If Language = _Language.CSimplified Then
+        If Language = _Language.简体中文 Then
             Return Str_C
-        ElseIf Language = _Language.CTraditional Then
+        ElseIf Language = _Language.繁体中文 Then
             Return Str_TW
         Else
             Return Str_E

@@ -14,10 +14,10 @@ Public Class PLC_User_Head
     End Sub
 
     Private Sub PLC_User_Head_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        If Language = _Language.Chinese Then
+        If Language = _Language.简体中文 Then
             tsmCopy.Text = "复制"
             tsmInsert.Text = "插入"
-        ElseIf Language = _Language.TraditionalChinese Then
+        ElseIf Language = _Language.繁体中文 Then
             ' Traditional Chinese uses the same insert text as Simplified Chinese.
             tsmCopy.Text = "複製"
             tsmInsert.Text = "插入"

@@ -63,13 +63,13 @@ Partial Public Class ReadConfigPW
         ComCmd.DialogShow = True
     End Sub
     Private Sub Linguister()
-        If Language = _Language.Chinese Then
+        If Language = _Language.简体中文 Then
             PasswordLabel.Text = "输入密码"
             UsernameLabel.Text = "选择用户"
             OK.Text = "确定(&O)"
             Cancel.Text = "取消(&C)"
             Text = "输入密码"
-        ElseIf Language = _Language.TradChinese Then
+        ElseIf Language = _Language.繁体中文 Then
             PasswordLabel.Text = "輸入密碼"
             UsernameLabel.Text = "選擇用戶"
             OK.Text = "確定(&O)"

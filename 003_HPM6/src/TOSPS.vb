@@ -28,7 +28,7 @@ Partial Public Class TOSPS
         Linguister()
     End Sub
     Private Sub Linguister()
-        If Language = _Language.Chinese Then
+        If Language = _Language.简体中文 Then
             OK.Text = "确定(&O)"
             Cancel.Text = "取消(&C)"
             GroupBox1.Text = "系统使用条款与隐私声明"
@@ -36,7 +36,7 @@ Partial Public Class TOSPS
             Label2.Text = "尊敬的用户，" & vbLf & vbLf & "  欢迎使用我们的监控系统。在开始使用本系统之前，请您仔细阅读以下条款和隐私声明。通过使用本系统，即表示您同意遵守这些条款，并接受我们对您的活动进行监控和记录。如果您不同意下列任何条款，请勿使用本系统。" & vbLf & vbLf & "  授权访问：本系统仅限于授权人员访问。所有试图未经授权访问的行为将被记录，并可能导致法律行动。" & vbLf & vbLf & "  监控与记录：为了确保系统的安全性和合规性，您的活动可能会被监控和记录。这些记录可能用于内部审计、故障排除及安全审查。" & vbLf & vbLf & "  隐私保护：我们将按照适用的法律法规保护您的个人数据。有关更多信息，请参阅我们的隐私政策。" & vbLf & vbLf & "  法律责任：违反本系统使用条款的行为将受到相应的法律追究。" & vbLf & vbLf & "  请勾选下方的复选框以确认您已阅读并理解以上所有条款。"
             Label1.Text = "勾选""同意""后，您可以继续登录并输入密码。"
             CheckBox1.Text = "我已阅读并同意上述条款"
-        ElseIf Language = _Language.TradChinese Then
+        ElseIf Language = _Language.繁体中文 Then
             OK.Text = "確定(&O)"
             Cancel.Text = "取消(&C)"
             GroupBox1.Text = "系統使用條款與隱私聲明"

@@ -76,7 +76,7 @@ Module WorkMain_HPM6
                 ' failed text read in step 12, which sets WorkNum to 0, gets retried.
                 Common.ComCmd.ReadUnicode = True
                 Common.ComCmd.WritePicture = False
-                Common.AlarmType = Common._AlarmType.NoAlr
+                Common.AlarmType = Common._AlarmType.无报警
                 Common.ProgressBar.Visible = False
                 Common.ProgressBar.Value = 0
                 ' Refresh is requested only when no communication error is recorded.
@@ -169,24 +169,24 @@ Module WorkMain_HPM6
                         RealTimeByteData(i) = InData(i)
                     Next
                     ' Bits 9 to 15 of word 0 are tested in this order, and the first set bit
-                    ' decides. With bits 10 and 13 both set the result is TripStopAlr; with none
-                    ' set it is NoAlr.
+                    ' decides. With bits 10 and 13 both set the result is 跳闸报警; with none
+                    ' set it is 无报警.
                     If SharedFun.BitUshortN(RealTimeByteData(0), 9) Then
-                        Common.AlarmType = Common._AlarmType.ShutAlr
+                        Common.AlarmType = Common._AlarmType.跳闸停机报警
                     ElseIf SharedFun.BitUshortN(RealTimeByteData(0), 10) Then
-                        Common.AlarmType = Common._AlarmType.TripStopAlr
+                        Common.AlarmType = Common._AlarmType.跳闸报警
                     ElseIf SharedFun.BitUshortN(RealTimeByteData(0), 11) Then
-                        Common.AlarmType = Common._AlarmType.TripAlr
+                        Common.AlarmType = Common._AlarmType.安全跳闸停机报警
                     ElseIf SharedFun.BitUshortN(RealTimeByteData(0), 12) Then
-                        Common.AlarmType = Common._AlarmType.SafeTripAlr
+                        Common.AlarmType = Common._AlarmType.安全跳闸报警
                     ElseIf SharedFun.BitUshortN(RealTimeByteData(0), 13) Then
-                        Common.AlarmType = Common._AlarmType.WarnAlr
+                        Common.AlarmType = Common._AlarmType.闭锁
                     ElseIf SharedFun.BitUshortN(RealTimeByteData(0), 14) Then
-                        Common.AlarmType = Common._AlarmType.IndAlr
+                        Common.AlarmType = Common._AlarmType.警告
                     ElseIf SharedFun.BitUshortN(RealTimeByteData(0), 15) Then
-                        Common.AlarmType = Common._AlarmType.ComAlr
+                        Common.AlarmType = Common._AlarmType.指示
                     Else
-                        Common.AlarmType = Common._AlarmType.NoAlr
+                        Common.AlarmType = Common._AlarmType.无报警
                     End If
                     ' Monitor-only mode reads the 318-register block and returns with WorkNum 1,
                     ' skipping the other reads and the dispatch below. The next call still checks
