@@ -7,14 +7,15 @@ Imports System.IO.Ports
 Friend Module Common_HPM6_PPU
 
     ''' <summary>
-    ''' Result of ReadModulePassword, as WorkMain_HPM6_PPU tests it: 0 fails the link, 2 refuses,
-    ''' 3 was cancelled by the user, 1 lets the command through.
+    ''' Result of ReadModulePassword, as WorkMain_HPM6_PPU and Mod_WriteFont test it: 0 (_False) the
+    ''' link failed, 2 refused, 3 (_NewParaSet) ends without a message (the password dialog was left),
+    ''' 1 lets the command through.
     ''' </summary>
     Public Enum ReadPWResult
-        通讯失败 = 0
-        成功 = 1
-        没有权限 = 2
-        取消 = 3
+        _False = 0
+        _True = 1
+        _NoRight = 2
+        _NewParaSet = 3
     End Enum
 
     Public Event ReadOverEvent()
@@ -326,21 +327,21 @@ Friend Module Common_HPM6_PPU
     ''' operator at 5500) and, while nobody is logged in, asks for one (InPW2).
     ''' </summary>
     Public Function ReadModulePassword() As ReadPWResult
-        If Not ReadWriteData(NorleNix.Common.ModAddr, 3, CULng(Addr_Config_Module + 3), 1) Then Return ReadPWResult.通讯失败
+        If Not ReadWriteData(NorleNix.Common.ModAddr, 3, CULng(Addr_Config_Module + 3), 1) Then Return ReadPWResult._False
         ModPassword = CStr(InData(0)).PadLeft(5, "0"c)
-        If Not ReadWriteData(NorleNix.Common.ModAddr, 3, 5000, 1) Then Return ReadPWResult.通讯失败
+        If Not ReadWriteData(NorleNix.Common.ModAddr, 3, 5000, 1) Then Return ReadPWResult._False
         TechnicianPwd = CStr(InData(0)).PadLeft(5, "0"c)
-        If Not ReadWriteData(NorleNix.Common.ModAddr, 3, 5500, 1) Then Return ReadPWResult.通讯失败
+        If Not ReadWriteData(NorleNix.Common.ModAddr, 3, 5500, 1) Then Return ReadPWResult._False
         OperatorPwd = CStr(InData(0)).PadLeft(5, "0"c)
-        If NorleNix.Common.UserQX = 1 Or NorleNix.Common.UserQX = 2 Or NorleNix.Common.UserQX = 9 Then Return ReadPWResult.成功
+        If NorleNix.Common.UserQX = 1 Or NorleNix.Common.UserQX = 2 Or NorleNix.Common.UserQX = 9 Then Return ReadPWResult._True
         Using dlg As New InPW2
             Select Case dlg.ShowDialog()
                 Case DialogResult.OK
-                    Return ReadPWResult.成功
+                    Return ReadPWResult._True
                 Case DialogResult.Cancel
-                    Return ReadPWResult.取消
+                    Return ReadPWResult._NewParaSet
                 Case Else
-                    Return ReadPWResult.没有权限
+                    Return ReadPWResult._NoRight
             End Select
         End Using
     End Function

@@ -97,7 +97,7 @@ Partial Public Class Frm_DIN16
     ''' BigConfig_4100 with Ext2Input. Even values show the first group (T7 to T14), odd values the
     ''' second (T16 to T23).
     ''' </summary>
-    Private Sub Frm_DIN16_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Frm_DIN16_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' If DIN16Num is none of 0 to 3, no branch runs. ThisConfig and XQAdd stay Nothing, Num
         ' stays 0 and the D labels keep their designer text.
         If DIN16Num = 0 Then
@@ -229,7 +229,7 @@ Partial Public Class Frm_DIN16
     ''' Nothing happens when the form is disabled. On re-enable the panels are refreshed first, then
     ''' the global ReadValueFlag decides whether values are read in or written back.
     ''' </summary>
-    Private Sub Frm_DIN16_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Frm_DIN16_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
         If Me.Enabled = True Then
             QXShow(Panel2, Panel3, Panel4)
             If ReadValueFlag = True Then
@@ -244,7 +244,7 @@ Partial Public Class Frm_DIN16
     ''' Values are written on every close, whatever the close reason. The close is never cancelled
     ''' here.
     ''' </summary>
-    Private Sub Frm_DIN16_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Frm_DIN16_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         WriteValue()
     End Sub
 

@@ -14,7 +14,7 @@ Public Class Frm_GOVAVR
 
         Timer1.Enabled = True
 
-        ReadSyncConfig = True
+        NorleNix.Common.ComCmd.ReadSyncConfig = True
     End Sub
     Private Sub Frm_GOVAVR_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
         ' When the form is re-enabled, the permission panel is refreshed, and ReadValueFlag
@@ -37,7 +37,7 @@ Public Class Frm_GOVAVR
     Private Sub Frm_GOVAVR_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         WriteValue()
         Timer1.Enabled = False
-        ReadSyncConfig = False
+        NorleNix.Common.ComCmd.ReadSyncConfig = False
     End Sub
     Private Sub ReadValue()
 
@@ -101,28 +101,28 @@ Public Class Frm_GOVAVR
         ' The offset added to Addr_Config_Sync is the same ConfigList index that ReadValue and
         ' WriteValue use for TrackBar1. The slider, the stored config and the device address must
         ' change together. The buffer is refilled before WriteJZData is set.
-        WriteJZData = 0 + Addr_Config_Sync + 12
+        NorleNix.Common.ComCmd.WriteJZData = 0 + Addr_Config_Sync + 12
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ReDim JZDataBuf(0)
         JZDataBuf(0) = TrackBar2.Value
         ' Offset 13 matches ConfigList(13) and TrackBar2.
-        WriteJZData = 0 + Addr_Config_Sync + 13
+        NorleNix.Common.ComCmd.WriteJZData = 0 + Addr_Config_Sync + 13
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ReDim JZDataBuf(0)
         JZDataBuf(0) = TrackBar3.Value
         ' Offset 39 matches ConfigList(39) and TrackBar3.
-        WriteJZData = 0 + Addr_Config_Sync + 39
+        NorleNix.Common.ComCmd.WriteJZData = 0 + Addr_Config_Sync + 39
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         ReDim JZDataBuf(0)
         JZDataBuf(0) = TrackBar4.Value
         ' Offset 40 matches ConfigList(40) and TrackBar4.
-        WriteJZData = 0 + Addr_Config_Sync + 40
+        NorleNix.Common.ComCmd.WriteJZData = 0 + Addr_Config_Sync + 40
     End Sub
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' Live values are shown only while MainConn is set or UsbConn is 1 or 3. Otherwise every

@@ -437,7 +437,7 @@ Partial Public Class Frm_Gen
     ''' change or after Enabled is set elsewhere. Disabling the panel also disables every control
     ''' inside it, which greys out the PT Primary and PT Secondary settings when PT Fitted is off.
     ''' </summary>
-    Private Sub CheckBox3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox3.CheckedChanged
         Panel3.Enabled = CheckBox3.Checked
     End Sub
 
@@ -445,7 +445,7 @@ Partial Public Class Frm_Gen
     ''' Same pattern as CheckBox3: Panel4 is enabled only while the Phase Loss box (CheckBox1) is
     ''' ticked. This also needs AddHandler to run and does not fire until the box first changes.
     ''' </summary>
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
         Panel4.Enabled = CheckBox1.Checked
     End Sub
 
@@ -453,7 +453,7 @@ Partial Public Class Frm_Gen
     ''' Panel5 follows the Reverse Phase box (CheckBox12) and is disabled together with its contents
     ''' whenever the box is clear.
     ''' </summary>
-    Private Sub CheckBox12_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox12_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox12.CheckedChanged
         Panel5.Enabled = CheckBox12.Checked
     End Sub
 
@@ -461,18 +461,18 @@ Partial Public Class Frm_Gen
     ''' Panel6 follows the Vector Shift 1 box (CheckBox5). Vector Shift 2 has its own box and panel,
     ''' so the two groups can be turned on and off separately.
     ''' </summary>
-    Private Sub CheckBox5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox5.CheckedChanged
         Panel6.Enabled = CheckBox5.Checked
     End Sub
 
     ''' <summary>
     ''' Panel7 follows the Vector Shift 2 box (CheckBox8), independent of Panel6.
     ''' </summary>
-    Private Sub CheckBox8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox8.CheckedChanged
         Panel7.Enabled = CheckBox8.Checked
     End Sub
 
-    Private Sub EditConfig_4_CValueChange(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EditConfig_4_CValueChange(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditConfig_4.CValueChange
         ' The handler works through sender rather than EditConfig_4, so one body can serve every
         ' voltage limit. sender is converted with no type check, so a sender of any other type
         ' throws InvalidCastException. The implicit conversion from Object compiles only with
@@ -485,7 +485,7 @@ Partial Public Class Frm_Gen
         EditConfig.CView = Format(EditConfig.CValue / 10, "0.0") & "%(" & NorleNix.SharedFun.GetDoubleNum(EditConfig_0.CValue * EditConfig.CValue / 1000, 1, NorleNix.SharedFun.Add_Cut.Cut) & "V)"
     End Sub
 
-    Private Sub EditConfig_0_CValueChange(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EditConfig_0_CValueChange(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditConfig_0.CValueChange
         ' Each limit's absolute voltage depends on the rated voltage, so a change to EditConfig_0
         ' must redo the text of EditConfig_4, _5 and _21. A new limit based on rated voltage needs
         ' a line here as well as in its own value handler. These lines must keep exactly the
@@ -499,18 +499,18 @@ Partial Public Class Frm_Gen
     ''' <summary>
     ''' Panel8 follows the Voltage THD 1 box (CheckBox41).
     ''' </summary>
-    Private Sub CheckBox41_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox41_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox41.CheckedChanged
         Panel8.Enabled = CheckBox41.Checked
     End Sub
 
     ''' <summary>
     ''' Panel9 follows the Voltage THD 2 box (CheckBox44), independent of Panel8.
     ''' </summary>
-    Private Sub CheckBox44_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox44_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox44.CheckedChanged
         Panel9.Enabled = CheckBox44.Checked
     End Sub
 
-    Private Sub EditConfig_9_CValueChange(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EditConfig_9_CValueChange(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditConfig_9.CValueChange
         ' Like the voltage handler, this works through sender so that it can serve every frequency
         ' limit. Only EditConfig_ senders are valid, because the unchecked conversion throws for
         ' any other type.
@@ -522,7 +522,7 @@ Partial Public Class Frm_Gen
         EditConfig.CView = Format(EditConfig.CValue / 10, "0.0") & "%(" & NorleNix.SharedFun.GetDoubleNum(EditConfig_6.CValue / 10 * EditConfig.CValue / 1000, 2, NorleNix.SharedFun.Add_Cut.Cut) & "Hz)"
     End Sub
 
-    Private Sub EditConfig_6_CValueChange(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EditConfig_6_CValueChange(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditConfig_6.CValueChange
         ' Same rule as for rated voltage: a change to the rated frequency must redo EditConfig_9,
         ' _22 and _23. The formula must stay identical to EditConfig_9_CValueChange, including the
         ' /10 on EditConfig_6 and the digit count of 2.
@@ -534,14 +534,14 @@ Partial Public Class Frm_Gen
     ''' <summary>
     ''' Panel13 follows the Voltage SHD1 box (CheckBox57).
     ''' </summary>
-    Private Sub CheckBox57_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox57_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox57.CheckedChanged
         Panel13.Enabled = CheckBox57.Checked
     End Sub
 
     ''' <summary>
     ''' Panel14 follows the Voltage SHD2 box (CheckBox60), independent of Panel13.
     ''' </summary>
-    Private Sub CheckBox60_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox60_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox60.CheckedChanged
         Panel14.Enabled = CheckBox60.Checked
     End Sub
 

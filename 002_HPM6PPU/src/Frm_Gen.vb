@@ -9,7 +9,7 @@ Partial Public Class Frm_Gen
     Friend WithEvents CheckBox63 As System.Windows.Forms.CheckBox
     Friend WithEvents CheckBox4 As System.Windows.Forms.CheckBox
 
-    Private Sub Frm_Gen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Frm_Gen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         AddComboItem(ComboBox3, MainsType_C, MainsType_TW, MainsType_E)
         AddComboItem(ComboBox2, ActionAlarm_C, ActionAlarm_TW, ActionAlarm_E)
         AddComboItem(ComboBox10, ActionAlarm_C, ActionAlarm_TW, ActionAlarm_E)
@@ -35,12 +35,12 @@ Partial Public Class Frm_Gen
         ' throws, and through ReadValue's catch that skips every remaining field.
         ReadValue()
     End Sub
-    Private Sub Frm_Gen_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Frm_Gen_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Closing always writes the current control values back, whether or not anything was
         ' edited.
         WriteValue()
     End Sub
-    Private Sub Frm_Gen_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Frm_Gen_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
         If Me.Enabled Then
             ' Access rights are applied again each time the form is re-enabled, before any values
             ' are reloaded or saved.

@@ -281,7 +281,7 @@ Partial Friend Class Frm_Input
     ''' Runs when the first input's mode changes. The other nine handlers repeat this body with
     ''' their own controls and slots, so a change to one row's layout has to be copied to all ten.
     ''' </summary>
-    Private Sub cboInput_1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboInput_1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboInput_1.SelectedIndexChanged
         ' IIf evaluates both branches and returns Object, which is harmless with these constants.
         ' The slot is the row number minus one on bank 0 and plus nine on any other bank, so input
         ' 1 maps to slot 0 or slot 10.
@@ -338,7 +338,7 @@ Partial Friend Class Frm_Input
     ''' Input 2 uses slot 1 on bank 0 and slot 11 on bank 1. Its latch box is CheckBox3 and its
     ''' auto-answer box is CheckBox4.
     ''' </summary>
-    Private Sub cboInput_2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboInput_2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboInput_2.SelectedIndexChanged
         Call JC_ITEM(Me.cboInput_2, IIf(DIN16Num = 0, 1, 11))
 
         If Me.cboInput_2.SelectedIndex <> 1 Then
@@ -380,7 +380,7 @@ Partial Friend Class Frm_Input
     ''' Input 3 uses slot 2 on bank 0 and slot 12 on bank 1. Its latch box is CheckBox5 and its
     ''' auto-answer box is CheckBox6.
     ''' </summary>
-    Private Sub cboInput_3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboInput_3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboInput_3.SelectedIndexChanged
         Call JC_ITEM(Me.cboInput_3, IIf(DIN16Num = 0, 2, 12))
 
         If Me.cboInput_3.SelectedIndex <> 1 Then
@@ -422,7 +422,7 @@ Partial Friend Class Frm_Input
     ''' Input 4 uses slot 3 on bank 0 and slot 13 on bank 1. Its latch box is CheckBox7 and its
     ''' auto-answer box is CheckBox8.
     ''' </summary>
-    Private Sub cboInput_4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboInput_4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboInput_4.SelectedIndexChanged
         Call JC_ITEM(Me.cboInput_4, IIf(DIN16Num = 0, 3, 13))
 
         If Me.cboInput_4.SelectedIndex <> 1 Then
@@ -464,7 +464,7 @@ Partial Friend Class Frm_Input
     ''' Input 5 uses slot 4 on bank 0 and slot 14 on bank 1. Its latch box is CheckBox9 and its
     ''' auto-answer box is CheckBox10.
     ''' </summary>
-    Private Sub cboInput_5_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboInput_5_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboInput_5.SelectedIndexChanged
         Call JC_ITEM(Me.cboInput_5, IIf(DIN16Num = 0, 4, 14))
 
         If Me.cboInput_5.SelectedIndex <> 1 Then
@@ -506,7 +506,7 @@ Partial Friend Class Frm_Input
     ''' Input 6 uses slot 5 on bank 0 and slot 15 on bank 1. Its language labels are Label25 and
     ''' Label46.
     ''' </summary>
-    Private Sub cboInput_6_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboInput_6_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboInput_6.SelectedIndexChanged
         Call JC_ITEM(Me.cboInput_6, IIf(DIN16Num = 0, 5, 15))
 
         If Me.cboInput_6.SelectedIndex <> 1 Then
@@ -549,7 +549,7 @@ Partial Friend Class Frm_Input
     ''' Input 7 uses slot 6 on bank 0 and slot 16 on bank 1. Its language labels are Label29 and
     ''' Label47.
     ''' </summary>
-    Private Sub cboInput_7_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboInput_7_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboInput_7.SelectedIndexChanged
         Call JC_ITEM(Me.cboInput_7, IIf(DIN16Num = 0, 6, 16))
 
         If Me.cboInput_7.SelectedIndex <> 1 Then
@@ -591,7 +591,7 @@ Partial Friend Class Frm_Input
     ''' Input 8 uses slot 7 on bank 0 and slot 17 on bank 1. Its language labels are Label33 and
     ''' Label48.
     ''' </summary>
-    Private Sub cboInput_8_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboInput_8_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboInput_8.SelectedIndexChanged
         Call JC_ITEM(Me.cboInput_8, IIf(DIN16Num = 0, 7, 17))
 
         If Me.cboInput_8.SelectedIndex <> 1 Then
@@ -633,7 +633,7 @@ Partial Friend Class Frm_Input
     ''' Input 9 uses slot 8 on bank 0 and slot 18 on bank 1. Its language labels are Label37 and
     ''' Label49.
     ''' </summary>
-    Private Sub cboInput_9_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboInput_9_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboInput_9.SelectedIndexChanged
         Call JC_ITEM(Me.cboInput_9, IIf(DIN16Num = 0, 8, 18))
 
         If Me.cboInput_9.SelectedIndex <> 1 Then
@@ -675,7 +675,7 @@ Partial Friend Class Frm_Input
     ''' Input 10 uses slot 9 on bank 0 and slot 19 on bank 1, the last slot of each bank's range.
     ''' Its language labels are Label41 and Label50.
     ''' </summary>
-    Private Sub cboInput_10_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboInput_10_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboInput_10.SelectedIndexChanged
         Call JC_ITEM(Me.cboInput_10, IIf(DIN16Num = 0, 9, 19))
 
         ' As in the other rows, any item other than 1 hides the row's detail controls. This

@@ -65,40 +65,40 @@ Partial Class Frm_Input
             j = j + 1
         Next
     End Sub
-    Private Sub TrackBar1_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TrackBar1_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar1.Scroll
         ' The slider value is in tenths of a second, so 25 is shown as "2.5s".
         Label19.Text = Format(TrackBar1.Value / 10, "0.0") & "s"
     End Sub
-    Private Sub TrackBar2_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TrackBar2_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar2.Scroll
         Label3.Text = Format(TrackBar2.Value / 10, "0.0") & "s"
     End Sub
-    Private Sub TrackBar3_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TrackBar3_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar3.Scroll
         Label5.Text = Format(TrackBar3.Value / 10, "0.0") & "s"
     End Sub
-    Private Sub TrackBar4_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TrackBar4_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar4.Scroll
         Label7.Text = Format(TrackBar4.Value / 10, "0.0") & "s"
     End Sub
-    Private Sub TrackBar5_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TrackBar5_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar5.Scroll
         Label9.Text = Format(TrackBar5.Value / 10, "0.0") & "s"
     End Sub
-    Private Sub TrackBar6_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TrackBar6_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar6.Scroll
         Label11.Text = Format(TrackBar6.Value / 10, "0.0") & "s"
     End Sub
-    Private Sub TrackBar7_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TrackBar7_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar7.Scroll
         Label27.Text = Format(TrackBar7.Value / 10, "0.0") & "s"
     End Sub
-    Private Sub TrackBar8_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TrackBar8_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar8.Scroll
         Label31.Text = Format(TrackBar8.Value / 10, "0.0") & "s"
     End Sub
-    Private Sub TrackBar9_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TrackBar9_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar9.Scroll
         Label35.Text = Format(TrackBar9.Value / 10, "0.0") & "s"
     End Sub
-    Private Sub TrackBar10_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TrackBar10_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar10.Scroll
         Label39.Text = Format(TrackBar10.Value / 10, "0.0") & "s"
     End Sub
 
 
-    Private Sub cboStr_1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub cboStr_1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cboStr_1.MouseClick, cboStr_2.MouseClick, cboStr_3.MouseClick, cboStr_4.MouseClick, cboStr_5.MouseClick, cboStr_6.MouseClick, cboStr_7.MouseClick, cboStr_8.MouseClick, cboStr_9.MouseClick, cboStr_10.MouseClick
         Dim ObjectName As ComboBox = CType(sender, ComboBox)
 
         ' A click on the placeholder clears it so the user starts with an empty box.
@@ -118,7 +118,7 @@ Partial Class Frm_Input
             ObjectName.ForeColor = System.Drawing.Color.Black
         End If
     End Sub
-    Private Sub cboStr_1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cboStr_1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboStr_1.TextChanged, cboStr_2.TextChanged, cboStr_3.TextChanged, cboStr_4.TextChanged, cboStr_5.TextChanged, cboStr_6.TextChanged, cboStr_7.TextChanged, cboStr_8.TextChanged, cboStr_9.TextChanged, cboStr_10.TextChanged
         Dim ObjectName As ComboBox = CType(sender, ComboBox)
         ' The byte limit applies only to user text. The grey placeholder is never checked against
         ' it.
@@ -135,7 +135,7 @@ Partial Class Frm_Input
             ChkTxtMaxByte_UTF8(sender, 30)
         End If
     End Sub
-    Private Sub Frm_Input_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Frm_Input_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MouseEnter
         ' Pulling focus to CheckBox1 makes a combo box left in edit raise LostFocus, which puts
         ' its placeholder back.
         CheckBox1.Focus()
@@ -147,7 +147,7 @@ Partial Class Frm_Input
     Protected Overloads Overrides Function ScrollToControl(ByVal activeControl As Control) As Point
         Return Me.AutoScrollPosition
     End Function
-    Private Sub cboStr_1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cboStr_1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboStr_1.LostFocus, cboStr_2.LostFocus, cboStr_3.LostFocus, cboStr_4.LostFocus, cboStr_5.LostFocus, cboStr_6.LostFocus, cboStr_7.LostFocus, cboStr_8.LostFocus, cboStr_9.LostFocus, cboStr_10.LostFocus
         Dim ObjectName As ComboBox = CType(sender, ComboBox)
         ' Whitespace-only text counts as empty and is replaced by the grey placeholder.
         If Len(Trim(ObjectName.Text)) = 0 Then
@@ -172,7 +172,7 @@ Partial Class Frm_Input
     End Sub
 
 
-    Private Sub cboInput_1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub cboInput_1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cboInput_1.KeyPress, cboInput_2.KeyPress, cboInput_3.KeyPress, cboInput_4.KeyPress, cboInput_5.KeyPress, cboInput_6.KeyPress, cboInput_7.KeyPress, cboInput_8.KeyPress, cboInput_9.KeyPress, cboInput_10.KeyPress
 
         Dim ObjectName As ComboBox = CType(sender, ComboBox)
         Try
@@ -191,9 +191,9 @@ Partial Class Frm_Input
         End Try
 
     End Sub
-    Private Sub cboInput_1_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cboInput_1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboInput_1.Leave, cboInput_2.Leave, cboInput_3.Leave, cboInput_4.Leave, cboInput_5.Leave, cboInput_6.Leave, cboInput_7.Leave, cboInput_8.Leave, cboInput_9.Leave, cboInput_10.Leave
     End Sub
-    Private Sub cboInput_1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub cboInput_1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cboInput_1.MouseClick, cboInput_2.MouseClick, cboInput_3.MouseClick, cboInput_4.MouseClick, cboInput_5.MouseClick, cboInput_6.MouseClick, cboInput_7.MouseClick, cboInput_8.MouseClick, cboInput_9.MouseClick, cboInput_10.MouseClick
         Dim ObjectName As ComboBox = CType(sender, ComboBox)
         ' Selecting all lets typing replace the current entry.
         ObjectName.SelectAll()

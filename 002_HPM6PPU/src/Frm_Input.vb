@@ -104,7 +104,7 @@ Partial Class Frm_Input
     ''' Sets up the screen for the module chosen by DIN16Num, fills the option lists, then loads
     ''' current values. Labels and lists are prepared before ReadValue runs.
     ''' </summary>
-    Private Sub Frm_Mains_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Frm_Mains_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' The arrays are typed as ComboBox, so each MyCombobox must convert to ComboBox. Keep
         ' channels 1 to 10 in order, or a combo gets paired with the wrong channel.

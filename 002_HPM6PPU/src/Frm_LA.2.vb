@@ -6,7 +6,7 @@ Partial Public Class Frm_LA
     ''' Bank selection must come before ReadValue at the end of this handler. Any DIN16Num other
     ''' than 0 or 1 leaves ThisConfig and XQAdd holding their earlier values.
     ''' </summary>
-    Private Sub Frm_LA_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Frm_LA_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If (DIN16Num = 0) Then
             ThisConfig = BigConfig_4400
             XQAdd = Config_UseConfig1.Ext1Led
@@ -125,7 +125,7 @@ Partial Public Class Frm_LA
     ''' <summary>
     ''' Only re-enabling acts here, since disabling the form does nothing.
     ''' </summary>
-    Private Sub Frm_LA_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Frm_LA_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
         If (Me.Enabled = True) Then
             ' Panel visibility is applied again on every re-enable, not just at load.
             QXShow(Panel12, Panel2, Panel3)
@@ -143,7 +143,7 @@ Partial Public Class Frm_LA
     ''' <summary>
     ''' Closing always writes the current values, whatever ReadValueFlag holds.
     ''' </summary>
-    Private Sub Frm_LA_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Frm_LA_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         WriteValue()
     End Sub
 

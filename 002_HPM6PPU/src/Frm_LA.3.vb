@@ -375,7 +375,7 @@ Partial Public Class Frm_LA
     ''' switches the colour to black because the placeholder is drawn grey. Only an exact match with
     ''' the output-note string from Info1 is cleared; a note the user typed stays as it is.
     ''' </summary>
-    Private Sub cboStr_1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub cboStr_1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cboStr_1.MouseClick, cboStr_2.MouseClick, cboStr_3.MouseClick, cboStr_4.MouseClick, cboStr_5.MouseClick, cboStr_6.MouseClick, cboStr_7.MouseClick, cboStr_8.MouseClick, cboStr_9.MouseClick, cboStr_10.MouseClick, cboStr_11.MouseClick, cboStr_12.MouseClick, cboStr_13.MouseClick, cboStr_14.MouseClick, cboStr_15.MouseClick, cboStr_16.MouseClick
         Dim tempcbo As ComboBox = CType(sender, ComboBox)
         If tempcbo.Text = Common_HPM6_PPU.Info1(ParaSet_HPM6_PPU.info_Text.输出口备注显示字符串) Then
             tempcbo.Text = ""
@@ -401,7 +401,7 @@ Partial Public Class Frm_LA
     ''' Leaves the placeholder out of the length check, so only text the user typed is passed on
     ''' with the limit of 30.
     ''' </summary>
-    Private Sub cboStr_1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cboStr_1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboStr_1.TextChanged, cboStr_2.TextChanged, cboStr_3.TextChanged, cboStr_4.TextChanged, cboStr_5.TextChanged, cboStr_6.TextChanged, cboStr_7.TextChanged, cboStr_8.TextChanged, cboStr_9.TextChanged, cboStr_10.TextChanged, cboStr_11.TextChanged, cboStr_12.TextChanged, cboStr_13.TextChanged, cboStr_14.TextChanged, cboStr_15.TextChanged, cboStr_16.TextChanged
 
         Dim tempcbo As ComboBox = CType(sender, ComboBox)
         If tempcbo.Text <> Common_HPM6_PPU.Info1(ParaSet_HPM6_PPU.info_Text.输出口备注显示字符串) Then
@@ -426,7 +426,7 @@ Partial Public Class Frm_LA
     ''' included; Trim only decides whether the note counts as empty. Setting Text raises
     ''' TextChanged, which then sees the placeholder and skips the length check.
     ''' </summary>
-    Private Sub cboStr_1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cboStr_1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboStr_1.LostFocus, cboStr_2.LostFocus, cboStr_3.LostFocus, cboStr_4.LostFocus, cboStr_5.LostFocus, cboStr_6.LostFocus, cboStr_7.LostFocus, cboStr_8.LostFocus, cboStr_9.LostFocus, cboStr_10.LostFocus, cboStr_11.LostFocus, cboStr_12.LostFocus, cboStr_13.LostFocus, cboStr_14.LostFocus, cboStr_15.LostFocus, cboStr_16.LostFocus
 
         Dim tempcbo As ComboBox = CType(sender, ComboBox)
         If Len(Trim(tempcbo.Text)) = 0 Then
@@ -455,7 +455,7 @@ Partial Public Class Frm_LA
     ''' OutputAlarm arrays of all three languages. The handler acts only while ByHand is True;
     ''' otherwise the list and its current selection stay untouched.
     ''' </summary>
-    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
         If ByHand = True Then
             ComboBox2.Items.Clear()
             Common_HPM6_PPU.AddComboItem(ComboBox2, ParaSet_HPM6_PPU.OutputAlarm_C, ParaSet_HPM6_PPU.OutputAlarm_TW, ParaSet_HPM6_PPU.OutputAlarm_E)
@@ -473,7 +473,7 @@ Partial Public Class Frm_LA
     ''' the selection again resets to the first entry. Neither handler of the pair reads Checked, so
     ''' each refills the list whenever its event runs.
     ''' </summary>
-    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
         If ByHand = True Then
             ComboBox2.Items.Clear()
             Common_HPM6_PPU.AddComboItem(ComboBox2, ParaSet_HPM6_PPU.Output_C, ParaSet_HPM6_PPU.Output_TW, ParaSet_HPM6_PPU.Output_E)
@@ -487,7 +487,7 @@ Partial Public Class Frm_LA
     ''' one is Function and fills from Output. The first pair is the only one where the odd button
     ''' is Alarm.
     ''' </summary>
-    Private Sub RadioButton4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton4.CheckedChanged
         If ByHand = True Then
             ComboBox4.Items.Clear()
             Common_HPM6_PPU.AddComboItem(ComboBox4, ParaSet_HPM6_PPU.OutputAlarm_C, ParaSet_HPM6_PPU.OutputAlarm_TW, ParaSet_HPM6_PPU.OutputAlarm_E)
@@ -497,7 +497,7 @@ Partial Public Class Frm_LA
 
 
     End Sub
-    Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton3.CheckedChanged
         If ByHand = True Then
             ComboBox4.Items.Clear()
             Common_HPM6_PPU.AddComboItem(ComboBox4, ParaSet_HPM6_PPU.Output_C, ParaSet_HPM6_PPU.Output_TW, ParaSet_HPM6_PPU.Output_E)
@@ -692,7 +692,7 @@ Partial Public Class Frm_LA
         End If
 
     End Sub
-    Private Sub RadioButton23_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton23_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton23.CheckedChanged
         If ByHand = True Then
             ComboBox35.Items.Clear()
             Common_HPM6_PPU.AddComboItem(ComboBox35, ParaSet_HPM6_PPU.Output_C, ParaSet_HPM6_PPU.Output_TW, ParaSet_HPM6_PPU.Output_E)
@@ -701,7 +701,7 @@ Partial Public Class Frm_LA
         End If
 
     End Sub
-    Private Sub RadioButton26_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton26_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton26.CheckedChanged
         If ByHand = True Then
             ComboBox24.Items.Clear()
             Common_HPM6_PPU.AddComboItem(ComboBox24, ParaSet_HPM6_PPU.OutputAlarm_C, ParaSet_HPM6_PPU.OutputAlarm_TW, ParaSet_HPM6_PPU.OutputAlarm_E)

@@ -6,7 +6,7 @@ Partial Public Class Frm_LA
     ''' CheckedChanged fires when a button is unchecked as well as checked, so each list is rebuilt
     ''' on either change.
     ''' </summary>
-    Private Sub RadioButton25_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton25_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton25.CheckedChanged
         If ByHand = True Then
             ComboBox24.Items.Clear()
             Common_HPM6_PPU.AddComboItem(ComboBox24, Output_C, Output_TW, Output_E)
@@ -15,7 +15,7 @@ Partial Public Class Frm_LA
         End If
     End Sub
 
-    Private Sub RadioButton28_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton28_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton28.CheckedChanged
         If ByHand = True Then
             ComboBox31.Items.Clear()
             Common_HPM6_PPU.AddComboItem(ComboBox31, OutputAlarm_C, OutputAlarm_TW, OutputAlarm_E)
@@ -23,7 +23,7 @@ Partial Public Class Frm_LA
         End If
     End Sub
 
-    Private Sub RadioButton27_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton27_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton27.CheckedChanged
         If ByHand = True Then
             ComboBox31.Items.Clear()
             Common_HPM6_PPU.AddComboItem(ComboBox31, Output_C, Output_TW, Output_E)
@@ -31,7 +31,7 @@ Partial Public Class Frm_LA
         End If
     End Sub
 
-    Private Sub RadioButton30_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton30_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton30.CheckedChanged
         If ByHand = True Then
             ComboBox23.Items.Clear()
             Common_HPM6_PPU.AddComboItem(ComboBox23, OutputAlarm_C, OutputAlarm_TW, OutputAlarm_E)
@@ -39,7 +39,7 @@ Partial Public Class Frm_LA
         End If
     End Sub
 
-    Private Sub RadioButton29_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton29_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton29.CheckedChanged
         If ByHand = True Then
             ComboBox23.Items.Clear()
             Common_HPM6_PPU.AddComboItem(ComboBox23, Output_C, Output_TW, Output_E)
@@ -47,7 +47,7 @@ Partial Public Class Frm_LA
         End If
     End Sub
 
-    Private Sub RadioButton32_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton32_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton32.CheckedChanged
         If ByHand = True Then
             ComboBox33.Items.Clear()
             Common_HPM6_PPU.AddComboItem(ComboBox33, OutputAlarm_C, OutputAlarm_TW, OutputAlarm_E)
@@ -55,7 +55,7 @@ Partial Public Class Frm_LA
         End If
     End Sub
 
-    Private Sub RadioButton31_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton31_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton31.CheckedChanged
         If ByHand = True Then
             ComboBox33.Items.Clear()
             Common_HPM6_PPU.AddComboItem(ComboBox33, Output_C, Output_TW, Output_E)
@@ -67,7 +67,7 @@ Partial Public Class Frm_LA
     ''' Acts on whichever drop-down raised the event. A typed entry number is zero-based, so "3"
     ''' selects the fourth item.
     ''' </summary>
-    Private Sub ComboBox2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub ComboBox2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ComboBox2.KeyPress
         Dim Combobox As System.Windows.Forms.ComboBox
         Combobox = CType(sender, System.Windows.Forms.ComboBox)
 
@@ -88,10 +88,10 @@ Partial Public Class Frm_LA
         End Try
     End Sub
 
-    Private Sub ComboBox2_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox2_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox2.Leave
     End Sub
 
-    Private Sub ComboBox2_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub ComboBox2_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ComboBox2.MouseClick
         Dim Combobox As System.Windows.Forms.ComboBox
         Combobox = CType(sender, System.Windows.Forms.ComboBox)
         ' Selects the whole text so a typed number replaces it.

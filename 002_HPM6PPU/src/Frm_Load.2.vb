@@ -527,15 +527,15 @@ Partial Public Class Frm_Load
     ''' method has no Handles clause, so it runs only if attached with AddHandler. The same holds
     ''' for every handler in this file.
     ''' </summary>
-    Private Sub CheckBox3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox3.CheckedChanged
         Panel3.Enabled = CheckBox3.Checked
     End Sub
 
-    Private Sub CheckBox14_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox14_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox14.CheckedChanged
         Panel8.Enabled = CheckBox14.Checked
     End Sub
 
-    Private Sub CheckBox17_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox17_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox17.CheckedChanged
         Panel9.Enabled = CheckBox17.Checked
     End Sub
 
@@ -546,7 +546,7 @@ Partial Public Class Frm_Load
     ''' which gives NaN rather than an exception. In this file, changing EditConfig_2 refreshes only
     ''' EditConfig_3's view.
     ''' </summary>
-    Private Sub EditConfig_2_CValueChange(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EditConfig_2_CValueChange(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditConfig_2.CValueChange
         EditConfig_3.CView = EditConfig_3.CValue & "kvar(" & Format(EditConfig_2.CValue / (EditConfig_3.CValue ^ 2 + EditConfig_2.CValue ^ 2) ^ 0.5, "0.00") & "lag)"
     End Sub
 
@@ -554,23 +554,23 @@ Partial Public Class Frm_Load
     ''' This must stay identical to the EditConfig_2 handler, so the figure is the same whichever of
     ''' P or Q was edited last.
     ''' </summary>
-    Private Sub EditConfig_3_CValueChange(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EditConfig_3_CValueChange(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditConfig_3.CValueChange
         EditConfig_3.CView = EditConfig_3.CValue & "kvar(" & Format(EditConfig_2.CValue / (EditConfig_3.CValue ^ 2 + EditConfig_2.CValue ^ 2) ^ 0.5, "0.00") & "lag)"
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
         Panel4.Enabled = CheckBox1.Checked
     End Sub
 
-    Private Sub CheckBox5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox5.CheckedChanged
         Panel5.Enabled = CheckBox5.Checked
     End Sub
 
-    Private Sub CheckBox8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox8.CheckedChanged
         Panel6.Enabled = CheckBox8.Checked
     End Sub
 
-    Private Sub CheckBox11_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox11_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox11.CheckedChanged
         Panel7.Enabled = CheckBox11.Checked
     End Sub
 
@@ -579,7 +579,7 @@ Partial Public Class Frm_Load
     ''' current × CValue / 1000 gives the amps. Example: rated current 500 with CValue 150 shows
     ''' 15.0% and 75 A before GetDoubleNum formats the amps.
     ''' </summary>
-    Private Sub EditConfig_24_CValueChange(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EditConfig_24_CValueChange(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditConfig_24.CValueChange
         ' The view is written through sender, so one method can serve several fields. sender must
         ' be an EditConfig_; any other type throws InvalidCastException on this assignment.
         Dim Temp As UserControl.EditConfig_ = sender
@@ -591,7 +591,7 @@ Partial Public Class Frm_Load
     ''' therefore rewrite each of them, or they keep amps worked out from the old rating. A new
     ''' field whose view is derived from EditConfig_1 has to be added to this list.
     ''' </summary>
-    Private Sub EditConfig_1_CValueChange(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EditConfig_1_CValueChange(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditConfig_1.CValueChange
         ' Same tenths-of-a-percent scaling as the shared handler above. If the scaling changes,
         ' change it in both places.
         EditConfig_24.CView = Format(EditConfig_24.CValue / 10, "0.0") & "%(" & SharedFun.GetDoubleNum((EditConfig_1.CValue * EditConfig_24.CValue) / 1000, 1, SharedFun.Add_Cut.Cut) & "A)"
@@ -604,7 +604,7 @@ Partial Public Class Frm_Load
     ''' EditConfig_6 is a whole percent, so the divisor is 100. Example: 80 with rated active power
     ''' 500 gives "80%" and 400 kW before GetDoubleNum formats it.
     ''' </summary>
-    Private Sub EditConfig_6_CValueChange(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EditConfig_6_CValueChange(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditConfig_6.CValueChange
         EditConfig_6.CView = EditConfig_6.CValue & "%(" & SharedFun.GetDoubleNum((EditConfig_2.CValue * EditConfig_6.CValue) / 100, 1, SharedFun.Add_Cut.Cut) & "kW)"
     End Sub
 
@@ -613,7 +613,7 @@ Partial Public Class Frm_Load
     ''' CValue / 10 and the kW divisor is 1000. Example: 250 with rated active power 500 shows 25.0%
     ''' and 125 kW.
     ''' </summary>
-    Private Sub EditConfig_9_CValueChange(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EditConfig_9_CValueChange(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditConfig_9.CValueChange
         EditConfig_9.CView = Format(EditConfig_9.CValue / 10, "0.0") & "%(" & SharedFun.GetDoubleNum((EditConfig_2.CValue * EditConfig_9.CValue) / 1000, 1, SharedFun.Add_Cut.Cut) & "kW)"
     End Sub
 

@@ -1886,4 +1886,28 @@ Partial Class Frm_Load
         Me.ResumeLayout(False)
 
     End Sub
+    Friend WithEvents Panel12 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Panel10 As System.Windows.Forms.Panel
+    Friend WithEvents Panel11 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboBox7 As UserControl.MyCombobox
+    Friend WithEvents ComboBox8 As UserControl.MyCombobox
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboBox5 As UserControl.MyCombobox
+    Friend WithEvents ComboBox6 As UserControl.MyCombobox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboBox3 As UserControl.MyCombobox
+    Friend WithEvents ComboBox4 As UserControl.MyCombobox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboBox1 As UserControl.MyCombobox
+    Friend WithEvents ComboBox2 As UserControl.MyCombobox
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboBox11 As UserControl.MyCombobox
+    Friend WithEvents ComboBox12 As UserControl.MyCombobox
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboBox9 As UserControl.MyCombobox
+    Friend WithEvents ComboBox10 As UserControl.MyCombobox
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
 End Class

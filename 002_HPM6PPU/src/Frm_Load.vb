@@ -8,7 +8,7 @@ Partial Public Class Frm_Load
     ''' assignment after it. The action lists take the low byte of each packed word and the range
     ''' lists take the high byte.
     ''' </summary>
-    Private Sub Frm_Load_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Frm_Load_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         AddComboItem(ComboBox6, ParaSet_HPM6_PPU.ActionAlarm_C, ParaSet_HPM6_PPU.ActionAlarm_TW, ParaSet_HPM6_PPU.ActionAlarm_E)
         AddComboItem(ComboBox2, ParaSet_HPM6_PPU.ActionAlarm_C, ParaSet_HPM6_PPU.ActionAlarm_TW, ParaSet_HPM6_PPU.ActionAlarm_E)
         AddComboItem(ComboBox4, ParaSet_HPM6_PPU.ActionAlarm_C, ParaSet_HPM6_PPU.ActionAlarm_TW, ParaSet_HPM6_PPU.ActionAlarm_E)
@@ -34,7 +34,7 @@ Partial Public Class Frm_Load
     ''' Values are saved on every close, whatever the close reason, since the handler checks neither
     ''' CloseReason nor Cancel.
     ''' </summary>
-    Private Sub Frm_Load_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Frm_Load_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         WriteValue()
     End Sub
 
@@ -42,7 +42,7 @@ Partial Public Class Frm_Load
     ''' Only a change to enabled does anything. ReadValueFlag picks the direction: True reloads the
     ''' controls from the stored config, and False writes the current control values back into it.
     ''' </summary>
-    Private Sub Frm_Load_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Frm_Load_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
         If Me.Enabled = True Then
             QXShow(Panel2, Panel10, Panel11)
             If ReadValueFlag = True Then

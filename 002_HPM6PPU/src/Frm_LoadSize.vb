@@ -100,7 +100,7 @@ Partial Public Class Frm_LoadSize
     '###########################################################################################
     '此函数处理TrackBar3的滚动函数
     '##########################################################################################
-    Private Sub TrackBar3_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TrackBar3_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrackBar3.ValueChanged
         If Start_chuli = True Then
             TrackBar3_process()
         End If
@@ -108,7 +108,7 @@ Partial Public Class Frm_LoadSize
     '#########################################################################################
     'TrackBar的滚动事件
     '########################################################################################
-    Private Sub TrackBar2_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TrackBar2_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrackBar2.ValueChanged
         Dim KVarMax As Single
         Dim JX As Single
 

@@ -17,7 +17,7 @@ Partial Public Class Frm_Net
             ' BigConfig_5000 and the Operator box with BigConfig_5500. The first table and index
             ' name the item the pair guards, e.g. 2200/60 for the network-setting box and 2200/108
             ' for the alarm options.
-            If UserQX = 9 Then
+            If NorleNix.Common.UserQX = 9 Then
                 'bitValue
                 writeLevel(BigConfig_2200, 60, BigConfig_5000, 82, CheckBox24.Checked, 42)
                 writeLevel(BigConfig_2200, 60, BigConfig_5500, 82, CheckBox23.Checked, 42)
@@ -157,7 +157,7 @@ Partial Public Class Frm_Net
 
         ' Any Language value other than the two Chinese ones falls through to the English
         ' captions.
-        If Language = _Language.简体中文 Then
+        If NorleNix.Common.Language = NorleNix.Common._Language.简体中文 Then
 
             CheckBox24.Text = "技术员"
             CheckBox23.Text = "操作员"
@@ -233,7 +233,7 @@ Partial Public Class Frm_Net
             CheckBox22.Text = "操作员"
 
 
-        ElseIf Language = _Language.繁体中文 Then
+        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
             CheckBox24.Text = "技術員"
             CheckBox23.Text = "操作員"
 

@@ -4,7 +4,7 @@ Imports NorleNix.Globals
 
 Partial Public Class Frm_Output
 
-    Private Sub Frm_Moudle_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Frm_Moudle_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The array order must match outputs 1 to 10, because the remark loops fill the boxes by
         ' position.
         Me.combs1 = New ComboBox() {Me.cboStr_1, Me.cboStr_2, Me.cboStr_3, Me.cboStr_4, Me.cboStr_5, _

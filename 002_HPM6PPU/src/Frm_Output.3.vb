@@ -362,7 +362,7 @@ Partial Public Class Frm_Output
 		End If
 	End Sub
 
-	Private Sub cboStr_1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub cboStr_1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cboStr_1.MouseClick, cboStr_2.MouseClick, cboStr_3.MouseClick, cboStr_4.MouseClick, cboStr_5.MouseClick, cboStr_6.MouseClick, cboStr_7.MouseClick, cboStr_8.MouseClick, cboStr_9.MouseClick, cboStr_10.MouseClick
 		Dim conControls As System.Windows.Forms.ComboBox = CType(sender, System.Windows.Forms.ComboBox)
 		' Only the placeholder is cleared on click, so text the user entered is kept.
 		If conControls.Text = Info1(info_Text.输出口备注显示字符串) Then
@@ -380,7 +380,7 @@ Partial Public Class Frm_Output
 		End If
 	End Sub
 
-	Private Sub cboStr_1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub cboStr_1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboStr_1.TextChanged, cboStr_2.TextChanged, cboStr_3.TextChanged, cboStr_4.TextChanged, cboStr_5.TextChanged, cboStr_6.TextChanged, cboStr_7.TextChanged, cboStr_8.TextChanged, cboStr_9.TextChanged, cboStr_10.TextChanged
 		Dim conControls As System.Windows.Forms.ComboBox = CType(sender, System.Windows.Forms.ComboBox)
 		' The placeholder is skipped here so it is never checked against the 30-byte limit.
 		If Not conControls.Text = Info1(info_Text.输出口备注显示字符串) Then ChkTxtMaxByte_UTF8(sender, 30) '输出备注
@@ -390,7 +390,7 @@ Partial Public Class Frm_Output
 		If Not conControls.Text = info_Text_E(56) Then ChkTxtMaxByte_UTF8(sender, 30) '输出备注
 	End Sub
 
-	Private Sub cboStr_1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub cboStr_1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboStr_1.LostFocus, cboStr_2.LostFocus, cboStr_3.LostFocus, cboStr_4.LostFocus, cboStr_5.LostFocus, cboStr_6.LostFocus, cboStr_7.LostFocus, cboStr_8.LostFocus, cboStr_9.LostFocus, cboStr_10.LostFocus
 		Dim conControls As System.Windows.Forms.ComboBox = CType(sender, System.Windows.Forms.ComboBox)
 		' Blank or whitespace-only text turns back into the placeholder. Gray (124,124,124) marks
 		' a placeholder and black marks entered text.

@@ -42,7 +42,7 @@ Partial Public Class Frm_Output
     Friend WithEvents ComboBox8 As UserControl.MyCombobox
     ''' <summary> 開關量##  0為常閉 1為常開,大於500為黃色底報警輸出設定 </summary>
 
-    Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton3.CheckedChanged
         ' While ByHand is False, switching the option leaves the list, the selection and Selects
         ' untouched.
         If ByHand = True Then
@@ -69,7 +69,7 @@ Partial Public Class Frm_Output
     ''' Slot 2 with ComboBox6: this option loads the OutputAlarm lists, RadioButton5 below loads the
     ''' Output lists, and both restore the same stripped index.
     ''' </summary>
-    Private Sub RadioButton6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton6.CheckedChanged
         If ByHand = True Then
             ComboBox6.Items.Clear()
             Common_HPM6_PPU.AddComboItem(ComboBox6, ParaSet_HPM6_PPU.OutputAlarm_C, ParaSet_HPM6_PPU.OutputAlarm_TW, ParaSet_HPM6_PPU.OutputAlarm_E)
@@ -80,7 +80,7 @@ Partial Public Class Frm_Output
             End If
         End If
     End Sub
-    Private Sub RadioButton5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton5.CheckedChanged
         If ByHand = True Then
             ComboBox6.Items.Clear()
             Common_HPM6_PPU.AddComboItem(ComboBox6, ParaSet_HPM6_PPU.Output_C, ParaSet_HPM6_PPU.Output_TW, ParaSet_HPM6_PPU.Output_E)
@@ -94,7 +94,7 @@ Partial Public Class Frm_Output
     ''' <summary>
     ''' Slot 3 with ComboBox8; RadioButton7 below loads the Output lists.
     ''' </summary>
-    Private Sub RadioButton8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton8.CheckedChanged
         If ByHand = True Then
             ComboBox8.Items.Clear()
             Common_HPM6_PPU.AddComboItem(ComboBox8, ParaSet_HPM6_PPU.OutputAlarm_C, ParaSet_HPM6_PPU.OutputAlarm_TW, ParaSet_HPM6_PPU.OutputAlarm_E)
@@ -105,7 +105,7 @@ Partial Public Class Frm_Output
             End If
         End If
     End Sub
-    Private Sub RadioButton7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton7.CheckedChanged
         If ByHand = True Then
             ComboBox8.Items.Clear()
             Common_HPM6_PPU.AddComboItem(ComboBox8, ParaSet_HPM6_PPU.Output_C, ParaSet_HPM6_PPU.Output_TW, ParaSet_HPM6_PPU.Output_E)
@@ -119,7 +119,7 @@ Partial Public Class Frm_Output
     ''' <summary>
     ''' Slot 4 with ComboBox10; RadioButton9 below loads the Output lists.
     ''' </summary>
-    Private Sub RadioButton10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton10.CheckedChanged
         If ByHand = True Then
             ComboBox10.Items.Clear()
             Common_HPM6_PPU.AddComboItem(ComboBox10, ParaSet_HPM6_PPU.OutputAlarm_C, ParaSet_HPM6_PPU.OutputAlarm_TW, ParaSet_HPM6_PPU.OutputAlarm_E)
@@ -130,7 +130,7 @@ Partial Public Class Frm_Output
             End If
         End If
     End Sub
-    Private Sub RadioButton9_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton9_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton9.CheckedChanged
         If ByHand = True Then
             ComboBox10.Items.Clear()
             Common_HPM6_PPU.AddComboItem(ComboBox10, ParaSet_HPM6_PPU.Output_C, ParaSet_HPM6_PPU.Output_TW, ParaSet_HPM6_PPU.Output_E)
@@ -144,7 +144,7 @@ Partial Public Class Frm_Output
     ''' <summary>
     ''' Slot 5 with ComboBox12; RadioButton11 below loads the Output lists.
     ''' </summary>
-    Private Sub RadioButton12_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton12_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton12.CheckedChanged
         If ByHand = True Then
             ComboBox12.Items.Clear()
             Common_HPM6_PPU.AddComboItem(ComboBox12, ParaSet_HPM6_PPU.OutputAlarm_C, ParaSet_HPM6_PPU.OutputAlarm_TW, ParaSet_HPM6_PPU.OutputAlarm_E)
@@ -155,7 +155,7 @@ Partial Public Class Frm_Output
             End If
         End If
     End Sub
-    Private Sub RadioButton11_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton11_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton11.CheckedChanged
         If ByHand = True Then
             ComboBox12.Items.Clear()
             Common_HPM6_PPU.AddComboItem(ComboBox12, ParaSet_HPM6_PPU.Output_C, ParaSet_HPM6_PPU.Output_TW, ParaSet_HPM6_PPU.Output_E)
@@ -169,7 +169,7 @@ Partial Public Class Frm_Output
     ''' <summary>
     ''' Slot 6 with ComboBox112; RadioButton13 below loads the Output lists.
     ''' </summary>
-    Private Sub RadioButton14_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton14_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton14.CheckedChanged
         If ByHand = True Then
             ComboBox112.Items.Clear()
             Common_HPM6_PPU.AddComboItem(ComboBox112, ParaSet_HPM6_PPU.OutputAlarm_C, ParaSet_HPM6_PPU.OutputAlarm_TW, ParaSet_HPM6_PPU.OutputAlarm_E)
@@ -180,7 +180,7 @@ Partial Public Class Frm_Output
             End If
         End If
     End Sub
-    Private Sub RadioButton13_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton13_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton13.CheckedChanged
         If ByHand = True Then
             ComboBox112.Items.Clear()
             Common_HPM6_PPU.AddComboItem(ComboBox112, ParaSet_HPM6_PPU.Output_C, ParaSet_HPM6_PPU.Output_TW, ParaSet_HPM6_PPU.Output_E)
@@ -194,7 +194,7 @@ Partial Public Class Frm_Output
     ''' <summary>
     ''' Slot 7 with ComboBox115; RadioButton15 below loads the Output lists.
     ''' </summary>
-    Private Sub RadioButton16_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton16_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton16.CheckedChanged
         If ByHand = True Then
             ComboBox115.Items.Clear()
             Common_HPM6_PPU.AddComboItem(ComboBox115, ParaSet_HPM6_PPU.OutputAlarm_C, ParaSet_HPM6_PPU.OutputAlarm_TW, ParaSet_HPM6_PPU.OutputAlarm_E)
@@ -205,7 +205,7 @@ Partial Public Class Frm_Output
             End If
         End If
     End Sub
-    Private Sub RadioButton15_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton15_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton15.CheckedChanged
         If ByHand = True Then
             ComboBox115.Items.Clear()
             Common_HPM6_PPU.AddComboItem(ComboBox115, ParaSet_HPM6_PPU.Output_C, ParaSet_HPM6_PPU.Output_TW, ParaSet_HPM6_PPU.Output_E)
@@ -219,7 +219,7 @@ Partial Public Class Frm_Output
     ''' <summary>
     ''' Slot 8 with ComboBox118; RadioButton17 below loads the Output lists.
     ''' </summary>
-    Private Sub RadioButton18_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton18_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton18.CheckedChanged
         If ByHand = True Then
             ComboBox118.Items.Clear()
             Common_HPM6_PPU.AddComboItem(ComboBox118, ParaSet_HPM6_PPU.OutputAlarm_C, ParaSet_HPM6_PPU.OutputAlarm_TW, ParaSet_HPM6_PPU.OutputAlarm_E)
@@ -230,7 +230,7 @@ Partial Public Class Frm_Output
             End If
         End If
     End Sub
-    Private Sub RadioButton17_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton17_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton17.CheckedChanged
         If ByHand = True Then
             ComboBox118.Items.Clear()
             Common_HPM6_PPU.AddComboItem(ComboBox118, ParaSet_HPM6_PPU.Output_C, ParaSet_HPM6_PPU.Output_TW, ParaSet_HPM6_PPU.Output_E)
@@ -244,7 +244,7 @@ Partial Public Class Frm_Output
     ''' <summary>
     ''' Slot 9 with ComboBox121; RadioButton19 below loads the Output lists.
     ''' </summary>
-    Private Sub RadioButton20_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton20_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton20.CheckedChanged
         If ByHand = True Then
             ComboBox121.Items.Clear()
             Common_HPM6_PPU.AddComboItem(ComboBox121, ParaSet_HPM6_PPU.OutputAlarm_C, ParaSet_HPM6_PPU.OutputAlarm_TW, ParaSet_HPM6_PPU.OutputAlarm_E)
@@ -255,7 +255,7 @@ Partial Public Class Frm_Output
             End If
         End If
     End Sub
-    Private Sub RadioButton19_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton19_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton19.CheckedChanged
         If ByHand = True Then
             ComboBox121.Items.Clear()
             Common_HPM6_PPU.AddComboItem(ComboBox121, ParaSet_HPM6_PPU.Output_C, ParaSet_HPM6_PPU.Output_TW, ParaSet_HPM6_PPU.Output_E)
@@ -313,7 +313,7 @@ Partial Public Class Frm_Output
     ''' Stores the code for slot 0. Each handler below does the same for its own slot, adding 500
     ''' only while the odd-numbered option of its pair is checked.
     ''' </summary>
-    Private Sub ComboBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox2.SelectedIndexChanged
         If RadioButton1.Checked = True Then
             Selects(0) = ComboBox2.SelectedIndex
         ElseIf RadioButton2.Checked = True Then
@@ -339,7 +339,7 @@ Partial Public Class Frm_Output
     ''' <summary>
     ''' Slot 2: RadioButton6 stores the bare index, RadioButton5 adds 500.
     ''' </summary>
-    Private Sub ComboBox6_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox6_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox6.SelectedIndexChanged
         If RadioButton6.Checked = True Then
             Selects(2) = ComboBox6.SelectedIndex
         ElseIf RadioButton5.Checked = True Then
@@ -347,7 +347,7 @@ Partial Public Class Frm_Output
         End If
     End Sub
 
-    Private Sub ComboBox8_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox8_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox8.SelectedIndexChanged
         If RadioButton8.Checked = True Then
             Selects(3) = ComboBox8.SelectedIndex
         ElseIf RadioButton7.Checked = True Then
@@ -355,7 +355,7 @@ Partial Public Class Frm_Output
         End If
     End Sub
 
-    Private Sub ComboBox10_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox10_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox10.SelectedIndexChanged
         If RadioButton10.Checked = True Then
             Selects(4) = ComboBox10.SelectedIndex
         ElseIf RadioButton9.Checked = True Then
@@ -363,7 +363,7 @@ Partial Public Class Frm_Output
         End If
     End Sub
 
-    Private Sub ComboBox12_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox12_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox12.SelectedIndexChanged
         If RadioButton12.Checked = True Then
             Selects(5) = ComboBox12.SelectedIndex
         ElseIf RadioButton11.Checked = True Then
@@ -371,7 +371,7 @@ Partial Public Class Frm_Output
         End If
     End Sub
 
-    Private Sub ComboBox112_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox112_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox112.SelectedIndexChanged
         If RadioButton14.Checked = True Then
             Selects(6) = ComboBox112.SelectedIndex
         ElseIf RadioButton13.Checked = True Then
@@ -379,7 +379,7 @@ Partial Public Class Frm_Output
         End If
     End Sub
 
-    Private Sub ComboBox115_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox115_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox115.SelectedIndexChanged
         If RadioButton16.Checked = True Then
             Selects(7) = ComboBox115.SelectedIndex
         ElseIf RadioButton15.Checked = True Then
@@ -387,7 +387,7 @@ Partial Public Class Frm_Output
         End If
     End Sub
 
-    Private Sub ComboBox118_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox118_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox118.SelectedIndexChanged
         If RadioButton18.Checked = True Then
             Selects(8) = ComboBox118.SelectedIndex
         ElseIf RadioButton17.Checked = True Then
@@ -398,7 +398,7 @@ Partial Public Class Frm_Output
     ''' <summary>
     ''' Slot 9: RadioButton20 stores the bare index, RadioButton19 adds 500.
     ''' </summary>
-    Private Sub ComboBox121_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox121_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox121.SelectedIndexChanged
         If RadioButton20.Checked = True Then
             Selects(9) = ComboBox121.SelectedIndex
         ElseIf RadioButton19.Checked = True Then

@@ -55,7 +55,7 @@ Partial Public Class Frm_Output
     ''' Runs on every change of Enabled, but only acts when the form becomes enabled; disabling it
     ''' neither loads nor stores values.
     ''' </summary>
-    Private Sub Frm_Output_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Frm_Output_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
         If Me.Enabled = True Then
             ' Panels are laid out first on each enable, so controls are in place before any values
             ' move in or out.
@@ -72,7 +72,7 @@ Partial Public Class Frm_Output
         End If
     End Sub
 
-    Private Sub Frm_Moudle_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub Frm_Moudle_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' Stores on close whatever the controls hold, whatever ReadValueFlag says.
         WriteValue()
     End Sub

@@ -48,7 +48,7 @@ Partial Public Class Frm_PowerProt
     ''' permissions, and the values are read last, so ReadValue always finds every list already
     ''' populated.
     ''' </summary>
-    Private Sub Frm_PowerProt_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Frm_PowerProt_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Alarm-action boxes are 1, 4, 6, 8 and so on up to 24. Boxes 2 and 3 are both range
         ' boxes, so the numbering does not pair up evenly. Each call passes all three language
@@ -92,7 +92,7 @@ Partial Public Class Frm_PowerProt
     ''' does nothing. Panel permissions are re-applied first, since the user may have changed while
     ''' the form was disabled.
     ''' </summary>
-    Private Sub Frm_PowerProt_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Frm_PowerProt_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
         If Me.Enabled Then
             Common_HPM6_PPU.QXShow(Panel3, Panel9, Panel10)
             ' The shared flag sets the direction: when true the screen is refreshed from the
@@ -109,7 +109,7 @@ Partial Public Class Frm_PowerProt
     ''' Every close writes the screen values back. The close is never cancelled, and nothing checks
     ''' whether anything was edited.
     ''' </summary>
-    Private Sub Frm_PowerProt_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Frm_PowerProt_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         WriteValue()
     End Sub
 

@@ -23,7 +23,7 @@ Public Class Frm_SyncCtrl
         Timer1.Enabled = True
         ' ReadSyncConfig is set here and cleared on closing, so it is True only while this form is
         ' open.
-        ReadSyncConfig = True
+        NorleNix.Common.ComCmd.ReadSyncConfig = True
     End Sub
     ''' <summary>
     ''' Runs again whenever the form is re-enabled. ReadValueFlag decides the direction: True
@@ -47,7 +47,7 @@ Public Class Frm_SyncCtrl
 
         Timer1.Enabled = False
 
-        ReadSyncConfig = False
+        NorleNix.Common.ComCmd.ReadSyncConfig = False
     End Sub
     ''' <summary>
     ''' Copies stored values into the controls. An exception ends the copy at that line, and
@@ -512,51 +512,51 @@ Public Class Frm_SyncCtrl
                 ' The offsets here must match the indices used in ReadValue, WriteValue and
                 ' Timer1_Tick. For example, MyConAdjust1 writes to Addr_Config_Sync + 8, the same
                 ' entry it reads from ConfigList(8).
-                WriteJZData = 0 + Addr_Config_Sync + 8
+                NorleNix.Common.ComCmd.WriteJZData = 0 + Addr_Config_Sync + 8
             Case MyConAdjust2.Name
-                WriteJZData = 0 + Addr_Config_Sync + 14
+                NorleNix.Common.ComCmd.WriteJZData = 0 + Addr_Config_Sync + 14
             Case MyConAdjust3.Name
-                WriteJZData = 0 + Addr_Config_Sync + 15
+                NorleNix.Common.ComCmd.WriteJZData = 0 + Addr_Config_Sync + 15
             Case MyConAdjust4.Name
-                WriteJZData = 0 + Addr_Config_Sync + 16
+                NorleNix.Common.ComCmd.WriteJZData = 0 + Addr_Config_Sync + 16
             Case MyConAdjust5.Name
-                WriteJZData = 0 + Addr_Config_Sync + 17
+                NorleNix.Common.ComCmd.WriteJZData = 0 + Addr_Config_Sync + 17
             Case MyConAdjust6.Name
-                WriteJZData = 0 + Addr_Config_Sync + 18
+                NorleNix.Common.ComCmd.WriteJZData = 0 + Addr_Config_Sync + 18
             Case MyConAdjust7.Name
-                WriteJZData = 0 + Addr_Config_Sync + 19
+                NorleNix.Common.ComCmd.WriteJZData = 0 + Addr_Config_Sync + 19
             Case MyConAdjust8.Name
-                WriteJZData = 0 + Addr_Config_Sync + 20
+                NorleNix.Common.ComCmd.WriteJZData = 0 + Addr_Config_Sync + 20
             Case MyConAdjust11.Name
-                WriteJZData = 0 + Addr_Config_Sync + 41
+                NorleNix.Common.ComCmd.WriteJZData = 0 + Addr_Config_Sync + 41
             Case MyConAdjust10.Name
-                WriteJZData = 0 + Addr_Config_Sync + 42
+                NorleNix.Common.ComCmd.WriteJZData = 0 + Addr_Config_Sync + 42
             Case MyConAdjust9.Name
-                WriteJZData = 0 + Addr_Config_Sync + 43
+                NorleNix.Common.ComCmd.WriteJZData = 0 + Addr_Config_Sync + 43
             Case MyConAdjust15.Name
-                WriteJZData = 0 + Addr_Config_Sync + 44
+                NorleNix.Common.ComCmd.WriteJZData = 0 + Addr_Config_Sync + 44
             Case MyConAdjust14.Name
-                WriteJZData = 0 + Addr_Config_Sync + 45
+                NorleNix.Common.ComCmd.WriteJZData = 0 + Addr_Config_Sync + 45
             Case MyConAdjust13.Name
-                WriteJZData = 0 + Addr_Config_Sync + 46
+                NorleNix.Common.ComCmd.WriteJZData = 0 + Addr_Config_Sync + 46
             Case MyConAdjust12.Name
-                WriteJZData = 0 + Addr_Config_Sync + 47
+                NorleNix.Common.ComCmd.WriteJZData = 0 + Addr_Config_Sync + 47
             Case MyConAdjust25.Name
-                WriteJZData = 0 + Addr_Config_Sync + 28
+                NorleNix.Common.ComCmd.WriteJZData = 0 + Addr_Config_Sync + 28
             Case MyConAdjust22.Name
-                WriteJZData = 0 + Addr_Config_Sync + 29
+                NorleNix.Common.ComCmd.WriteJZData = 0 + Addr_Config_Sync + 29
             Case MyConAdjust21.Name
-                WriteJZData = 0 + Addr_Config_Sync + 30
+                NorleNix.Common.ComCmd.WriteJZData = 0 + Addr_Config_Sync + 30
             Case MyConAdjust20.Name
-                WriteJZData = 0 + Addr_Config_Sync + 31
+                NorleNix.Common.ComCmd.WriteJZData = 0 + Addr_Config_Sync + 31
             Case MyConAdjust19.Name
-                WriteJZData = 0 + Addr_Config_Sync + 32
+                NorleNix.Common.ComCmd.WriteJZData = 0 + Addr_Config_Sync + 32
             Case MyConAdjust18.Name
-                WriteJZData = 0 + Addr_Config_Sync + 33
+                NorleNix.Common.ComCmd.WriteJZData = 0 + Addr_Config_Sync + 33
             Case MyConAdjust17.Name
-                WriteJZData = 0 + Addr_Config_Sync + 34
+                NorleNix.Common.ComCmd.WriteJZData = 0 + Addr_Config_Sync + 34
             Case MyConAdjust16.Name
-                WriteJZData = 0 + Addr_Config_Sync + 35
+                NorleNix.Common.ComCmd.WriteJZData = 0 + Addr_Config_Sync + 35
 
         End Select
     End Sub
