@@ -34,6 +34,8 @@ Public Class USB_HID_4000N
     ''' </summary>
     Public Shared Function WriteReport(ByVal Data() As Byte) As Integer
         Try
+            ' A link the device has closed (it was stopped or restarted) is opened again.
+            If Link IsNot Nothing AndAlso Link.Client.Poll(0, SelectMode.SelectRead) AndAlso Link.Available = 0 Then Close()
             If Link Is Nothing OrElse Not Link.Connected Then
                 Link = New TcpClient()
                 Link.ReceiveTimeout = 1000
