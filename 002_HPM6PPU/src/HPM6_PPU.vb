@@ -25,23 +25,10 @@ Public Class HPM6_PPU
         ParaSet_HPM6_PPU.InitTables()
         Initvalue_HPM6_PPU.SetInitvalue()
         FillBigConfigList()
-        CallIfPresent("HPM6_PPU.Mod_PLCReadWrite", "InitPLC")
-        CallIfPresent("HPM6_PPU.PLC_Define", "InitPLCAlarmStr")
-        CallIfPresent("HPM6.PLC_Define", "InitPLCAlarmStr")
+        Mod_PLCReadWrite.InitPLC()
+        PLC_Define.InitPLCAlarmStr()
         WorkNum = 1
         NorleNix.Common.ComCmd = New NorleNix.Common.Cmd
-    End Sub
-
-    ''' <summary>Runs a shared member of a module that another part of the work may bring in.</summary>
-    Private Shared Sub CallIfPresent(ByVal TypeName As String, ByVal Member As String)
-        For Each asm In AppDomain.CurrentDomain.GetAssemblies()
-            Dim t As Type = asm.GetType(TypeName, False)
-            If t IsNot Nothing Then
-                Dim m = t.GetMethod(Member, Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
-                If m IsNot Nothing Then m.Invoke(Nothing, Nothing)
-                Exit Sub
-            End If
-        Next
     End Sub
 
     Private Shared Sub FillBigConfigList()
@@ -273,8 +260,6 @@ Public Class HPM6_PPU
 
     ''' <summary>The PLC buffers of Mod_PLCReadWrite, as //Timer, //Counter, //Fun and //PLC/Amount, //PLC/Data.</summary>
     Private Shared Sub SavePLCTo(ByVal xd As XmlDocument, ByVal root As XmlElement)
-        Dim plc As Type = FindModule("HPM6_PPU.Mod_PLCReadWrite")
-        If plc Is Nothing Then Exit Sub
         Dim put = Sub(name As String, data As IEnumerable)
                       Dim el As XmlElement = xd.CreateElement(name)
                       For Each b In data
@@ -282,54 +267,46 @@ Public Class HPM6_PPU
                       Next
                       root.AppendChild(el)
                   End Sub
-        put("Timer", CType(plc.GetField("PLC_Timer_Data").GetValue(Nothing), IEnumerable))
-        put("Counter", CType(plc.GetField("PLC_Counter_Data").GetValue(Nothing), IEnumerable))
-        put("Fun", CType(plc.GetField("PLC_Function_Data").GetValue(Nothing), IEnumerable))
-        Dim count As Integer = CInt(plc.GetField("PLC_Count").GetValue(Nothing))
-        Dim logic(,) As Byte = CType(plc.GetField("PLC_Logic_Data").GetValue(Nothing), Byte(,))
+        put("Timer", PLC_Timer_Data)
+        put("Counter", PLC_Counter_Data)
+        put("Fun", PLC_Function_Data)
         Dim p As XmlElement = xd.CreateElement("PLC")
         root.AppendChild(p)
-        CType(p.AppendChild(xd.CreateElement("Amount")), XmlElement).SetAttribute("Value", CStr(count))
+        CType(p.AppendChild(xd.CreateElement("Amount")), XmlElement).SetAttribute("Value", CStr(PLC_Count))
         Dim d As XmlElement = xd.CreateElement("Data")
         p.AppendChild(d)
-        For r As Integer = 0 To Math.Min(count, logic.GetLength(0)) - 1
+        For r As Integer = 0 To Math.Min(PLC_Count, PLC_Logic_Data.GetLength(0)) - 1
             For c As Integer = 0 To 15
-                CType(d.AppendChild(xd.CreateElement("V")), XmlElement).SetAttribute("Value", CStr(logic(r, c)))
+                CType(d.AppendChild(xd.CreateElement("V")), XmlElement).SetAttribute("Value", CStr(PLC_Logic_Data(r, c)))
             Next
         Next
     End Sub
 
     Private Shared Function LoadPLCFrom(ByVal xd As XmlDocument) As Boolean
-        Dim plc As Type = FindModule("HPM6_PPU.Mod_PLCReadWrite")
-        If plc Is Nothing Then Return True
-        Dim take = Sub(path As String, field As String)
+        Dim take = Sub(path As String, arr() As Byte)
                        Dim node As XmlNode = xd.SelectSingleNode(path)
                        If node Is Nothing Then Exit Sub
-                       Dim arr As Array = CType(plc.GetField(field).GetValue(Nothing), Array)
                        Dim i As Integer = 0
                        For Each c As XmlNode In node.ChildNodes
                            If i >= arr.Length Then Exit For
-                           arr.SetValue(CByte(Val(c.Attributes("Value").Value)), i)
+                           arr(i) = CByte(Val(c.Attributes("Value").Value))
                            i += 1
                        Next
                    End Sub
-        take("//Timer", "PLC_Timer_Data")
-        take("//Counter", "PLC_Counter_Data")
-        take("//Fun", "PLC_Function_Data")
+        take("//Timer", PLC_Timer_Data)
+        take("//Counter", PLC_Counter_Data)
+        take("//Fun", PLC_Function_Data)
         Dim amount As XmlNode = xd.SelectSingleNode("//PLC/Amount")
-        Dim count As Integer = If(amount Is Nothing, 0, CInt(Val(amount.Attributes("Value").Value)))
-        Dim logic(,) As Byte = CType(plc.GetField("PLC_Logic_Data").GetValue(Nothing), Byte(,))
-        count = Math.Min(count, logic.GetLength(0))
+        PLC_Count = Math.Min(If(amount Is Nothing, 0, CInt(Val(amount.Attributes("Value").Value))), PLC_Logic_Data.GetLength(0))
         Dim data As XmlNode = xd.SelectSingleNode("//PLC/Data")
         If data IsNot Nothing Then
             Dim k As Integer = 0
             For Each c As XmlNode In data.ChildNodes
-                If k >= count * 16 Then Exit For
-                logic(k \ 16, k Mod 16) = CByte(Val(c.Attributes("Value").Value))
+                If k >= PLC_Count * 16 Then Exit For
+                PLC_Logic_Data(k \ 16, k Mod 16) = CByte(Val(c.Attributes("Value").Value))
                 k += 1
             Next
         End If
-        plc.GetField("PLC_Count").SetValue(Nothing, count)
         Return True
     End Function
 

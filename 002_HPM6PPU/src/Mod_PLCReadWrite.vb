@@ -166,7 +166,7 @@ Module Mod_PLCReadWrite
     ''' already be partly updated by then.
     ''' </summary>
     Public Function ReadPLCData() As Boolean
-        Frm_PLC.ListBox2.Items.Clear()
+        Frm_PLC.DefaultInstance.ListBox2.Items.Clear()
 
         Dim tempPLCAddr As UInt16 = PLC_Addr_ReadDataV11
         If ReadWriteData(ModAddr, 3, tempPLCAddr, 1, Nothing) = False Then
