@@ -50,7 +50,6 @@ Public Class EditConfig_
         LblView.AutoSize = True
         TrkValue.TickStyle = TickStyle.None
         TrkValue.AutoSize = False
-        NumValue.TextAlign = HorizontalAlignment.Right
         Me.Controls.AddRange(New Control() {LblName, NumValue, LblUnit, TrkValue, LblRange, LblView})
         Me.Size = New Size(620, 28)
         Me.ResumeLayout(False)
