@@ -1,0 +1,228 @@
+Imports System.IO
+Imports System.Threading
+
+''' <summary>
+''' The HPM6 controller (003) as FrmMain drives it: its tree and protection page, its .hgm file,
+''' and its configuration jobs against the stand-in controller (stubs/Device, on a free loopback
+''' port, stopped at the end of each test).
+''' </summary>
+<Collection("HPM6 shared state")>
+Public Class HPM6Tests
+
+    Private Shared Function NewController() As HPM6.HPM6
+        NorleNix.Common.ProgressBar = New ToolStripProgressBar
+        NorleNix.Common.BtnCancel = New ToolStripSplitButton
+        NorleNix.Common.Language = NorleNix.Common._Language.简体中文
+        NorleNix.Common.UserQX = HPM6.Qx.SUPPER_MANAGER
+        NorleNix.Common.CancelFlag = False
+        NorleNix.Common.Frm_MDI = Nothing
+        Return New HPM6.HPM6("HPM6", True)
+    End Function
+
+    Private Shared Function Edit(ByVal Page As Form, ByVal Name As String) As UserControl.EditConfig_
+        Return CType(Page.Controls.Find(Name, True)(0), UserControl.EditConfig_)
+    End Function
+
+    Private Shared Function OpenProtectionPage(ByVal Contr As HPM6.HPM6) As Form
+        Using tv As New TreeView
+            Contr.LoadTree(tv)
+            Contr.TreeViewEvents(New TreeViewEventArgs(tv.Nodes(0).Nodes(0)))
+        End Using
+        Return NorleNix.Common.fr
+    End Function
+
+    <Fact>
+    Public Sub TreeHasItsThreeRootsAndTheProtectionPageShowsTheInitialValues()
+        Dim Contr = NewController()
+        Using tv As New TreeView
+            Contr.LoadTree(tv)
+            Assert.Equal({"模块配置", "模块监控", "模块校准"}, tv.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text).ToArray())
+            Assert.True(tv.Nodes(0).Nodes.Count > 0)
+        End Using
+        Dim Page = OpenProtectionPage(Contr)
+        Try
+            Assert.IsType(Of HPM6.Frm_Gen)(Page)
+            Assert.Equal(CLng(HPM6.BigConfig_1150.ConfigList(1).InitValue), Edit(Page, "EditConfig_0").CValue)
+        Finally
+            Page.Close()
+        End Try
+    End Sub
+
+    ''' <summary>An edit on the page survives closing it, Save, a new controller and Open.</summary>
+    <Fact>
+    Public Sub ProtectionEditSurvivesSaveANewControllerAndOpen()
+        Dim Contr = NewController()
+        Dim File As String = Path.GetTempFileName()
+        Try
+            Dim Page = OpenProtectionPage(Contr)
+            Dim Wanted As Long = HPM6.BigConfig_1150.ConfigList(1).InitValue + 17
+            Edit(Page, "EditConfig_0").CValue = Wanted
+            Page.Close()
+            Assert.Equal(CUShort(Wanted), HPM6.BigConfig_1150.ConfigList(1).IndataValue)
+            Assert.True(Contr.SaveFile(File))
+
+            Contr = NewController()
+            Assert.NotEqual(CUShort(Wanted), HPM6.BigConfig_1150.ConfigList(1).IndataValue)
+            Assert.True(Contr.LoadFile(File))
+            Page = OpenProtectionPage(Contr)
+            Assert.Equal(Wanted, Edit(Page, "EditConfig_0").CValue)
+            Page.Close()
+        Finally
+            IO.File.Delete(File)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub LoadFileRefusesAnotherControllersFile()
+        Dim Contr = NewController()
+        Dim File As String = Path.GetTempFileName()
+        Try
+            IO.File.WriteAllText(File, "<Config><ConName>HPM6-PPU</ConName></Config>")
+            Assert.False(Contr.LoadFile(File))
+        Finally
+            IO.File.Delete(File)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Rights of element i of a block: bit i Mod 16 of word QXindex + i \ 16 of the rights block;
+    ''' the page's technician box of a 5-entry group sets all five bits, across a word boundary.
+    ''' </summary>
+    <Fact>
+    Public Sub RightsBitsFollowTheElementAcrossWords()
+        NewController()
+        Dim Tech = HPM6.BigConfig_5000
+        For Each c In Tech.ConfigList
+            c.IndataValue = 0
+        Next
+        HPM6.Common_HPM6.writeLevel(HPM6.BigConfig_1150, 110, Tech, 11, True, 5)
+        Assert.Equal(CUShort(&HC000), Tech.ConfigList(17).IndataValue)
+        Assert.Equal(CUShort(&H7), Tech.ConfigList(18).IndataValue)
+        Assert.True(HPM6.Common_HPM6.readLevel(HPM6.BigConfig_1150, 114, Tech, 11))
+        Assert.False(HPM6.Common_HPM6.readLevel(HPM6.BigConfig_1150, 115, Tech, 11))
+        HPM6.Common_HPM6.writeLevel(HPM6.BigConfig_1150, 111, Tech, 11, False, 1)
+        Assert.Equal(CUShort(&H4000), Tech.ConfigList(17).IndataValue)
+    End Sub
+
+    Private Shared Function StartDevice(ByVal Memory As Device.Bank) As Device.Links
+        Dim Stand As New Device.Links(Memory, False)
+        Dim Port = Stand.ListenTcp(0)
+        NorleNix.Common.TCPClient = New NorleNix.ModbusTCP("127.0.0.1", CUShort(Port))
+        NorleNix.Common.TCPClient.Connect()
+        Dim Deadline As Date = Now.AddSeconds(3)
+        While Not NorleNix.Common.TCPClient.Connected AndAlso Now < Deadline
+            Thread.Sleep(10)
+        End While
+        Assert.True(NorleNix.Common.TCPClient.Connected)
+        NorleNix.Common.MainConn = True
+        Return Stand
+    End Function
+
+    Private Shared Sub StopDevice(ByVal Stand As Device.Links)
+        NorleNix.Common.MainConn = False
+        NorleNix.Common.TCPClient.DisConnect()
+        NorleNix.Common.TCPClient = Nothing
+        Stand.Stop()
+    End Sub
+
+    ''' <summary>Read shows the device's values; write sends only the changed ones; compare lists a difference.</summary>
+    <Fact>
+    Public Sub ReadWriteAndCompareTheConfigurationWithTheDevice()
+        NewController()
+        Dim Memory As New Device.Bank()
+        Memory.Holding(1151) = 4150
+        Memory.Holding(1152) = 1111
+        Dim Stand = StartDevice(Memory)
+        Try
+            Assert.True(HPM6.Common_HPM6.ReadConfig(HPM6.BigConfig_1150, 8, False))
+            Assert.Equal(CUShort(4150), HPM6.BigConfig_1150.ConfigList(1).IndataValue)
+
+            HPM6.BigConfig_1150.ConfigList(2).IndataValue = 1234
+            Memory.Holding(1151) = 999   ' changed on the device only: a write must not touch it
+            Assert.True(HPM6.Common_HPM6.WriteConfig(HPM6.BigConfig_1150, 31, 2, 11, False))
+            Assert.Equal(CUShort(1234), Memory.Holding(1152))
+            Assert.Equal(CUShort(999), Memory.Holding(1151))
+
+            NorleNix.Common.AddrValue.Clear() : NorleNix.Common.PCValue.Clear() : NorleNix.Common.CtrlValue.Clear()
+            Assert.True(HPM6.Common_HPM6.ReadModConfig(HPM6.BigConfig_1150, 2, False))
+            Assert.Equal(1, HPM6.BigConfig_1150.getCompare())
+            Assert.Equal({1151, 4150, 999}, {NorleNix.Common.AddrValue(0), NorleNix.Common.PCValue(0), NorleNix.Common.CtrlValue(0)})
+        Finally
+            StopDevice(Stand)
+        End Try
+    End Sub
+
+    ''' <summary>Passwords: six ASCII digits in 9500[56..58] (last word first), kept as five.</summary>
+    <Fact>
+    Public Sub ModulePasswordsAreReadFromTheDevice()
+        NewController()
+        Dim Memory As New Device.Bank()
+        Dim Words() As UShort = {&H3234, &H3230, &H3030, &H3137, &H3033, &H3030, &H3538, &H3130, &H3030}
+        For i As Integer = 0 To 8
+            Memory.Holding(9556 + i) = Words(i)
+        Next
+        Dim Stand = StartDevice(Memory)
+        Try
+            Assert.Equal(HPM6.Common_HPM6.ReadPWResult.成功, HPM6.Common_HPM6.ReadModulePassword())
+            Assert.Equal("02024", HPM6.ModPassword)
+            Assert.Equal("00317", HPM6.TechnicianPwd)
+            Assert.Equal("01058", HPM6.OperatorPwd)
+        Finally
+            StopDevice(Stand)
+        End Try
+        Assert.Equal("00318", HPM6.Common_HPM6.PasswordText(12600, 12339, 12336))
+    End Sub
+
+    ''' <summary>Alarm records: code (label address + 1), year/month, day/hour, minute/second; 0 ends.</summary>
+    <Fact>
+    Public Sub AlarmLogShowsTheDevicesRecords()
+        NewController()
+        Dim Memory As New Device.Bank()
+        Dim Rec() As UShort = {3, &H1806, &H1C0D, &H1E05, 25, &H1801, &H20A, &H0, 0}
+        For i As Integer = 0 To Rec.Length - 1
+            Memory.Holding(CInt(HPM6.AlarmLogAddr) + i) = Rec(i)
+        Next
+        Dim Stand = StartDevice(Memory)
+        Try
+            Assert.True(HPM6.Common_HPM6.ReadAlarmlog())
+            Assert.Equal(2, HPM6.EventRecord.Length)
+            Assert.Equal("002 跳闸停机报警1", HPM6.EventRecord(0).EventType)
+            Assert.Equal("2024-06-28", HPM6.EventRecord(0).EventDate)
+            Assert.Equal("13:30:05", HPM6.EventRecord(0).EventTime)
+        Finally
+            StopDevice(Stand)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Framing: long reads go out in frames of at most 120 registers; function 10 writes memory in
+    ''' frames of at most 52 bytes at rising addresses; function 6 writes one register.
+    ''' </summary>
+    <Fact>
+    Public Sub ReadWriteDataSplitsLongTransfersIntoFrames()
+        NewController()
+        Dim Memory As New Device.Bank()
+        For i As Integer = 0 To 249
+            Memory.Holding(3000 + i) = CUShort(i * 7)
+        Next
+        Dim Stand = StartDevice(Memory)
+        Try
+            Assert.True(HPM6.Common_HPM6.ReadWriteData(1, 3, 3000, 250))
+            Assert.Equal(CUShort(249 * 7), HPM6.InData(249))
+            Assert.Equal(CUShort(120 * 7), HPM6.InData(120))
+            Dim Bytes(129) As Byte
+            For i As Integer = 0 To 129
+                Bytes(i) = CByte(i + 1)
+            Next
+            Assert.True(HPM6.Common_HPM6.ReadWriteData(0, 10, &H8180040UL, 130, Bytes))
+            For i As Integer = 0 To 129
+                Assert.Equal(CByte(i + 1), Memory.FlashByte(&H8180040UI + CUInt(i)))
+            Next
+            Assert.True(HPM6.Common_HPM6.ReadWriteData(0, 6, 4321, 77))
+            Assert.Equal(CUShort(77), Memory.Holding(4321))
+        Finally
+            StopDevice(Stand)
+        End Try
+        Assert.Equal(New Byte() {9, 10, 8, 24, 0, 64, 3, 1, 2, 3, 0, 0}, HPM6.Common_HPM6.LongFrame(9, 10, &H8180040UL, 3, New Byte() {1, 2, 3}))
+    End Sub
+End Class

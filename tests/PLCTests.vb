@@ -1,0 +1,145 @@
+''' <summary>
+''' The PLC ladder editor of 003: the 16-byte rows of a page drawn as rungs and encoded back, the
+''' pages of a program in one block, and the rule each editing dialog stores its values by.
+''' </summary>
+<Collection("HPM6 shared state")>
+Public Class PLCTests
+
+    Private Shared Sub Fresh()
+        NorleNix.Common.Language = NorleNix.Common._Language.简体中文
+        HPM6.Initvalue_HPM6.SetInitvalue()
+        HPM6.Mod_PLCReadWrite.InitPLC()
+    End Sub
+
+    Private Shared Function Row(ByVal Kind As Byte, ByVal Code As Byte, ParamArray Data() As Byte) As Byte()
+        Dim r(15) As Byte
+        r(2) = Kind
+        r(3) = Code
+        Array.Copy(Data, 0, r, 4, Data.Length)
+        Return r
+    End Function
+
+    Private Shared Function Ctl(Of T As Control)(ByVal Frm As Control, ByVal Name As String) As T
+        Return CType(Frm.Controls.Find(Name, True)(0), T)
+    End Function
+
+    ''' <summary>
+    ''' A label and a rung (flag AND (NOT counter OR timer) AND NOT instrument range, with a set-flag
+    ''' output) drawn from their rows and encoded again by the editor give the same rows.
+    ''' </summary>
+    <Fact>
+    Public Sub LadderRowsSurviveDrawingAndEncoding()
+        Fresh()
+        Dim Rows As New List(Of Byte()) From {
+            Row(0, 1, 0, AscW("L"c), 0, AscW("1"c), 0, 32, 0, 32, 0, 32, 0, 32),
+            Row(1, 0, 0, 3),
+            Row(1, 1, 1, 2),
+            Row(1, 4, 2, 4),
+            Row(1, 6),
+            Row(1, 3, 3, 6, 0, 5, &HE8, 3, 0, 0, &HD0, 7, 0, 0),
+            Row(1, 8, 0, 7),
+            Row(1, 9)}
+        Dim Page(Rows.Count - 1, 15) As Byte
+        For i As Integer = 0 To Rows.Count - 1
+            Rows(i)(0) = CByte(i + 1)
+            For j As Integer = 0 To 15
+                Page(i, j) = Rows(i)(j)
+            Next
+        Next
+        Dim Editor As HPM6.Frm_PLC = HPM6.Frm_PLC.DefaultInstance
+        Try
+            HPM6.PLC_Page_LogicData_List.Clear()
+            HPM6.PLC_Page_LogicData_List.Add(Page)
+            HPM6.PLC_Page_Current_PageNum = 0
+            Editor.Show()
+            Assert.Equal(2, Editor.FLPMain.Controls.Count)
+            Dim Rung As Panel = Editor.FLPMain.Controls(1)
+            Dim Info = HPM6.PLC_Information.FindInfoClass(Rung)
+            Assert.Equal(3, Info.FirstLeafNode.RootNode.XMaxNums)
+            Assert.Equal(2, Info.FirstLeafNode.RootNode.YMaxNums)
+            Assert.Equal(1, Info.PLC_OUT_NodeList.Count)
+
+            HPM6.ReadValueFlag = False
+            Editor.Enabled = False
+            Editor.Enabled = True
+            Dim Again = HPM6.PLC_Page_LogicData_List(0)
+            Assert.Equal(Page.GetLength(0), Again.GetLength(0))
+            Assert.Equal(Page.Cast(Of Byte).ToArray(), Again.Cast(Of Byte).ToArray())
+        Finally
+            Editor.Close()
+        End Try
+    End Sub
+
+    ''' <summary>Pages go out as one block, each page's last row marked C8 C8, and come back apart.</summary>
+    <Fact>
+    Public Sub PagesSplitAgainAtTheirMarks()
+        Fresh()
+        Dim P1(1, 15) As Byte, P2(0, 15) As Byte
+        P1(0, 2) = 1 : P1(1, 3) = 9 : P2(0, 3) = 9 : P2(0, 4) = 5
+        HPM6.PLC_Page_LogicData_List.AddRange({P1, Nothing, P2})
+        Dim Block = HPM6.Mod_PLC_Page.GetSavePLCLogicData()
+        Assert.Equal(4, HPM6.PLC_Count)
+        Assert.Equal(4 * 16, Block.Length)
+        HPM6.Mod_PLC_Page.SetPLC_Page_DataList(Block)
+        Assert.Equal(2, HPM6.PLC_Page_LogicData_List.Count)
+        Assert.Equal(New Byte() {&HC8, &HC8, 0, 9}, Enumerable.Range(0, 4).Select(Function(j) HPM6.PLC_Page_LogicData_List(0)(1, j)).ToArray())
+        Assert.Equal(5, HPM6.PLC_Page_LogicData_List(1)(0, 4))
+    End Sub
+
+    ''' <summary>A counter's preset is stored low byte first at 2 * its index.</summary>
+    <Fact>
+    Public Sub CounterDialogStoresPresetsLowByteFirst()
+        Fresh()
+        Using Dlg As New HPM6.Frm_PLC_Counter
+            Dlg.Show()
+            Dlg.Controls.OfType(Of NumericUpDown)().ElementAt(1).Value = 300
+            Dlg.Controls.OfType(Of Button)().First().PerformClick()
+        End Using
+        Assert.Equal(New Byte() {0, 0, 44, 1}, HPM6.PLC_Counter_Data.Take(4).ToArray())
+    End Sub
+
+    ''' <summary>Timers keep tenths (x10), except rows 11-20 of the first page, kept as shown.</summary>
+    <Fact>
+    Public Sub TimerDialogScalesAllButTheFirstPagesCountdowns()
+        Fresh()
+        Using Dlg As New HPM6.Frm_PLC_Timer
+            Dlg.Show()
+            Ctl(Of NumericUpDown)(Dlg, "NumericUpDown1").Value = 12.5D
+            Ctl(Of NumericUpDown)(Dlg, "NumericUpDown11").Value = 300
+            Ctl(Of Button)(Dlg, "Button1").PerformClick()
+        End Using
+        Assert.Equal(New Byte() {125, 0}, HPM6.PLC_Timer_Data.Take(2).ToArray())
+        Assert.Equal(New Byte() {44, 1}, HPM6.PLC_Timer_Data.Skip(50).Take(2).ToArray())
+    End Sub
+
+    ''' <summary>A flag condition taken from the function outputs is stored as 500 + its index.</summary>
+    <Fact>
+    Public Sub ConditionDialogMarksFunctionOutputsFrom500()
+        Fresh()
+        Dim Node As New HPM6.PLC_Condition_Node
+        Using Dlg As New HPM6.Frm_PLC_Condition
+            Dlg.EditNode = Node
+            Dlg.Show()
+            Ctl(Of RadioButton)(Dlg, "RadioButton2").Checked = True
+            Ctl(Of ComboBox)(Dlg, "Cbo_Source").SelectedIndex = 3
+            Ctl(Of Button)(Dlg, "Btn_OK").PerformClick()
+        End Using
+        Assert.Equal(CUShort(503), Node.Source)
+        Assert.Equal("功能函数4", Node.LblTop.Text)
+    End Sub
+
+    ''' <summary>Outputs show flags from 1 and store them from 0.</summary>
+    <Fact>
+    Public Sub OutputDialogStoresTheFlagFromZero()
+        Fresh()
+        Dim Node As New HPM6.PLC_OUT_Node
+        Using Dlg As New HPM6.Frm_PLC_OUT
+            Dlg.EditNode = Node
+            Dlg.Show()
+            Ctl(Of NumericUpDown)(Dlg, "Nud_Counter").Value = 5
+            Ctl(Of Button)(Dlg, "Btn_OK").PerformClick()
+        End Using
+        Assert.Equal(HPM6.Enum_OutType.SetFlag, Node.OUTType)
+        Assert.Equal(CUShort(4), Node.FlagValue)
+    End Sub
+End Class
