@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Frm_DIN16
     Inherits System.Windows.Forms.Form
 #Region "Windows Form Designer generated code "
