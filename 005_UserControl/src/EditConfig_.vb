@@ -278,7 +278,7 @@ Public Class EditConfig_
         SetValue(CLng(Math.Round(NumValue.Value * mScale)), False)
     End Sub
 
-    Private Sub TrkValue_Scroll(ByVal sender As Object, ByVal e As EventArgs) Handles TrkValue.Scroll
+    Private Sub TrkValue_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles TrkValue.ValueChanged
         If mUpdating Then Return
         SetValue(TrkValue.Value, False)
     End Sub
