@@ -49,6 +49,10 @@ Module Program
             Try
                 Dim Kind As Char = Char.ToUpperInvariant(Words(0)(0))
                 If Kind = "Q"c Then Exit While
+                If "HIFC".IndexOf(Kind) < 0 Then
+                    Console.WriteLine("h START [COUNT] | i START [COUNT] | f ADDRESS [COUNT] | c | q")
+                    Continue While
+                End If
                 Dim Start As Long = If(Words.Length > 1, CLng(Words(1).Replace("0x", "&H")), 0)
                 Dim Count As Integer = If(Words.Length > 2, CInt(Words(2)), 1)
                 Console.Write(Memory.Dump(Kind, Start, Count))
