@@ -192,7 +192,7 @@ Public Class EditConfig_
         End Set
     End Property
 
-    ''' <summary>The view text, shown at the end of the row unless CViewStyle shows the value itself.</summary>
+    ''' <summary>The view text shown at the end of the row (see ShowValue for CViewStyle).</summary>
     Public Property CView() As String
         Get
             Return mView
@@ -254,15 +254,17 @@ Public Class EditConfig_
         NumValue.Value = Math.Max(NumValue.Minimum, Math.Min(NumValue.Maximum, shown))
         TrkValue.Value = CInt(Math.Max(TrkValue.Minimum, Math.Min(TrkValue.Maximum, mValue)))
         mUpdating = False
-        Select Case mViewStyle
-            Case CVType.CValue
-                LblView.Text = FormatShown() & LblUnit.Text
-            Case CVType.似值
-                LblView.Text = "≈" & FormatShown() & LblUnit.Text
-            Case Else
-                ' "CView" is the text the row is made with; it stands for no text yet.
-                LblView.Text = If(mView = "CView", "", mView)
-        End Select
+        ' "CView" is the text the row is made with: no view text set yet. Text set by the form's
+        ' handlers shows in every style; until then the value styles show the value itself.
+        If mView <> "CView" Then
+            LblView.Text = mView
+        ElseIf mViewStyle = CVType.CValue Then
+            LblView.Text = FormatShown() & LblUnit.Text
+        ElseIf mViewStyle = CVType.似值 Then
+            LblView.Text = "≈" & FormatShown() & LblUnit.Text
+        Else
+            LblView.Text = ""
+        End If
     End Sub
 
     Protected Function ShownValue() As Double
