@@ -26,6 +26,12 @@ Partial Public Class Frm_PowerProt
         For Each cb In New CheckBox() {CheckBox1, CheckBox4, CheckBox7, CheckBox10, CheckBox13, CheckBox16, CheckBox31, CheckBox34, CheckBox41, CheckBox44, CheckBox47, CheckBox50}
             cb.Text = T("使能", "使能", "Enable")
         Next
+        ' Each protection's pair of labels: the odd one beside its range box, the even one beside its
+        ' action box (Label1/Label2 for the first protection).
+        Dim lbls() As Label = {Label1, Label2, Label3, Label4, Label5, Label6, Label7, Label8, Label9, Label10, Label11, Label12, Label13, Label14, Label15, Label16, Label17, Label18, Label19, Label20, Label21, Label22, Label23, Label24}
+        For k As Integer = 0 To lbls.Length - 1
+            lbls(k).Text = If(k Mod 2 = 0, T("有效范围", "有效範圍", "Range"), T("报警类型", "報警類型", "Action"))
+        Next
         Me.Text = T("功率保护", "功率保護", "Power Protection")
     End Sub
 

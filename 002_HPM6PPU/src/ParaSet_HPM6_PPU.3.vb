@@ -3,7 +3,8 @@ Partial Module ParaSet_HPM6_PPU
     ''' Fills the option tables of the pages (called by the HPM6_PPU constructor). Entry n of a
     ''' table is the text of stored code n of the field it shows: the action modes of _Action, the
     ''' alarms of AlarmEnum (output sources below 500), the status bits of JianKong0/JianKong1
-    ''' (output sources from 500, input functions from 2), the messages of info_Text.
+    ''' (output sources from 500, input functions from 2, then the key functions of Fun_05), the
+    ''' messages of info_Text.
     ''' </summary>
     Public Sub InitTables()
         ActionAlarm_C = New String() _
@@ -13,11 +14,11 @@ Partial Module ParaSet_HPM6_PPU
         ActionAlarm_E = New String() _
         {"None", "Warning", "Block", "Trip", "Trip and Stop", "Shutdown"}
         ActionAlarmRange_C = New String() _
-        {"从安全运行开始", "从起动开始", "一直", "从不"}
+        {"从不", "一直", "从起动开始", "从安全运行开始", "从发电正常开始", "从合闸开始", "从并网开始"}
         ActionAlarmRange_TW = New String() _
-        {"從安全運行開始", "從起動開始", "一直", "從不"}
+        {"從不", "一直", "從起動開始", "從安全運行開始", "從發電正常開始", "從合閘開始", "從併網開始"}
         ActionAlarmRange_E = New String() _
-        {"From Safety On", "From Crank", "Always", "Never"}
+        {"Never", "Always", "From Crank", "From Safety On", "From Gen Normal", "From Breaker Closed", "From Paralleled"}
         MainsType_C = New String() _
         {"三相四线", "三相三线", "两相三线", "单相两线"}
         MainsType_TW = New String() _
@@ -156,15 +157,19 @@ Partial Module ParaSet_HPM6_PPU
         {"Analog Input 1", "Analog Input 2"}
         Input_C = New String() _
         {"不使用", "用户自定义", "开机禁止输入", "越控模式", "轻载模式", "固定功率模式", "安全模式", "主发无效输入", "岸电供电输入", "输入口调速控制", "输入口调压控制", _
-         "等待机组就绪", "保留6", "保留7", "面板按键禁止", "系统在自动模式", "系统在半自动模式", "系统在手动模式"}
+         "等待机组就绪", "保留6", "保留7", "面板按键禁止", "系统在自动模式", "系统在半自动模式", "系统在手动模式", "开机", "停机", "保留2", "自动", "半自动", "发电合闸", _
+         "发电分闸", "上翻", "下翻", "保留9", "保留10", "确定/翻页", "1键优先级", "应答", "报警复位", "轻载有效", "保留16", "报警静音", "保留18"}
         Input_TW = New String() _
         {"不使用", "用戶自定義", "開機禁止輸入", "越控模式", "輕載模式", "固定功率模式", "安全模式", "主發無效輸入", "岸電供電輸入", "輸入口調速控制", "輸入口調壓控制", _
-         "等待機組就緒", "保留6", "保留7", "面板按鍵禁止", "系統在自動模式", "系統在半自動模式", "系統在手動模式"}
+         "等待機組就緒", "保留6", "保留7", "面板按鍵禁止", "系統在自動模式", "系統在半自動模式", "系統在手動模式", "開機", "停機", "保留2", "自動", "半自動", "發電合閘", _
+         "發電分閘", "上翻", "下翻", "保留9", "保留10", "確定/翻頁", "1鍵優先級", "應答", "報警復位", "輕載有效", "保留16", "報警靜音", "保留18"}
         Input_E = New String() _
         {"Not Used", "User Defined", "Start Inhibit", "Override Mode", "Light Load Mode", "Fixed Power Mode", _
          "Safety Mode", "Main Gen Invalid", "Shore Supply", "Speed Control by Input", "Voltage Control by Input", _
          "Wait for Set Ready", "Reserved 6", "Reserved 7", "Panel Lock", "System in Auto", "System in Semi-auto", _
-         "System in Manual"}
+         "System in Manual", "Start", "Stop", "Reserved 2", "Auto Mode", "Semi-auto Mode", "Gen Breaker Close", _
+         "Gen Breaker Open", "Page Up", "Page Down", "Reserved 9", "Reserved 10", "Confirm/Page", "One-key Priority", _
+         "Acknowledge", "Alarm Reset", "Light Load", "Reserved 16", "Alarm Mute", "Reserved 18"}
         Output_C = New String() _
         {"公共报警", "公共跳闸停机报警", "公共跳闸报警", "公共安全跳闸停机", "公共安全跳闸", "公共闭锁报警", "公共警告报警", "公共指示报警", "公共自锁报警", "公共跳闸停机自锁报警", _
          "公共跳闸自锁报警", "公共安全跳闸停机自锁报警", "公共安全跳闸自锁报警", "公共闭锁自锁报警", "公共警告自锁报警", "公共指示自锁报警", "开机禁止输入", "越控模式", "轻载模式", _
