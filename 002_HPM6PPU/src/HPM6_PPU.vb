@@ -1,4 +1,5 @@
 Imports System.Xml
+<Assembly: System.Runtime.CompilerServices.InternalsVisibleTo("Tests")>
 ''' <summary>
 ''' The HPM6-PPU controller as FrmMain drives it: the tree of its pages, the page shown, its work
 ''' cycle (WorkMain_HPM6_PPU) and its configuration file (.hgm, XML).

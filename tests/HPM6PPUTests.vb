@@ -1,0 +1,201 @@
+Imports System.IO
+Imports System.Threading
+Imports System.Windows.Forms
+Imports HPM6_PPU
+
+''' <summary>
+''' 002 (HPM6-PPU): the controller's tree and pages as FrmMain drives them, the configuration file,
+''' the rights bits and option tables the pages rest on, and read/write/compare of a block with the
+''' stand-in controller (stubs/Device) over Modbus TCP on loopback.
+''' </summary>
+Public Class HPM6PPUTests
+
+    Private Shared Function NewController() As HPM6_PPU.HPM6_PPU
+        NorleNix.Common.Language = NorleNix.Common._Language.简体中文
+        NorleNix.Common.ProgressBar = New ToolStripProgressBar()
+        NorleNix.Common.BtnCancel = New ToolStripSplitButton()
+        NorleNix.Common.UserQX = -1
+        Return New HPM6_PPU.HPM6_PPU("HPM6-PPU", True)
+    End Function
+
+    <Fact>
+    Public Sub TreeHasTheRootsFrmMainWalksAndOpensAPageWithItsBlockValues()
+        Dim c As HPM6_PPU.HPM6_PPU = NewController()
+        Dim tv As New TreeView()
+        c.LoadTree(tv)
+        Assert.Equal(3, tv.Nodes.Count)
+        Assert.Equal("Net", tv.Nodes(0).Nodes(0).Name)
+        Assert.Equal("模块监控", tv.Nodes(1).Text)
+        Assert.Equal("日期/时间及累计数据", tv.Nodes(2).Nodes(0).Text)
+        ' The generator page shows block 1150: its first word is the mains type list's index.
+        Define_HPM6_PPU.BigConfig_1150.ConfigList(0).IndataValue = 2
+        c.TreeViewEvents(New TreeViewEventArgs(tv.Nodes.Find("Gen", True)(0)))
+        Dim page As Frm_Gen = Assert.IsType(Of Frm_Gen)(NorleNix.Common.fr)
+        Try
+            Assert.Equal(2, page.ComboBox3.SelectedIndex)
+            Assert.Equal("两相三线", page.ComboBox3.Text)
+            ' An edit on the page reaches the block when the page is left (FormClosing).
+            page.ComboBox3.SelectedIndex = 3
+        Finally
+            page.Close()
+        End Try
+        Assert.Equal(CUShort(3), Define_HPM6_PPU.BigConfig_1150.ConfigList(0).IndataValue)
+        ' A page's number is set before it opens: custom outputs page 3 shows outputs 5 and 6.
+        c.TreeViewEvents(New TreeViewEventArgs(tv.Nodes.Find("OutCom3", True)(0)))
+        Dim outs As Frm_Out_Relay_Com = Assert.IsType(Of Frm_Out_Relay_Com)(NorleNix.Common.fr)
+        Assert.Equal("5", outs.Label70.Text)
+        outs.Close()
+    End Sub
+
+    <Fact>
+    Public Sub TreeFollowsTheLanguage()
+        Dim c As HPM6_PPU.HPM6_PPU = NewController()
+        Dim tv As New TreeView()
+        NorleNix.Common.Language = NorleNix.Common._Language.英文
+        c.LoadTree(tv)
+        NorleNix.Common.Language = NorleNix.Common._Language.简体中文
+        Assert.Equal("Module", tv.Nodes(0).Text)
+        Assert.Equal("Module Calibrate", tv.Nodes(2).Text)
+    End Sub
+
+    <Fact>
+    Public Sub FileKeepsEditsOfEveryBlockAndRefusesAnotherModel()
+        Dim c As HPM6_PPU.HPM6_PPU = NewController()
+        Dim file As String = Path.Combine(Path.GetTempPath(), "hpm6ppu_" & Guid.NewGuid().ToString("N") & ".hgm")
+        Try
+            Define_HPM6_PPU.BigConfig_1150.ConfigList(1).IndataValue = 4161
+            Define_HPM6_PPU.BigConfig_1350.ConfigList(36).IndataValue = 1234
+            Define_HPM6_PPU.BigConfig_20000.ConfigList(2549).IndataValue = 65535
+            Mod_PLCReadWrite.PLC_Count = 2
+            Mod_PLCReadWrite.PLC_Logic_Data(1, 15) = 77
+            Mod_PLCReadWrite.PLC_Timer_Data(3) = 9
+            Assert.True(c.SaveFile(file))
+            ' A new controller starts from the initial values, then the file brings the edits back.
+            Dim c2 As HPM6_PPU.HPM6_PPU = NewController()
+            Assert.NotEqual(CUShort(4161), Define_HPM6_PPU.BigConfig_1150.ConfigList(1).IndataValue)
+            Assert.Equal(0, Mod_PLCReadWrite.PLC_Count)
+            Assert.True(c2.LoadFile(file))
+            Assert.Equal(CUShort(4161), Define_HPM6_PPU.BigConfig_1150.ConfigList(1).IndataValue)
+            Assert.Equal(CUShort(1234), Define_HPM6_PPU.BigConfig_1350.ConfigList(36).IndataValue)
+            Assert.Equal(CUShort(65535), Define_HPM6_PPU.BigConfig_20000.ConfigList(2549).IndataValue)
+            Assert.Equal(2, Mod_PLCReadWrite.PLC_Count)
+            Assert.Equal(CByte(77), Mod_PLCReadWrite.PLC_Logic_Data(1, 15))
+            Assert.Equal(CByte(9), Mod_PLCReadWrite.PLC_Timer_Data(3))
+            ' FrmMain picks the model by //ConName; another model's file is refused.
+            System.IO.File.WriteAllText(file, System.IO.File.ReadAllText(file).Replace("<ConName>HPM6-PPU<", "<ConName>HPM6<"))
+            Assert.False(c2.LoadFile(file))
+        Finally
+            System.IO.File.Delete(file)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub RightsBitsSitInTheSectionWordOfTheirElement()
+        NewController()
+        Dim rights As BigConfig = Define_HPM6_PPU.BigConfig_5000
+        For Each cfg In rights.ConfigList
+            cfg.IndataValue = 0
+        Next
+        ' Gen section starts at word 11: element 3 is bit 3 of word 11, element 17 bit 1 of word 12.
+        Common_HPM6_PPU.writeLevel(Define_HPM6_PPU.BigConfig_1150, 14, rights, 11, True, 5)
+        Assert.Equal(CUShort(&HC000), rights.ConfigList(11).IndataValue)
+        Assert.Equal(CUShort(&H7), rights.ConfigList(12).IndataValue)
+        Assert.True(Common_HPM6_PPU.readLevel(Define_HPM6_PPU.BigConfig_1150, 17, rights, 11))
+        Assert.False(Common_HPM6_PPU.readLevel(Define_HPM6_PPU.BigConfig_1150, 13, rights, 11))
+        Common_HPM6_PPU.writeLevel(Define_HPM6_PPU.BigConfig_1150, 15, rights, 11, False, 1)
+        Assert.Equal(CUShort(&H4000), rights.ConfigList(11).IndataValue)
+        ' A bit past the rights block is neither read nor written.
+        Common_HPM6_PPU.writeLevel(Define_HPM6_PPU.BigConfig_1150, 16 * 300, rights, 11, True, 1)
+        Assert.False(Common_HPM6_PPU.readLevel(Define_HPM6_PPU.BigConfig_1150, 16 * 300, rights, 11))
+        ' The enable word: bit 0 enable, bit 1 auto answer, bit 2 latch.
+        Assert.Equal(CUShort(5), Common_HPM6_PPU.setEnableInfo(True, False, True))
+        Assert.True(Common_HPM6_PPU.getEnableInfo(5, 2))
+        Assert.False(Common_HPM6_PPU.getEnableInfo(5, 1))
+    End Sub
+
+    <Fact>
+    Public Sub TableCodesGiveTheirTextInTheLanguageChosen()
+        NewController()
+        Assert.Equal("紧急停机报警", Common_HPM6_PPU.GetLanString(0, ParaSet_HPM6_PPU.OutputAlarm_C, ParaSet_HPM6_PPU.OutputAlarm_TW, ParaSet_HPM6_PPU.OutputAlarm_E))
+        Assert.Equal(320, ParaSet_HPM6_PPU.OutputAlarm_C.Length)
+        NorleNix.Common.Language = NorleNix.Common._Language.英文
+        Assert.Equal("Shutdown", Common_HPM6_PPU.GetLanString(ParaSet_HPM6_PPU._Action.报警停机, ParaSet_HPM6_PPU.ActionAlarm_C, ParaSet_HPM6_PPU.ActionAlarm_TW, ParaSet_HPM6_PPU.ActionAlarm_E))
+        Assert.Equal("Communication failed!", Common_HPM6_PPU.Info(ParaSet_HPM6_PPU.info_Text.通讯失败))
+        NorleNix.Common.Language = NorleNix.Common._Language.繁体中文
+        Assert.Equal("跳閘停機", Common_HPM6_PPU.GetLanString(4, ParaSet_HPM6_PPU.ActionAlarm_C, ParaSet_HPM6_PPU.ActionAlarm_TW, ParaSet_HPM6_PPU.ActionAlarm_E))
+        NorleNix.Common.Language = NorleNix.Common._Language.简体中文
+        ' A code outside the table shows nothing rather than failing.
+        Assert.Equal("", Common_HPM6_PPU.GetLanString(99, ParaSet_HPM6_PPU.ActionAlarm_C, ParaSet_HPM6_PPU.ActionAlarm_TW, ParaSet_HPM6_PPU.ActionAlarm_E))
+        ' Every stored code of the initial configuration has an entry (high byte 6 = alarm range 6).
+        Assert.True(ParaSet_HPM6_PPU.ActionAlarmRange_C.Length > Define_HPM6_PPU.BigConfig_1150.ConfigList(104).IndataValue >> 8)
+    End Sub
+
+    <Fact>
+    Public Sub BlockReadsFromWritesToAndComparesWithTheDevice()
+        NewController()
+        Dim Memory As New Device.Bank()
+        Dim Stand As New Device.Links(Memory, False)
+        Dim Client As NorleNix.ModbusTCP = Nothing
+        Dim block As BigConfig = Define_HPM6_PPU.BigConfig_1150
+        Try
+            For i As Integer = 0 To block.ConfigList.Count - 1
+                Memory.Holding(block.Addr + i) = CUShort(1000 + i)
+            Next
+            Client = New NorleNix.ModbusTCP("127.0.0.1", CUShort(Stand.ListenTcp(0)))
+            Client.Connect()
+            Dim Deadline As Date = Now.AddSeconds(3)
+            While Not Client.Connected AndAlso Now < Deadline
+                Thread.Sleep(10)
+            End While
+            NorleNix.Common.TCPClient = Client
+            NorleNix.Common.MainConn = True
+            ' Read configuration: the block takes the device's words (130 words: two frames).
+            Assert.True(Common_HPM6_PPU.ReadConfig(block, 10, False))
+            Assert.Equal(CUShort(1000), block.ConfigList(0).IndataValue)
+            Assert.Equal(CUShort(1130), block.ConfigList(130).IndataValue)
+            ' Write configuration: only the changed word goes out.
+            block.ConfigList(5).IndataValue = 555
+            Memory.Holding(block.Addr + 6) = 7
+            Assert.True(Common_HPM6_PPU.WriteConfig(block, 0, 1, -1, False))
+            Assert.Equal(CUShort(555), Memory.Holding(block.Addr + 5))
+            Assert.Equal(CUShort(7), Memory.Holding(block.Addr + 6))
+            ' Compare: the word changed on the device since is listed with both values.
+            NorleNix.Common.AddrValue.Clear() : NorleNix.Common.PCValue.Clear() : NorleNix.Common.CtrlValue.Clear()
+            Assert.True(Common_HPM6_PPU.ReadModConfig(block, 0, False))
+            Assert.Equal(1, block.getCompare())
+            Assert.Equal(block.Addr + 6, CUInt(NorleNix.Common.AddrValue(0)))
+            Assert.Equal(1006, NorleNix.Common.PCValue(0))
+            Assert.Equal(7, NorleNix.Common.CtrlValue(0))
+        Finally
+            NorleNix.Common.MainConn = False
+            NorleNix.Common.TCPClient = Nothing
+            If Client IsNot Nothing Then Client.DisConnect()
+            Stand.Stop()
+        End Try
+        ' With the link gone a read fails and the connection is marked lost.
+        NorleNix.Common.MainConn = True
+        Assert.False(Common_HPM6_PPU.ReadWriteData(1, 3, 1150, 1))
+        Assert.False(NorleNix.Common.MainConn)
+    End Sub
+
+    <Fact>
+    Public Sub PowerPageBoxesEnableTheirPanelsAndValuesShowKilowatts()
+        NewController()
+        Define_HPM6_PPU.BigConfig_1350.ConfigList(2).IndataValue = 500
+        Define_HPM6_PPU.BigConfig_1350.ConfigList(3).IndataValue = 300
+        Using page As New Frm_PowerProt()
+            page.Show()
+            page.CheckBox1.Checked = True
+            page.CheckBox1.Checked = False
+            Assert.False(page.Panel4.Enabled)
+            page.CheckBox50.Checked = False
+            page.CheckBox50.Checked = True
+            Assert.True(page.Panel17.Enabled)
+            page.EditConfig_4.CValue = 250
+            Assert.Equal("25.0%(125.0kW)", page.EditConfig_4.CView)
+            page.EditConfig_34.CValue = 250
+            Assert.Equal("25.0%(75.0kvar)", page.EditConfig_34.CView)
+            page.Close()
+        End Using
+    End Sub
+End Class
