@@ -238,7 +238,10 @@ Namespace Microsoft.VisualBasic.PowerPacks
         End Function
     End Class
 
-    ''' <summary>A transparent control over the whole of its parent that paints its shapes.</summary>
+    ''' <summary>
+    ''' A transparent control over the whole of its parent that paints its shapes. It keeps itself
+    ''' behind the other controls of its parent, so it hides none of them.
+    ''' </summary>
     Public Class ShapeContainer
         Inherits Control
 
@@ -251,6 +254,22 @@ Namespace Microsoft.VisualBasic.PowerPacks
                      ControlStyles.ResizeRedraw, True)
             BackColor = Color.Transparent
             Dock = DockStyle.Fill
+        End Sub
+
+        Private mHost As Control
+
+        Protected Overrides Sub OnParentChanged(e As EventArgs)
+            MyBase.OnParentChanged(e)
+            If mHost IsNot Nothing Then RemoveHandler mHost.ControlAdded, AddressOf HostControlAdded
+            mHost = Parent
+            If mHost IsNot Nothing Then
+                AddHandler mHost.ControlAdded, AddressOf HostControlAdded
+                SendToBack()
+            End If
+        End Sub
+
+        Private Sub HostControlAdded(sender As Object, e As ControlEventArgs)
+            If e.Control IsNot Me Then SendToBack()
         End Sub
 
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
