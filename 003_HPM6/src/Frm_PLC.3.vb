@@ -30,6 +30,12 @@ Partial Public Class Frm_PLC
         AddHandler Button1.Click, AddressOf Button1_Click
         AddHandler Button2.Click, AddressOf Button2_Click
         AddHandler Button3.Click, AddressOf Button3_Click
+        For Each it As ToolStripItem In ToolStrip1.Items
+            AddHandler it.Click, AddressOf ConditionTool_Click
+        Next
+        For Each it As ToolStripItem In ToolStrip2.Items
+            If it IsNot TSBDebug Then AddHandler it.Click, AddressOf OutputTool_Click
+        Next
     End Sub
 
 #Region "页面"
@@ -95,6 +101,12 @@ Partial Public Class Frm_PLC
         Next
         For i As Integer = 0 To ToolStrip2.Items.Count - 1
             If i < PLC_Define.Str_OUTType_C.Length Then ToolStrip2.Items(i).Text = Common_HPM6.GetLanString(i, PLC_Define.Str_OUTType_C, PLC_Define.Str_OUTType_TW, PLC_Define.Str_OUTType_E)
+        Next
+        ' The tool images are blank placeholders (My Project/Resources.resx), so the tools show their names.
+        For Each ts In {ToolStrip1, ToolStrip2, ToolStrip3}
+            For Each it As ToolStripItem In ts.Items
+                it.DisplayStyle = ToolStripItemDisplayStyle.Text
+            Next
         Next
     End Sub
 
@@ -265,6 +277,45 @@ Partial Public Class Frm_PLC
         WriteValue()
         My.Forms.Frm_PLC_Monitor.Show()
         My.Forms.Frm_PLC_Monitor.BringToFront()
+    End Sub
+
+    ''' <summary>
+    ''' A click on a condition tool (the tools stand in the order of Enum_NodeConditionType) places
+    ''' the condition without dragging, where Mono's drag-and-drop does not reach the ladder: after
+    ''' the selected contact (in parallel below it while Ctrl is held), at the end of the selected
+    ''' rung, or as a new rung at the end of the page.
+    ''' </summary>
+    Private Sub ConditionTool_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Dim nd As New PLC_Condition_Node
+        nd.NodePolarity = Enum_NodePolarity.NormallyOpen
+        nd.NodeConditionType = ToolStrip1.Items.IndexOf(sender)
+        nd.LblTop.Text = ""
+        Dim target = PLC_Condition_Node.CurrentNode
+        Dim pnl As Panel = If(target IsNot Nothing AndAlso Not target.IsDisposed, TryCast(target.Parent, Panel), PLC_Condition_Node.CurrentPNL)
+        If pnl Is Nothing OrElse pnl.IsDisposed OrElse PLC_Information.FindInfoClass(pnl) Is Nothing Then
+            FLPMain.Controls.Add(CreateRung(nd, New List(Of PLC_OUT_Node)))
+            Exit Sub
+        End If
+        Dim info = PLC_Information.FindInfoClass(pnl)
+        If target IsNot Nothing AndAlso target.Parent Is pnl Then
+            target.InsertNode(nd, If((Control.ModifierKeys And Keys.Control) = Keys.Control, Enum_NodeType.OR_P, Enum_NodeType.AND_S))
+            PLC_Condition_Node.DrawRung(info, target.RootNode)
+        Else
+            PLC_Condition_Node.DrawRung(info, PLC_Condition_Node.Combine(info.FirstLeafNode.RootNode, nd, Enum_NodeType.AND_S))
+        End If
+    End Sub
+
+    ''' <summary>A click on an output tool (in the order of Enum_OutType) adds the output to the selected rung.</summary>
+    Private Sub OutputTool_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Dim target = PLC_Condition_Node.CurrentNode
+        Dim pnl As Panel = If(target IsNot Nothing AndAlso Not target.IsDisposed, TryCast(target.Parent, Panel), PLC_Condition_Node.CurrentPNL)
+        If pnl Is Nothing OrElse pnl.IsDisposed OrElse PLC_Information.FindInfoClass(pnl) Is Nothing Then Exit Sub
+        Dim info = PLC_Information.FindInfoClass(pnl)
+        Dim o As New PLC_OUT_Node
+        o.OUTType = ToolStrip2.Items.IndexOf(sender)
+        o.SetText()
+        info.InsertToOUTList(o, info.PLC_OUT_NodeList.Count)
+        PLC_Condition_Node.DrawRung(info, info.FirstLeafNode.RootNode)
     End Sub
 
     Private Sub PLC_FlagTest_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)

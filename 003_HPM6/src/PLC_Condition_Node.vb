@@ -284,6 +284,14 @@ Public Class PLC_Condition_Node
         Next
         info.VerticalLineList.Clear()
         PlaceNode(info, root, 0, 0, root.XMaxNums)
+        '最后一列到输出的连线
+        If info.PLC_OUT_NodeList.Count > 0 Then
+            Dim lead As New Label With {.BackColor = Color.Black, .AutoSize = False, .Height = 3}
+            lead.Location = New Point(125 + root.XMaxNums * XStep - 4, LineY)
+            lead.Width = 128 - XStep + 4
+            info.VerticalLineList.Add(lead)
+            pnl.Controls.Add(lead)
+        End If
         Dim rows = root.YMaxNums
         pnl.Height = Math.Max(rows, info.PLC_OUT_NodeList.Count) * YStep + 2
         pnl.Width = 125 + root.XMaxNums * XStep + 128 + 160

@@ -45,10 +45,13 @@ Module ParaSet_HPM6
     Public ActionAlarm_TW() As String = {"跳閘停機", "跳閘", "安全跳閘停機", "安全跳閘", "閉鎖", "警告", "指示", "無動作"}
     Public ActionAlarm_E() As String = {"Trip and Stop", "Trip", "Safety Trip and Stop", "Safety Trip", "Block", "Warning", "Indication", "None"}
 
-    '报警有效范围（高字节）
-    Public ActionAlarmRange_C() As String = {"从安全运行开始", "从起动开始", "一直", "从不"}
-    Public ActionAlarmRange_TW() As String = {"從安全運行開始", "從起動開始", "一直", "從不"}
-    Public ActionAlarmRange_E() As String = {"From Safety On", "From Crank", "Always", "Never"}
+    ''' <summary>
+    ''' Alarm range (high byte). The initial values (Initvalue_HPM6: 1537 = range 6, action 1) use
+    ''' codes up to 6; codes past the four named ones show their number.
+    ''' </summary>
+    Public ActionAlarmRange_C() As String = {"从安全运行开始", "从起动开始", "一直", "从不", "范围4", "范围5", "范围6"}
+    Public ActionAlarmRange_TW() As String = {"從安全運行開始", "從起動開始", "一直", "從不", "範圍4", "範圍5", "範圍6"}
+    Public ActionAlarmRange_E() As String = {"From Safety On", "From Crank", "Always", "Never", "Range 4", "Range 5", "Range 6"}
 
     '相序（各语言相同）
     Public XiangXuSelect_C() As String = {"ABC", "ACB"}
