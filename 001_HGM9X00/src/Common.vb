@@ -514,7 +514,7 @@ Module Common
                 End If
 
                 If NorleNix.Common.isEncrypted Then
-                    InByte = NativeMethods.encode(InByte)
+                    InByte = NorleNix.NativeMethods.encode(InByte)
                 End If
                 Select Case NorleNix.Common.ComStyle
                     Case 2 'USB
@@ -589,7 +589,7 @@ Module Common
                     ' Decode works on the padded buffer but is given the true length m, and
                     ' the CRC below covers only those m bytes.
                     ByteNum = m
-                    InByte = NativeMethods.decode(InByte, ByteNum)
+                    InByte = NorleNix.NativeMethods.decode(InByte, ByteNum)
                 End If
 
                 CRCH = 255
@@ -788,7 +788,7 @@ l2:
             InByte(7) = NorleNix.Common.CRCH
         End If
         If NorleNix.Common.isEncrypted Then
-            InByte = NativeMethods.encode(InByte)
+            InByte = NorleNix.NativeMethods.encode(InByte)
         End If
         Select Case NorleNix.Common.ComStyle
             Case 2, 3
@@ -992,7 +992,7 @@ l2:
             InByte(7) = NorleNix.Common.CRCH
         End If
         If NorleNix.Common.isEncrypted Then
-            InByte = NativeMethods.encode(InByte)
+            InByte = NorleNix.NativeMethods.encode(InByte)
         End If
         ' The 1000 ms timeouts bound the blocking Write and Read calls. Clearing both buffers
         ' first stops leftovers from an earlier exchange from being taken as this reply.
@@ -1025,7 +1025,7 @@ l2:
         NorleNix.Common.COM.DiscardInBuffer()
         If NorleNix.Common.isEncrypted Then
             ByteNum = ByteSend
-            InByte = NativeMethods.decode(InByte, ByteNum)
+            InByte = NorleNix.NativeMethods.decode(InByte, ByteNum)
         End If
 
         ReDim Preserve InData(ReadByteNum / 2 - 1 + j)

@@ -69,8 +69,12 @@ Partial Public Class FrmMain
     End Sub
 
     Private Sub TreeView1_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView1.AfterSelect
-        ' Throws if no controller has been created yet.
-        Define.CurrentContr.TreeViewEvents(e)
+        ' The HGM9xxx models have no controller object; their pages open from FrmMain.
+        If Define.CurrentContr Is Nothing Then
+            HGMTreeViewEvents(e)
+        Else
+            Define.CurrentContr.TreeViewEvents(e)
+        End If
     End Sub
 
     Public Sub FrmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
@@ -96,15 +100,15 @@ Partial Public Class FrmMain
 
     Private Sub FrmMain_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' Delete and Backspace only act while the PLC form is the active page.
-        If Define.fr IsNot My.Forms.m_Frm_PLC Then
+        If Not TypeOf NorleNix.Common.fr Is Frm_PLC Then
             Exit Sub
         End If
         ' Removes both the selected condition and the selected output, then clears each reference
         ' so a repeated press does nothing.
         If e.KeyValue = Keys.Delete Or e.KeyValue = Keys.Back Then
-            If PLC_Condition_Node.CurrentNode IsNot Nothing Then
-                PLC_Condition_Node.CurrentNode.DeleteMyself()
-                PLC_Condition_Node.CurrentNode = Nothing
+            If HPM6.PLC_Condition_Node.CurrentNode IsNot Nothing Then
+                HPM6.PLC_Condition_Node.CurrentNode.DeleteMyself()
+                HPM6.PLC_Condition_Node.CurrentNode = Nothing
             End If
             If PLC_OUT_Node.CurrentOUT IsNot Nothing Then
                 PLC_OUT_Node.CurrentOUT.DeleteMyself()

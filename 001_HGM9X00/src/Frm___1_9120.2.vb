@@ -134,37 +134,37 @@ Partial Public Class Frm_实时1_9120
 
         Select Case tmpbut.Name
             Case "Button1"        '分合闸
-                Define.ComCmd.RemoteControl = 21
+                NorleNix.Common.ComCmd.RemoteControl = 21
             ' Each even button clears RemoteContorlFlag and then sends the same code as the odd
             ' button before it. The flag is the only difference between the two.
             Case "Button2"
                 Define.RemoteContorlFlag = 0
-                Define.ComCmd.RemoteControl = 21
+                NorleNix.Common.ComCmd.RemoteControl = 21
             Case "Button3"   '语音报警
-                Define.ComCmd.RemoteControl = 22
+                NorleNix.Common.ComCmd.RemoteControl = 22
             Case "Button4"
                 Define.RemoteContorlFlag = 0
-                Define.ComCmd.RemoteControl = 22
+                NorleNix.Common.ComCmd.RemoteControl = 22
             Case "Button5"
-                Define.ComCmd.RemoteControl = 23
+                NorleNix.Common.ComCmd.RemoteControl = 23
             Case "Button6"
                 Define.RemoteContorlFlag = 0
-                Define.ComCmd.RemoteControl = 23
+                NorleNix.Common.ComCmd.RemoteControl = 23
             Case "Button7"
-                Define.ComCmd.RemoteControl = 24
+                NorleNix.Common.ComCmd.RemoteControl = 24
             Case "Button8"
                 Define.RemoteContorlFlag = 0
-                Define.ComCmd.RemoteControl = 24
+                NorleNix.Common.ComCmd.RemoteControl = 24
             Case "Button9"
-                Define.ComCmd.RemoteControl = 25
+                NorleNix.Common.ComCmd.RemoteControl = 25
             Case "Button10"
                 Define.RemoteContorlFlag = 0
-                Define.ComCmd.RemoteControl = 25
+                NorleNix.Common.ComCmd.RemoteControl = 25
             Case "Button11"
-                Define.ComCmd.RemoteControl = 26
+                NorleNix.Common.ComCmd.RemoteControl = 26
             Case "Button12"
                 Define.RemoteContorlFlag = 0
-                Define.ComCmd.RemoteControl = 26
+                NorleNix.Common.ComCmd.RemoteControl = 26
         End Select
 
     End Sub

@@ -159,7 +159,7 @@ Public Class Frm_面板9120
         ' While communication is in error, all LEDs are forced to Green_Ulight and Panel1 is
         ' disabled, so no key can be clicked. The sub exits before reading RealTimeData, so the
         ' state labels keep their last text.
-        If Common.ComData_Err Or Common.Com_Err Then
+        If NorleNix.Common.ComData_Err Or NorleNix.Common.Com_Err Then
             PictureBox2.Image = My.Resources.Green_Ulight
             PictureBox3.Image = My.Resources.Green_Ulight
             PictureBox7.Image = My.Resources.Green_Ulight

@@ -332,8 +332,8 @@ Public Class HGM9560 : Inherits Controller
 
             Define.ReadWriteFlag = False    '将数据写入到文件中，不再等待客户修改数据，防止在打印过程中修改数据
 
-            Define.fr.Enabled = False       '设置定时器，防止刚刷新完毕就开始读取
-            Define.fr.Enabled = True
+            NorleNix.Common.fr.Enabled = False       '设置定时器，防止刚刷新完毕就开始读取
+            NorleNix.Common.fr.Enabled = True
 
             ' Headings and blank lines take slots just as settings do. tmpInt always points at the
             ' last slot filled, so every new line is preceded by tmpInt + 1.

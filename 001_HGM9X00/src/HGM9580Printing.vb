@@ -48,9 +48,9 @@ Partial Public Class HGM9580
             ' written right after an increment.
             Dim indexArr As Integer = 0
 
-            If InitValue(1) = Language.Chinese Then
+            If InitValue(1) = Language.简体中文 Then
                 strArr(indexArr) = "------------电池电压------------"
-            ElseIf InitValue(1) = Language.Taiwu Then
+            ElseIf InitValue(1) = Language.繁体中文 Then
                 strArr(indexArr) = "------------電池電壓------------"
             Else
                 strArr(indexArr) = "------------Battery Voltage------------"
@@ -79,9 +79,9 @@ Partial Public Class HGM9580
             indexArr += 1
             strArr(indexArr) = ""
             indexArr += 1
-            If InitValue(1) = Language.Chinese Then
+            If InitValue(1) = Language.简体中文 Then
                 strArr(indexArr) = "------------母排设置------------"
-            ElseIf InitValue(1) = Language.Taiwu Then
+            ElseIf InitValue(1) = Language.繁体中文 Then
                 strArr(indexArr) = "------------母排設置------------"
             Else
                 strArr(indexArr) = "------------Bus------------"
@@ -94,9 +94,9 @@ Partial Public Class HGM9580
                         ParaName = GetName(StartIndex) & " =" & EnableLanguage(IndataConfig(StartIndex))
                         Exit Select
                     Case 0
-                        If InitValue(1) = Language.Chinese Then
+                        If InitValue(1) = Language.简体中文 Then
                             ParaName = GetName(StartIndex) & " =" & ParaSet.MainsType_C(IndataConfig(StartIndex))
-                        ElseIf InitValue(1) = Language.Taiwu Then
+                        ElseIf InitValue(1) = Language.繁体中文 Then
                             ParaName = GetName(StartIndex) & " =" & ParaSet.MainsType_TW(IndataConfig(StartIndex))
                         Else
                             ParaName = GetName(StartIndex) & " =" & ParaSet.MainsType_E(IndataConfig(StartIndex))
@@ -104,11 +104,11 @@ Partial Public Class HGM9580
 
                         Exit Select
                     Case 7, 8
-                        If InitValue(1) = Language.Chinese Then
+                        If InitValue(1) = Language.简体中文 Then
                             ' The Chinese names for offsets 7 and 8 have 发电 replaced with 母排 so
                             ' they read as bus settings. The English name is printed unchanged.
                             ParaName = Replace(GetName(StartIndex), "发电", "母排") & " =" & IndataConfig(StartIndex)
-                        ElseIf InitValue(1) = Language.Taiwu Then
+                        ElseIf InitValue(1) = Language.繁体中文 Then
                             ParaName = Replace(GetName(StartIndex), "發電", "母排") & " =" & IndataConfig(StartIndex)
                         Else
                             ParaName = GetName(StartIndex) & "=" & IndataConfig(StartIndex)
@@ -125,9 +125,9 @@ Partial Public Class HGM9580
             indexArr += 1
             strArr(indexArr) = ""
             indexArr += 1
-            If InitValue(1) = Language.Chinese Then
+            If InitValue(1) = Language.简体中文 Then
                 strArr(indexArr) = "------------开关设置------------"
-            ElseIf InitValue(1) = Language.Taiwu Then
+            ElseIf InitValue(1) = Language.繁体中文 Then
                 strArr(indexArr) = "------------開關設置------------"
             Else
                 strArr(indexArr) = "------------Switch------------"
@@ -141,9 +141,9 @@ Partial Public Class HGM9580
             indexArr += 1
             strArr(indexArr) = ""
             indexArr += 1
-            If InitValue(1) = Language.Chinese Then
+            If InitValue(1) = Language.简体中文 Then
                 strArr(indexArr) = "------------开关量输入口设置------------"
-            ElseIf InitValue(1) = Language.Taiwu Then
+            ElseIf InitValue(1) = Language.繁体中文 Then
                 strArr(indexArr) = "------------開關量輸入口設置------------"
             Else
                 strArr(indexArr) = "------------Digital Inputs------------"
@@ -154,11 +154,11 @@ Partial Public Class HGM9580
             For StartIndex = ConfigAddr.输入口1功能 To 623 'Parameter
                 Select Case StartIndex - ConfigAddr.输入口1功能
                     Case 0, 15, 30, 45, 60, 75, 90
-                        If InitValue(1) = Language.Chinese Then
+                        If InitValue(1) = Language.简体中文 Then
                             ' The stored function value is used directly as an index into the
                             ' input label arrays, which cover codes 0 to 50.
                             ParaName = GetName(StartIndex) & "=" & ConfigControl.Input_C(IndataConfig(StartIndex))
-                        ElseIf InitValue(1) = Language.Taiwu Then
+                        ElseIf InitValue(1) = Language.繁体中文 Then
                             ParaName = GetName(StartIndex) & "=" & ConfigControl.Input_TW(IndataConfig(StartIndex))
                         Else
                             ParaName = GetName(StartIndex) & "=" & ConfigControl.Input_E(IndataConfig(StartIndex))
@@ -166,9 +166,9 @@ Partial Public Class HGM9580
 
                         Exit Select
                     Case 1, 16, 31, 46, 61, 76, 91
-                        If InitValue(1) = Language.Chinese Then
+                        If InitValue(1) = Language.简体中文 Then
                             ParaName = GetName(StartIndex) & "=" & ParaSet.InputAv_C(IndataConfig(StartIndex))
-                        ElseIf InitValue(1) = Language.Taiwu Then
+                        ElseIf InitValue(1) = Language.繁体中文 Then
                             ParaName = GetName(StartIndex) & "=" & ParaSet.InputAv_TW(IndataConfig(StartIndex))
                         Else
                             ParaName = GetName(StartIndex) & "=" & ParaSet.InputAv_E(IndataConfig(StartIndex))
@@ -176,9 +176,9 @@ Partial Public Class HGM9580
 
                         Exit Select
                     Case 2, 17, 32, 47, 62, 77, 92
-                        If InitValue(1) = Language.Chinese Then
+                        If InitValue(1) = Language.简体中文 Then
                             ParaName = GetName(StartIndex) & "=" & ParaSet.InputRanage_C(IndataConfig(StartIndex))
-                        ElseIf InitValue(1) = Language.Taiwu Then
+                        ElseIf InitValue(1) = Language.繁体中文 Then
                             ParaName = GetName(StartIndex) & "=" & ParaSet.InputRanage_TW(IndataConfig(StartIndex))
                         Else
                             ParaName = GetName(StartIndex) & "=" & ParaSet.InputRanage_E(IndataConfig(StartIndex))
@@ -186,9 +186,9 @@ Partial Public Class HGM9580
 
                         Exit Select
                     Case 3, 18, 33, 48, 63, 78, 93
-                        If InitValue(1) = Language.Chinese Then
+                        If InitValue(1) = Language.简体中文 Then
                             ParaName = GetName(StartIndex) & "=" & ParaSet.Action_C(IndataConfig(StartIndex))
-                        ElseIf InitValue(1) = Language.Taiwu Then
+                        ElseIf InitValue(1) = Language.繁体中文 Then
                             ParaName = GetName(StartIndex) & "=" & ParaSet.Action_TW(IndataConfig(StartIndex))
                         Else
                             ParaName = GetName(StartIndex) & "=" & ParaSet.Action_E(IndataConfig(StartIndex))
@@ -204,9 +204,9 @@ Partial Public Class HGM9580
             indexArr += 1
             strArr(indexArr) = ""
             indexArr += 1
-            If InitValue(1) = Language.Chinese Then
+            If InitValue(1) = Language.简体中文 Then
                 strArr(indexArr) = "------------继电器输出口设置------------"
-            ElseIf InitValue(1) = Language.Taiwu Then
+            ElseIf InitValue(1) = Language.繁体中文 Then
                 strArr(indexArr) = "------------繼電器輸出口設置------------"
             Else
                 strArr(indexArr) = "------------Relay Outputs------------"
@@ -218,9 +218,9 @@ Partial Public Class HGM9580
                 Select Case StartIndex - ConfigAddr.输出口A功能
                     Case 0, 2, 4, 6, 8, 10, 12, 14
 
-                        If InitValue(1) = Language.Chinese Then
+                        If InitValue(1) = Language.简体中文 Then
                             ParaName = GetName(StartIndex) & "=" & ParaSet.OutputAv_C(IndataConfig(StartIndex))
-                        ElseIf InitValue(1) = Language.Taiwu Then
+                        ElseIf InitValue(1) = Language.繁体中文 Then
                             ParaName = GetName(StartIndex) & "=" & ParaSet.OutputAv_TW(IndataConfig(StartIndex))
                         Else
                             ParaName = GetName(StartIndex) & "=" & ParaSet.OutputAv_E(IndataConfig(StartIndex))
@@ -230,9 +230,9 @@ Partial Public Class HGM9580
                     ' Every function offset indexes the output label arrays, which cover codes 0
                     ' to 239.
                     Case 1, 3, 5, 7, 9, 11, 13, 15, 51, 53, 55, 57, 59, 61, 63, 65, 67, 69, 71, 73, 75, 77, 79, 81, 83, 85
-                        If InitValue(1) = Language.Chinese Then
+                        If InitValue(1) = Language.简体中文 Then
                             ParaName = GetName(StartIndex) & "=" & ConfigControl.Output_C(IndataConfig(StartIndex))
-                        ElseIf InitValue(1) = Language.Taiwu Then
+                        ElseIf InitValue(1) = Language.繁体中文 Then
                             ParaName = GetName(StartIndex) & "=" & ConfigControl.Output_TW(IndataConfig(StartIndex))
                         Else
                             ParaName = GetName(StartIndex) & "=" & ConfigControl.Output_E(IndataConfig(StartIndex))
@@ -240,9 +240,9 @@ Partial Public Class HGM9580
 
                         Exit Select
                     Case 50, 52, 54, 56, 58, 60, 62, 64, 66, 68, 70, 72, 74, 76, 78, 80, 82, 84
-                        If InitValue(1) = Language.Chinese Then
+                        If InitValue(1) = Language.简体中文 Then
                             ParaName = GetName(StartIndex) & "=" & ParaSet.Av_C(IndataConfig(StartIndex))
-                        ElseIf InitValue(1) = Language.Taiwu Then
+                        ElseIf InitValue(1) = Language.繁体中文 Then
                             ParaName = GetName(StartIndex) & "=" & ParaSet.Av_TW(IndataConfig(StartIndex))
                         Else
                             ParaName = GetName(StartIndex) & "=" & ParaSet.Av_E(IndataConfig(StartIndex))
@@ -258,17 +258,17 @@ Partial Public Class HGM9580
             indexArr += 1
             strArr(indexArr) = ""
             indexArr += 1
-            If InitValue(1) = Language.Chinese Then
+            If InitValue(1) = Language.简体中文 Then
                 strArr(indexArr) = "------------模块配置------------"
-            ElseIf InitValue(1) = Language.Taiwu Then
+            ElseIf InitValue(1) = Language.繁体中文 Then
                 strArr(indexArr) = "------------模塊配置------------"
             Else
                 strArr(indexArr) = "------------Module Settings------------"
             End If
             indexArr += 1
-            If InitValue(1) = Language.Chinese Then
+            If InitValue(1) = Language.简体中文 Then
                 strArr(indexArr) = GetName(ConfigAddr.电源模块) & "=" & ParaSet.ShangDianModule_C(IndataConfig(ConfigAddr.电源模块))
-            ElseIf InitValue(1) = Language.Taiwu Then
+            ElseIf InitValue(1) = Language.繁体中文 Then
                 strArr(indexArr) = GetName(ConfigAddr.电源模块) & "=" & ParaSet.ShangDianModule_TW(IndataConfig(ConfigAddr.电源模块))
             Else
                 strArr(indexArr) = GetName(ConfigAddr.电源模块) & "=" & ParaSet.ShangDianModule_E(IndataConfig(ConfigAddr.电源模块))
@@ -277,9 +277,9 @@ Partial Public Class HGM9580
             indexArr += 1
             strArr(indexArr) = GetName(ConfigAddr.扩展模块数量) & "=" & IndataConfig(ConfigAddr.扩展模块数量)
             indexArr += 1
-            If InitValue(1) = Language.Chinese Then
+            If InitValue(1) = Language.简体中文 Then
                 strArr(indexArr) = GetName(ConfigAddr.语言设置) & "=" & ParaSet.Language_C(IndataConfig(ConfigAddr.语言设置))
-            ElseIf InitValue(1) = Language.Taiwu Then
+            ElseIf InitValue(1) = Language.繁体中文 Then
                 strArr(indexArr) = GetName(ConfigAddr.语言设置) & "=" & ParaSet.Language_TW(IndataConfig(ConfigAddr.语言设置))
             Else
                 strArr(indexArr) = GetName(ConfigAddr.语言设置) & "=" & ParaSet.Language_E(IndataConfig(ConfigAddr.语言设置))
@@ -292,9 +292,9 @@ Partial Public Class HGM9580
             indexArr += 1
             strArr(indexArr) = ""
             indexArr += 1
-            If InitValue(1) = Language.Chinese Then
+            If InitValue(1) = Language.简体中文 Then
                 strArr(indexArr) = "------------同步设置------------"
-            ElseIf InitValue(1) = Language.Taiwu Then
+            ElseIf InitValue(1) = Language.繁体中文 Then
                 strArr(indexArr) = "------------同步設置------------"
             Else
                 strArr(indexArr) = "------------Sync------------"
@@ -316,10 +316,10 @@ Partial Public Class HGM9580
             strArr(indexArr) = GetName(ConfigAddr.合闸脉冲时间) & "(0.1s)=" & IndataConfig(ConfigAddr.合闸脉冲时间)
             ' Each branch does its own increment, so exactly one line is added whichever language
             ' is active.
-            If InitValue(1) = Language.Chinese Then
+            If InitValue(1) = Language.简体中文 Then
                 indexArr += 1
                 strArr(indexArr) = GetName(ConfigAddr.BTB失步输出) & "=" & ParaSet.Action_C(IndataConfig(ConfigAddr.BTB失步输出))
-            ElseIf InitValue(1) = Language.Taiwu Then
+            ElseIf InitValue(1) = Language.繁体中文 Then
                 indexArr += 1
                 strArr(indexArr) = GetName(ConfigAddr.BTB失步输出) & "=" & ParaSet.Action_TW(IndataConfig(ConfigAddr.BTB失步输出))
             Else
@@ -333,7 +333,7 @@ Partial Public Class HGM9580
             strArr(indexArr) = GetName(ConfigAddr.MSC通讯波特率) & "=" & ParaSet.MSCBaudRate(IndataConfig(ConfigAddr.MSC通讯波特率))
             ' Only stored values 0, 1 and 2 fill the slot. Any other value leaves the incremented
             ' slot as Nothing, so the writing loop silently drops that setting.
-            If InitValue(1) = Language.Chinese Then
+            If InitValue(1) = Language.简体中文 Then
                 indexArr += 1
                 Select Case IndataConfig(ConfigAddr.MSC通讯断开动作)
                     Case 0
@@ -343,7 +343,7 @@ Partial Public Class HGM9580
                     Case 2
                         strArr(indexArr) = GetName(ConfigAddr.MSC通讯断开动作) & "=跳闸"
                 End Select
-            ElseIf InitValue(1) = Language.Taiwu Then
+            ElseIf InitValue(1) = Language.繁体中文 Then
                 indexArr += 1
                 Select Case IndataConfig(ConfigAddr.MSC通讯断开动作)
                     Case 0
@@ -368,9 +368,9 @@ Partial Public Class HGM9580
             indexArr += 1
             strArr(indexArr) = ""
             indexArr += 1
-            If InitValue(1) = Language.Chinese Then
+            If InitValue(1) = Language.简体中文 Then
                 strArr(indexArr) = "------------同步校准------------"
-            ElseIf InitValue(1) = Language.Taiwu Then
+            ElseIf InitValue(1) = Language.繁体中文 Then
                 strArr(indexArr) = "------------同步校準------------"
             Else
                 strArr(indexArr) = "------------Sync Calibration------------"
@@ -444,13 +444,13 @@ Partial Public Class HGM9580
     ''' text.
     ''' </summary>
     Public Shared Function EnableLanguage(ByVal tmpShort As UShort) As String
-        If InitValue(1) = Language.Chinese Then
+        If InitValue(1) = Language.简体中文 Then
             If tmpShort = 1 Then
                 Return "使能"
             Else
                 Return "不使能"
             End If
-        ElseIf InitValue(1) = Language.Taiwu Then
+        ElseIf InitValue(1) = Language.繁体中文 Then
             If tmpShort = 1 Then
                 Return "使能"
             Else
@@ -484,7 +484,7 @@ Partial Public Class HGM9580
 
         ' The page number is incremented before the header, so the first page reads 1.
         PageNum += 1
-        If InitValue(1) = Language.Chinese Then
+        If InitValue(1) = Language.简体中文 Then
             ' The title (y = 10) and the page number (y = 30) use fixed positions that do not
             ' depend on the margins.
             ev.Graphics.DrawString("HGM9580模块配置清单", New Font("Arial", 14), Brushes.Black, XPos, 10, New StringFormat())
@@ -512,7 +512,7 @@ Partial Public Class HGM9580
                 End If
                 intPrintLine += 1
             End While
-        ElseIf InitValue(1) = Language.Taiwu Then
+        ElseIf InitValue(1) = Language.繁体中文 Then
             ev.Graphics.DrawString("HGM9580模塊配置清單", New Font("Arial", 14), Brushes.Black, XPos, 10, New StringFormat())
             ev.Graphics.DrawString("第" & PageNum & "頁", New System.Drawing.Font("Arial", 10), Brushes.Black, ev.MarginBounds.Width - 100, 30, New StringFormat())
             While intPrintLine < intCount
@@ -573,9 +573,9 @@ Partial Public Class HGM9580
     ''' </summary>
     Private Shared Sub pd_BeginPrint(ByVal sender As Object, ByVal ev As PrintEventArgs)
         PageNum = 0
-        If InitValue(1) = Language.Chinese Then
+        If InitValue(1) = Language.简体中文 Then
             streamToPrint = New StreamReader(Application.StartupPath & "\PrintConfigHGM7XXXTemp.hgm", System.Text.Encoding.GetEncoding("GB2312"))
-        ElseIf InitValue(1) = Language.Taiwu Then
+        ElseIf InitValue(1) = Language.繁体中文 Then
             streamToPrint = New StreamReader(Application.StartupPath & "\PrintConfigHGM7XXXTemp.hgm", System.Text.Encoding.GetEncoding("big5"))
 
         Else

@@ -1017,4 +1017,27 @@ Partial Module Mod_ComProtocol
 
 #End Region
 
+#Region "HGM配置块"
+    ''' <summary>
+    ''' Start register of the live monitoring block; ReadWriteData stores it at InData slot 0
+    ''' like block 1000.
+    ''' </summary>
+    Public Const JianKongAddr As UInt16 = 200
+
+    ''' <summary>
+    ''' Start slots (in IndataConfig, as CalcPYAdr places them) of byte strings packed two per
+    ''' word, read through Common.ByteData/ByteDataG.
+    ''' </summary>
+    Public Enum HGM7200_Config_GSM As UInt16
+        短信号码 = 0
+    End Enum
+
+    ''' <summary>
+    ''' Start slots of the sensor name strings, read through Common.ByteDataN.
+    ''' </summary>
+    Public Enum HGM7200_Config_Sensor As UInt16
+        传感器名称 = 0
+    End Enum
+#End Region
+
 End Module

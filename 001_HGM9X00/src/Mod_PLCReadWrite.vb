@@ -99,10 +99,10 @@ Module Mod_PLCReadWrite
         Dim intTmp As Integer
         Dim Point As UInt16
         FrmMain.ToolStripProgressBar1.Value = 0
-        Frm_PLC.ListBox2.Items.Clear()
+        Frm_PLC.DefaultInstance.ListBox2.Items.Clear()
         ' Register &H9C40 is 40000, the same as PLC_Addr_ReadData. The count is read alone first
         ' because the length of the second read depends on it.
-        If Not ReadPLCData(Define.ModAddr, FunNum:=3, StartAddr:=&H9C40, ByteSum:=2) Then
+        If Not ReadPLCData(NorleNix.Common.ModAddr, FunNum:=3, StartAddr:=&H9C40, ByteSum:=2) Then
             Define.WorkNum = 0
             Return False
         End If
@@ -120,7 +120,7 @@ Module Mod_PLCReadWrite
 
         ' One read from register 40001 returns timers, counters, functions and logic in that
         ' order; e.g. 10 nodes give 10 * 16 + 680 = 840 bytes, i.e. 420 registers.
-        If Not ReadPLCData(Define.ModAddr, FunNum:=3, StartAddr:=&H9C41, ByteSum:=(PLC_Count * 16 + 40 + 40 + 600)) Then
+        If Not ReadPLCData(NorleNix.Common.ModAddr, FunNum:=3, StartAddr:=&H9C41, ByteSum:=(PLC_Count * 16 + 40 + 40 + 600)) Then
             Define.WorkNum = 0
             Return False
         End If
@@ -335,7 +335,7 @@ Module Mod_PLCReadWrite
         Dim tmpSn As Integer
         ' Only the USB path sends; otherwise this returns False before Com_Hold or ComData_Err are
         ' touched.
-        If (Define.USB_Com = False) Then Exit Function
+        If (NorleNix.Common.USB_Com = False) Then Exit Function
         On Error GoTo ErrHandle
         NorleNix.Common.Com_Hold = True
 
@@ -373,13 +373,13 @@ Module Mod_PLCReadWrite
 
                 ' The CRC is seeded with FF FF, run over every byte before it, and appended low
                 ' byte first.
-                Define.CRCH = 255
-                Define.CRCL = 255
+                NorleNix.Common.CRCH = 255
+                NorleNix.Common.CRCL = 255
                 For i = 0 To 7
                     Common.Calc_CRC((SendBytes(i)))
                 Next
-                SendBytes(8) = Define.CRCL
-                SendBytes(9) = Define.CRCH
+                SendBytes(8) = NorleNix.Common.CRCL
+                SendBytes(9) = NorleNix.Common.CRCH
             ElseIf FunNum = 10 Then
                 If LenNow = 0 Then Return True
                 ' The frame is 7 header bytes, LenNow data bytes and 2 CRC bytes.
@@ -397,16 +397,16 @@ Module Mod_PLCReadWrite
                 For i = 0 To LenNow - 1
                     SendBytes(7 + i) = ByteDatas(i + LenNow2)
                 Next
-                Define.CRCH = 255
-                Define.CRCL = 255
+                NorleNix.Common.CRCH = 255
+                NorleNix.Common.CRCL = 255
                 For i = 0 To 6 + LenNow
                     Common.Calc_CRC(SendBytes(i))
                 Next
-                SendBytes(7 + LenNow) = Define.CRCL
-                SendBytes(8 + LenNow) = Define.CRCH
+                SendBytes(7 + LenNow) = NorleNix.Common.CRCL
+                SendBytes(8 + LenNow) = NorleNix.Common.CRCH
             End If
 
-            If Define.USB_Com = True Then
+            If NorleNix.Common.USB_Com = True Then
                 If USB_HID_4000N.WriteReport(SendBytes) = 0 Then
                     GoTo ErrHandle
                 End If
@@ -533,16 +533,16 @@ ErrHandle:
                     SendBytes(3) = (StartAddr + AlreadySend) And &HFF
                     SendBytes(4) = (LenNow) >> 8
                     SendBytes(5) = ((LenNow) And &HFF)
-                    Define.CRCH = 255
-                    Define.CRCL = 255
+                    NorleNix.Common.CRCH = 255
+                    NorleNix.Common.CRCL = 255
                     Common.Calc_CRC(SendBytes(0))
                     Common.Calc_CRC(SendBytes(1))
                     Common.Calc_CRC(SendBytes(2))
                     Common.Calc_CRC(SendBytes(3))
                     Common.Calc_CRC(SendBytes(4))
                     Common.Calc_CRC(SendBytes(5))
-                    SendBytes(6) = Define.CRCL
-                    SendBytes(7) = Define.CRCH
+                    SendBytes(6) = NorleNix.Common.CRCL
+                    SendBytes(7) = NorleNix.Common.CRCH
                 End If
 
                 Select Case NorleNix.Common.ComStyle
@@ -552,13 +552,13 @@ ErrHandle:
                             GoTo ErrHandle
                         End If
                     Case 1
-                        Define.COM.WriteTimeout = 1000
-                        Define.COM.ReadTimeout = 1000
+                        NorleNix.Common.COM.WriteTimeout = 1000
+                        NorleNix.Common.COM.ReadTimeout = 1000
                         ' Both buffers are flushed so that stale bytes are not taken for this
                         ' reply.
-                        Define.COM.DiscardOutBuffer()
-                        Define.COM.DiscardInBuffer()
-                        Define.COM.Write(buffer:=SendBytes, offset:=0, count:=8)
+                        NorleNix.Common.COM.DiscardOutBuffer()
+                        NorleNix.Common.COM.DiscardInBuffer()
+                        NorleNix.Common.COM.Write(buffer:=SendBytes, offset:=0, count:=8)
                 End Select
 
                 If bytLen = 0 Then Exit Function
@@ -605,22 +605,22 @@ ErrHandle:
                             ' Waits for exactly bytLen bytes; any other length runs to the 1 s
                             ' timeout, and whatever has arrived is then read and left to the CRC
                             ' check.
-                            If Define.COM.BytesToRead = bytLen Then
+                            If NorleNix.Common.COM.BytesToRead = bytLen Then
                                 Exit While
                             End If
                             Application.DoEvents()
                         End While
                         Common.Tmr_Rxd.Enabled = False
-                        If Define.COM.BytesToRead Then
-                            Define.COM.Read(buffer:=ReadBytes, offset:=0, count:=bytLen)
+                        If NorleNix.Common.COM.BytesToRead Then
+                            NorleNix.Common.COM.Read(buffer:=ReadBytes, offset:=0, count:=bytLen)
                         End If
-                        Define.COM.DiscardInBuffer()
+                        NorleNix.Common.COM.DiscardInBuffer()
                 End Select
 
 
                 If Not (NorleNix.Common.ComStyle = 3) Then
-                    Define.CRCH = 255
-                    Define.CRCL = 255
+                    NorleNix.Common.CRCH = 255
+                    NorleNix.Common.CRCL = 255
                     ' CRC over all but the last two bytes, compared with the trailing low and high
                     ' bytes.
                     For i = 0 To bytLen - 3
@@ -639,7 +639,7 @@ ErrHandle:
                     Next
                     ReadPLCData = True
                 Else
-                    If (((ReadBytes(bytLen - 2) = Define.CRCL) And (ReadBytes(bytLen - 1) = Define.CRCH))) Then
+                    If (((ReadBytes(bytLen - 2) = NorleNix.Common.CRCL) And (ReadBytes(bytLen - 1) = NorleNix.Common.CRCH))) Then
                         For i = 0 To LenNow2 - 1
                             tempPLCData(i + AlreadySend * 2) = ReadBytes(i + ReadError)
                         Next
