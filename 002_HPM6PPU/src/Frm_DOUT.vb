@@ -233,16 +233,10 @@ Partial Public Class Frm_DOUT
     ''' unchanged; otherwise 500 is added. For example, item 3 of the Output list is stored as 503.
     ''' </summary>
     Public Sub setContent(ByVal com As ComboBox, ByVal Item As UShort, ByVal RadioButtonL As RadioButton, ByVal RadioButtonR As RadioButton)
-        If Language = _Language.简体中文 Then
-            If RadioButtonL.Checked Then
-                ThisConfig.ConfigList(1 + 4 * Item).IndataValue = com.SelectedIndex
-            Else
-                ThisConfig.ConfigList(1 + 4 * Item).IndataValue = com.SelectedIndex + 500
-            End If
-        ElseIf Language = _Language.繁体中文 Then
-
+        If RadioButtonL.Checked Then
+            ThisConfig.ConfigList(1 + 4 * Item).IndataValue = com.SelectedIndex
         Else
-
+            ThisConfig.ConfigList(1 + 4 * Item).IndataValue = com.SelectedIndex + 500
         End If
     End Sub
 

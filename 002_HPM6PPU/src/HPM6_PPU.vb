@@ -111,8 +111,10 @@ Public Class HPM6_PPU
         Dim cal As TreeNode = TV.Nodes.Add("Calibrate", T("模块校准", "模塊校準", "Module Calibrate"))
         Add(cal, "TimeAdjust", T("日期/时间及累计数据", "日期/時間及累計數據", "Date/Time and Accumulation"), "Frm_TimeAdjust")
         Pages("DataAdjust") = New PageDef("Frm_Calibrate_VoltCurrent")
+        root.Expand()
+        mon.Expand()
+        cal.Expand()
         TV.EndUpdate()
-        TV.ExpandAll()
     End Sub
 
     Private Sub Add(ByVal Parent As TreeNode, ByVal Key As String, ByVal Text As String, ByVal TypeName As String, Optional ByVal Num As Integer = 0)
