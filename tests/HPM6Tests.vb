@@ -104,7 +104,7 @@ Public Class HPM6Tests
         Assert.Equal(CUShort(&H4000), Tech.ConfigList(17).IndataValue)
     End Sub
 
-    Private Shared Function StartDevice(ByVal Memory As Device.Bank) As Device.Links
+    Friend Shared Function StartDevice(ByVal Memory As Device.Bank) As Device.Links
         Dim Stand As New Device.Links(Memory, False)
         Dim Port = Stand.ListenTcp(0)
         NorleNix.Common.TCPClient = New NorleNix.ModbusTCP("127.0.0.1", CUShort(Port))
@@ -118,7 +118,7 @@ Public Class HPM6Tests
         Return Stand
     End Function
 
-    Private Shared Sub StopDevice(ByVal Stand As Device.Links)
+    Friend Shared Sub StopDevice(ByVal Stand As Device.Links)
         NorleNix.Common.MainConn = False
         NorleNix.Common.TCPClient.DisConnect()
         NorleNix.Common.TCPClient = Nothing

@@ -9,6 +9,7 @@ Public Class PLCTests
         NorleNix.Common.Language = NorleNix.Common._Language.简体中文
         HPM6.Initvalue_HPM6.SetInitvalue()
         HPM6.Mod_PLCReadWrite.InitPLC()
+        HPM6.PLC_Define.InitPLCAlarmStr()
     End Sub
 
     Private Shared Function Row(ByVal Kind As Byte, ByVal Code As Byte, ParamArray Data() As Byte) As Byte()
@@ -141,5 +142,32 @@ Public Class PLCTests
         End Using
         Assert.Equal(HPM6.Enum_OutType.SetFlag, Node.OUTType)
         Assert.Equal(CUShort(4), Node.FlagValue)
+    End Sub
+    ''' <summary>
+    ''' The program (two pages, a timer) written to the device with the configuration and read
+    ''' back: the same pages and timer bytes.
+    ''' </summary>
+    <Fact>
+    Public Sub ProgramGoesToTheDeviceAndComesBack()
+        Fresh()
+        NorleNix.Common.ProgressBar = New ToolStripProgressBar
+        HPM6.MainBuild = 7
+        Dim P1(1, 15) As Byte, P2(0, 15) As Byte
+        P1(0, 2) = 1 : P1(0, 5) = 3 : P1(1, 2) = 1 : P1(1, 3) = 9
+        P2(0, 2) = 1 : P2(0, 3) = 9
+        HPM6.PLC_Page_LogicData_List.AddRange({P1, P2})
+        HPM6.PLC_Timer_Data(5) = 125
+        Dim Stand = HPM6Tests.StartDevice(New Device.Bank())
+        Try
+            Assert.True(HPM6.Mod_PLCReadWrite.WritePLCData())
+            HPM6.Mod_PLCReadWrite.InitPLC()
+            Assert.True(HPM6.Mod_PLCReadWrite.ReadPLCData())
+        Finally
+            HPM6Tests.StopDevice(Stand)
+        End Try
+        Assert.Equal(2, HPM6.PLC_Page_LogicData_List.Count)
+        Assert.Equal(P1.Cast(Of Byte).ToArray(), HPM6.PLC_Page_LogicData_List(0).Cast(Of Byte).ToArray())
+        Assert.Equal(P2.Cast(Of Byte).ToArray(), HPM6.PLC_Page_LogicData_List(1).Cast(Of Byte).ToArray())
+        Assert.Equal(CByte(125), HPM6.PLC_Timer_Data(5))
     End Sub
 End Class

@@ -401,6 +401,7 @@ Partial Public Class Frm_PLC
         ' Zero when the page is empty; the listing buttons use it to stop at the rows just
         ' written.
         PLC_Count = loc + 1
+        OpenNewPlcFlag = True
 
         PLC_Page_TabName_List.Clear()
         ' One name per tab in tab order, with an empty string for an untagged tab, so names stay

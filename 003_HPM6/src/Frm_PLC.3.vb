@@ -55,6 +55,17 @@ Partial Public Class Frm_PLC
         FLPMain.ResumeLayout()
         If PLC_Page_LogicData_List.Count = 0 Then PLC_Page_LogicData_List.Add(Nothing)
         If PLC_Page_Current_PageNum < 0 Or PLC_Page_Current_PageNum > PLC_Page_LogicData_List.Count - 1 Then PLC_Page_Current_PageNum = 0
+        If TabControl1.TabPages.Count <> PLC_Page_LogicData_List.Count Then
+            '读入的程序页数不同：重建页签
+            Dim loaded = is_load
+            is_load = False
+            TabControl1.TabPages.Clear()
+            For i As Integer = 0 To PLC_Page_LogicData_List.Count - 1
+                TabControl1.TabPages.Add(CStr(i + 1))
+            Next
+            TabControl1.SelectedIndex = PLC_Page_Current_PageNum
+            is_load = loaded
+        End If
         Dim page = PLC_Page_LogicData_List(PLC_Page_Current_PageNum)
         If page IsNot Nothing Then DrawLadder(page, page.GetLength(0), 0)
         For i As Integer = 0 To TabControl1.TabPages.Count - 1

@@ -24,6 +24,7 @@ Public Class HPM6
         FillBigConfigList()
         Mod_PLCReadWrite.InitPLC()
         Mod_PLCReadWrite.Clear_PLC_Page_TabName_List()
+        OpenNewPlcFlag = False
         PLC_Define.InitPLCAlarmStr()
         NorleNix.Common.ComCmd = New NorleNix.Common.Cmd
         ' WorkNum 0 makes the next cycle step the full reset (step 1).

@@ -736,8 +736,9 @@ Module WorkMain_HPM6
                         If Not WriteConfig(BigConfig_9500, 97, 1, 244, False) Then Exit Sub
                         If Not WriteConfig(Bigconfig_2900, 98, 1, 244, False) Then Exit Sub
                     End If
-                    ' PLC data is written only when WritePLC is set.
-                    If Common.ComCmd.WritePLC Then
+                    ' PLC data is written when WritePLC is set or a program was opened or
+                    ' edited (OpenNewPlcFlag).
+                    If Common.ComCmd.WritePLC Or OpenNewPlcFlag Then
                         If Not WritePLCData() Then
                             WorkNum = 0
                             Common.ComCmd.WConfig = False
