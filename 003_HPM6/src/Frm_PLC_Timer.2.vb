@@ -8,18 +8,18 @@ Partial Public Class Frm_PLC_Timer
     End Sub
 
     ''' <summary>
-    ''' Builds the row arrays (row i: Label i+1, delay NumericUpDown i+1 with unit Label i+21, output
-    ''' time NumericUpDown 40-i, mode ComboBox i+1), fills the mode lists and shows page 1.
+    ''' Builds the row arrays from the columns of Panel1, top to bottom: names (x 28), delays
+    ''' (x 152) with their units (x 262), output times (x 300) and modes (x 447); fills the mode lists
+    ''' and shows page 1.
     ''' </summary>
     Private Sub Frm_PLC_Timer_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
-        Dim ctl = Function(name As String) Panel1.Controls.Find(name, True)(0)
-        ReDim nums(19), numsSecond(19), coms(19), lblNames(19), lblUnits(19)
+        Dim Column = Function(x As Integer) Panel1.Controls.Cast(Of Control)().Where(Function(c) c.Left = x AndAlso c.Top > 40).OrderBy(Function(c) c.Top).ToArray()
+        lblNames = Column(28).OfType(Of Label)().ToArray()
+        nums = Column(152).OfType(Of NumericUpDown)().ToArray()
+        lblUnits = Column(262).OfType(Of Label)().ToArray()
+        numsSecond = Column(300).OfType(Of NumericUpDown)().ToArray()
+        coms = Column(447).OfType(Of ComboBox)().ToArray()
         For i As Integer = 0 To 19
-            nums(i) = ctl("NumericUpDown" & (i + 1))
-            numsSecond(i) = ctl("NumericUpDown" & (40 - i))
-            coms(i) = ctl("ComboBox" & (i + 1))
-            lblNames(i) = ctl("Label" & (i + 1))
-            lblUnits(i) = ctl("Label" & (i + 21))
             coms(i).Items.Clear()
             If NorleNix.Common.Language = NorleNix.Common._Language.英文 Then
                 coms(i).Items.AddRange(New Object() {"Once", "Cycle"})
