@@ -1,3 +1,5 @@
+<Assembly: System.Runtime.CompilerServices.InternalsVisibleTo("Tests")>
+
 Namespace My
 
     ''' <summary>
