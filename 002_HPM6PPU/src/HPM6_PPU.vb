@@ -265,8 +265,8 @@ Public Class HPM6_PPU
     Private Shared Sub SavePLCTo(ByVal xd As XmlDocument, ByVal root As XmlElement)
         Dim put = Sub(name As String, data As IEnumerable)
                       Dim el As XmlElement = xd.CreateElement(name)
-                      For Each b In data
-                          CType(el.AppendChild(xd.CreateElement("V")), XmlElement).SetAttribute("Value", CStr(b))
+                      For Each v In data
+                          CType(el.AppendChild(xd.CreateElement("V")), XmlElement).SetAttribute("Value", CStr(v))
                       Next
                       root.AppendChild(el)
                   End Sub
