@@ -11,11 +11,13 @@ Public Class HPM6Tests
 
     Private Shared Function NewController() As HPM6.HPM6
         NorleNix.Common.ProgressBar = New ToolStripProgressBar
+        NorleNix.Common.ProgressBarFont = New ToolStripProgressBar
         NorleNix.Common.BtnCancel = New ToolStripSplitButton
         NorleNix.Common.Language = NorleNix.Common._Language.简体中文
         NorleNix.Common.UserQX = HPM6.Qx.SUPPER_MANAGER
         NorleNix.Common.CancelFlag = False
         NorleNix.Common.Frm_MDI = Nothing
+        NorleNix.Common.fr = New Form
         Return New HPM6.HPM6("HPM6", True)
     End Function
 
@@ -125,29 +127,58 @@ Public Class HPM6Tests
         Stand.Stop()
     End Sub
 
-    ''' <summary>Read shows the device's values; write sends only the changed ones; compare lists a difference.</summary>
+    ''' <summary>Steps the work cycle (as FrmMain's timer does) until Done, at most 60 steps.</summary>
+    Private Shared Sub Cycle(ByVal Contr As HPM6.HPM6, ByVal Done As Func(Of Boolean))
+        For i As Integer = 1 To 60
+            Contr.Main_Cycle()
+            Application.DoEvents()
+            If Done() Then Exit Sub
+        Next
+        Assert.True(Done())
+    End Sub
+
+    ''' <summary>
+    ''' Read configuration shows the device's values; Write (confirmed in FrmCompareDialog) sends
+    ''' the words where the PC and the device differ; Compare lists a word changed on the device.
+    ''' The dialogs the cycle shows are answered by a timer.
+    ''' </summary>
     <Fact>
-    Public Sub ReadWriteAndCompareTheConfigurationWithTheDevice()
-        NewController()
+    Public Sub ReadWriteAndCompareThroughTheWorkCycle()
+        Dim Contr = NewController()
         Dim Memory As New Device.Bank()
+        Memory.Holding(173) = 7
         Memory.Holding(1151) = 4150
-        Memory.Holding(1152) = 1111
         Dim Stand = StartDevice(Memory)
+        Dim Closer As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler Closer.Tick, Sub()
+                                    For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+                                        If TypeOf f Is HPM6.FrmCompareDialog Then
+                                            f.DialogResult = DialogResult.OK
+                                        ElseIf f.GetType().Name.Contains("MessageBox") OrElse TypeOf f Is HPM6.Dialog1 Then
+                                            f.Close()
+                                        End If
+                                    Next
+                                End Sub
+        Closer.Start()
         Try
-            Assert.True(HPM6.Common_HPM6.ReadConfig(HPM6.BigConfig_1150, 8, False))
+            NorleNix.Common.ComCmd.RConfig = True
+            Cycle(Contr, Function() Not NorleNix.Common.ComCmd.RConfig)
             Assert.Equal(CUShort(4150), HPM6.BigConfig_1150.ConfigList(1).IndataValue)
 
             HPM6.BigConfig_1150.ConfigList(2).IndataValue = 1234
-            Memory.Holding(1151) = 999   ' changed on the device only: a write must not touch it
-            Assert.True(HPM6.Common_HPM6.WriteConfig(HPM6.BigConfig_1150, 31, 2, 11, False))
+            Memory.Holding(1151) = 999   ' changed on the device meanwhile: the PC's value goes back
+            NorleNix.Common.ComCmd.WConfig = True
+            Cycle(Contr, Function() Not NorleNix.Common.ComCmd.WConfig)
             Assert.Equal(CUShort(1234), Memory.Holding(1152))
-            Assert.Equal(CUShort(999), Memory.Holding(1151))
+            Assert.Equal(CUShort(4150), Memory.Holding(1151))
 
+            Memory.Holding(1151) = 999
             NorleNix.Common.AddrValue.Clear() : NorleNix.Common.PCValue.Clear() : NorleNix.Common.CtrlValue.Clear()
-            Assert.True(HPM6.Common_HPM6.ReadModConfig(HPM6.BigConfig_1150, 2, False))
-            Assert.Equal(1, HPM6.BigConfig_1150.getCompare())
+            NorleNix.Common.ComCmd.CompareConfig = True
+            Cycle(Contr, Function() Not NorleNix.Common.ComCmd.CompareConfig)
             Assert.Equal({1151, 4150, 999}, {NorleNix.Common.AddrValue(0), NorleNix.Common.PCValue(0), NorleNix.Common.CtrlValue(0)})
         Finally
+            Closer.Dispose()
             StopDevice(Stand)
         End Try
     End Sub

@@ -97,13 +97,20 @@ Public Class HPM6
         If InCycle Then Exit Sub
         InCycle = True
         Try
+            IsConn()
             WorkMain_HPM6.Main_BigCycle()
         Finally
             InCycle = False
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The link state the work cycle tests: the controller is reached over its TCP client or an
+    ''' open serial port (MainConn), the display over TCPClientShow (ShowConn).
+    ''' </summary>
     Public Overrides Function IsConn() As Boolean
+        NorleNix.Common.MainConn = (TCPClient IsNot Nothing AndAlso TCPClient.Connected) OrElse (COM IsNot Nothing AndAlso COM.IsOpen)
+        NorleNix.Common.ShowConn = TCPClientShow IsNot Nothing AndAlso TCPClientShow.Connected
         Return NorleNix.Common.MainConn Or NorleNix.Common.ShowConn Or NorleNix.Common.UsbConn > 0
     End Function
 #End Region

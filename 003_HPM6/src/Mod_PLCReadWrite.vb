@@ -516,7 +516,19 @@ Public Module Mod_PLCReadWrite
             Case Variable_Type.配置量 : pv.VarYParameterAddress = CUShort(y And &HFFFF)
             Case Variable_Type.通信量 : pv.VarYCommRTIndex = CUShort(y And &HFFFF)
         End Select
-        pv.Label2.Text = pv.VarName & " = " & OperandText(pv.VarXType, x) & " " & PLC_Define.Str_Variable_Operator_C(Math.Min(CInt(pv.VarOperate), PLC_Define.Str_Variable_Operator_C.Length - 1)) & " " & OperandText(pv.VarYType, y)
+        ' The same text Frm_Variable gives the row.
+        Dim op As String = PLC_Define.Str_Variable_Operator_C(Math.Min(CInt(pv.VarOperate), PLC_Define.Str_Variable_Operator_C.Length - 1))
+        Dim tx As String = OperandText(pv.VarXType, x), ty As String = OperandText(pv.VarYType, y)
+        Select Case pv.VarOperate
+            Case Variable_Operator.相加, Variable_Operator.相减, Variable_Operator.相乘
+                pv.Label2.Text = pv.VarName & " = " & op & "(" & tx & "," & ty & ")"
+            Case Variable_Operator.取反
+                pv.Label2.Text = pv.VarName & " = " & op & "(" & tx & ")"
+            Case Variable_Operator.移位
+                pv.Label2.Text = pv.VarName & " = " & tx & " &" & op & " " & ty
+            Case Else
+                pv.Label2.Text = pv.VarName & " = " & tx & " " & op & " " & ty
+        End Select
         Return pv
     End Function
 
