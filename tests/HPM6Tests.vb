@@ -9,14 +9,14 @@ Imports System.Threading
 <Collection("HPM6 shared state")>
 Public Class HPM6Tests
 
-    Private Shared Function NewController() As HPM6.HPM6
+    Friend Shared Function NewController() As HPM6.HPM6
         NorleNix.Common.ProgressBar = New ToolStripProgressBar
         NorleNix.Common.ProgressBarFont = New ToolStripProgressBar
         NorleNix.Common.BtnCancel = New ToolStripSplitButton
         NorleNix.Common.Language = NorleNix.Common._Language.简体中文
         NorleNix.Common.UserQX = HPM6.Qx.SUPPER_MANAGER
         NorleNix.Common.CancelFlag = False
-        NorleNix.Common.Frm_MDI = Nothing
+        NorleNix.Common.Frm_MDI = New Form
         NorleNix.Common.fr = New Form
         Return New HPM6.HPM6("HPM6", True)
     End Function
@@ -128,7 +128,7 @@ Public Class HPM6Tests
     End Sub
 
     ''' <summary>Steps the work cycle (as FrmMain's timer does) until Done, at most 60 steps.</summary>
-    Private Shared Sub Cycle(ByVal Contr As HPM6.HPM6, ByVal Done As Func(Of Boolean))
+    Friend Shared Sub Cycle(ByVal Contr As HPM6.HPM6, ByVal Done As Func(Of Boolean))
         For i As Integer = 1 To 60
             Contr.Main_Cycle()
             Application.DoEvents()

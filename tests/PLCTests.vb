@@ -170,4 +170,39 @@ Public Class PLCTests
         Assert.Equal(P2.Cast(Of Byte).ToArray(), HPM6.PLC_Page_LogicData_List(1).Cast(Of Byte).ToArray())
         Assert.Equal(CByte(125), HPM6.PLC_Timer_Data(5))
     End Sub
+    ''' <summary>
+    ''' The debug view (the PLC debug node) has the cycle read the debug block at 6100 and lights a
+    ''' flag's lamp for each bit set (bit j of word i is flag 16i+j+1); timers show tenths.
+    ''' </summary>
+    <Fact>
+    Public Sub DebugViewShowsTheDevicesFlags()
+        Dim Contr = HPM6Tests.NewController()
+        Dim Memory As New Device.Bank()
+        Memory.Holding(173) = 7
+        Memory.Holding(6100) = &H5
+        Memory.Holding(6100 + 38) = 125
+        Dim Stand = HPM6Tests.StartDevice(Memory)
+        Dim View As Form = Nothing
+        Try
+            Using tv As New TreeView
+                Contr.LoadTree(tv)
+                Contr.TreeViewEvents(New TreeViewEventArgs(tv.Nodes(1).Nodes(1)))
+            End Using
+            View = Application.OpenForms.OfType(Of HPM6.Frm_PLC_Monitor)().Single()
+            Assert.True(NorleNix.Common.ComCmd.ReadPLCDebugData)
+            HPM6Tests.Cycle(Contr, Function() HPM6.PLC_Debug_Data(0) = 5)
+            Dim Until As Date = Now.AddMilliseconds(600)
+            While Now < Until
+                Application.DoEvents()
+                Threading.Thread.Sleep(20)
+            End While
+            Dim Flags = Ctl(Of DataGridView)(View, "DGVFlag")
+            Assert.Equal({1, 0, 1}, {CInt(Flags.Item(1, 0).Tag), CInt(Flags.Item(1, 1).Tag), CInt(Flags.Item(1, 2).Tag)})
+            Assert.Equal("12.5", CStr(Ctl(Of DataGridView)(View, "DGVTimer").Item(2, 0).Value))
+        Finally
+            If View IsNot Nothing Then View.Close()
+            HPM6Tests.StopDevice(Stand)
+        End Try
+        Assert.False(NorleNix.Common.ComCmd.ReadPLCDebugData)
+    End Sub
 End Class

@@ -183,8 +183,8 @@ Public Class Frm_PLC_Monitor
                 ' Timers at index 10–19 (rows 11–20) show the raw value. All other timers divide
                 ' by 10 with one decimal, so a raw 125 shows as "12.5".
                 If (i >= 10) And (i < 20) Then
-                    DGVTimer.Item(2, i).Value = PLC_Debug_Data(38 + i)
-                    DGVTimer.Item(3, i).Value = PLC_Debug_Data(118 + i)
+                    DGVTimer.Item(2, i).Value = CStr(PLC_Debug_Data(38 + i))
+                    DGVTimer.Item(3, i).Value = CStr(PLC_Debug_Data(118 + i))
                 Else
                     DGVTimer.Item(2, i).Value = Format(PLC_Debug_Data(38 + i) / 10, "0.0")
                     DGVTimer.Item(3, i).Value = Format(PLC_Debug_Data(118 + i) / 10, "0.0")
@@ -227,7 +227,7 @@ Public Class Frm_PLC_Monitor
                 ' The high word is at the odd index and the low word just before it: high 1 and
                 ' low 2 give 65538. Using a UInt32 multiplier widens the high word before it is
                 ' scaled.
-                DGVVar.Item(2, i).Value = Cint32(PLC_Debug_Data(199 + i * 2) * Convert.ToUInt32(65536) + PLC_Debug_Data(198 + i * 2))
+                DGVVar.Item(2, i).Value = CStr(Cint32(PLC_Debug_Data(199 + i * 2) * Convert.ToUInt32(65536) + PLC_Debug_Data(198 + i * 2)))
             Next
             For i = 0 To 19
                 ' A counter word of 65535 turns the lamp on. The shown value then comes from
@@ -239,7 +239,7 @@ Public Class Frm_PLC_Monitor
                         DGVCounter.Item(1, i).Tag = 1
                     End If
                 Else
-                    DGVCounter.Item(2, i).Value = PLC_Debug_Data(18 + i)
+                    DGVCounter.Item(2, i).Value = CStr(PLC_Debug_Data(18 + i))
                     If DGVCounter.Item(1, i).Tag = 1 Then
                         DGVCounter.Item(1, i).Value = My.Resources.ULight
                         DGVCounter.Item(1, i).Tag = 0
@@ -278,8 +278,8 @@ Public Class Frm_PLC_Monitor
 
             For i = 0 To 19
                 If (i >= 10) And (i < 20) Then
-                    DGVTimer.Item(2, i).Value = PLC_Debug_Data(23 + i)
-                    DGVTimer.Item(3, i).Value = PLC_Debug_Data(43 + i)
+                    DGVTimer.Item(2, i).Value = CStr(PLC_Debug_Data(23 + i))
+                    DGVTimer.Item(3, i).Value = CStr(PLC_Debug_Data(43 + i))
                 Else
                     DGVTimer.Item(2, i).Value = Format(PLC_Debug_Data(23 + i) / 10, "0.0")
                     DGVTimer.Item(3, i).Value = Format(PLC_Debug_Data(43 + i) / 10, "0.0")
@@ -297,7 +297,7 @@ Public Class Frm_PLC_Monitor
 
 
             For i = 0 To 39
-                DGVVar.Item(2, i).Value = Cint32(PLC_Debug_Data(64 + i * 2) * Convert.ToUInt32(65536) + PLC_Debug_Data(63 + i * 2))
+                DGVVar.Item(2, i).Value = CStr(Cint32(PLC_Debug_Data(64 + i * 2) * Convert.ToUInt32(65536) + PLC_Debug_Data(63 + i * 2)))
             Next
             For i = 0 To 19
                 If PLC_Debug_Data(3 + i) = 65535 Then
@@ -307,7 +307,7 @@ Public Class Frm_PLC_Monitor
                         DGVCounter.Item(1, i).Tag = 1
                     End If
                 Else
-                    DGVCounter.Item(2, i).Value = PLC_Debug_Data(3 + i)
+                    DGVCounter.Item(2, i).Value = CStr(PLC_Debug_Data(3 + i))
                     If DGVCounter.Item(1, i).Tag = 1 Then
                         DGVCounter.Item(1, i).Value = My.Resources.ULight
                         DGVCounter.Item(1, i).Tag = 0

@@ -73,6 +73,13 @@ Public Class HPM6
     ''' </summary>
     Public Overrides Sub TreeViewEvents(ByVal e As System.Windows.Forms.TreeViewEventArgs)
         If e.Node Is Nothing OrElse Not Pages.ContainsKey(e.Node.Name) Then Exit Sub
+        If e.Node.Name = "PLCTest" Then
+            ' The debug view floats beside the main window (its Load places it) next to the page shown.
+            Dim view As Form = Pages(e.Node.Name)()
+            view.Show()
+            view.BringToFront()
+            Exit Sub
+        End If
         If NorleNix.Common.fr IsNot Nothing AndAlso Not NorleNix.Common.fr.IsDisposed AndAlso NorleNix.Common.fr.Visible Then
             NorleNix.Common.fr.Close()
         End If
