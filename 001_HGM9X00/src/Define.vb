@@ -28,11 +28,20 @@ Module Define
             Return NorleNix.Common.InData
         End Get
     End Property
-    Public ModConfig(1199) As UInt16
+    ''' <summary>
+    ''' The mode configuration (ComCmd.RModeConfig) is read by ReadModConfig into the same slots.
+    ''' </summary>
+    Public ReadOnly Property ModConfig() As UInt16()
+        Get
+            Return IndataConfig
+        End Get
+    End Property
     Public RealTimeSync(99) As UInt16
-    Public BitData(543) As UInt16
+    ''' <summary>The alarm and state bit words are the monitor words themselves.</summary>
+    Public BitData() As UInt16 = RealTimeData
     Public ActionType(1023) As Byte
-    Public GenSet As UInt16
+    ''' <summary>Monitor word of the mode and key lamps.</summary>
+    Public Const GenSet As UInt16 = 0
 
     Public MonitoringControl As Controller
     Public ConfigControl As Controller

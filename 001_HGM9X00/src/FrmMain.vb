@@ -629,10 +629,13 @@ Partial Public Class FrmMain
     ''' link pumps messages.
     ''' </summary>
     Private Sub TmrMain_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TmrMain.Tick
-        If Define.CurrentContr Is Nothing Then Exit Sub
         TmrMain.Enabled = False
         Try
-            Define.CurrentContr.Main_Cycle()
+            If Define.CurrentContr Is Nothing Then
+                HGM_Cycle()
+            Else
+                Define.CurrentContr.Main_Cycle()
+            End If
         Finally
             TmrMain.Enabled = True
         End Try
@@ -760,19 +763,27 @@ Partial Public Class FrmMain
             Case Else
                 TreeView1.Nodes.Clear()
         End Select
+        TreeView1.ExpandAll()
     End Sub
 
     ''' <summary>
-    ''' The monitoring nodes of an HGM tree open their page: Remote Control the front panel,
-    ''' the status node the live view. Nodes with no page stay as they are.
+    ''' The nodes of an HGM tree open their page: Remote Control the front panel, the status node
+    ''' the live view, PLC the ladder editor (with its function and output editors). Nodes with
+    ''' no page stay as they are.
     ''' </summary>
     Private Sub HGMTreeViewEvents(ByVal e As System.Windows.Forms.TreeViewEventArgs)
-        If e.Node.Parent Is Nothing OrElse e.Node.Parent.Index <> 1 Then Exit Sub
+        If e.Node.Parent Is Nothing Then Exit Sub
         Dim Page As Form = Nothing
-        Select Case e.Node.Index
-            Case 0
-                Page = IIf(InitValue(0) = "HGM9120", CType(My.Forms.Frm_面板9120, Form), My.Forms.Frm_面板)
-        End Select
+        If e.Node.Name = "PLC" Then
+            Page = Frm_PLC.DefaultInstance
+        ElseIf e.Node.Parent.Index = 1 Then
+            Select Case e.Node.Index
+                Case 0
+                    Page = If(InitValue(0) = "HGM9120", CType(My.Forms.Frm_面板9120, Form), My.Forms.Frm_面板)
+                Case 1
+                    Page = If(InitValue(0) = "HGM9120", CType(My.Forms.Frm_实时1_9120, Form), My.Forms.Frm_实时1)
+            End Select
+        End If
         If Page Is Nothing Then Exit Sub
         Page.MdiParent = Me
         Page.WindowState = FormWindowState.Maximized
@@ -804,6 +815,29 @@ Partial Public Class FrmMain
     Private Sub WriteHGMPLC()
         If MsgBox(写入配置WToolStripMenuItem.Text.Replace("(&W)", "").Replace("&", "") & "?", MsgBoxStyle.OkCancel + MsgBoxStyle.Question, Common.Info(ParaSet.info_Text.提示)) <> MsgBoxResult.Ok Then Exit Sub
         Mod_PLCReadWrite.WritePLCData()
+    End Sub
+
+    ''' <summary>
+    ''' The work cycle of the HGM9xxx models (TmrMain), served while one of their pages is open:
+    ''' a panel key's command (function 5), the mode configuration (ReadModConfig), else the
+    ''' monitor words (function 4 from JianKongAddr) into RealTimeData.
+    ''' </summary>
+    Private Sub HGM_Cycle()
+        If NorleNix.Common.Com_Hold Then Exit Sub
+        Dim PageOpen As Boolean = False
+        For Each Page As Form In Me.MdiChildren
+            If TypeOf Page Is Frm_面板 OrElse TypeOf Page Is Frm_面板9120 OrElse TypeOf Page Is Frm_实时1 OrElse TypeOf Page Is Frm_实时1_9120 Then PageOpen = True
+        Next
+        If Not PageOpen Then Exit Sub
+        If NorleNix.Common.Com_Err AndAlso Not Common.OpenCom() Then Exit Sub
+        If NorleNix.Common.ComCmd.RemoteControl <> 0 Then
+            Common.ReadWriteData(NorleNix.Common.ModAddr, 5, NorleNix.Common.ComCmd.RemoteControl, &HFF00)
+            NorleNix.Common.ComCmd.RemoteControl = 0
+        ElseIf NorleNix.Common.ComCmd.RModeConfig And RealTimeData(170) <> 0 Then
+            If Common.ReadModConfig() Then NorleNix.Common.ComCmd.RModeConfig = False
+        ElseIf Common.ReadWriteData(NorleNix.Common.ModAddr, 4, Mod_ComProtocol.JianKongAddr, 214) Then
+            Array.Copy(NorleNix.Common.InData, RealTimeData, 214)
+        End If
     End Sub
 
     Private Sub 打印PToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 打印PToolStripMenuItem.Click

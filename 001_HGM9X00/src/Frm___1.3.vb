@@ -568,8 +568,8 @@ Partial Public Class Frm_实时1
             ' The year is built as "20" followed by two digits. Right(...,2) keeps only the last
             ' two digits if the register holds 100 or more, so 5 gives "2005" and 105 also gives
             ' "2005".
-            Label118.Text = "20" & Right(Format(RealTimeData(178), "00"), 2) & "-" & _
-            Right(Format(RealTimeData(179), "00"), 2) & "-" & _
+            Label118.Text = "20" & Strings.Right(Format(RealTimeData(178), "00"), 2) & "-" & _
+            Strings.Right(Format(RealTimeData(179), "00"), 2) & "-" & _
             Format(RealTimeData(180), "00")
 
             Label120.Text = Format(RealTimeData(182), "00") & ":" & _
@@ -799,8 +799,8 @@ Partial Public Class Frm_实时1
                 End If
             End If
 
-            ' Each call pairs a lamp with a bit index in GenSet or ParaSet. The indices follow the
-            ' lamp layout, not a numeric order.
+            ' Each call pairs a lamp with a bit of monitor word GenSet (0) or word 43. The indices
+            ' follow the lamp layout, not a numeric order.
             Call LedDisplayN1(PictureBox26, GenSet, 11)
 
             Call LedDisplayN1(PictureBox27, GenSet, 10)
@@ -809,12 +809,12 @@ Partial Public Class Frm_实时1
 
             Call LedDisplayN1(PictureBox29, GenSet, 9)
 
-            Call LedDisplayN1(PictureBox30, ParaSet, 0)
-            Call LedDisplayN1(PictureBox31, ParaSet, 1)
-            Call LedDisplayN1(PictureBox32, ParaSet, 2)
-            Call LedDisplayN1(PictureBox33, ParaSet, 3)
+            Call LedDisplayN1(PictureBox30, 43, 0)
+            Call LedDisplayN1(PictureBox31, 43, 1)
+            Call LedDisplayN1(PictureBox32, 43, 2)
+            Call LedDisplayN1(PictureBox33, 43, 3)
             Call LedDisplayN1(PictureBox34, GenSet, 0)
-            Call LedDisplayN1(PictureBox35, ParaSet, 4)
+            Call LedDisplayN1(PictureBox35, 43, 4)
 
             ' The lamp at position i in Panel2 is bound to the enum member named "输入口" & (i + 1) &
             ' "状态". The order of the controls must therefore match the input numbering. Enum.Parse
@@ -822,7 +822,7 @@ Partial Public Class Frm_实时1
             ' members.
             For i = 0 To Panel2.Controls.Count - 1
                 Call DigitalDisplayN(CType(Panel2.Controls.Item(i), PictureBox), _
-                     Mod_ComProtocol.JianKong36, _
+                     35, _
                      CInt([Enum].Parse(GetType(Mod_ComProtocol.JianKong36), _
                      "输入口" & CStr(i + 1) & "状态")))
             Next
@@ -831,18 +831,18 @@ Partial Public Class Frm_实时1
             ' controls in Panel3 decides which output each lamp shows.
             For i = 0 To Panel3.Controls.Count - 1
                 Call LedDisplayN1(CType(Panel3.Controls.Item(i), PictureBox), _
-                     Mod_ComProtocol.JianKong38, _
+                     37, _
                      CInt([Enum].Parse(GetType(Mod_ComProtocol.JianKong38), _
                      "可编程输出口" & CStr(i + 1) & "状态")))
             Next
 
             ' Bits 0 and 1 of JianKong38 drive the two fixed output lamps. These two are addressed
             ' directly rather than by enum name.
-            Call LedDisplayN1(PictureBox24, Mod_ComProtocol.JianKong38, 0)
-            Call LedDisplayN1(PictureBox25, Mod_ComProtocol.JianKong38, 1)
+            Call LedDisplayN1(PictureBox24, 37, 0)
+            Call LedDisplayN1(PictureBox25, 37, 1)
 
             ' Bit 0 of JianKong36 selects which emergency-stop image is shown.
-            If BitDataN(Mod_ComProtocol.JianKong36, 0) Then
+            If BitDataN(35, 0) Then
                 PictureBox13.Image = My.Resources.急停_合
             Else
                 PictureBox13.Image = My.Resources.急停_断

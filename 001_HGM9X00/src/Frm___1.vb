@@ -78,7 +78,7 @@ Partial Public Class Frm_实时1
     ''' Enables the display timer and disables GroupBox11 before labelling the inputs and outputs.
     ''' GroupBox4 is shown only when InitValue(0) names one of the four listed models.
     ''' </summary>
-    Private Sub Frm_实时1_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Frm_实时1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ComCmd.RModeConfig = True
 
         TmrDisplay.Enabled = True

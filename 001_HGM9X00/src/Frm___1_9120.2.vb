@@ -125,7 +125,7 @@ Partial Public Class Frm_实时1_9120
     End Sub
 
     '按键
-    Private Sub Multicontrols_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Multicontrols_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click, Button2.Click, Button3.Click, Button4.Click, Button5.Click, Button6.Click, Button7.Click, Button8.Click, Button9.Click, Button10.Click, Button11.Click, Button12.Click
 
         Dim tmpbut As Button
         tmpbut = sender
@@ -169,7 +169,7 @@ Partial Public Class Frm_实时1_9120
 
     End Sub
 
-    Private Sub Frm_实时1_Resize(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Frm_实时1_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
         If Me.Width > Panel1.Width Then
             ' For example, a form 1000 wide and a panel 800 wide give Left = 100.
             Panel1.Left = (Me.Width - Panel1.Width) / 2

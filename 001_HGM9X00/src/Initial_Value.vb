@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Names and action types of the controller's alarm and state bits. Bit b of monitor word w has
 ''' index 16 * w + b; the names come from the JianKong enums of Mod_ComProtocol (JianKongN is word
-''' N).
+''' N - 1, as the live views read JianKong36 from word 35).
 ''' </summary>
 Module Initial_Value
 
@@ -14,7 +14,7 @@ Module Initial_Value
         If ActionName(48) <> "" And Not ReLoad Then Exit Sub
         For Each t As Type In GetType(Mod_ComProtocol).GetNestedTypes()
             If t.IsEnum AndAlso t.Name.ToLower.StartsWith("jiankong") Then
-                Dim Word As Integer = CInt(t.Name.Substring(8))
+                Dim Word As Integer = CInt(t.Name.Substring(8)) - 1
                 For Each Name As String In [Enum].GetNames(t)
                     Dim Bit As Integer = CInt([Enum].Parse(t, Name))
                     If Bit < 16 And Not Name.StartsWith("保留") Then ActionName(16 * Word + Bit) = Name
