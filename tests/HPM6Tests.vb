@@ -173,7 +173,6 @@ Public Class HPM6Tests
             Assert.Equal(CUShort(4150), Memory.Holding(1151))
 
             Memory.Holding(1151) = 999
-            NorleNix.Common.AddrValue.Clear() : NorleNix.Common.PCValue.Clear() : NorleNix.Common.CtrlValue.Clear()
             NorleNix.Common.ComCmd.CompareConfig = True
             Cycle(Contr, Function() Not NorleNix.Common.ComCmd.CompareConfig)
             Assert.Equal({1151, 4150, 999}, {NorleNix.Common.AddrValue(0), NorleNix.Common.PCValue(0), NorleNix.Common.CtrlValue(0)})

@@ -35,14 +35,7 @@ Public Class Dialog1
         Next
     End Sub
 
-    ''' <summary>The lists are emptied on close, so the next compare shows only its own differences.</summary>
     Private Sub OK_Button_Click(ByVal sender As Object, ByVal e As EventArgs) Handles OK_Button.Click
         Me.Close()
-    End Sub
-
-    Private Sub Dialog1_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
-        NorleNix.Common.AddrValue.Clear()
-        NorleNix.Common.PCValue.Clear()
-        NorleNix.Common.CtrlValue.Clear()
     End Sub
 End Class
