@@ -90,6 +90,30 @@ Public Class HPM6PPUTests
     End Sub
 
     <Fact>
+    Public Sub FileOpenedWhileAPageIsShownIsNotOverwrittenByThatPage()
+        Dim c As HPM6_PPU.HPM6_PPU = NewController()
+        Dim tv As New TreeView()
+        c.LoadTree(tv)
+        Dim file As String = Path.Combine(Path.GetTempPath(), "hpm6ppu_" & Guid.NewGuid().ToString("N") & ".hgm")
+        c.TreeViewEvents(New TreeViewEventArgs(tv.Nodes.Find("Gen", True)(0)))
+        Dim page As Frm_Gen = Assert.IsType(Of Frm_Gen)(NorleNix.Common.fr)
+        Try
+            ' Save takes the page's edit; a later edit is not saved.
+            page.ComboBox3.SelectedIndex = 3
+            Assert.True(c.SaveFile(file))
+            page.ComboBox3.SelectedIndex = 0
+            ' Opening the file (FrmMain: a new controller, then LoadFile) shows the file's value.
+            Dim c2 As HPM6_PPU.HPM6_PPU = NewController()
+            Assert.True(c2.LoadFile(file))
+            Assert.Equal(3, page.ComboBox3.SelectedIndex)
+        Finally
+            page.Close()
+            System.IO.File.Delete(file)
+        End Try
+        Assert.Equal(CUShort(3), Define_HPM6_PPU.BigConfig_1150.ConfigList(0).IndataValue)
+    End Sub
+
+    <Fact>
     Public Sub RightsBitsSitInTheSectionWordOfTheirElement()
         NewController()
         Dim rights As BigConfig = Define_HPM6_PPU.BigConfig_5000

@@ -30,6 +30,19 @@ Public Class HPM6_PPU
         PLC_Define.InitPLCAlarmStr()
         WorkNum = 1
         NorleNix.Common.ComCmd = New NorleNix.Common.Cmd
+        RefreshPage()
+    End Sub
+
+    ''' <summary>
+    ''' The page shown reads its blocks again (re-enabled with ReadValueFlag set), so that its
+    ''' FormClosing does not put the values it showed before over new or loaded ones.
+    ''' </summary>
+    Private Shared Sub RefreshPage()
+        If NorleNix.Common.fr Is Nothing OrElse NorleNix.Common.fr.IsDisposed OrElse Not NorleNix.Common.fr.Visible Then Exit Sub
+        ReadValueFlag = True
+        NorleNix.Common.fr.Enabled = False
+        NorleNix.Common.fr.Enabled = True
+        ReadValueFlag = False
     End Sub
 
     Private Shared Sub FillBigConfigList()
@@ -229,6 +242,7 @@ Public Class HPM6_PPU
                 Next
             Next
             LoadPLCFrom(xd)
+            RefreshPage()
             Return True
         Catch ex As Exception
             Return False
