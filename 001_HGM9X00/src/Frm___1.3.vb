@@ -208,7 +208,7 @@ Partial Public Class Frm_实时1
                 Else
                     ' Cint16 makes the raw word signed so temperatures below zero show correctly.
                     ' °F = 32 + °C * 1.8, rounded by "###". For example, 85 gives "85°C,185°F".
-                    Label3.Text = CStr(Cint16(RealTimeData(119))) & "°C," & Format((32 + (Cint16(RealTimeData(119))) * 1.8), "###") & "°F"
+                    Label3.Text = CStr(SharedFun.Cint16(RealTimeData(119))) & "°C," & Format((32 + (SharedFun.Cint16(RealTimeData(119))) * 1.8), "###") & "°F"
                 End If
 
                 If RealTimeData(120) = &H7FFF Then
@@ -216,7 +216,7 @@ Partial Public Class Frm_实时1
                 ElseIf RealTimeData(120) = &H7FFE Then
                     Label4.Text = "####°C,####°F"
                 Else
-                    Label4.Text = CStr(Cint16(RealTimeData(120))) & "°C," & Format((32 + (Cint16(RealTimeData(120))) * 1.8), "###") & "°F"
+                    Label4.Text = CStr(SharedFun.Cint16(RealTimeData(120))) & "°C," & Format((32 + (SharedFun.Cint16(RealTimeData(120))) * 1.8), "###") & "°F"
                 End If
 
 
@@ -225,7 +225,7 @@ Partial Public Class Frm_实时1
                 ElseIf RealTimeData(121) = &H7FFE Then
                     Label5.Text = "####°C,####°F"
                 Else
-                    Label5.Text = CStr(Cint16(RealTimeData(121))) & "°C," & Format((32 + (Cint16(RealTimeData(121))) * 1.8), "###") & "°F"
+                    Label5.Text = CStr(SharedFun.Cint16(RealTimeData(121))) & "°C," & Format((32 + (SharedFun.Cint16(RealTimeData(121))) * 1.8), "###") & "°F"
                 End If
 
 
@@ -261,7 +261,7 @@ Partial Public Class Frm_实时1
                 ElseIf RealTimeData(116) = &H7FFE Then
                     Label40.Text = "####°C"
                 Else
-                    Label40.Text = CStr(Cint16(RealTimeData(116))) & "°C"
+                    Label40.Text = CStr(SharedFun.Cint16(RealTimeData(116))) & "°C"
                 End If
 
                 ' The total is a 32-bit value. Register 125 is the high word and 124 the low word,
@@ -312,7 +312,7 @@ Partial Public Class Frm_实时1
                     Label72.Text = "####°C,####°F"
                 Else
                     ' This label reads the same register as Label3 but shows only °C.
-                    Label72.Text = CStr(Cint16(RealTimeData(119))) & "°C"
+                    Label72.Text = CStr(SharedFun.Cint16(RealTimeData(119))) & "°C"
                 End If
 
 
@@ -330,7 +330,7 @@ Partial Public Class Frm_实时1
                 ElseIf RealTimeData(212) = &H7FFE Then
                     Label67.Text = "####°C"
                 Else
-                    Label67.Text = CStr(Cint16(RealTimeData(212))) & "°C"
+                    Label67.Text = CStr(SharedFun.Cint16(RealTimeData(212))) & "°C"
                 End If
 
                 If RealTimeData(213) = &H7FFF Then
@@ -431,7 +431,7 @@ Partial Public Class Frm_实时1
                 ElseIf RealTimeData(102) = &H7FFE Then
                     Label32.Text = "####°C,####°F"
                 Else
-                    Label32.Text = CStr(Cint16(RealTimeData(102))) & "°C," & Format((32 + (Cint16(RealTimeData(102))) * 1.8), "###") & "°F"
+                    Label32.Text = CStr(SharedFun.Cint16(RealTimeData(102))) & "°C," & Format((32 + (SharedFun.Cint16(RealTimeData(102))) * 1.8), "###") & "°F"
                 End If
                 Label27.Visible = True
                 Label32.Visible = True
@@ -483,7 +483,7 @@ Partial Public Class Frm_实时1
                         ElseIf RealTimeData(108) = &H7FFE Then
                             Label35.Text = "####°C,####°F"
                         Else
-                            Label35.Text = CStr(Cint16(RealTimeData(108))) & "°C," & Format((32 + (Cint16(RealTimeData(108))) * 1.8), "###") & "°F"
+                            Label35.Text = CStr(SharedFun.Cint16(RealTimeData(108))) & "°C," & Format((32 + (SharedFun.Cint16(RealTimeData(108))) * 1.8), "###") & "°F"
                         End If
                     Case 2
                         If RealTimeData(108) = &H7FFF Then
@@ -522,7 +522,7 @@ Partial Public Class Frm_实时1
                         ElseIf RealTimeData(110) = &H7FFE Then
                             Label36.Text = "####°C,####°F"
                         Else
-                            Label36.Text = CStr(Cint16(RealTimeData(110))) & "°C," & Format((32 + (Cint16(RealTimeData(110))) * 1.8), "###") & "°F"
+                            Label36.Text = CStr(SharedFun.Cint16(RealTimeData(110))) & "°C," & Format((32 + (SharedFun.Cint16(RealTimeData(110))) * 1.8), "###") & "°F"
                         End If
                     Case 2
                         If RealTimeData(110) = &H7FFF Then
@@ -561,9 +561,9 @@ Partial Public Class Frm_实时1
 
             ' In each pair the higher-numbered register is passed first, as in the total for
             ' Label8. The result is in tenths and is shown with one decimal.
-            Label96.Text = Format(CU16toInt32(RealTimeData(157), RealTimeData(156)) / 10, "0.0")
-            Label97.Text = Format(CU16toInt32(RealTimeData(159), RealTimeData(158)) / 10, "0.0")
-            Label99.Text = Format(CU16toInt32(RealTimeData(161), RealTimeData(160)) / 10, "0.0")
+            Label96.Text = Format(SharedFun.CU16toInt32(RealTimeData(157), RealTimeData(156)) / 10, "0.0")
+            Label97.Text = Format(SharedFun.CU16toInt32(RealTimeData(159), RealTimeData(158)) / 10, "0.0")
+            Label99.Text = Format(SharedFun.CU16toInt32(RealTimeData(161), RealTimeData(160)) / 10, "0.0")
 
             ' The year is built as "20" followed by two digits. Right(...,2) keeps only the last
             ' two digits if the register holds 100 or more, so 5 gives "2005" and 105 also gives

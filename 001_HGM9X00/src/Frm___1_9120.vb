@@ -138,7 +138,7 @@ Partial Public Class Frm_实时1_9120
                     ' Temperatures pass through Cint16, while pressures and percentages are
                     ' printed raw. °F is 32 + °C × 1.8, formatted with "###" to whole degrees, so
                     ' 25 °C reads 77 °F.
-                    Label3.Text = Cint16(RealTimeData(119)) & "°C," & Format(32 + Cint16(RealTimeData(119)) * 1.8, "###") & "°F"
+                    Label3.Text = SharedFun.Cint16(RealTimeData(119)) & "°C," & Format(32 + SharedFun.Cint16(RealTimeData(119)) * 1.8, "###") & "°F"
                 End If
                 '/////////////////////////////////////////////////////////////////////////////////////'  
                 If RealTimeData(120) = 32767 Then '环境温度 0x1757
@@ -146,7 +146,7 @@ Partial Public Class Frm_实时1_9120
                 ElseIf RealTimeData(120) = 32766 Then '"####"
                     Label4.Text = "####°C,####°F"
                 Else
-                    Label4.Text = Cint16(RealTimeData(120)) & "°C," & Format(32 + Cint16(RealTimeData(120)) * 1.8, "###") & "°F"
+                    Label4.Text = SharedFun.Cint16(RealTimeData(120)) & "°C," & Format(32 + SharedFun.Cint16(RealTimeData(120)) * 1.8, "###") & "°F"
                 End If
                 '/////////////////////////////////////////////////////////////////////////////////////'  
                 If RealTimeData(121) = 32767 Then '增压温度 0x1758
@@ -154,7 +154,7 @@ Partial Public Class Frm_实时1_9120
                 ElseIf RealTimeData(121) = 32766 Then '"####"
                     Label5.Text = "####°C,####°F"
                 Else
-                    Label5.Text = Cint16(RealTimeData(121)) & "°C," & Format(32 + Cint16(RealTimeData(121)) * 1.8, "###") & "°F"
+                    Label5.Text = SharedFun.Cint16(RealTimeData(121)) & "°C," & Format(32 + SharedFun.Cint16(RealTimeData(121)) * 1.8, "###") & "°F"
                 End If
                 '/////////////////////////////////////////////////////////////////////////////////////'  
                 If RealTimeData(122) = 32767 Then '燃油压力 0x1759
@@ -187,7 +187,7 @@ Partial Public Class Frm_实时1_9120
                 ElseIf RealTimeData(116) = 32766 Then '"####"
                     Label40.Text = "####°C"
                 Else  '通道采集的数据0-1000，精度1
-                    Label40.Text = Cint16(RealTimeData(116)) & "°C"
+                    Label40.Text = SharedFun.Cint16(RealTimeData(116)) & "°C"
                 End If
                 '/////////////////////////////////////////////////////////////////////////////////////'  
                 If ((CInt(RealTimeData(125)) << 16) + RealTimeData(124)) = &H7FFFFFFF Then '累计油耗 0x176A
@@ -285,7 +285,7 @@ Partial Public Class Frm_实时1_9120
                 ElseIf RealTimeData(102) = 32766 Then '"####"
                     Label32.Text = "####°C,####°F"
                 Else
-                    Label32.Text = Cint16(RealTimeData(102)) & "°C," & Format(32 + Cint16(RealTimeData(102)) * 1.8, "###") & "°F"
+                    Label32.Text = SharedFun.Cint16(RealTimeData(102)) & "°C," & Format(32 + SharedFun.Cint16(RealTimeData(102)) * 1.8, "###") & "°F"
                 End If
                 Label27.Enabled = True
                 Label32.Enabled = True
@@ -333,7 +333,7 @@ Partial Public Class Frm_实时1_9120
                 ElseIf RealTimeData(108) = 32766 Then '"####"
                     Label57.Text = "####°C,####°F"
                 Else
-                    Label57.Text = Cint16(RealTimeData(108)) & "°C," & Format(32 + Cint16(RealTimeData(108)) * 1.8, "###") & "°F"
+                    Label57.Text = SharedFun.Cint16(RealTimeData(108)) & "°C," & Format(32 + SharedFun.Cint16(RealTimeData(108)) * 1.8, "###") & "°F"
                 End If
                 Label41.Enabled = True
                 Label57.Enabled = True
@@ -349,7 +349,7 @@ Partial Public Class Frm_实时1_9120
                 ElseIf RealTimeData(110) = 32766 Then '"####"
                     Label58.Text = "####°C,####°F"
                 Else
-                    Label58.Text = Cint16(RealTimeData(110)) & "°C," & Format(32 + Cint16(RealTimeData(110)) * 1.8, "###") & "°F"
+                    Label58.Text = SharedFun.Cint16(RealTimeData(110)) & "°C," & Format(32 + SharedFun.Cint16(RealTimeData(110)) * 1.8, "###") & "°F"
                 End If
                 Label48.Enabled = True
                 Label58.Enabled = True
@@ -373,7 +373,7 @@ Partial Public Class Frm_实时1_9120
                         ElseIf RealTimeData(112) = 32766 Then '"####"
                             Label35.Text = "####°C,####°F"
                         Else
-                            Label35.Text = Cint16(RealTimeData(112)) & "°C," & Format(32 + Cint16(RealTimeData(112)) * 1.8, "###") & "°F"
+                            Label35.Text = SharedFun.Cint16(RealTimeData(112)) & "°C," & Format(32 + SharedFun.Cint16(RealTimeData(112)) * 1.8, "###") & "°F"
                         End If
                     Case 1 '压力
                         If RealTimeData(112) = 32767 Then
@@ -409,7 +409,7 @@ Partial Public Class Frm_实时1_9120
                         ElseIf RealTimeData(114) = 32766 Then '"####"
                             Label36.Text = "####°C,####°F"
                         Else
-                            Label36.Text = Cint16(RealTimeData(114)) & "°C," & Format(32 + Cint16(RealTimeData(114)) * 1.8, "###") & "°F"
+                            Label36.Text = SharedFun.Cint16(RealTimeData(114)) & "°C," & Format(32 + SharedFun.Cint16(RealTimeData(114)) * 1.8, "###") & "°F"
                         End If
                     Case 1 '压力
                         If RealTimeData(114) = 32767 Then '0xFFFF
@@ -443,9 +443,9 @@ Partial Public Class Frm_实时1_9120
             '''''''''''''''''''''
             Label92.Text = RealTimeData(155) '暖机时间
             '''''''''''''''''''''
-            Label96.Text = Format(CU16toInt32(RealTimeData(157), RealTimeData(156)) / 10, "0.0") '无功功率 0x1767
-            Label97.Text = Format(CU16toInt32(RealTimeData(159), RealTimeData(158)) / 10, "0.0") '有功功率 0x1769     kW
-            Label99.Text = Format(CU16toInt32(RealTimeData(161), RealTimeData(160)) / 10, "0.0") '功率因数     0.1
+            Label96.Text = Format(SharedFun.CU16toInt32(RealTimeData(157), RealTimeData(156)) / 10, "0.0") '无功功率 0x1767
+            Label97.Text = Format(SharedFun.CU16toInt32(RealTimeData(159), RealTimeData(158)) / 10, "0.0") '有功功率 0x1769     kW
+            Label99.Text = Format(SharedFun.CU16toInt32(RealTimeData(161), RealTimeData(160)) / 10, "0.0") '功率因数     0.1
             '''''''''''''''''''''
             Label118.Text = "20" + Microsoft.VisualBasic.Right(Format(RealTimeData(178), "00"), 2) & "-" & Microsoft.VisualBasic.Right(Format(RealTimeData(179), "00"), 2) & "-" & Format(RealTimeData(180), "00")                                      '日期 
             Label120.Text = Format(RealTimeData(182), "00") & ":" & Format(RealTimeData(183), "00") & ":" & Format(RealTimeData(184), "00")                                     '时间 x:x:x
