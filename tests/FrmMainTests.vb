@@ -366,6 +366,27 @@ Public Class FrmMainTests
         End Try
     End Sub
 
+    ''' <summary>Write (confirmed in the cycle) sends the changed value to the device.</summary>
+    <Fact>
+    Public Sub WriteIsServedToTheDevice()
+        Dim frm = StartMain("HPM6", "TCP/IP")
+        Dim Memory As New Device.Bank()
+        Dim Stand = StartDevice(Memory)
+        Try
+            Using Ask As New Answerer(DialogResult.OK)
+                frm.读取配置RToolStripMenuItem.PerformClick()
+                Assert.True(PumpUntil(Function() Not NorleNix.Common.ComCmd.RConfig, 60))
+                HPM6.BigConfig_1150.ConfigList(2).IndataValue = 1234
+                frm.写入配置WToolStripMenuItem.PerformClick()
+                Assert.True(PumpUntil(Function() Not NorleNix.Common.ComCmd.WConfig, 60))
+            End Using
+            Assert.Equal(CUShort(1234), Memory.Holding(1152))
+        Finally
+            StopDevice(Stand)
+            EndMain(frm)
+        End Try
+    End Sub
+
     ''' <summary>The language switch retitles menus and tree and saves the setting.</summary>
     <Fact>
     Public Sub LanguageSwitchFollowsThroughMenusTreeAndSettings()
