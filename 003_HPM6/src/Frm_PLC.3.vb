@@ -20,6 +20,8 @@ Partial Public Class Frm_PLC
     Public Sub New()
         InitializeComponent()
         TabControl1.ContextMenuStrip = ContextMenuStrip1
+        ' FillToRight only matters for multiline tabs; Mono gives each tab the whole row with it.
+        TabControl1.SizeMode = TabSizeMode.Normal
         AddHandler Me.Load, AddressOf Frm_PLC_Load
         AddHandler Me.FormClosed, AddressOf Frm_PLC_FormClosed
         AddHandler Me.EnabledChanged, AddressOf Frm_PLC_EnabledChanged
@@ -80,13 +82,6 @@ Partial Public Class Frm_PLC
         t.Text = (TabControl1.TabPages.IndexOf(t) + 1) & If(name = "", "", " " & name)
     End Sub
 
-    ''' <summary>Renumbers the tabs after a page was added, removed or moved.</summary>
-    Private Sub RenumberTabs()
-        For Each t As TabPage In TabControl1.TabPages
-            SetTabName(t, If(t.Tag Is Nothing, "", t.Tag.ToString))
-        Next
-    End Sub
-
     Private Sub Linguister()
         Dim T = Function(c As String, tw As String, en As String) Common_HPM6.GetLanString(0, {c}, {tw}, {en})
         Me.Text = T("PLC编程", "PLC編程", "PLC Programming")
@@ -133,18 +128,33 @@ Partial Public Class Frm_PLC
         ReadValue()
     End Sub
 
-    ''' <summary>Adds a page (an empty one at the end, or after the current one with tsmInsert).</summary>
+    ''' <summary>The tabs anew, one a page, with the names given (Mono's TabPages.Insert does not show).</summary>
+    Private Sub RebuildTabs(ByVal Names As List(Of String))
+        is_load = False
+        TabControl1.TabPages.Clear()
+        For i As Integer = 0 To PLC_Page_LogicData_List.Count - 1
+            Dim t As New TabPage(CStr(i + 1))
+            TabControl1.TabPages.Add(t)
+            SetTabName(t, If(i < Names.Count, Names(i), ""))
+        Next
+        TabControl1.SelectedIndex = PLC_Page_Current_PageNum
+        is_load = True
+    End Sub
+
+    Private Function TabNames() As List(Of String)
+        Return TabControl1.TabPages.Cast(Of TabPage)().Select(Function(t) If(t.Tag Is Nothing, "", t.Tag.ToString)).ToList()
+    End Function
+
+    ''' <summary>Adds an empty page (at the end, or after the current one with tsmInsert).</summary>
     Private Sub AddPage(ByVal index As Integer)
         WriteValue()
+        Dim names = TabNames()
         PLC_Page_LogicData_List.Insert(index, Nothing)
-        PLC_Page_TabName_List.Insert(Math.Min(index, PLC_Page_TabName_List.Count), "")
-        is_load = False
-        TabControl1.TabPages.Insert(index, CStr(index + 1))
-        RenumberTabs()
+        names.Insert(Math.Min(index, names.Count), "")
         PLC_Page_Current_PageNum = index
-        TabControl1.SelectedIndex = index
+        RebuildTabs(names)
         ReadValue()
-        is_load = True
+        WriteValue()
     End Sub
 
     Private Sub btnAddPage_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnAddPage.Click
@@ -178,14 +188,12 @@ Partial Public Class Frm_PLC
             ReadValue()
             Exit Sub
         End If
-        is_load = False
+        Dim names = TabNames()
         PLC_Page_LogicData_List.RemoveAt(idx)
-        TabControl1.TabPages.RemoveAt(idx)
-        RenumberTabs()
+        names.RemoveAt(idx)
         PLC_Page_Current_PageNum = Math.Min(idx, PLC_Page_LogicData_List.Count - 1)
-        TabControl1.SelectedIndex = PLC_Page_Current_PageNum
+        RebuildTabs(names)
         ReadValue()
-        is_load = True
         WriteValue()
     End Sub
 
@@ -197,15 +205,13 @@ Partial Public Class Frm_PLC
         Dim d = PLC_Page_LogicData_List(idx)
         PLC_Page_LogicData_List(idx) = PLC_Page_LogicData_List(other)
         PLC_Page_LogicData_List(other) = d
-        Dim t1 = TabControl1.TabPages(idx).Tag, t2 = TabControl1.TabPages(other).Tag
-        TabControl1.TabPages(idx).Tag = t2
-        TabControl1.TabPages(other).Tag = t1
-        is_load = False
-        RenumberTabs()
+        Dim names = TabNames()
+        Dim n = names(idx)
+        names(idx) = names(other)
+        names(other) = n
         PLC_Page_Current_PageNum = other
-        TabControl1.SelectedIndex = other
+        RebuildTabs(names)
         ReadValue()
-        is_load = True
         WriteValue()
     End Sub
 
