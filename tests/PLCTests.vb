@@ -205,4 +205,39 @@ Public Class PLCTests
         End Try
         Assert.False(NorleNix.Common.ComCmd.ReadPLCDebugData)
     End Sub
+    ''' <summary>A function keeps its action at bytes 6-7 and its range at 4-5 of its 30-byte record.</summary>
+    <Fact>
+    Public Sub FunctionDialogStoresActionAndRangeCrossed()
+        Fresh()
+        Using Dlg As New HPM6.Frm_PLC_Function
+            Dlg.Show()
+            Dim Fun2 = Ctl(Of HPM6.UC_PLC_Function)(Dlg, "UC_PLC_Function2")
+            Fun2.ComboBox3.SelectedIndex = 2
+            Fun2.ComboBox4.SelectedIndex = 1
+            Ctl(Of Button)(Dlg, "Button1").PerformClick()
+        End Using
+        Assert.Equal(New Byte() {1, 0, 2, 0}, HPM6.PLC_Function_Data.Skip(30 + 4).Take(4).ToArray())
+    End Sub
+
+    ''' <summary>A formula row keeps its operand kinds and values; add shows in function form.</summary>
+    <Fact>
+    Public Sub FormulaDialogSetsTheRow()
+        Fresh()
+        Dim Row As New HPM6.PLC_Variable With {.VarIndex = 0, .VarName = "X1"}
+        HPM6.PLC_Variable.CurrentVar = Row
+        Using Dlg As New HPM6.Frm_Variable
+            Dlg.Show()
+            Ctl(Of ComboBox)(Dlg, "ComboBox2").SelectedIndex = HPM6.Variable_Type.常量
+            Ctl(Of ComboBox)(Dlg, "ComboBox1").Text = "5"
+            Ctl(Of ComboBox)(Dlg, "ComboBox3").SelectedIndex = HPM6.Variable_Operator.加号
+            Ctl(Of ComboBox)(Dlg, "ComboBox4").SelectedIndex = HPM6.Variable_Type.变量
+            Ctl(Of ComboBox)(Dlg, "ComboBox5").SelectedIndex = 1
+            Ctl(Of Button)(Dlg, "Btn_OK").PerformClick()
+        End Using
+        Assert.Equal(HPM6.Variable_Type.常量, Row.VarXType)
+        Assert.Equal(5UI, Row.VarXConstValue)
+        Assert.Equal(HPM6.Variable_Type.变量, Row.VarYType)
+        Assert.Equal(CByte(1), Row.VarYVarIndex)
+        Assert.Equal("X1 = ADD(5,X2)", Row.Label2.Text)
+    End Sub
 End Class
