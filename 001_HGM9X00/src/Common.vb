@@ -109,6 +109,7 @@ Module Common
                 NorleNix.Common.ComStyle = 4
                 USB_Com = False
                 NorleNix.Common.USB_Com = False
+                NorleNix.Common.OpenCloud()
             Else
                 If NorleNix.Common.TCPClient IsNot Nothing Then
                     If NorleNix.Common.TCPClient.Connected Then NorleNix.Common.TCPClient.DisConnect()

@@ -481,8 +481,12 @@ Partial Public Class FrmMain
     ''' ComCmd flag is set; the progress bar and the cancel button show meanwhile. With no link the
     ''' program says so.
     ''' </summary>
-    Private Function CanTransfer() As Boolean
+    Private Function CanTransfer(Optional ByVal QXLX As Common._QXLX = Common._QXLX.读配置) As Boolean
         If Define.CurrentContr Is Nothing Then Return False
+        If NorleNix.Common.ComStyle = 4 AndAlso Not Common.PDQX(QXLX) Then
+            MsgBox(IIf(InitValue(1) = 1, "No permission from the cloud server!", IIf(InitValue(1) = 2, "雲服務器未授權！", "云服务器未授权！")), MsgBoxStyle.Exclamation, Common.Info(ParaSet.info_Text.提示))
+            Return False
+        End If
         If Not Define.CurrentContr.IsConn() Then
             MsgBox(IIf(InitValue(1) = 1, "Not connected to the controller!", IIf(InitValue(1) = 2, "未連接控制器！", "未连接控制器！")), MsgBoxStyle.Exclamation, Common.Info(ParaSet.info_Text.提示))
             Return False
@@ -505,7 +509,7 @@ Partial Public Class FrmMain
     Private Sub 写入配置WToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 写入配置WToolStripMenuItem.Click, TLSBtn_WriteConfig.Click
         If Define.CurrentContr Is Nothing Then
             WriteHGMPLC()
-        ElseIf CanTransfer() Then
+        ElseIf CanTransfer(Common._QXLX.写配置) Then
             NorleNix.Common.ComCmd.WConfig = True
         End If
     End Sub

@@ -366,6 +366,15 @@ Public Class Common
         Loop While (t2.Ticks - t1.Ticks) < (num * 10000)
     End Sub
 
+    ''' <summary>
+    ''' 打开云服务器通讯（地址取自设置 CloudIP、CloudPort）
+    ''' </summary>
+    Public Shared Sub OpenCloud()
+        If TCPCloudClient IsNot Nothing AndAlso (TCPCloudClient.Connected Or TCPCloudClient.AsynConnecting) Then Exit Sub
+        TCPCloudClient = New ModbusTCP(My.Settings.CloudIP, My.Settings.CloudPort)
+        TCPCloudClient.Connect()
+    End Sub
+
     Public Shared Sub OpeniGMP6()
         ' Any failure to start it is swallowed, so callers never see an error.
         Try
