@@ -138,8 +138,9 @@ Public Class HPM6Tests
     End Sub
 
     ''' <summary>
-    ''' Read configuration shows the device's values; Write (confirmed in FrmCompareDialog) sends
-    ''' the words where the PC and the device differ; Compare lists a word changed on the device.
+    ''' Read configuration shows the device's values on the protection page; Write (confirmed in
+    ''' FrmCompareDialog) sends the page's edit and every word where the PC and the device differ;
+    ''' Compare lists a word changed on the device.
     ''' The dialogs the cycle shows are answered by a timer.
     ''' </summary>
     <Fact>
@@ -160,12 +161,13 @@ Public Class HPM6Tests
                                     Next
                                 End Sub
         Closer.Start()
+        Dim Page = OpenProtectionPage(Contr)
         Try
             NorleNix.Common.ComCmd.RConfig = True
             Cycle(Contr, Function() Not NorleNix.Common.ComCmd.RConfig)
-            Assert.Equal(CUShort(4150), HPM6.BigConfig_1150.ConfigList(1).IndataValue)
+            Assert.Equal(4150L, Edit(Page, "EditConfig_0").CValue)
 
-            HPM6.BigConfig_1150.ConfigList(2).IndataValue = 1234
+            Edit(Page, "EditConfig_4").CValue = 1234
             Memory.Holding(1151) = 999   ' changed on the device meanwhile: the PC's value goes back
             NorleNix.Common.ComCmd.WConfig = True
             Cycle(Contr, Function() Not NorleNix.Common.ComCmd.WConfig)
@@ -177,6 +179,7 @@ Public Class HPM6Tests
             Cycle(Contr, Function() Not NorleNix.Common.ComCmd.CompareConfig)
             Assert.Equal({1151, 4150, 999}, {NorleNix.Common.AddrValue(0), NorleNix.Common.PCValue(0), NorleNix.Common.CtrlValue(0)})
         Finally
+            Page.Close()
             Closer.Dispose()
             StopDevice(Stand)
         End Try
