@@ -155,7 +155,7 @@ Public Class CustBus
                         Me.SwitchColse(i).Visible = False
                         Me.SwitchOpen(i).Visible = True
                     End If
-                    If Common.Language = Common._Language.chinese Then
+                    If Common.Language = Common._Language.简体中文 Then
                         Me.StatesLabel(i).Text = "报警状态:"
                         getAlarm(DataList(i).mState, i)
                         Me.Pic(i).Visible = False
@@ -167,7 +167,7 @@ Public Class CustBus
                         Me.GDGLLabel(i).Visible = False
                         Me.SysLabel(i).Text = "系统:" & "---"
                         Me.StartLabel(i).Text = "开机:" & "----"
-                    ElseIf Common.Language = Common._Language.traditional Then
+                    ElseIf Common.Language = Common._Language.繁体中文 Then
                         Me.StatesLabel(i).Text = "報警狀態:"
                         getAlarm(DataList(i).mState, i)
                         Me.Pic(i).Visible = False
@@ -203,7 +203,7 @@ Public Class CustBus
                         Me.SwitchOpen(i).Visible = True
                     End If
 
-                    If Common.Language = Common._Language.chinese Then
+                    If Common.Language = Common._Language.简体中文 Then
                         Me.StatesLabel(i).Text = "报警状态:"
                         getAlarm(DataList(i).mState, i)
                         ' Power and voltage arrive in tenths and frequency in hundredths. For
@@ -219,7 +219,7 @@ Public Class CustBus
                             Me.GDGLLabel(i).Visible = False
                         End If
 
-                    ElseIf Common.Language = Common._Language.traditional Then
+                    ElseIf Common.Language = Common._Language.繁体中文 Then
                         Me.StatesLabel(i).Text = "報警狀態:"
                         getAlarm(DataList(i).mState, i)
                         Me.YGLabel(i).Text = "有功:" & Format(DataList(i).mYG / 10, "0.0") & "kWh"
@@ -272,7 +272,7 @@ Public Class CustBus
                 End If
                 ' Generator IDs are shown as received, with no offset.
                 Me.IDLabel(i).Text = "DG ID:" & DataList(i).mId - 0 & "(" & DataList(i).mPri & ")"
-                If Common.Language = Common._Language.chinese Then
+                If Common.Language = Common._Language.简体中文 Then
                     Me.StatesLabel(i).Text = "报警状态:"
                     getAlarm(DataList(i).mState, i)
                     Me.YGLabel(i).Text = "有功:" & Format(DataList(i).mYG / 10, "0.0") & "kWh"
@@ -285,7 +285,7 @@ Public Class CustBus
                     Else
                         Me.GDGLLabel(i).Visible = False
                     End If
-                ElseIf Common.Language = Common._Language.traditional Then
+                ElseIf Common.Language = Common._Language.繁体中文 Then
                     Me.StatesLabel(i).Text = "報警狀態:"
                     getAlarm(DataList(i).mState, i)
                     Me.YGLabel(i).Text = "有功:" & Format(DataList(i).mYG / 10, "0.0") & "kWh"
@@ -330,7 +330,7 @@ Public Class CustBus
     End Sub
     Public Function getSysMode(ByVal value As Integer, ByVal index As UInt16) As String
         Dim ret As String = ""
-        If Common.Language = Common._Language.chinese Then
+        If Common.Language = Common._Language.简体中文 Then
             ' Bits 3, 4 and 5 are tested in that order and the first one set wins. With none set
             ' the function returns an empty string and the label goes blank.
             If SharedFun.BitUshortN(value, 3) Then
@@ -340,7 +340,7 @@ Public Class CustBus
             ElseIf SharedFun.BitUshortN(value, 5) Then
                 ret = "系统:" & ParaSet_HPM6_PPU.SysMode_C(2)
             End If
-        ElseIf Common.Language = Common._Language.traditional Then
+        ElseIf Common.Language = Common._Language.繁体中文 Then
             If SharedFun.BitUshortN(value, 3) Then
                 ret = "系統:" & ParaSet_HPM6_PPU.SysMode_TW(0)
             ElseIf SharedFun.BitUshortN(value, 4) Then
@@ -364,7 +364,7 @@ Public Class CustBus
         ' This keeps bits 8 to 15, so value &H0105 gives 1. Any result other than 0 or 1 shows
         ' ----.
         value = (value >> 8) Mod 256
-        If Common.Language = Common._Language.chinese Then
+        If Common.Language = Common._Language.简体中文 Then
             If value = 0 Then
                 ret = "开机:线性开机"
             ElseIf value = 1 Then
@@ -372,7 +372,7 @@ Public Class CustBus
             Else
                 ret = "开机:----"
             End If
-        ElseIf Common.Language = Common._Language.traditional Then
+        ElseIf Common.Language = Common._Language.繁体中文 Then
             If value = 0 Then
                 ret = "開機:綫性開機"
             ElseIf value = 1 Then
@@ -430,7 +430,7 @@ Public Class CustBus
         Me.ID5.Text = "SG:0"
         Me.ID6.Text = "SC:0"
         For i As Integer = 0 To 5
-            If Common.Language = Common._Language.chinese Then
+            If Common.Language = Common._Language.简体中文 Then
                 Me.StatesLabel(i).Text = "报警状态:"
                 Me.Pic(i).Visible = False
                 Me.YGLabel(i).Text = "有功:" & "---"
@@ -441,7 +441,7 @@ Public Class CustBus
                 Me.GDGLLabel(i).Visible = False
                 Me.SysLabel(i).Text = "系统:" & "---"
                 Me.StartLabel(i).Text = "开机:" & "----"
-            ElseIf Common.Language = Common._Language.traditional Then
+            ElseIf Common.Language = Common._Language.繁体中文 Then
                 Me.StatesLabel(i).Text = "報警狀態:"
                 Me.Pic(i).Visible = False
                 Me.YGLabel(i).Text = "有功:" & "---"

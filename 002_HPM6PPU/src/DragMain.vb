@@ -406,9 +406,9 @@ Public Class DragMain
         Dim me1 As System.Windows.Forms.ComboBox = CType(sender, System.Windows.Forms.ComboBox)
         me1.Cursor = System.Windows.Forms.Cursors.Hand
         ' With any other language, the tooltip text stays empty.
-        If Language = _Language.Chinese Then
+        If Language = _Language.简体中文 Then
             mstring = "母排串联开关数"
-        ElseIf Language = _Language.English Then
+        ElseIf Language = _Language.英文 Then
             mstring = "Switch Number"
         End If
         ToolTip1.SetToolTip(me1, mstring)

@@ -113,9 +113,9 @@ Partial Public Class Frm_AlarmLog
         '弹出保存文件的对话框
         Dim sf As New System.Windows.Forms.SaveFileDialog
 
-        If Language = _Language.CN Then
+        If Language = _Language.简体中文 Then
             sf.Filter = "文本文件(.txt)|*.txt"
-        ElseIf Language = _Language.TW Then
+        ElseIf Language = _Language.繁体中文 Then
             sf.Filter = "文本文件(.txt)|*.txt"
         Else
             sf.Filter = "File(.txt)|*.txt"
@@ -267,7 +267,7 @@ Partial Public Class Frm_AlarmLog
     End Sub
 
     Private Sub Linguister()
-        If Language = _Language.CN Then
+        If Language = _Language.简体中文 Then
             GroupBox18.Text = " " + "报警记录"
             ' The header order must match the columns that ReadLog fills and the widths that the
             ' export uses.
@@ -300,7 +300,7 @@ Partial Public Class Frm_AlarmLog
             Label19.Text = "对应上位机"
             Label10.Text = "建议升级到最新版本"
             Label23.Text = "发布日期"
-        ElseIf Language = _Language.TW Then
+        ElseIf Language = _Language.繁体中文 Then
             GroupBox18.Text = " " + "报警記錄"
             With Me.DataGridView1
                 .Columns(0).HeaderText = "序號"

@@ -46,10 +46,10 @@ Public Class Frm_Along1
             cbo_4.SelectedIndex = 13
             cbo_5.SelectedIndex = 21
             cbo_6.SelectedIndex = 25
-            If Language = _Language.cn_Ch Then
+            If Language = _Language.简体中文 Then
                 Button2.Text = "重置"
                 Button1.Text = "停止"
-            ElseIf Language = _Language.cn_tw Then
+            ElseIf Language = _Language.繁体中文 Then
                 Button2.Text = "重置"
                 Button1.Text = "停止"
             Else
@@ -220,9 +220,9 @@ Public Class Frm_Along1
         End Select
         ' This runs for every selectNum, so the title shown is always the localized list entry and
         ' replaces any unit title set above. The three string lists are indexed by selectNum.
-        If Language = _Language.cn_Ch Then
+        If Language = _Language.简体中文 Then
             AxTChart1.Series(index).Title = Str_Instrument_HGM9420N_C(selectNum)
-        ElseIf Language = _Language.cn_tw Then
+        ElseIf Language = _Language.繁体中文 Then
             AxTChart1.Series(index).Title = Str_Instrument_HGM9420N_TW(selectNum)
         Else
             AxTChart1.Series(index).Title = Str_Instrument_HGM9420N_E(selectNum)

@@ -310,7 +310,7 @@ Partial Class Frm_Calibrate_VoltCurrent
     ''' Order matters here. isLoad must be true before the first timer tick so the analog defaults
     ''' get applied. Linguister runs before the radio buttons are checked.
     ''' </summary>
-    Private Sub Frm_Calibrate_MultiSet_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Frm_Calibrate_MultiSet_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ComboBox5.Items.Add("HPM6-PPU")
         ComboBox5.SelectedIndex = 0
         GroupBox4.AllowDrop = True
@@ -359,7 +359,7 @@ Partial Class Frm_Calibrate_VoltCurrent
         ReDim RXishu.MainVolt(5), RXishu.GenVolt(5), RXishu.MainYin(5), RXishu.GenYin(5), RXishu.Current(3), RXishu.DCvoltage(0)
     End Sub
 
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         If ShowConn Or UsbConn = 2 Or UsbConn = 4 Then
             CheckBox2.Enabled = True
             Label66.Enabled = True
@@ -524,7 +524,7 @@ Partial Class Frm_Calibrate_VoltCurrent
 
     End Sub
 
-    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
         ' A non-zero WriteJZData means a calibration write is already queued. Returning here keeps
         ' JZDataBuf from being overwritten before that write is handled.
         If ComCmd.WriteJZData > 0 Then
@@ -552,7 +552,7 @@ Partial Class Frm_Calibrate_VoltCurrent
         End Try
     End Sub
 
-    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
         If ComCmd.WriteJZData > 0 Then
             Exit Sub
         End If

@@ -20,7 +20,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
     Friend WithEvents NumericUpDown16 As UserControl.MyNumericUpDown
     Friend WithEvents NumericUpDown1 As UserControl.MyNumericUpDown
 
-    Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button25.Click
         ' A nonzero WriteJZData means a write is still queued. The click is ignored so JZDataBuf
         ' is not replaced while that write is pending.
         If ComCmd.WriteJZData > 0 Then
@@ -51,7 +51,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         End Try
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If ComCmd.WriteJZData > 0 Then
             Exit Sub
         End If
@@ -69,7 +69,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         End Try
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         If ComCmd.WriteJZData > 0 Then
             Exit Sub
         End If
@@ -87,7 +87,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         End Try
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         If ComCmd.WriteJZData > 0 Then
             Exit Sub
         End If
@@ -105,7 +105,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         End Try
     End Sub
 
-    Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button28.Click
         If ComCmd.WriteJZData > 0 Then
             Exit Sub
         End If
@@ -122,7 +122,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
     End Sub
 
 
-    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
         If ComCmd.WriteJZData > 0 Then
             Exit Sub
         End If
@@ -150,7 +150,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         End Try
     End Sub
 
-    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         If ComCmd.WriteJZData > 0 Then
             Exit Sub
         End If
@@ -170,7 +170,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         End Try
     End Sub
 
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         If ComCmd.WriteJZData > 0 Then
             Exit Sub
         End If
@@ -188,7 +188,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         End Try
     End Sub
 
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         If ComCmd.WriteJZData > 0 Then
             Exit Sub
         End If
@@ -206,7 +206,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         End Try
     End Sub
 
-    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         If ComCmd.WriteJZData > 0 Then
             Exit Sub
         End If
@@ -224,7 +224,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         End Try
     End Sub
 
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         If ComCmd.WriteJZData > 0 Then
             Exit Sub
         End If
@@ -242,7 +242,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         End Try
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         If ComCmd.WriteJZData > 0 Then
             Exit Sub
         End If
@@ -260,7 +260,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         End Try
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         If ComCmd.WriteJZData > 0 Then
             Exit Sub
         End If

@@ -14,7 +14,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
     ''' entry 230.0, reading 2300 and factor 10000 give 230 * 10 * 10000 / 2300 = 10000. The buffer
     ''' order matches the JZSJData order, and the write starts at offset 6.
     ''' </summary>
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Dim myEx As Exception
         ' A non-zero WriteJZData means a write is still queued, so the shared JZDataBuf is left
         ' alone until it clears.
@@ -57,7 +57,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
     ''' Writes only factor 12. Buttons 38, 37 and 35 do the same for offsets 13, 14 and 15, each
     ''' with its own RealTimeData reading.
     ''' </summary>
-    Private Sub Button39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button39.Click
         Dim myEx As Exception
         If ComCmd.WriteJZData > 0 Then Exit Sub
         Try
@@ -77,7 +77,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
     End Sub
 
 
-    Private Sub Button38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button38.Click
         Dim myEx As Exception
         If ComCmd.WriteJZData > 0 Then Exit Sub
         Try
@@ -97,7 +97,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
     End Sub
 
 
-    Private Sub Button37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button37.Click
         Dim myEx As Exception
         If ComCmd.WriteJZData > 0 Then Exit Sub
         Try
@@ -117,7 +117,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
     End Sub
 
 
-    Private Sub Button35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button35.Click
         Dim myEx As Exception
         If ComCmd.WriteJZData > 0 Then Exit Sub
         Try
@@ -137,7 +137,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
     End Sub
 
     ''软件满度
-    Private Sub Button33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button33.Click
         If ComCmd.WriteJZData > 0 Then Exit Sub
 
         ' Writes 10000 to the four factors at offsets 12 to 15, the same block Button34 writes.
@@ -199,7 +199,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
     End Sub
 
     '(对外CAN自发电标定)
-    Private Sub Button34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button34.Click
         Dim myEx As Exception
         If ComCmd.WriteJZData > 0 Then Exit Sub
         Try
@@ -224,7 +224,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
 
         End Try
     End Sub
-    Private Sub Button44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button44.Click
         Dim myEx As Exception
         If ComCmd.WriteJZData > 0 Then Exit Sub
         Try

@@ -179,7 +179,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
 
     End Sub
 
-    Private Sub RadioButton3_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton3_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton3.CheckedChanged
         If isLoad Then Exit Sub
         If RadioButton3.Checked = True Then
             NumericUpDown26.Value = 300
@@ -192,7 +192,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         End If
     End Sub
 
-    Private Sub RadioButton4_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton4_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton4.CheckedChanged
         If isLoad Then Exit Sub
         If RadioButton4.Checked = True Then
             NumericUpDown26.Value = 20
@@ -205,7 +205,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         End If
     End Sub
 
-    Private Sub RadioButton5_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton5_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton5.CheckedChanged
         If isLoad Then Exit Sub
         If RadioButton5.Checked = True Then
             NumericUpDown26.Value = 10
@@ -218,7 +218,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         End If
     End Sub
 
-    Private Sub Button51_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button51_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button51.Click
         If ComCmd.WriteJZData > 0 Then Exit Sub
         ReDim JZDataBuf(0)
         If RadioButton3.Checked = True Then

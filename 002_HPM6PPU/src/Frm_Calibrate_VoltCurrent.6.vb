@@ -30,6 +30,9 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         Dim DCvoltage() As UInt32  '电池电压校准
     End Structure
 
+    Dim RValue As ReadValue
+    Dim RXishu As ReadXishu
+
     Structure ReadXishu
         Dim MainVolt() As UInt16   '市电电压校准系数
         Dim GenVolt() As UInt16    '发电电压校准系数
@@ -44,7 +47,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
     ''' returns to zero. Every write handler fills JZDataBuf first and sets WriteJZData last, so the
     ''' request is never posted with a half-built buffer.
     ''' </summary>
-    Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button31.Click
         If ComCmd.WriteJZData > 0 Then
             Exit Sub
         End If
@@ -67,7 +70,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         ComCmd.WriteJZData = 23 + Addr_Config_Adjust
     End Sub
 
-    Private Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button30.Click
         If ComCmd.WriteJZData > 0 Then
             Exit Sub
         End If
@@ -84,7 +87,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         ComCmd.WriteJZData = 24 + Addr_Config_Adjust
     End Sub
 
-    Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button29.Click
         If ComCmd.WriteJZData > 0 Then
             Exit Sub
         End If
@@ -101,7 +104,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         ComCmd.WriteJZData = 25 + Addr_Config_Adjust
     End Sub
 
-    Private Sub Button32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button32.Click
         If ComCmd.WriteJZData > 0 Then
             Exit Sub
         End If
@@ -119,7 +122,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
     End Sub
 
 
-    Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
         If ComCmd.WriteJZData > 0 Then
             Exit Sub
         End If
@@ -136,7 +139,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         ComCmd.WriteJZData = 27 + Addr_Config_Adjust
     End Sub
 
-    Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click
         If ComCmd.WriteJZData > 0 Then
             Exit Sub
         End If
@@ -183,7 +186,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         End Try
     End Sub
 
-    Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button23.Click
         If ComCmd.WriteJZData > 0 Then
             Exit Sub
         End If
@@ -200,7 +203,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         ComCmd.WriteJZData = 23 + Addr_Config_Adjust
     End Sub
 
-    Private Sub Button40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button40.Click
         If ComCmd.WriteJZData > 0 Then
             Exit Sub
         End If
@@ -380,7 +383,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
     End Sub
 
 
-    Private Sub GroupBox4_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub GroupBox4_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles GroupBox4.DragDrop
         Dim filepath, filename As String
         Try
             Dim filePaths() As String
@@ -404,7 +407,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
 
     End Sub
 
-    Private Sub GroupBox1_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub GroupBox1_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles GroupBox1.DragDrop
         Dim filepath, filename As String
         Try
             Dim filePaths() As String

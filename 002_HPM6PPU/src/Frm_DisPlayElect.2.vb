@@ -53,9 +53,9 @@ Partial Public Class Frm_DisPlayElect
     Public Function getString(ByVal index As UShort)
 
         Dim str As Object = ""
-        If Common.Language = Common._Language.Chinese Then
+        If Common.Language = Common._Language.简体中文 Then
             str = MoniInput_C(index)
-        ElseIf Common.Language = Common._Language.Traditional Then
+        ElseIf Common.Language = Common._Language.繁体中文 Then
             str = MoniInput_TW(index)
         Else
             str = MoniInput_E(index)

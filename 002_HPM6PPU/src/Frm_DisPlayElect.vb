@@ -287,7 +287,7 @@ Partial Public Class Frm_DisPlayElect
             Label98.Text = Format(RealTimeData(61) / 10, "0.0") + "A"
             ' The AIN labels read 15 entries starting at 975 and 990. The Chinese interface reads
             ' them from BigConfig_20000, and every other language reads them from BigConfig_10000.
-            If Common.Language = Common._Language.Chinese Then
+            If Common.Language = Common._Language.简体中文 Then
                 Label99.Text = "AIN1(" & stringFromConfig(BigConfig_20000, 975, 15, False) & ")"
                 Label97.Text = "AIN2(" & stringFromConfig(BigConfig_20000, 990, 15, False) & ")"
 

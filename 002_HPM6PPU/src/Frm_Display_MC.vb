@@ -21,7 +21,7 @@ Partial Public Class Frm_Display_MC
     ''' after the flip, so a change to AlarmRed shows on the next tick. AlarmRed starts False, so
     ''' the lamp blinks green until it is set.
     ''' </summary>
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         If PictureBox14.Visible = True Then
             PictureBox14.Visible = False
         Else
@@ -38,7 +38,7 @@ Partial Public Class Frm_Display_MC
     ''' This also drives PictureBox14. If it runs alongside Timer1, both flip visibility and the
     ''' colour is whichever tick ran last.
     ''' </summary>
-    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         If PictureBox14.Visible = True Then
             PictureBox14.Visible = False
         Else
@@ -47,7 +47,7 @@ Partial Public Class Frm_Display_MC
         PictureBox14.Image = My.Resources.Yellow_Light
     End Sub
 
-    Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
         If PictureBox17.Visible = True Then
             PictureBox17.Visible = False
         Else
@@ -100,7 +100,7 @@ Partial Public Class Frm_Display_MC
         MyLabel.Cursor = System.Windows.Forms.Cursors.Hand
         ' Any language other than SChinese or English falls through to the traditional Chinese
         ' texts.
-        If Language = _Language.SChinese Then
+        If Language = _Language.简体中文 Then
             Select Case MyLabel.Name
                 Case "Label1"
                     url = "分闸"
@@ -120,7 +120,7 @@ Partial Public Class Frm_Display_MC
                     url = "应答"
 
             End Select
-        ElseIf Language = _Language.English Then
+        ElseIf Language = _Language.英文 Then
             Select Case MyLabel.Name
                 Case "Label1"
                     url = "Open"
@@ -206,12 +206,12 @@ Partial Public Class Frm_Display_MC
 
     End Sub
 
-    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         ComCmd.RemoteControl = 41
 
     End Sub
 
-    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
         ' This differs from Button1_Click only in clearing RemoteContorlFlag before assigning the
         ' same code 41.
         RemoteContorlFlag = 0

@@ -27,8 +27,8 @@ Partial Class Frm_DrawPic
         Me.Panel5 = New System.Windows.Forms.Panel()
         Me.PictureBox2 = New System.Windows.Forms.PictureBox()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
-        Me.DargLabel1 = New HPM6_PPU.DargLabel()
-        Me.DragMain1 = New HPM6_PPU.DragMain()
+        Me.DargLabel1 = New Global.HPM6_PPU.DargLabel()
+        Me.DragMain1 = New Global.HPM6_PPU.DragMain()
         Me.Panel7 = New System.Windows.Forms.Panel()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Panel6 = New System.Windows.Forms.Panel()
@@ -234,8 +234,8 @@ Partial Class Frm_DrawPic
     Friend WithEvents Panel6 As System.Windows.Forms.Panel
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents Panel7 As System.Windows.Forms.Panel
-    Friend WithEvents DragMain1 As HPM6_PPU.DragMain
-    Friend WithEvents DargLabel1 As HPM6_PPU.DargLabel
+    Friend WithEvents DragMain1 As Global.HPM6_PPU.DragMain
+    Friend WithEvents DargLabel1 As Global.HPM6_PPU.DargLabel
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
 End Class

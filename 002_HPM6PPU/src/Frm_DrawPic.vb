@@ -349,8 +349,8 @@ Public Class Frm_DrawPic
         End Try
     End Sub
     Public Sub Linguister()
-        If Language = _Language.Chinese Then
-        ElseIf Language = _Language.English Then
+        If Language = _Language.简体中文 Then
+        ElseIf Language = _Language.英文 Then
         End If
     End Sub
 

@@ -26,12 +26,12 @@ Partial Class Frm_DuoJi
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Frm_DuoJi))
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.Panel2 = New System.Windows.Forms.Panel()
-        Me.CustBus6 = New HPM6_PPU.CustBus()
-        Me.CustBus5 = New HPM6_PPU.CustBus()
-        Me.CustBus4 = New HPM6_PPU.CustBus()
-        Me.CustBus3 = New HPM6_PPU.CustBus()
-        Me.CustBus2 = New HPM6_PPU.CustBus()
-        Me.CustBus1 = New HPM6_PPU.CustBus()
+        Me.CustBus6 = New Global.HPM6_PPU.CustBus()
+        Me.CustBus5 = New Global.HPM6_PPU.CustBus()
+        Me.CustBus4 = New Global.HPM6_PPU.CustBus()
+        Me.CustBus3 = New Global.HPM6_PPU.CustBus()
+        Me.CustBus2 = New Global.HPM6_PPU.CustBus()
+        Me.CustBus1 = New Global.HPM6_PPU.CustBus()
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.Panel1.SuspendLayout()
         Me.Panel2.SuspendLayout()
@@ -103,10 +103,10 @@ Partial Class Frm_DuoJi
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
-    Friend WithEvents CustBus6 As HPM6_PPU.CustBus
-    Friend WithEvents CustBus5 As HPM6_PPU.CustBus
-    Friend WithEvents CustBus4 As HPM6_PPU.CustBus
-    Friend WithEvents CustBus3 As HPM6_PPU.CustBus
-    Friend WithEvents CustBus2 As HPM6_PPU.CustBus
-    Friend WithEvents CustBus1 As HPM6_PPU.CustBus
+    Friend WithEvents CustBus6 As Global.HPM6_PPU.CustBus
+    Friend WithEvents CustBus5 As Global.HPM6_PPU.CustBus
+    Friend WithEvents CustBus4 As Global.HPM6_PPU.CustBus
+    Friend WithEvents CustBus3 As Global.HPM6_PPU.CustBus
+    Friend WithEvents CustBus2 As Global.HPM6_PPU.CustBus
+    Friend WithEvents CustBus1 As Global.HPM6_PPU.CustBus
 End Class

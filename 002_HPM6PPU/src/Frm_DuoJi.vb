@@ -1,5 +1,4 @@
 Imports NorleNix.Common
-Imports NorleNix.Common.ComCmd
 Imports NorleNix.SharedFun
 
 ''' <summary>
@@ -33,11 +32,11 @@ Public Class Frm_DuoJi
     Private Sub Frm_DuoJi_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Cleared on closing so the shared flag stops reporting this screen as open. Load sets it
         ' back to True.
-        ReadMonitorDUOJI = False
+        ComCmd.ReadMonitorDUOJI = False
     End Sub
 
     Private Sub Frm_DuoJi_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
-        ReadMonitorDUOJI = True
+        ComCmd.ReadMonitorDUOJI = True
         ' All six panels start hidden. fillContent makes visible only the ones needed for buses
         ' that have members.
         CustBus1.Visible = False
@@ -220,7 +219,7 @@ Public Class Frm_DuoJi
         ' 1 has members.
         CustBus1.setFirstInVis(IIf(BigConfig_2400.ConfigList(97).ModValue = 1, True, False))
 
-        If Language = _Language.ChineseSim Then
+        If Language = _Language.简体中文 Then
             CustBus1.fillContent("母排1", BitUshortN(RealTimeByteData(156), 7), List1)
             CustBus2.fillContent("母排2", BitUshortN(RealTimeByteData(156), 8), List2)
             CustBus3.fillContent("母排3", BitUshortN(RealTimeByteData(156), 9), List3)
@@ -228,7 +227,7 @@ Public Class Frm_DuoJi
             CustBus5.fillContent("母排5", BitUshortN(RealTimeByteData(156), 11), List5)
             CustBus6.fillContent("母排6", BitUshortN(RealTimeByteData(156), 12), List6)
 
-        ElseIf Language = _Language.ChineseTic Then
+        ElseIf Language = _Language.繁体中文 Then
             ' Traditional Chinese uses the same labels as Simplified Chinese.
             CustBus1.fillContent("母排1", BitUshortN(RealTimeByteData(156), 7), List1)
             CustBus2.fillContent("母排2", BitUshortN(RealTimeByteData(156), 8), List2)
@@ -254,7 +253,7 @@ Public Class Frm_DuoJi
     ''' setLastInVis(True).
     ''' </summary>
     Public Sub fillContent()
-        If Language = _Language.ChineseSim Then
+        If Language = _Language.简体中文 Then
             If List1.Count > 0 Then
                 CustBus1.Visible = True
                 CustBus1.setNum(List1.Count)
@@ -337,7 +336,7 @@ Public Class Frm_DuoJi
             Else
                 If BigConfig_2400.ConfigList(97).ModValue = 1 Then CustBus5.setLastInVis(True)
             End If
-        ElseIf Language = _Language.ChineseTic Then
+        ElseIf Language = _Language.繁体中文 Then
             ' Same sequence as the Simplified Chinese branch, with identical labels.
             If List1.Count > 0 Then
                 CustBus1.Visible = True

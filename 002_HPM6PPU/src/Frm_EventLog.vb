@@ -88,9 +88,9 @@ Public Class Frm_EventLog
         End If
         Const gENG_FILTER As String = "File(.txt)|*.txt"
         Dim SaveFileDialog1 As New SaveFileDialog
-        If Common.Language = Common._Language.Chinese Then
+        If Common.Language = Common._Language.简体中文 Then
             SaveFileDialog1.Filter = "文本文件(.txt)|*.txt"
-        ElseIf Common.Language = Common._Language.China Then
+        ElseIf Common.Language = Common._Language.简体中文 Then
             SaveFileDialog1.Filter = "文本文件(.txt)|*.txt"
         Else
             SaveFileDialog1.Filter = gENG_FILTER
@@ -155,7 +155,7 @@ Public Class Frm_EventLog
     ''' Any language other than the two Chinese settings falls back to English.
     ''' </summary>
     Private Sub Linguister()
-        If Common.Language = Common._Language.Chinese Then
+        If Common.Language = Common._Language.简体中文 Then
             GroupBox18.Text = " 事件记录"
             With DataGridView1
                 .Columns(0).HeaderText = "序号"
@@ -167,7 +167,7 @@ Public Class Frm_EventLog
             Button1.Text = "读记录"
             Button3.Text = "清除记录"
             Button2.Text = "导出到文本"
-        ElseIf Common.Language = Common._Language.China Then
+        ElseIf Common.Language = Common._Language.简体中文 Then
             GroupBox18.Text = " 事件記錄"
             With DataGridView1
                 .Columns(0).HeaderText = "序號"

@@ -112,13 +112,13 @@ Public Class Frm_OutputMonitor
     ''' </summary>
     Public Function getString(ByVal index As Integer) As String
         Dim myString As String = ""
-        If Language = _Language.SCH Then
+        If Language = _Language.简体中文 Then
             If index >= 500 Then
                 myString = Output_C(index - 500)
             Else
                 myString = OutputAlarm_C(index)
             End If
-        ElseIf Language = _Language.TCH Then
+        ElseIf Language = _Language.繁体中文 Then
             If index >= 500 Then
                 myString = Output_TW(index - 500)
             Else
@@ -139,7 +139,7 @@ Public Class Frm_OutputMonitor
     ''' replaces the label texts with function names.
     ''' </summary>
     Public Sub Linguister()
-        If Language = _Language.SCH Then
+        If Language = _Language.简体中文 Then
             GroupBox1.Text = "输出口(1-10)"
             GroupBox2.Text = "输出口(11-20)"
             Label1.Text = "输出口1"
@@ -162,7 +162,7 @@ Public Class Frm_OutputMonitor
             Label17.Text = "输出口18"
             Label16.Text = "输出口19"
             Label15.Text = "输出口20"
-        ElseIf Language = _Language.TCH Then
+        ElseIf Language = _Language.繁体中文 Then
             GroupBox1.Text = "輸出口(1-10)"
             GroupBox2.Text = "輸出口(11-20)"
             Label1.Text = "輸出口1"

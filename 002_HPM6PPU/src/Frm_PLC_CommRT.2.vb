@@ -5,7 +5,7 @@ Partial Public Class Frm_PLC_CommRT
     ''' Packs the dialog into PLC_CommRT_Data and closes. Bytes 0-279 hold 20 entries of 14 bytes
     ''' each, and bytes 280-439 hold 40 read IDs of 4 bytes each.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
         ' Entry i starts at i * 14. For example, entry 3 uses bytes 42-55: ID at 42-45, first type
         ' at 46, first operand at 47-50, second type at 51, second operand at 52-55.
         For i As Byte = 0 To 19
@@ -93,13 +93,13 @@ Partial Public Class Frm_PLC_CommRT
         ' the previous contents stay.
         Me.Close()
     End Sub
-    Private Sub Button2_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button2.Click
         Me.Close()
     End Sub
     Private Sub Linguister()
-        If NorleNix.Common.Language = NorleNix.Common._Language.ChineseS Then
+        If NorleNix.Common.Language = NorleNix.Common._Language.简体中文 Then
             Me.Text = "通信量设置"
-        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.ChineseT Then
+        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
             Me.Text = "通信量設置"
         Else
             Me.Text = "Communication"

@@ -32,8 +32,8 @@ Partial Class Frm_Test
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
-        Me.DargLabel1 = New HPM6_PPU.DargLabel()
-        Me.DragMain1 = New HPM6_PPU.DragMain()
+        Me.DargLabel1 = New Global.HPM6_PPU.DargLabel()
+        Me.DragMain1 = New Global.HPM6_PPU.DragMain()
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Button3 = New System.Windows.Forms.Button()
         Me.Timer2 = New System.Windows.Forms.Timer(Me.components)
@@ -195,9 +195,9 @@ Partial Class Frm_Test
     Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents DragMain1 As HPM6_PPU.DragMain
+    Friend WithEvents DragMain1 As Global.HPM6_PPU.DragMain
     Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents DargLabel1 As HPM6_PPU.DargLabel
+    Friend WithEvents DargLabel1 As Global.HPM6_PPU.DargLabel
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents Button3 As System.Windows.Forms.Button
     Friend WithEvents Timer2 As System.Windows.Forms.Timer

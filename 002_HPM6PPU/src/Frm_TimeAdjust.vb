@@ -64,7 +64,7 @@ Partial Public Class Frm_TimeAdjust
     ''' </summary>
     Sub Linguister()
         ' Simplified Chinese captions.
-        If Language = _Language.Chinese Then
+        If Language = _Language.简体中文 Then
             Groupbox2.Text = "日期/时间"
             _Frame2_88.Text = "设置模块日期/时间"
             _Label68_0.Text = "日期"
@@ -140,7 +140,7 @@ Partial Public Class Frm_TimeAdjust
             Button18.Text = "设置"
             Label54.Text = "无功电能"
             Label52.Text = "视在电能"
-        ElseIf Language = _Language.Forsign Then
+        ElseIf Language = _Language.繁体中文 Then
             Groupbox2.Text = "日期/時間"
             _Frame2_88.Text = "設置模塊日期/時間"
             _Label68_0.Text = "日期"

@@ -12,14 +12,14 @@ Public Class Frm_Translate
     Private StandardDir As String
     Private Sub Frm_Translate_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Label1.Text = ""
-        If Common.Language = Common._Language.中文 Then
+        If Common.Language = Common._Language.简体中文 Then
             Me.Text = "写入语言包"
             button1.Text = "语言选择"
             button2.Text = "保存"
             button3.Text = "另存为"
             button4.Text = "写入"
             Column1.HeaderText = "中文"
-        ElseIf Common.Language = Common._Language.繁体 Then
+        ElseIf Common.Language = Common._Language.繁体中文 Then
             Me.Text = "寫入語言包"
             button1.Text = "語言選擇"
             button2.Text = "保存"
@@ -187,9 +187,9 @@ Public Class Frm_Translate
                 filename = openfile.FileName
                 LanguagePath = filename
                 label1.Text = filename
-                If Common.Language = Common._Language.中文 Then
+                If Common.Language = Common._Language.简体中文 Then
                     FillDataGridView(Application.StartupPath & StandardDir & "\Chinese.lang", 1)
-                ElseIf Common.Language = Common._Language.繁体 Then
+                ElseIf Common.Language = Common._Language.繁体中文 Then
                     FillDataGridView(Application.StartupPath & StandardDir & "\TraditionalChinese.lang", 1)
                 Else
                     FillDataGridView(Application.StartupPath & StandardDir & "\English.lang", 1)

@@ -416,7 +416,7 @@ Module Mod_WriteFont
     Private Sub AddStrtoUnicode()
         '将所有的字符串都放到
         For i As Integer = 0 To 169
-            If Common.Language = Common._Language.Chinese Then
+            If Common.Language = Common._Language.简体中文 Then
                 addUnicode(stringFromConfig(BigConfig_20000, CType(i * 15, Short), 15))
             Else
                 addUnicode(stringFromConfig(BigConfig_10000, CType(i * 15, Short), 15))

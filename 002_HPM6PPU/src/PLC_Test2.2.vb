@@ -27,13 +27,13 @@ Partial Public Class PLC_Test2
         Timer1.Enabled = True
 
         ' Any language other than CHS or CHT falls through to English.
-        If (Language = _Language.CHS) Then
+        If (Language = _Language.简体中文) Then
             Me.Text = "调试"
             Label1.Text = "标志"
             Label42.Text = "计数器"
             Label43.Text = "定时器"
             Label144.Text = "变量"
-        ElseIf (Language = _Language.CHT) Then
+        ElseIf (Language = _Language.繁体中文) Then
             Me.Text = "調試"
             Label1.Text = "標誌"
             Label42.Text = "計數器"

@@ -519,7 +519,7 @@ Public Class SinglePic
     End Sub
 
     Sub Linguister()
-        If NorleNix.Common.Language = NorleNix.Common._Language.Chinese_S Then
+        If NorleNix.Common.Language = NorleNix.Common._Language.简体中文 Then
 
             CheckBox1.Text = "技术员"
             CheckBox2.Text = "操作员"
@@ -527,7 +527,7 @@ Public Class SinglePic
             CheckBox3.Text = "环形母排使能"
             Label2.Text = "母排" & vbCrLf & "(拖动添加)"
             Label3.Text = "机组" & vbCrLf & "(拖动添加)"
-        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.Chinese_T Then
+        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
 
             CheckBox1.Text = "技術員"
             CheckBox2.Text = "操作員"
