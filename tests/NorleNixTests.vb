@@ -60,24 +60,29 @@ Public Class NorleNixTests
 
     <Fact>
     Public Sub CloudGrantsUpToTheLevelInItsSettingsFile()
+        ' The program opens the cloud link at its settings' address (127.0.0.1:6000) when the
+        ' Cloud port is chosen, and asks the cloud's permission through PDQX.
         Dim settings As String = Path.GetTempFileName()
         File.WriteAllText(settings, "1" & vbLf)
-        Dim port As Integer = 47000 + Process.GetCurrentProcess().Id Mod 1000
         Dim dir As String = Path.GetDirectoryName(New Uri(GetType(NorleNixTests).Assembly.CodeBase).LocalPath)
-        Dim cloud As Process = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(dir, "Cloud.exe") & """ " & port & " """ & settings & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        Dim client As New ModbusTCP("127.0.0.1", port)
+        Dim cloud As Process = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(dir, "Cloud.exe") & """ 6000 """ & settings & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim savedPort As String = HGM9X00.Define.InitValue(2)
         Try
             Assert.Contains("listening", cloud.StandardOutput.ReadLine())
-            client.Connect()
-            Assert.True(WaitFor(Function() client.Connected))
+            HGM9X00.Define.InitValue(2) = "Cloud"
+            If Common.COM Is Nothing Then Common.COM = New IO.Ports.SerialPort
+            Assert.True(HGM9X00.Common.OpenCom())
+            Assert.Equal(4, CInt(Common.ComStyle))
+            Assert.True(WaitFor(Function() Common.TCPCloudClient.Connected))
             ' _QXLX: 0 read config, 1 write config, 2 control.
-            For Each item In {({0, 1}), ({1, 1}), ({2, 0})}
-                client.WriteAsyncData(New Byte() {254, CByte(item(0))})
-                Assert.True(WaitFor(Function() client.ReadSuccess))
-                Assert.Equal(New Byte() {254, CByte(item(1))}, client.ReadData)
-            Next
+            Assert.True(HGM9X00.Common.PDQX(HGM9X00.Common._QXLX.读配置))
+            Assert.True(HGM9X00.Common.PDQX(HGM9X00.Common._QXLX.写配置))
+            Assert.False(HGM9X00.Common.PDQX(HGM9X00.Common._QXLX.控制))
         Finally
-            client.DisConnect()
+            Common.TCPCloudClient.DisConnect()
+            Common.TCPCloudClient = Nothing
+            HGM9X00.Define.InitValue(2) = savedPort
+            Common.ComStyle = 0
             cloud.Kill()
             cloud.WaitForExit(3000)
             File.Delete(settings)
