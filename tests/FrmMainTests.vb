@@ -316,6 +316,11 @@ Public Class FrmMainTests
         Dim Memory As New Device.Bank()
         Dim Stand = StartDevice(Memory)
         Try
+            ' HPM6's calibration root has no page of its own: the toggle still shows Compare.
+            Tick(frm, "FrmMain_KeyPress", New KeyPressEventArgs(ChrW(10)))
+            Tick(frm, "FrmMain_KeyPress", New KeyPressEventArgs(ChrW(26)))
+            Assert.True(frm.比较ToolStripMenuItem.Available)
+            Assert.Equal("DataAdjust", frm.TreeView1.SelectedNode.Name)
             Tick(frm, "比较ToolStripMenuItem_Click")
             Assert.True(NorleNix.Common.ComCmd.CompareConfig)
             Using Ask As New Answerer(DialogResult.OK)

@@ -128,10 +128,10 @@ Partial Public Class FrmMain
             Define.KeyName = ""
         End If
         If Define.KeyName = "JZ" Then
-            ' More than one child under Nodes(2) means the calibration page is showing, so this
-            ' press hides it. Otherwise it is added at index 1.
-            If TreeView1.Nodes(2).Nodes.Count > 1 Then
-                TreeView1.Nodes(2).Nodes(1).Remove()
+            ' A DataAdjust child under Nodes(2) means the calibration page is showing, so this
+            ' press hides it. Otherwise it is added.
+            If TreeView1.Nodes(2).Nodes.ContainsKey("DataAdjust") Then
+                TreeView1.Nodes(2).Nodes.RemoveByKey("DataAdjust")
                 If TreeView1.Nodes(2).Nodes.Count > 1 Then
                     TreeView1.Nodes(2).Nodes(1).Remove()
                 End If
@@ -147,7 +147,7 @@ Partial Public Class FrmMain
                     TreeView1.Nodes(2).Nodes.Add("DataAdjust", "Data Calibrate")
                 End If
 
-                TreeView1.SelectedNode = TreeView1.Nodes(2).Nodes(1)
+                TreeView1.SelectedNode = TreeView1.Nodes(2).Nodes("DataAdjust")
                 比较ToolStripMenuItem.Visible = True
 
             End If
