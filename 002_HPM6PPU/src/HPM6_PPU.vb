@@ -176,17 +176,8 @@ Public Class HPM6_PPU
 #End Region
 
 #Region "通讯"
-    Private Shared BigCycle As Reflection.MethodInfo
-
-    ''' <summary>One step of WorkMain_HPM6_PPU.Main_BigCycle (found by name while the module waits
-    ''' for Mod_WriteFont and Mod_PLCReadWrite to join the build).</summary>
     Public Overrides Sub Main_Cycle()
-        If BigCycle Is Nothing Then
-            Dim t As Type = FindModule("HPM6_PPU.WorkMain_HPM6_PPU")
-            If t Is Nothing Then Exit Sub
-            BigCycle = t.GetMethod("Main_BigCycle")
-        End If
-        BigCycle.Invoke(Nothing, Nothing)
+        WorkMain_HPM6_PPU.Main_BigCycle()
     End Sub
 
     Public Overrides Function IsConn() As Boolean
@@ -327,8 +318,5 @@ Public Class HPM6_PPU
         Return True
     End Function
 
-    Private Shared Function FindModule(ByVal Name As String) As Type
-        Return GetType(HPM6_PPU).Assembly.GetType(Name, False)
-    End Function
 #End Region
 End Class
