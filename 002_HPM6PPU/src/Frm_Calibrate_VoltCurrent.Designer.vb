@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Frm_Calibrate_VoltCurrent
     Inherits System.Windows.Forms.Form
 
