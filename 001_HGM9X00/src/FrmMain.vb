@@ -417,7 +417,7 @@ Partial Public Class FrmMain
     ''' <summary>
     ''' The address typed in IpAddr1 joins the lists of main and display addresses.
     ''' </summary>
-    Private Sub ComboBoxMain_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBoxMain.Click
+    Private Sub ComboBoxMain_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBoxMain.Click, ComboBoxMain.DropDown
         Dim Ip As String = IpAddr1.IpAddress
         If Not ComboBoxMain.Items.Contains(Ip) Then ComboBoxMain.Items.Add(Ip)
         If Not ComboBoxShow.Items.Contains(Ip) Then ComboBoxShow.Items.Add(Ip)
