@@ -1,0 +1,228 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports HPM6_PPU
+
+''' <summary>
+''' 002 (HPM6-PPU) live pages: remote control, electrical readings, multi-set bus, alarm log, time
+''' setting, system layout and the display's font memory, through the pages' own code and the work
+''' cycle, against the stand-in controller (stubs/Device) on loopback.
+''' </summary>
+Public Class HPM6PPULiveTests
+
+    Private Shared Sub Setup()
+        NorleNix.Common.Language = NorleNix.Common._Language.简体中文
+        NorleNix.Common.ProgressBar = New ToolStripProgressBar()
+        NorleNix.Common.ComCmd = New NorleNix.Common.Cmd
+        NorleNix.Common.BtnCancel = New ToolStripSplitButton()
+        NorleNix.Common.UserQX = -1
+        Dim c As New HPM6_PPU.HPM6_PPU("HPM6-PPU", True)
+        Define_HPM6_PPU.MainBuild = 0
+    End Sub
+
+    ''' <summary>Raises a control's Click as a user's click does.</summary>
+    Private Shared Sub ClickOn(ByVal c As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Steps the work cycle until Done (at most 20 steps).</summary>
+    Private Shared Sub Cycle(ByVal Done As Func(Of Boolean))
+        For i As Integer = 1 To 20
+            WorkMain_HPM6_PPU.Main_BigCycle()
+            If Done() Then Exit Sub
+        Next
+        Assert.True(Done())
+    End Sub
+
+    <Fact>
+    Public Sub RemoteKeyOfTheControlPanelSwitchesTheDeviceCoil()
+        Setup()
+        Dim Memory As New Device.Bank()
+        Dim Stand = HPM6Tests.StartDevice(Memory)
+        Try
+            Using page As New Frm_Display_MC()
+                ' 分闸 (Label1) is command 7: coil 6 on.
+                ClickOn(page.Label1)
+                Assert.Equal(CByte(7), NorleNix.Common.ComCmd.RemoteControl)
+                Define_HPM6_PPU.WorkNum = 2
+                Cycle(Function() NorleNix.Common.ComCmd.RemoteControl = 0)
+                Assert.True(Memory.Coils(6))
+                ' Button2 clears the flag first: command 41 goes out as OFF.
+                Memory.Coils(40) = True
+                ClickOn(page.Button2)
+                Define_HPM6_PPU.WorkNum = 2
+                Cycle(Function() NorleNix.Common.ComCmd.RemoteControl = 0)
+                Assert.False(Memory.Coils(40))
+            End Using
+        Finally
+            HPM6Tests.StopDevice(Stand)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ElectricalPageScalesSignsAndDrawsThePhasors()
+        Setup()
+        NorleNix.Common.MainConn = True
+        ReDim Define_HPM6_PPU.RealTimeData(269)
+        Dim d = Define_HPM6_PPU.RealTimeData
+        d(28) = 4000 : d(29) = 0            ' L1-L2 400.0 V (32-bit, upper word second)
+        d(43) = 5000                        ' 50.00 Hz
+        d(58) = 123                         ' 12.3 A
+        d(74) = &HFFF6 : d(75) = &HFFFF     ' Q1 = -1.0 kvar: capacitive
+        d(40) = &H7FFE                      ' no angle
+        d(41) = 1200                        ' Ub at 120.0 degrees
+        Try
+            Using page As New Frm_DisPlayElect()
+                page.DisValue()
+                Assert.Equal("400.0V", page.Lbl_LL1.Text)
+                Assert.Equal("50.00", page.Lbl_F1.Text)
+                Assert.Equal("12.3", page.Lbl_I1.Text)
+                Assert.Equal("-1.0", page.Lbl_Q1.Text)
+                Assert.Equal("####", page.Lbl_PH1.Text)
+                Assert.Equal("120.0", page.Lbl_PH2.Text)
+                ' The phasor of Ub (slot 2) points down-right from the diagram's centre.
+                page.DrawLine(2, 1200, 100, "Ub")
+                Dim l3 As Microsoft.VisualBasic.PowerPacks.LineShape = GetType(Frm_DisPlayElect).GetProperty("Line3", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(page)
+                Assert.True(l3.X2 > l3.X1)
+                Assert.True(l3.Y2 > l3.Y1)
+                Assert.Equal("Ub", page.Lab3.Text)
+            End Using
+        Finally
+            NorleNix.Common.MainConn = False
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub BusSlotShowsTheUnitsStateBitsAndScaledValues()
+        Setup()
+        Using bus As New CustBus()
+            bus.setNum(2)
+            Dim dg As New DataShow
+            ' Bit 0 breaker closed, bit 1 alarm; 123.4 kW, 50.00 Hz.
+            dg.setData(3, &H3, 1234, 56, 4000, 5000, "1", enumComType.dg, False, False)
+            Dim line As New DataShow
+            ' A bus-tie line (outCtrl) shows its breaker from moutCorO and no readings.
+            line.setData(21, 0, 1, 1, 1, 1, "2", enumComType.hpm, True, True)
+            bus.fillContent("母排1", True, New List(Of DataShow) From {dg, line})
+            Assert.Equal("母排1", bus.Label1.Text)
+            Assert.True(bus.SwitchColse(0).Visible)
+            Assert.False(bus.SwitchOpen(0).Visible)
+            Assert.Equal("有功:123.4kWh", bus.YGLabel(0).Text)
+            Assert.Equal("频率:50.00Hz", bus.FreLabel(0).Text)
+            Assert.Equal("DG ID:3(1)", bus.IDLabel(0).Text)
+            Assert.True(bus.SwitchColse(1).Visible)
+            Assert.Equal("有功:---", bus.YGLabel(1).Text)
+            Assert.Equal("SC ID:1(2)", bus.IDLabel(1).Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AlarmLogListsTheDeviceRecordsAndClearsThem()
+        Setup()
+        Dim Memory As New Device.Bank()
+        Dim a As Integer = CInt(Define_HPM6_PPU.AlarmLogAddr)
+        ' Code 1 on 2024-05-06 07:08:09.
+        Memory.Holding(a) = 1 : Memory.Holding(a + 1) = &H1805 : Memory.Holding(a + 2) = &H607 : Memory.Holding(a + 3) = &H809
+        Dim Stand = HPM6Tests.StartDevice(Memory)
+        Try
+            Using page As New Frm_AlarmLog()
+                page.Show()
+                Assert.True(Common_HPM6_PPU.ReadAlarmlog())
+                Application.DoEvents()
+                Assert.Equal(1, page.DataGridView1.RowCount)
+                Assert.Equal("2024-05-06", page.DataGridView1(4, 0).Value)
+                Assert.Equal("07:08:09", page.DataGridView1(5, 0).Value)
+                Assert.True(Common_HPM6_PPU.ClearEvent())
+                Application.DoEvents()
+                Assert.Equal(CUShort(1), Memory.Holding(Mod_Enum_HPM6_PPU.Addr_Adjust_ClearEvent))
+                Assert.Equal(0, page.DataGridView1.RowCount)
+                page.Close()
+            End Using
+        Finally
+            HPM6Tests.StopDevice(Stand)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SettingTheTimeWritesTheClockRegisters()
+        Setup()
+        Dim Memory As New Device.Bank()
+        Dim Stand = HPM6Tests.StartDevice(Memory)
+        Try
+            Using page As New Frm_TimeAdjust()
+                page.DateTimePicker1.Value = New Date(2025, 3, 4)
+                page.DateTimePicker2.Value = New Date(2025, 3, 4, 5, 6, 7)
+                ClickOn(page.TimeSet_Command)
+                Define_HPM6_PPU.WorkNum = 2
+                Cycle(Function() NorleNix.Common.ComCmd.WriteJZData = 0)
+            End Using
+            Dim r As Integer = Mod_Enum_HPM6_PPU.Addr_Monitor + 134
+            Assert.Equal(New UShort() {25, 3, 4, 2, 5, 6, 7}, Enumerable.Range(r, 7).Select(Function(i) Memory.Holding(i)).ToArray())
+        Finally
+            HPM6Tests.StopDevice(Stand)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub LayoutOfABusWithTwoUnitsIsKeptInTheBlock()
+        Setup()
+        Dim b = Define_HPM6_PPU.BigConfig_2400
+        b.ConfigList(91).IndataValue = 1
+        ' Bus 1: main generator 2 (switch bit 2) and shore connection 1 (coil bit 4 + 1).
+        b.ConfigList(98).IndataValue = &H4
+        b.ConfigList(99).IndataValue = &H20
+        Using page As New Frm_DrawPic()
+            page.Show()
+            Dim dm As DragMain = page.Panel6.Controls(0)
+            Assert.Equal(2, dm.UpList.Count)
+            Assert.Equal(CUShort(2), dm.UpList(1).mType)
+            Assert.Equal(CUShort(1), dm.UpList(1).mID)
+            b.ConfigList(98).IndataValue = 0
+            b.ConfigList(99).IndataValue = 0
+            page.Close()
+        End Using
+        ' Closing keeps the layout: the masks are written back from the tiles.
+        Assert.Equal(CUShort(&H4), b.ConfigList(98).IndataValue)
+        Assert.Equal(CUShort(&H20), b.ConfigList(99).IndataValue)
+        Assert.Equal(CUShort(1), b.ConfigList(91).IndataValue)
+    End Sub
+
+    <Fact>
+    Public Sub FontMemoryHoldsTheTableThenTheGlyphs()
+        Dim glyphs = FontUtil.findFontChar(New List(Of UShort) From {&H4E2D, &H6587})
+        Assert.Equal(2, glyphs.Count)
+        Assert.Equal(32, glyphs(0).Data.Length)
+        ' A CJK glyph has ink.
+        Assert.True(glyphs(0).Data.Any(Function(x) x <> 0))
+        Dim img() As Byte = FontUtil.generate(glyphs, &H8140000UI)
+        Assert.Equal(4 + 2 * 8 + 2 * 32, img.Length)
+        Assert.Equal(2UI, BitConverter.ToUInt32(img, 0))
+        Assert.Equal(CUShort(&H4E2D), BitConverter.ToUInt16(img, 4))
+        Assert.Equal(&H8140000UI + 20UI, BitConverter.ToUInt32(img, 8))
+        Assert.Equal(&H8140000UI + 52UI, BitConverter.ToUInt32(img, 16))
+        Assert.Equal(glyphs(1).Data, img.Skip(52).Take(32).ToArray())
+        Assert.Equal(New Byte() {&H2D, &H4E}, FontUtil.UshortListToBytes(New List(Of UShort) From {&H4E2D}, True))
+        Assert.Equal(New Byte() {&H4E, &H2D}, FontUtil.UshortListToBytes(New List(Of UShort) From {&H4E2D}, False))
+    End Sub
+
+    <Fact>
+    Public Sub LanguageStringsGoToTheDisplayFlashAddressTable()
+        Setup()
+        Dim Memory As New Device.Bank()
+        Dim Stand = HPM6Tests.StartDevice(Memory)
+        Try
+            NorleNix.Common.TCPClientShow = NorleNix.Common.TCPClient
+            Mod_WriteFont.ZiKu_StrList.Clear()
+            Mod_WriteFont.ZiKu_StrList.AddRange({"AB", "C"})
+            Mod_WriteFont.Flag_WriteNewZiKu = False
+            Assert.True(Mod_WriteFont.WriteZiKu())
+            ' Two 4-byte addresses, then "AB\0C\0": the strings start at &H8160008 and &H816000B.
+            Dim f = Function(a As UInteger) Memory.FlashByte(a)
+            Assert.Equal(&H8160008UI, BitConverter.ToUInt32({f(&H8160000UI), f(&H8160001UI), f(&H8160002UI), f(&H8160003UI)}, 0))
+            Assert.Equal(&H816000BUI, BitConverter.ToUInt32({f(&H8160004UI), f(&H8160005UI), f(&H8160006UI), f(&H8160007UI)}, 0))
+            Assert.Equal(New Byte() {65, 66, 0, 67, 0}, Enumerable.Range(8, 5).Select(Function(i) f(&H8160000UI + CUInt(i))).ToArray())
+        Finally
+            NorleNix.Common.TCPClientShow = Nothing
+            HPM6Tests.StopDevice(Stand)
+        End Try
+    End Sub
+End Class
