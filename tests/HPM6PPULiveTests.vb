@@ -59,6 +59,48 @@ Public Class HPM6PPULiveTests
     End Sub
 
     <Fact>
+    Public Sub OutputForceButtonsSwitchTheOutputCoilOnAndOff()
+        Setup()
+        Dim Memory As New Device.Bank()
+        Dim Stand = HPM6Tests.StartDevice(Memory)
+        Try
+            Using page As New Frm_OutputMonitor()
+                ' Output 2: Button4 forces on, Button3 off (command 22, coil 21).
+                ClickOn(page.Button4)
+                Define_HPM6_PPU.WorkNum = 2
+                Cycle(Function() NorleNix.Common.ComCmd.RemoteControl = 0)
+                Assert.True(Memory.Coils(21))
+                ClickOn(page.Button3)
+                Define_HPM6_PPU.WorkNum = 2
+                Cycle(Function() NorleNix.Common.ComCmd.RemoteControl = 0)
+                Assert.False(Memory.Coils(21))
+            End Using
+        Finally
+            HPM6Tests.StopDevice(Stand)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CommRTRowsShowAndKeepTheirData()
+        Setup()
+        Dim d = HPM6_PPU.Mod_PLCReadWrite.PLC_CommRT_Data
+        Array.Clear(d, 0, d.Length)
+        ' Row 2: ID &H18FF1234, Data1 a constant 70000, Data2 measure 5; R11 = &H1ABC.
+        BitConverter.GetBytes(&H18FF1234UI).CopyTo(d, 14)
+        d(18) = 1 : BitConverter.GetBytes(70000UI).CopyTo(d, 19)
+        d(23) = 2 : d(24) = 5
+        BitConverter.GetBytes(&H1ABCUI).CopyTo(d, 280 + 10 * 4)
+        Dim saved() As Byte = CType(d.Clone(), Byte())
+        Using page As New Frm_PLC_CommRT()
+            page.Show()
+            Assert.Equal(CDec(&H18FF1234), page.NumericUpDown2.Value)
+            Array.Clear(d, 0, d.Length)
+            ClickOn(page.Button1)
+        End Using
+        Assert.Equal(saved, d)
+    End Sub
+
+    <Fact>
     Public Sub ElectricalPageScalesSignsAndDrawsThePhasors()
         Setup()
         NorleNix.Common.MainConn = True
