@@ -239,8 +239,8 @@ Namespace Microsoft.VisualBasic.PowerPacks
     End Class
 
     ''' <summary>
-    ''' A transparent control over the whole of its parent that paints its shapes. It keeps itself
-    ''' behind the other controls of its parent, so it hides none of them.
+    ''' A transparent control (placed over its parent by Location and Size) that paints its shapes.
+    ''' It keeps itself behind the other controls of its parent, so it hides none of them.
     ''' </summary>
     Public Class ShapeContainer
         Inherits Control
@@ -253,7 +253,6 @@ Namespace Microsoft.VisualBasic.PowerPacks
                      ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or
                      ControlStyles.ResizeRedraw, True)
             BackColor = Color.Transparent
-            Dock = DockStyle.Fill
         End Sub
 
         Private mHost As Control
