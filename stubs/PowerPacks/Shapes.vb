@@ -13,7 +13,6 @@ Namespace Microsoft.VisualBasic.PowerPacks
 
         Private mVisible As Boolean = True
         Private mBorderWidth As Integer = 1
-        Private mBorderColor As Color = SystemColors.WindowText
         Private mCursor As Cursor = Cursors.Default
 
         Public Property Name As String = ""
@@ -39,15 +38,6 @@ Namespace Microsoft.VisualBasic.PowerPacks
             End Set
         End Property
 
-        Public Property BorderColor As Color
-            Get
-                Return mBorderColor
-            End Get
-            Set(value As Color)
-                If mBorderColor <> value Then mBorderColor = value : Changed()
-            End Set
-        End Property
-
         ''' <summary>The cursor the container shows while the mouse is over this shape.</summary>
         Public Property Cursor As Cursor
             Get
@@ -68,7 +58,7 @@ Namespace Microsoft.VisualBasic.PowerPacks
         Friend MustOverride Function HitTest(p As Point) As Boolean
     End Class
 
-    ''' <summary>A straight line from (X1, Y1) to (X2, Y2), BorderWidth wide, in BorderColor.</summary>
+    ''' <summary>A straight line from (X1, Y1) to (X2, Y2), BorderWidth wide.</summary>
     Public Class LineShape
         Inherits Shape
 
@@ -111,7 +101,7 @@ Namespace Microsoft.VisualBasic.PowerPacks
         End Property
 
         Friend Overrides Sub Draw(g As Graphics)
-            Using pen As New Pen(BorderColor, BorderWidth)
+            Using pen As New Pen(SystemColors.WindowText, BorderWidth)
                 g.DrawLine(pen, mX1, mY1, mX2, mY2)
             End Using
         End Sub
@@ -127,7 +117,7 @@ Namespace Microsoft.VisualBasic.PowerPacks
         End Function
     End Class
 
-    ''' <summary>A shape in a box (Location, Size): outlined in BorderColor, filled with BackColor
+    ''' <summary>A shape in a box (Location, Size): outlined, filled with BackColor
     ''' unless BackColor is Transparent.</summary>
     Public MustInherit Class SimpleShape
         Inherits Shape
@@ -179,7 +169,7 @@ Namespace Microsoft.VisualBasic.PowerPacks
                         g.FillPath(brush, path)
                     End Using
                 End If
-                Using pen As New Pen(BorderColor, BorderWidth)
+                Using pen As New Pen(SystemColors.WindowText, BorderWidth)
                     g.DrawPath(pen, path)
                 End Using
             End Using
