@@ -13,6 +13,7 @@ Public Class HPM6PPUTests
     Private Shared Function NewController() As HPM6_PPU.HPM6_PPU
         NorleNix.Common.Language = NorleNix.Common._Language.简体中文
         NorleNix.Common.ProgressBar = New ToolStripProgressBar()
+        NorleNix.Common.ProgressBarFont = New ToolStripProgressBar()
         NorleNix.Common.BtnCancel = New ToolStripSplitButton()
         NorleNix.Common.UserQX = -1
         Return New HPM6_PPU.HPM6_PPU("HPM6-PPU", True)
@@ -200,6 +201,74 @@ Public Class HPM6PPUTests
         NorleNix.Common.MainConn = True
         Assert.False(Common_HPM6_PPU.ReadWriteData(1, 3, 1150, 1))
         Assert.False(NorleNix.Common.MainConn)
+    End Sub
+
+    ''' <summary>Runs the work cycle until Done, closing the cycle's message boxes and answering its dialogs with OK.</summary>
+    Private Shared Sub Cycle(ByVal c As HPM6_PPU.HPM6_PPU, ByVal Done As Func(Of Boolean))
+        Dim closer As New System.Windows.Forms.Timer With {.Interval = 100}
+        AddHandler closer.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                        If f.Modal Then f.DialogResult = DialogResult.OK
+                                    Next
+                                End Sub
+        closer.Start()
+        Try
+            Dim Deadline As Date = Now.AddSeconds(30)
+            While Not Done() AndAlso Now < Deadline
+                c.Main_Cycle()
+                Application.DoEvents()
+            End While
+        Finally
+            closer.Stop()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub WorkCycleReadsWritesAndComparesTheConfigurationWithTheDevice()
+        Dim c As HPM6_PPU.HPM6_PPU = NewController()
+        Dim Memory As New Device.Bank()
+        Dim Stand As New Device.Links(Memory, False)
+        Dim Client As NorleNix.ModbusTCP = Nothing
+        Try
+            Memory.Holding(1151) = 690
+            Memory.Holding(1352) = 800
+            Client = New NorleNix.ModbusTCP("127.0.0.1", CUShort(Stand.ListenTcp(0)))
+            Client.Connect()
+            Dim Deadline As Date = Now.AddSeconds(3)
+            While Not Client.Connected AndAlso Now < Deadline
+                Thread.Sleep(10)
+            End While
+            NorleNix.Common.TCPClient = Client
+            NorleNix.Common.MainConn = True
+            ' Read configuration (the toolbar sets RConfig): every block takes the device's words.
+            NorleNix.Common.ComCmd.RConfig = True
+            Cycle(c, Function() Not NorleNix.Common.ComCmd.RConfig)
+            Assert.Equal(CUShort(690), Define_HPM6_PPU.BigConfig_1150.ConfigList(1).IndataValue)
+            Assert.Equal(CUShort(800), Define_HPM6_PPU.BigConfig_1350.ConfigList(2).IndataValue)
+            ' Write configuration: after the confirmation the changed words reach the device.
+            Define_HPM6_PPU.BigConfig_1150.ConfigList(1).IndataValue = 400
+            Define_HPM6_PPU.BigConfig_2200.ConfigList(1).IndataValue = 7
+            NorleNix.Common.ComCmd.WConfig = True
+            Cycle(c, Function() Not NorleNix.Common.ComCmd.WConfig)
+            Assert.Equal(CUShort(400), Memory.Holding(1151))
+            Assert.Equal(CUShort(7), Memory.Holding(2201))
+            ' Compare lists the word changed on the device since.
+            Memory.Holding(1352) = 900
+            NorleNix.Common.ComCmd.CompareConfig = True
+            Cycle(c, Function() Not NorleNix.Common.ComCmd.CompareConfig)
+            Assert.Equal(1, NorleNix.Common.AddrValue.Count)
+            Assert.Equal(1352, NorleNix.Common.AddrValue(0))
+            Assert.Equal(900, NorleNix.Common.CtrlValue(0))
+        Finally
+            For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                If TypeOf f Is Dialog1 Then f.Close()
+            Next
+            NorleNix.Common.ComCmd = New NorleNix.Common.Cmd
+            NorleNix.Common.MainConn = False
+            NorleNix.Common.TCPClient = Nothing
+            If Client IsNot Nothing Then Client.DisConnect()
+            Stand.Stop()
+        End Try
     End Sub
 
     <Fact>

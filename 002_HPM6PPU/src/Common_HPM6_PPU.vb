@@ -152,8 +152,8 @@ Friend Module Common_HPM6_PPU
     ''' <summary>
     ''' One Modbus transfer with the controller. Functions 3/4 read DataLeng registers into InData
     ''' (at most 120 a frame over TCP, 93 on the serial port), 5 writes coil StartAddr with value
-    ''' DataLeng, 6 writes register StartAddr with value DataLeng; 9 and 10 carry a 32-bit address
-    ''' and ByteDatas. PStart/PEnd, when set, move the progress bar across the transfer.
+    ''' DataLeng, 6 writes register StartAddr with value DataLeng; 9 (a flash command DataLeng) and
+    ''' 10 (DataLeng bytes of ByteDatas) carry a 32-bit address. PStart/PEnd, when set, move the progress bar across the transfer.
     ''' </summary>
     Public Function ReadWriteData(ByVal Addr As Byte, ByVal FunNum As Byte, ByVal StartAddr As ULong, ByVal DataLeng As UInt16,
                                   Optional ByVal ByteDatas() As Byte = Nothing, Optional ByVal PStart As Integer = -1, Optional ByVal PEnd As Integer = -1) As Boolean
@@ -193,6 +193,19 @@ Friend Module Common_HPM6_PPU
                     End If
                 End While
                 Return True
+            ElseIf FunNum = 10 Then
+                ' The bytes go out in blocks of at most 52, each at its own flash address.
+                If ByteDatas Is Nothing Then Return True
+                total = Math.Min(total, ByteDatas.Length)
+                While done < total
+                    Dim part() As Byte = ByteDatas.Skip(done).Take(Math.Min(52, total - done)).ToArray()
+                    If Not OneFrame(Client, Addr, FunNum, StartAddr + CULng(done), CUShort(part.Length), part, Nothing) Then Return False
+                    done += part.Length
+                    If PStart >= 0 AndAlso PEnd > PStart AndAlso NorleNix.Common.ProgressBar IsNot Nothing Then
+                        NorleNix.Common.ProgressBar.Value = PStart + (PEnd - PStart) * done \ Math.Max(total, 1)
+                    End If
+                End While
+                Return True
             Else
                 Dim reply() As Byte = Nothing
                 If Not OneFrame(Client, Addr, FunNum, StartAddr, DataLeng, ByteDatas, reply) Then Return False
@@ -213,10 +226,14 @@ Friend Module Common_HPM6_PPU
     ''' <summary>The request of functions 9 and 10 as an RTU frame (with room for the CRC), as ModbusTCP sends it.</summary>
     Private Function LongFrame(ByVal Addr As Byte, ByVal FunNum As Byte, ByVal StartAddr As ULong, ByVal DataLeng As UInt16, ByVal ByteDatas() As Byte) As Byte()
         Dim l As New List(Of Byte) From {Addr, FunNum, CByte((StartAddr >> 24) And &HFF), CByte((StartAddr >> 16) And &HFF),
-                                         CByte((StartAddr >> 8) And &HFF), CByte(StartAddr And &HFF), CByte(DataLeng >> 8), CByte(DataLeng And &HFF)}
-        If FunNum = 10 AndAlso ByteDatas IsNot Nothing Then
-            l.Add(CByte(Math.Min(ByteDatas.Length, 255)))
+                                         CByte((StartAddr >> 8) And &HFF), CByte(StartAddr And &HFF)}
+        If FunNum = 10 Then
+            ' The byte count follows the address (ModbusTCP expects a reply of count + 13 bytes).
+            l.Add(CByte(ByteDatas.Length))
             l.AddRange(ByteDatas)
+        Else
+            l.Add(CByte(DataLeng >> 8))
+            l.Add(CByte(DataLeng And &HFF))
         End If
         l.Add(0) : l.Add(0)
         Return l.ToArray()

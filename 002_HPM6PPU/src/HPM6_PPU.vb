@@ -171,6 +171,10 @@ Public Class HPM6_PPU
         End If
         Page.WindowState = FormWindowState.Maximized
         NorleNix.Common.fr = Page
+        ' A page closed by its own close box is no longer the one the work cycle refreshes.
+        AddHandler Page.FormClosed, Sub()
+                                        If NorleNix.Common.fr Is Page Then NorleNix.Common.fr = New Form
+                                    End Sub
         Page.Show()
     End Sub
 #End Region
