@@ -272,6 +272,32 @@ Public Class HPM6PPUTests
     End Sub
 
     <Fact>
+    Public Sub BlockReadsAndWritesOverTheUsbLink()
+        NewController()
+        Dim Memory As New Device.Bank()
+        Dim Stand As New Device.Links(Memory, False)
+        Dim port As Integer = USB_HID_4000N.Port
+        Dim block As BigConfig = Define_HPM6_PPU.BigConfig_1150
+        Try
+            For i As Integer = 0 To block.ConfigList.Count - 1
+                Memory.Holding(block.Addr + i) = CUShort(2000 + i)
+            Next
+            USB_HID_4000N.Port = Stand.ListenUsb(0)
+            NorleNix.Common.ComStyle = 2
+            ' RTU frames over USB: a 131-word read and a single-register write.
+            Assert.True(Common_HPM6_PPU.ReadConfig(block, 10, False))
+            Assert.Equal(CUShort(2130), block.ConfigList(130).IndataValue)
+            block.ConfigList(3).IndataValue = 33
+            Assert.True(Common_HPM6_PPU.WriteConfig(block, 0, 1, -1, False))
+            Assert.Equal(CUShort(33), Memory.Holding(block.Addr + 3))
+        Finally
+            NorleNix.Common.ComStyle = 0
+            USB_HID_4000N.Port = port
+            Stand.Stop()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub PowerPageBoxesEnableTheirPanelsAndValuesShowKilowatts()
         NewController()
         Define_HPM6_PPU.BigConfig_1350.ConfigList(2).IndataValue = 500

@@ -2,7 +2,7 @@ Imports System.Text
 Imports System.IO.Ports
 ''' <summary>
 ''' Shared helpers of the HPM6-PPU pages: language tables, rights bits, enable bits, the Modbus link
-''' (TCP through NorleNix.Common.TCPClient, or RTU on NorleNix.Common.COM) and the log reads.
+''' (TCP through NorleNix.Common.TCPClient, RTU over USB or on NorleNix.Common.COM) and the log reads.
 ''' </summary>
 Friend Module Common_HPM6_PPU
 
@@ -243,7 +243,9 @@ Friend Module Common_HPM6_PPU
     Private Function OneFrame(ByVal Client As NorleNix.ModbusTCP, ByVal Addr As Byte, ByVal FunNum As Byte, ByVal StartAddr As ULong, ByVal DataLeng As UInt16,
                               ByVal ByteDatas() As Byte, ByRef Reply() As Byte) As Boolean
         For attempt As Integer = 1 To 3
-            If Client IsNot Nothing Then
+            If NorleNix.Common.ComStyle = 2 Then
+                If RtuFrame(True, Addr, FunNum, StartAddr, DataLeng, ByteDatas, Reply) Then Return True
+            ElseIf Client IsNot Nothing Then
                 If Not Client.Connected Then Return False
                 Dim frame() As Byte = If(FunNum = 9 Or FunNum = 10, LongFrame(Addr, FunNum, StartAddr, DataLeng, ByteDatas), Nothing)
                 Client.WriteAsyncData(StartAddr, DataLeng, FunNum, frame)
@@ -257,7 +259,7 @@ Friend Module Common_HPM6_PPU
                     Return True
                 End If
             ElseIf NorleNix.Common.COM IsNot Nothing AndAlso NorleNix.Common.COM.IsOpen Then
-                If SerialFrame(Addr, FunNum, StartAddr, DataLeng, ByteDatas, Reply) Then Return True
+                If RtuFrame(False, Addr, FunNum, StartAddr, DataLeng, ByteDatas, Reply) Then Return True
             Else
                 Return False
             End If
@@ -266,9 +268,12 @@ Friend Module Common_HPM6_PPU
         Return False
     End Function
 
-    ''' <summary>Modbus RTU on the serial port: request with CRC, reply checked by its CRC.</summary>
-    Private Function SerialFrame(ByVal Addr As Byte, ByVal FunNum As Byte, ByVal StartAddr As ULong, ByVal DataLeng As UInt16,
-                                 ByVal ByteDatas() As Byte, ByRef Reply() As Byte) As Boolean
+    ''' <summary>
+    ''' Modbus RTU on the USB link (one frame a report, USB_HID_4000N) or on the serial port: request
+    ''' with CRC, reply checked by its CRC.
+    ''' </summary>
+    Private Function RtuFrame(ByVal Usb As Boolean, ByVal Addr As Byte, ByVal FunNum As Byte, ByVal StartAddr As ULong, ByVal DataLeng As UInt16,
+                              ByVal ByteDatas() As Byte, ByRef Reply() As Byte) As Boolean
         Dim tx() As Byte
         If FunNum = 9 Or FunNum = 10 Then
             tx = LongFrame(Addr, FunNum, StartAddr, DataLeng, ByteDatas)
@@ -276,31 +281,35 @@ Friend Module Common_HPM6_PPU
             tx = New Byte() {Addr, FunNum, CByte((StartAddr >> 8) And &HFF), CByte(StartAddr And &HFF), CByte(DataLeng >> 8), CByte(DataLeng And &HFF), 0, 0}
         End If
         Crc(tx, tx.Length - 2)
-        Dim port As SerialPort = NorleNix.Common.COM
-        port.DiscardInBuffer()
-        port.Write(tx, 0, tx.Length)
-        Dim expect As Integer
-        Select Case FunNum
-            Case 3, 4 : expect = DataLeng * 2 + 5
-            Case 9 : expect = DataLeng + 5
-            Case Else : expect = 8
-        End Select
+        ' A read answers with its registers, every other function with 6 bytes of its request.
+        Dim expect As Integer = If(FunNum = 3 Or FunNum = 4, DataLeng * 2 + 5, 8)
         Dim rx(expect - 1) As Byte
-        Dim got As Integer = 0
         Dim sw As Stopwatch = Stopwatch.StartNew()
-        While got < expect AndAlso sw.ElapsedMilliseconds < 1000
-            If port.BytesToRead > 0 Then
-                got += port.Read(rx, got, Math.Min(port.BytesToRead, expect - got))
-            Else
+        If Usb Then
+            If USB_HID_4000N.WriteReport(tx) = 0 Then Return False
+            While Not USB_HID_4000N.ReadReport(rx)
+                If sw.ElapsedMilliseconds > 1000 Then Return False
                 Application.DoEvents()
-                Threading.Thread.Sleep(1)
-            End If
-        End While
-        If got < expect Then Return False
+            End While
+        Else
+            Dim port As SerialPort = NorleNix.Common.COM
+            port.DiscardInBuffer()
+            port.Write(tx, 0, tx.Length)
+            Dim got As Integer = 0
+            While got < expect AndAlso sw.ElapsedMilliseconds < 1000
+                If port.BytesToRead > 0 Then
+                    got += port.Read(rx, got, Math.Min(port.BytesToRead, expect - got))
+                Else
+                    Application.DoEvents()
+                    Threading.Thread.Sleep(1)
+                End If
+            End While
+            If got < expect Then Return False
+        End If
         Dim chk() As Byte = CType(rx.Clone(), Byte())
         Crc(chk, expect - 2)
         If chk(expect - 2) <> rx(expect - 2) OrElse chk(expect - 1) <> rx(expect - 1) Then Return False
-        Dim start As Integer = If(FunNum = 3 Or FunNum = 4 Or FunNum = 9, 3, 4)
+        Dim start As Integer = If(FunNum = 3 Or FunNum = 4, 3, 4)
         Reply = New Byte(expect - 2 - start - 1) {}
         Array.Copy(rx, start, Reply, 0, Reply.Length)
         Return True
