@@ -273,7 +273,7 @@ Public Class HPM6PPUTests
 
     <Fact>
     Public Sub BlockReadsAndWritesOverTheUsbLink()
-        NewController()
+        Dim c As HPM6_PPU.HPM6_PPU = NewController()
         Dim Memory As New Device.Bank()
         Dim Stand As New Device.Links(Memory, False)
         Dim port As Integer = USB_HID_4000N.Port
@@ -284,13 +284,24 @@ Public Class HPM6PPUTests
             Next
             USB_HID_4000N.Port = Stand.ListenUsb(0)
             NorleNix.Common.ComStyle = 2
+            ' The cycle finds the controller on the USB link before it talks to it.
+            NorleNix.Common.MainConn = False
+            NorleNix.Common.UsbConn = 0
+            c.Main_Cycle()
+            Assert.Equal(1US, NorleNix.Common.UsbConn)
+            Assert.True(c.IsConn())
             ' RTU frames over USB: a 131-word read and a single-register write.
             Assert.True(Common_HPM6_PPU.ReadConfig(block, 10, False))
             Assert.Equal(CUShort(2130), block.ConfigList(130).IndataValue)
             block.ConfigList(3).IndataValue = 33
             Assert.True(Common_HPM6_PPU.WriteConfig(block, 0, 1, -1, False))
             Assert.Equal(CUShort(33), Memory.Holding(block.Addr + 3))
+            ' A link that stops answering counts as lost.
+            Stand.Stop()
+            Assert.False(Common_HPM6_PPU.ReadConfig(block, 10, False))
+            Assert.Equal(0US, NorleNix.Common.UsbConn)
         Finally
+            NorleNix.Common.UsbConn = 0
             NorleNix.Common.ComStyle = 0
             USB_HID_4000N.Port = port
             Stand.Stop()

@@ -159,7 +159,10 @@ Friend Module Common_HPM6_PPU
                                   Optional ByVal ByteDatas() As Byte = Nothing, Optional ByVal PStart As Integer = -1, Optional ByVal PEnd As Integer = -1) As Boolean
         Dim ok As Boolean = Transfer(NorleNix.Common.TCPClient, Addr, FunNum, StartAddr, DataLeng, ByteDatas, PStart, PEnd)
         NorleNix.Common.ComData_Err = Not ok
-        If Not ok Then NorleNix.Common.MainConn = False
+        If Not ok Then
+            NorleNix.Common.MainConn = False
+            If NorleNix.Common.ComStyle = 2 Then NorleNix.Common.UsbConn = 0
+        End If
         Return ok
     End Function
 

@@ -180,7 +180,22 @@ Public Class HPM6_PPU
 #End Region
 
 #Region "通讯"
+    ''' <summary>
+    ''' One step of the work cycle. While no link is up, the link chosen is tried first: the TCP
+    ''' client's connection, or an answer over USB (UsbConn 1) or the serial port, since the cycle
+    ''' talks to the controller only once MainConn or UsbConn says so.
+    ''' </summary>
     Public Overrides Sub Main_Cycle()
+        If Not NorleNix.Common.MainConn AndAlso NorleNix.Common.UsbConn = 0 AndAlso Not NorleNix.Common.Com_Hold Then
+            Select Case NorleNix.Common.ComStyle
+                Case 3
+                    NorleNix.Common.MainConn = NorleNix.Common.TCPClient IsNot Nothing AndAlso NorleNix.Common.TCPClient.Connected
+                Case 1, 2
+                    If Common_HPM6_PPU.ReadWriteData(NorleNix.Common.ModAddr, 3, Addr_MainBuildAdd, 1) Then
+                        If NorleNix.Common.ComStyle = 2 Then NorleNix.Common.UsbConn = 1 Else NorleNix.Common.MainConn = True
+                    End If
+            End Select
+        End If
         WorkMain_HPM6_PPU.Main_BigCycle()
     End Sub
 
