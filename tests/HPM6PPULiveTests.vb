@@ -253,9 +253,18 @@ Public Class HPM6PPULiveTests
         Dim Stand = HPM6Tests.StartDevice(Memory)
         Try
             NorleNix.Common.TCPClientShow = NorleNix.Common.TCPClient
-            Mod_WriteFont.ZiKu_StrList.Clear()
-            Mod_WriteFont.ZiKu_StrList.AddRange({"AB", "C"})
-            Mod_WriteFont.Flag_WriteNewZiKu = False
+            NorleNix.Common.ShowConn = True
+            ' The edited translation column goes to the display: one string a row.
+            Using page As New Frm_Translate()
+                page.DataGridView1.RowCount = 2
+                page.DataGridView1.Item(2, 0).Value = "AB"
+                page.DataGridView1.Item(2, 1).Value = "C"
+                ClickOn(page.button4)
+            End Using
+            Assert.True(NorleNix.Common.ComCmd.WriteLangString)
+            Assert.Equal({"AB", "C"}, Mod_WriteFont.ZiKu_StrList.ToArray())
+            Assert.False(Mod_WriteFont.Flag_WriteNewZiKu)
+            ' The work cycle's language step.
             Assert.True(Mod_WriteFont.WriteZiKu())
             ' Two 4-byte addresses, then "AB\0C\0": the strings start at &H8160008 and &H816000B.
             Dim f = Function(a As UInteger) Memory.FlashByte(a)
@@ -264,6 +273,7 @@ Public Class HPM6PPULiveTests
             Assert.Equal(New Byte() {65, 66, 0, 67, 0}, Enumerable.Range(8, 5).Select(Function(i) f(&H8160000UI + CUInt(i))).ToArray())
         Finally
             NorleNix.Common.TCPClientShow = Nothing
+            NorleNix.Common.ShowConn = False
             HPM6Tests.StopDevice(Stand)
         End Try
     End Sub
