@@ -205,6 +205,31 @@ Public Class HPM6PPULiveTests
     End Sub
 
     <Fact>
+    Public Sub CalibrationFactorFromTheTargetAndTheReadingGoesToTheDevice()
+        Setup()
+        Dim Memory As New Device.Bank()
+        Dim Stand = HPM6Tests.StartDevice(Memory)
+        Try
+            ReDim Define_HPM6_PPU.RealTimeData(269)
+            Define_HPM6_PPU.RealTimeData(6) = 3800      ' the reading: 380.0 V
+            Define_HPM6_PPU.JZSJData(3) = 10000         ' the factor now in use
+            Using page As New Frm_Calibrate_VoltCurrent()
+                ' (Building the page checks its range radio button, which queues the range write first.)
+                NorleNix.Common.ComCmd.WriteJZData = 0
+                ' Target 400.0 V: 400 * 10 * 10000 / 3800 = 10526.
+                page.NumericUpDown1.Value = 400
+                ClickOn(page.Button1)
+                Assert.Equal(CULng(Mod_Enum_HPM6_PPU.Addr_Config_Adjust + 3), CULng(NorleNix.Common.ComCmd.WriteJZData))
+                Define_HPM6_PPU.WorkNum = 2
+                Cycle(Function() NorleNix.Common.ComCmd.WriteJZData = 0)
+            End Using
+            Assert.Equal(CUShort(10526), Memory.Holding(Mod_Enum_HPM6_PPU.Addr_Config_Adjust + 3))
+        Finally
+            HPM6Tests.StopDevice(Stand)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub LayoutOfABusWithTwoUnitsIsKeptInTheBlock()
         Setup()
         Dim b = Define_HPM6_PPU.BigConfig_2400
