@@ -109,6 +109,8 @@ Public Class HPM6Tests
     Friend Shared Function StartDevice(ByVal Memory As Device.Bank) As Device.Links
         Dim Stand As New Device.Links(Memory, False)
         Dim Port = Stand.ListenTcp(0)
+        NorleNix.Common.ComStyle = 3
+        NorleNix.Common.USB_Com = False
         NorleNix.Common.TCPClient = New NorleNix.ModbusTCP("127.0.0.1", CUShort(Port))
         NorleNix.Common.TCPClient.Connect()
         Dim Deadline As Date = Now.AddSeconds(3)
