@@ -9,7 +9,7 @@ Imports HPM6_PPU
 ''' </summary>
 Public Class HPM6PPULiveTests
 
-    Private Shared Sub Setup()
+    Private Shared Function Setup() As HPM6_PPU.HPM6_PPU
         NorleNix.Common.Language = NorleNix.Common._Language.简体中文
         NorleNix.Common.ProgressBar = New ToolStripProgressBar()
         NorleNix.Common.ComCmd = New NorleNix.Common.Cmd
@@ -17,7 +17,8 @@ Public Class HPM6PPULiveTests
         NorleNix.Common.UserQX = -1
         Dim c As New HPM6_PPU.HPM6_PPU("HPM6-PPU", True)
         Define_HPM6_PPU.MainBuild = 0
-    End Sub
+        Return c
+    End Function
 
     ''' <summary>Raises a control's Click as a user's click does.</summary>
     Private Shared Sub ClickOn(ByVal c As Control)
@@ -231,7 +232,7 @@ Public Class HPM6PPULiveTests
 
     <Fact>
     Public Sub LayoutOfABusWithTwoUnitsIsKeptInTheBlock()
-        Setup()
+        Dim c As HPM6_PPU.HPM6_PPU = Setup()
         Dim b = Define_HPM6_PPU.BigConfig_2400
         b.ConfigList(91).IndataValue = 1
         ' Bus 1: main generator 2 (switch bit 2) and shore connection 1 (coil bit 4 + 1).
@@ -251,6 +252,19 @@ Public Class HPM6PPULiveTests
         Assert.Equal(CUShort(&H4), b.ConfigList(98).IndataValue)
         Assert.Equal(CUShort(&H20), b.ConfigList(99).IndataValue)
         Assert.Equal(CUShort(1), b.ConfigList(91).IndataValue)
+        ' ... and the configuration file keeps it.
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "layout_" & Guid.NewGuid().ToString("N") & ".xml")
+        Try
+            Assert.True(c.SaveFile(file))
+            b = Define_HPM6_PPU.BigConfig_2400
+            b.ConfigList(98).IndataValue = 0 : b.ConfigList(99).IndataValue = 0
+            Assert.True(c.LoadFile(file))
+            b = Define_HPM6_PPU.BigConfig_2400
+            Assert.Equal(CUShort(&H4), b.ConfigList(98).IndataValue)
+            Assert.Equal(CUShort(&H20), b.ConfigList(99).IndataValue)
+        Finally
+            IO.File.Delete(file)
+        End Try
     End Sub
 
     <Fact>
