@@ -215,8 +215,8 @@ Public Class HPM6PPULiveTests
             Define_HPM6_PPU.RealTimeData(6) = 3800      ' the reading: 380.0 V
             Define_HPM6_PPU.JZSJData(3) = 10000         ' the factor now in use
             Using page As New Frm_Calibrate_VoltCurrent()
-                ' (Building the page checks its range radio button, which queues the range write first.)
-                NorleNix.Common.ComCmd.WriteJZData = 0
+                ' Building the page (its range radio button checked) queues no write.
+                Assert.Equal(0UL, CULng(NorleNix.Common.ComCmd.WriteJZData))
                 ' Target 400.0 V: 400 * 10 * 10000 / 3800 = 10526.
                 page.NumericUpDown1.Value = 400
                 ClickOn(page.Button1)

@@ -12,7 +12,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
     ''' While isLoad is True the range handlers return at once, so radio buttons set from code send
     ''' no range command.
     ''' </summary>
-    Dim isLoad As Boolean
+    Dim isLoad As Boolean = True
     ''' <summary>
     ''' Calibrates the first output channel. It uses gain slots 40 and 48 and offset slot 44. The
     ''' two buttons below use the same slots shifted by one (41/49/45, then 42/50/46).
