@@ -91,7 +91,7 @@ Partial Public Class Frm_Display_MC
         End If
     End Sub
 
-    Private Sub Multicontrols_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label2.MouseEnter, Label1.MouseEnter, Label7.MouseEnter, Label6.MouseEnter, Label5.MouseEnter, Label4.MouseEnter, Label3.MouseEnter
+    Private Sub Multicontrols_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label2.MouseEnter, Label1.MouseEnter, Label7.MouseEnter, Label6.MouseEnter, Label5.MouseEnter, Label4.MouseEnter, Label3.MouseEnter, Label19.MouseEnter
 
         ' If the label name matches no case, url stays empty and the tooltip gets empty text.
         Dim url As String = ""
@@ -167,7 +167,7 @@ Partial Public Class Frm_Display_MC
         ToolTip1.SetToolTip(MyLabel, url)
     End Sub
 
-    Private Sub Multicontrols_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label2.MouseLeave, Label1.MouseLeave, Label7.MouseLeave, Label6.MouseLeave, Label5.MouseLeave, Label4.MouseLeave, Label3.MouseLeave
+    Private Sub Multicontrols_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label2.MouseLeave, Label1.MouseLeave, Label7.MouseLeave, Label6.MouseLeave, Label5.MouseLeave, Label4.MouseLeave, Label3.MouseLeave, Label19.MouseLeave
         Dim MyLabel As Label
         MyLabel = CType(sender, Label)
         MyLabel.Cursor = System.Windows.Forms.Cursors.Hand
@@ -175,7 +175,7 @@ Partial Public Class Frm_Display_MC
         ToolTip1.Hide(MyLabel)
     End Sub
 
-    Private Sub Multicontrols_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label2.Click, Label1.Click, Label7.Click, Label6.Click, Label5.Click, Label4.Click, Label3.Click
+    Private Sub Multicontrols_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label2.Click, Label1.Click, Label7.Click, Label6.Click, Label5.Click, Label4.Click, Label3.Click, Label19.Click
         Dim MyLabel As Label
         MyLabel = CType(sender, Label)
         MyLabel.Cursor = System.Windows.Forms.Cursors.Hand
