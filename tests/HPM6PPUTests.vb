@@ -153,6 +153,7 @@ Public Class HPM6PPUTests
         Assert.Equal("", Common_HPM6_PPU.GetLanString(99, ParaSet_HPM6_PPU.ActionAlarm_C, ParaSet_HPM6_PPU.ActionAlarm_TW, ParaSet_HPM6_PPU.ActionAlarm_E))
         ' Every stored code of the initial configuration has an entry (high byte 6 = alarm range 6).
         Assert.True(ParaSet_HPM6_PPU.ActionAlarmRange_C.Length > Define_HPM6_PPU.BigConfig_1150.ConfigList(104).IndataValue >> 8)
+        Assert.True(ParaSet_HPM6_PPU.Output_E.Length > Define_HPM6_PPU.BigConfig_1950.ConfigList(17).IndataValue - 500)
     End Sub
 
     <Fact>

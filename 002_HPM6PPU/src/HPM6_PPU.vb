@@ -141,6 +141,9 @@ Public Class HPM6_PPU
         Dim p As PageDef = Pages(e.Node.Name)
         Dim t As Type = FindType(p.TypeName)
         If t Is Nothing Then Exit Sub
+        ' The page shown closes first, while the page numbers are still its own (its closing
+        ' writes back to the blocks they select).
+        ClosePage()
         If p.TypeName = "Frm_Sensor" Then
             SensorNum = p.Num
         Else
@@ -158,14 +161,18 @@ Public Class HPM6_PPU
         Return Nothing
     End Function
 
+    Private Shared Sub ClosePage()
+        If NorleNix.Common.fr IsNot Nothing AndAlso Not NorleNix.Common.fr.IsDisposed AndAlso NorleNix.Common.fr.Visible Then
+            NorleNix.Common.fr.Close()
+        End If
+    End Sub
+
     ''' <summary>
     ''' Closes the page shown (its FormClosing keeps its values), then shows Page in the main
     ''' window and makes it NorleNix.Common.fr, which the work cycle refreshes.
     ''' </summary>
     Public Shared Sub ShowPage(ByVal Page As Form)
-        If NorleNix.Common.fr IsNot Nothing AndAlso Not NorleNix.Common.fr.IsDisposed AndAlso NorleNix.Common.fr.Visible Then
-            NorleNix.Common.fr.Close()
-        End If
+        ClosePage()
         If NorleNix.Common.Frm_MDI IsNot Nothing AndAlso NorleNix.Common.Frm_MDI.IsMdiContainer Then
             Page.MdiParent = NorleNix.Common.Frm_MDI
         End If

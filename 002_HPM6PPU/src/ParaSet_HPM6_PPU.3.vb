@@ -2,7 +2,7 @@ Partial Module ParaSet_HPM6_PPU
     ''' <summary>
     ''' Fills the option tables of the pages (called by the HPM6_PPU constructor). Entry n of a
     ''' table is the text of stored code n of the field it shows: the action modes of _Action, the
-    ''' alarms of AlarmEnum (output sources below 500), the status bits of JianKong0/JianKong1
+    ''' alarms of AlarmEnum (output sources below 500), the status bits of JianKong0 to JianKong3
     ''' (output sources from 500, input functions from 2, then the key functions of Fun_05), the
     ''' messages of info_Text.
     ''' </summary>
@@ -174,12 +174,18 @@ Partial Module ParaSet_HPM6_PPU
         {"公共报警", "公共跳闸停机报警", "公共跳闸报警", "公共安全跳闸停机", "公共安全跳闸", "公共闭锁报警", "公共警告报警", "公共指示报警", "公共自锁报警", "公共跳闸停机自锁报警", _
          "公共跳闸自锁报警", "公共安全跳闸停机自锁报警", "公共安全跳闸自锁报警", "公共闭锁自锁报警", "公共警告自锁报警", "公共指示自锁报警", "开机禁止输入", "越控模式", "轻载模式", _
          "固定功率模式", "安全模式", "主发无效输入", "岸电供电输入", "输入口调速控制", "输入口调压控制", "等待机组就绪", "保留6", "保留7", "面板按键禁止", "系统在自动模式", _
-         "系统在半自动模式", "系统在手动模式"}
+         "系统在半自动模式", "系统在手动模式", "监控字2位0", "监控字2位1", "监控字2位2", "监控字2位3", "监控字2位4", "监控字2位5", "监控字2位6", "监控字2位7", _
+         "监控字2位8", "监控字2位9", "监控字2位10", "监控字2位11", "监控字2位12", "监控字2位13", "监控字2位14", "监控字2位15", "监控字3位0", "监控字3位1", _
+         "监控字3位2", "监控字3位3", "监控字3位4", "监控字3位5", "监控字3位6", "监控字3位7", "监控字3位8", "监控字3位9", "监控字3位10", "监控字3位11", _
+         "监控字3位12", "监控字3位13", "监控字3位14", "监控字3位15"}
         Output_TW = New String() _
         {"公共報警", "公共跳閘停機報警", "公共跳閘報警", "公共安全跳閘停機", "公共安全跳閘", "公共閉鎖報警", "公共警告報警", "公共指示報警", "公共自鎖報警", "公共跳閘停機自鎖報警", _
          "公共跳閘自鎖報警", "公共安全跳閘停機自鎖報警", "公共安全跳閘自鎖報警", "公共閉鎖自鎖報警", "公共警告自鎖報警", "公共指示自鎖報警", "開機禁止輸入", "越控模式", "輕載模式", _
          "固定功率模式", "安全模式", "主發無效輸入", "岸電供電輸入", "輸入口調速控制", "輸入口調壓控制", "等待機組就緒", "保留6", "保留7", "面板按鍵禁止", "系統在自動模式", _
-         "系統在半自動模式", "系統在手動模式"}
+         "系統在半自動模式", "系統在手動模式", "監控字2位0", "監控字2位1", "監控字2位2", "監控字2位3", "監控字2位4", "監控字2位5", "監控字2位6", "監控字2位7", _
+         "監控字2位8", "監控字2位9", "監控字2位10", "監控字2位11", "監控字2位12", "監控字2位13", "監控字2位14", "監控字2位15", "監控字3位0", "監控字3位1", _
+         "監控字3位2", "監控字3位3", "監控字3位4", "監控字3位5", "監控字3位6", "監控字3位7", "監控字3位8", "監控字3位9", "監控字3位10", "監控字3位11", _
+         "監控字3位12", "監控字3位13", "監控字3位14", "監控字3位15"}
         Output_E = New String() _
         {"Common Alarm", "Common Trip and Stop", "Common Trip", "Common Safety Trip and Stop", "Common Safety Trip", _
          "Common Block", "Common Warning", "Common Indication", "Common Latched Alarm", "Common Latched Trip and Stop", _
@@ -187,7 +193,15 @@ Partial Module ParaSet_HPM6_PPU
          "Common Latched Block", "Common Latched Warning", "Common Latched Indication", "Start Inhibit", _
          "Override Mode", "Light Load Mode", "Fixed Power Mode", "Safety Mode", "Main Gen Invalid", "Shore Supply", _
          "Speed Control by Input", "Voltage Control by Input", "Wait for Set Ready", "Reserved 6", "Reserved 7", _
-         "Panel Lock", "System in Auto", "System in Semi-auto", "System in Manual"}
+         "Panel Lock", "System in Auto", "System in Semi-auto", "System in Manual", "Status word 2 bit 0", _
+         "Status word 2 bit 1", "Status word 2 bit 2", "Status word 2 bit 3", "Status word 2 bit 4", _
+         "Status word 2 bit 5", "Status word 2 bit 6", "Status word 2 bit 7", "Status word 2 bit 8", _
+         "Status word 2 bit 9", "Status word 2 bit 10", "Status word 2 bit 11", "Status word 2 bit 12", _
+         "Status word 2 bit 13", "Status word 2 bit 14", "Status word 2 bit 15", "Status word 3 bit 0", _
+         "Status word 3 bit 1", "Status word 3 bit 2", "Status word 3 bit 3", "Status word 3 bit 4", _
+         "Status word 3 bit 5", "Status word 3 bit 6", "Status word 3 bit 7", "Status word 3 bit 8", _
+         "Status word 3 bit 9", "Status word 3 bit 10", "Status word 3 bit 11", "Status word 3 bit 12", _
+         "Status word 3 bit 13", "Status word 3 bit 14", "Status word 3 bit 15"}
         OutputAlarm_C = New String() _
         {"紧急停机报警", "超速报警", "欠速报警", "速度信号丢失", "发电过频", "发电欠频", "发电过压", "发电欠压", "起动失败报警", "发电过流", "电流不平衡", "接地故障", _
          "逆功率报警", "过功率报警", "失磁故障", "ECU通信失败", "ECU报警", "温度高输入报警", "油压低输入报警", "MSC_ID错误", "电压总线错误", "发电相序错误", _
