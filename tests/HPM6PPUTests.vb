@@ -67,21 +67,14 @@ Public Class HPM6PPUTests
             Define_HPM6_PPU.BigConfig_1150.ConfigList(1).IndataValue = 4161
             Define_HPM6_PPU.BigConfig_1350.ConfigList(36).IndataValue = 1234
             Define_HPM6_PPU.BigConfig_20000.ConfigList(2549).IndataValue = 65535
-            Mod_PLCReadWrite.PLC_Count = 2
-            Mod_PLCReadWrite.PLC_Logic_Data(1, 15) = 77
-            Mod_PLCReadWrite.PLC_Timer_Data(3) = 9
             Assert.True(c.SaveFile(file))
             ' A new controller starts from the initial values, then the file brings the edits back.
             Dim c2 As HPM6_PPU.HPM6_PPU = NewController()
             Assert.NotEqual(CUShort(4161), Define_HPM6_PPU.BigConfig_1150.ConfigList(1).IndataValue)
-            Assert.Equal(0, Mod_PLCReadWrite.PLC_Count)
             Assert.True(c2.LoadFile(file))
             Assert.Equal(CUShort(4161), Define_HPM6_PPU.BigConfig_1150.ConfigList(1).IndataValue)
             Assert.Equal(CUShort(1234), Define_HPM6_PPU.BigConfig_1350.ConfigList(36).IndataValue)
             Assert.Equal(CUShort(65535), Define_HPM6_PPU.BigConfig_20000.ConfigList(2549).IndataValue)
-            Assert.Equal(2, Mod_PLCReadWrite.PLC_Count)
-            Assert.Equal(CByte(77), Mod_PLCReadWrite.PLC_Logic_Data(1, 15))
-            Assert.Equal(CByte(9), Mod_PLCReadWrite.PLC_Timer_Data(3))
             ' FrmMain picks the model by //ConName; another model's file is refused.
             System.IO.File.WriteAllText(file, System.IO.File.ReadAllText(file).Replace("<ConName>HPM6-PPU<", "<ConName>HPM6<"))
             Assert.False(c2.LoadFile(file))
@@ -269,6 +262,75 @@ Public Class HPM6PPUTests
             NorleNix.Common.TCPClient = Nothing
             If Client IsNot Nothing Then Client.DisConnect()
             Stand.Stop()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The PLC of 003's editor is the controller's: a rung in the editor's page is in the file, is
+    ''' drawn again by the editor after LoadFile in a new controller, is what Write configuration
+    ''' sends to the device, and comes back with Read configuration.
+    ''' </summary>
+    <Fact>
+    Public Sub EditorsPLCIsSavedOpenedWrittenAndReadBack()
+        Dim c As HPM6_PPU.HPM6_PPU = NewController()
+        Dim file As String = Path.Combine(Path.GetTempPath(), "hpm6ppu_" & Guid.NewGuid().ToString("N") & ".hgm")
+        ' A label "L1" and a rung (flag 3, then an output) ending in the page's end row, as the
+        ' editor keeps a page.
+        Dim Page(3, 15) As Byte
+        Page(0, 0) = 1 : Page(0, 3) = 1 : Page(0, 5) = AscW("L"c) : Page(0, 7) = AscW("1"c)
+        Page(0, 9) = 32 : Page(0, 11) = 32 : Page(0, 13) = 32 : Page(0, 15) = 32
+        Page(1, 0) = 2 : Page(1, 2) = 1 : Page(1, 5) = 3
+        Page(2, 0) = 3 : Page(2, 2) = 1 : Page(2, 3) = 8 : Page(2, 5) = 7
+        Page(3, 0) = 4 : Page(3, 2) = 1 : Page(3, 3) = 9
+        HPM6.PLC_Page_LogicData_List.Add(Page)
+        HPM6.Mod_PLCReadWrite.PLC_Timer_Data(3) = 9
+        Dim Memory As New Device.Bank()
+        Dim Stand As New Device.Links(Memory, False)
+        Dim Client As NorleNix.ModbusTCP = Nothing
+        Try
+            Assert.True(c.SaveFile(file))
+            Dim Rows() As Byte = Page.Cast(Of Byte)().ToArray()
+            Dim c2 As HPM6_PPU.HPM6_PPU = NewController()
+            Assert.Equal(0, HPM6.PLC_Page_LogicData_List.Count)
+            Assert.True(c2.LoadFile(file))
+            Assert.Equal(Rows, HPM6.PLC_Page_LogicData_List(0).Cast(Of Byte)().ToArray())
+            Assert.Equal(CByte(9), HPM6.Mod_PLCReadWrite.PLC_Timer_Data(3))
+            Dim tv As New TreeView()
+            c2.LoadTree(tv)
+            c2.TreeViewEvents(New TreeViewEventArgs(tv.Nodes.Find("PLC", True)(0)))
+            Dim Editor As HPM6.Frm_PLC = Assert.IsType(Of HPM6.Frm_PLC)(NorleNix.Common.fr)
+            Assert.Equal(2, Editor.FLPMain.Controls.Count)
+            Editor.Close()
+            ' Write configuration: the count, the timers at +2 and the rows at &H81803C0.
+            Client = New NorleNix.ModbusTCP("127.0.0.1", CUShort(Stand.ListenTcp(0)))
+            Client.Connect()
+            Dim Deadline As Date = Now.AddSeconds(3)
+            While Not Client.Connected AndAlso Now < Deadline
+                Thread.Sleep(10)
+            End While
+            NorleNix.Common.TCPClient = Client
+            NorleNix.Common.MainConn = True
+            NorleNix.Common.ComCmd.WConfig = True
+            Cycle(c2, Function() Not NorleNix.Common.ComCmd.WConfig)
+            Assert.Equal(CByte(4), Memory.FlashByte(Device.Bank.PLC_Flash))
+            Assert.Equal(CByte(9), Memory.FlashByte(Device.Bank.PLC_Flash + 2UI + 3UI))
+            Assert.Equal(Rows, Enumerable.Range(0, Rows.Length).Select(Function(i) Memory.FlashByte(&H81803C0UI + CUInt(i))).ToArray())
+            ' Read configuration brings the same rung back into the editor's page.
+            Dim c3 As HPM6_PPU.HPM6_PPU = NewController()
+            NorleNix.Common.ComCmd.RConfig = True
+            Cycle(c3, Function() Not NorleNix.Common.ComCmd.RConfig)
+            Assert.Equal(Rows, HPM6.PLC_Page_LogicData_List(0).Cast(Of Byte)().ToArray())
+            Assert.Equal(CByte(9), HPM6.Mod_PLCReadWrite.PLC_Timer_Data(3))
+        Finally
+            For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                If TypeOf f Is Dialog1 OrElse TypeOf f Is HPM6.Frm_PLC Then f.Close()
+            Next
+            NorleNix.Common.ComCmd = New NorleNix.Common.Cmd
+            NorleNix.Common.MainConn = False
+            NorleNix.Common.TCPClient = Nothing
+            If Client IsNot Nothing Then Client.DisConnect()
+            Stand.Stop()
+            System.IO.File.Delete(file)
         End Try
     End Sub
 

@@ -149,7 +149,8 @@ Public Class HPM6_PPU
         Else
             DIN16Num = p.Num
         End If
-        ShowPage(CType(Activator.CreateInstance(t), Form))
+        ' The PLC editor is 003's default instance, the one DrawLadder draws the rungs into.
+        ShowPage(If(t Is GetType(Global.HPM6.Frm_PLC), Global.HPM6.Frm_PLC.DefaultInstance, CType(Activator.CreateInstance(t), Form)))
     End Sub
 
     Private Shared Function FindType(ByVal Name As String) As Type
@@ -292,55 +293,17 @@ Public Class HPM6_PPU
         End Try
     End Function
 
-    ''' <summary>The PLC buffers of Mod_PLCReadWrite, as //Timer, //Counter, //Fun and //PLC/Amount, //PLC/Data.</summary>
+    ''' <summary>
+    ''' The PLC of the editor (003's Frm_PLC and its buffers), in the form the HPM6 file keeps it:
+    ''' Mod_PLC_Page writes it and reads it back.
+    ''' </summary>
     Private Shared Sub SavePLCTo(ByVal xd As XmlDocument, ByVal root As XmlElement)
-        Dim put = Sub(name As String, data As IEnumerable)
-                      Dim el As XmlElement = xd.CreateElement(name)
-                      For Each v In data
-                          CType(el.AppendChild(xd.CreateElement("V")), XmlElement).SetAttribute("Value", CStr(v))
-                      Next
-                      root.AppendChild(el)
-                  End Sub
-        put("Timer", PLC_Timer_Data)
-        put("Counter", PLC_Counter_Data)
-        put("Fun", PLC_Function_Data)
-        Dim p As XmlElement = xd.CreateElement("PLC")
-        root.AppendChild(p)
-        CType(p.AppendChild(xd.CreateElement("Amount")), XmlElement).SetAttribute("Value", CStr(PLC_Count))
-        Dim d As XmlElement = xd.CreateElement("Data")
-        p.AppendChild(d)
-        For r As Integer = 0 To Math.Min(PLC_Count, PLC_Logic_Data.GetLength(0)) - 1
-            For c As Integer = 0 To 15
-                CType(d.AppendChild(xd.CreateElement("V")), XmlElement).SetAttribute("Value", CStr(PLC_Logic_Data(r, c)))
-            Next
-        Next
+        Mod_PLC_Page.SavePLCConfig(xd, root)
     End Sub
 
     Private Shared Function LoadPLCFrom(ByVal xd As XmlDocument) As Boolean
-        Dim take = Sub(path As String, arr() As Byte)
-                       Dim node As XmlNode = xd.SelectSingleNode(path)
-                       If node Is Nothing Then Exit Sub
-                       Dim i As Integer = 0
-                       For Each c As XmlNode In node.ChildNodes
-                           If i >= arr.Length Then Exit For
-                           arr(i) = CByte(Val(c.Attributes("Value").Value))
-                           i += 1
-                       Next
-                   End Sub
-        take("//Timer", PLC_Timer_Data)
-        take("//Counter", PLC_Counter_Data)
-        take("//Fun", PLC_Function_Data)
-        Dim amount As XmlNode = xd.SelectSingleNode("//PLC/Amount")
-        PLC_Count = Math.Min(If(amount Is Nothing, 0, CInt(Val(amount.Attributes("Value").Value))), PLC_Logic_Data.GetLength(0))
-        Dim data As XmlNode = xd.SelectSingleNode("//PLC/Data")
-        If data IsNot Nothing Then
-            Dim k As Integer = 0
-            For Each c As XmlNode In data.ChildNodes
-                If k >= PLC_Count * 16 Then Exit For
-                PLC_Logic_Data(k \ 16, k Mod 16) = CByte(Val(c.Attributes("Value").Value))
-                k += 1
-            Next
-        End If
+        Global.HPM6.Mod_PLCReadWrite.InitPLC()
+        Mod_PLC_Page.LoadPLCConfig(xd)
         Return True
     End Function
 

@@ -28,13 +28,9 @@ Module Mod_PLCReadWrite
 
     Public Const PLC_Addr_ReadDataV11 As UInt16 = 20000
 
-    Public PLC_Count As Integer
-
     '控制软件数据
-    Public PLC_Logic_Data(799, 15) As Byte
-    Public PLC_Timer_Data(99) As Byte
-    Public PLC_Counter_Data(39) As Byte
-    Public PLC_Function_Data(239) As Byte
+    ' PLC_Count, the logic rows and the timer, counter and assignment data are the PLC editor's
+    ' (003's Mod_PLCReadWrite and Mod_PLC_Page), so the PLC edited is the one saved and written.
     Public PLC_CycleTimer_Data(79) As Byte
     Public PLC_CommRT_Data(439) As Byte
     Public PLC_CustomDis_Data(1679) As Byte
@@ -58,15 +54,13 @@ Module Mod_PLCReadWrite
     Private tempPLCData() As Byte
 
     ''' <summary>
-    ''' ReDim without Preserve reallocates each buffer filled with zeros. PLC_Logic_Data and the
-    ''' debug arrays are not reset, and with PLC_Count at 0 no logic rows are written.
+    ''' Empties the editor's PLC (003's InitPLC, page names, no program opened); ReDim without
+    ''' Preserve reallocates the other buffers filled with zeros. The debug arrays are not reset.
     ''' </summary>
     Public Sub InitPLC()
-        PLC_Count = 0
-
-        ReDim PLC_Timer_Data(99)
-        ReDim PLC_Counter_Data(39)
-        ReDim PLC_Function_Data(239)
+        Global.HPM6.Mod_PLCReadWrite.InitPLC()
+        Clear_PLC_Page_TabName_List()
+        OpenNewPlcFlag = False
         ReDim PLC_CycleTimer_Data(79)
         ReDim PLC_CommRT_Data(439)
         ReDim PLC_CustomDis_Data(1679)
@@ -99,20 +93,21 @@ Module Mod_PLCReadWrite
 
             DelayTime(250)
 
+            CalePLCCount()  ' the rows of the editor's pages
             Dim tempBytes() As Byte = New Byte(1) {0, 0}    'PLC Condition Count
             ' The count goes low byte first. With the 800-block ceiling the high byte is 0 to 3,
             ' and a count above 65535 would overflow CByte.
             tempBytes(0) = CByte(PLC_Count And &HFF)
             tempBytes(1) = CByte(PLC_Count >> 8)
 
-            ' The image is the 2-byte count, then 100 timer, 40 counter and 240 assignment bytes,
-            ' which matches the +2, +&H66 and +&H8E offsets of the address constants. The upper
+            ' The image is the 2-byte count, then the first 100 timer, 40 counter and 240 assignment
+            ' bytes of the editor's buffers, which matches the +2, +&H66 and +&H8E offsets of the address constants. The upper
             ' bound is inclusive, so the array holds 383 bytes and the last one stays zero.
-            Dim tempPLC_Data(2 + PLC_Timer_Data.Length + PLC_Counter_Data.Length + PLC_Function_Data.Length) As Byte    '计数器 + 计时器 + 赋值
+            Dim tempPLC_Data(2 + 100 + 40 + 240) As Byte    '计数器 + 计时器 + 赋值
             Array.Copy(tempBytes, 0, tempPLC_Data, 0, tempBytes.Length)
-            Array.Copy(PLC_Timer_Data, 0, tempPLC_Data, tempBytes.Length, PLC_Timer_Data.Length)
-            Array.Copy(PLC_Counter_Data, 0, tempPLC_Data, tempBytes.Length + PLC_Timer_Data.Length, PLC_Counter_Data.Length)
-            Array.Copy(PLC_Function_Data, 0, tempPLC_Data, tempBytes.Length + PLC_Timer_Data.Length + PLC_Counter_Data.Length, PLC_Function_Data.Length)
+            Array.Copy(PLC_Timer_Data, 0, tempPLC_Data, tempBytes.Length, 100)
+            Array.Copy(PLC_Counter_Data, 0, tempPLC_Data, tempBytes.Length + 100, 40)
+            Array.Copy(PLC_Function_Data, 0, tempPLC_Data, tempBytes.Length + 100 + 40, 240)
 
             '扩大到32的倍数
             Dim WriteData((tempPLC_Data.Length + 32 - (tempPLC_Data.Length Mod 32)) - 1) As Byte
@@ -129,9 +124,8 @@ Module Mod_PLCReadWrite
             End If
 
             If PLC_Count > 0 Then   '包含逻辑
-                ' Only the first PLC_Count rows are flattened, row by row, and rows past them are
-                ' not sent. PLC_Count is passed as a Short.
-                Dim PLC_Logic_Data_Temp() As Byte = TwoToOneArray(PLC_Logic_Data, PLC_Count)
+                ' The rows of every page, each page ending in its split row, then the end row.
+                Dim PLC_Logic_Data_Temp() As Byte = GetSavePLCLogicData()
                 ' The logic blocks are padded the same way: 3 blocks are 48 bytes and become 64,
                 ' and 2 blocks are 32 bytes and also become 64.
                 Dim WriteData_Logic((PLC_Logic_Data_Temp.Length + 32 - (PLC_Logic_Data_Temp.Length Mod 32)) - 1) As Byte
@@ -174,8 +168,8 @@ Module Mod_PLCReadWrite
             Return False
         End If
 
-        ' The first register holds the block count. The 800 ceiling checked next matches the 800
-        ' rows of PLC_Logic_Data, and that early return leaves WorkNum unchanged.
+        ' The first register holds the block count. The 800 ceiling checked next is the
+        ' controller's, and that early return leaves WorkNum unchanged.
         PLC_Count = InData(0)
 
         '最大支持800组逻辑
@@ -220,8 +214,8 @@ Module Mod_PLCReadWrite
             PLC_Function_Data(i - 140) = tempPLCData(i)
         Next
 
-        ' With no logic blocks the read ends here and PLC_Logic_Data keeps whatever rows it held
-        ' before, so users of it must stop at PLC_Count.
+        ' With no logic blocks the read ends here and the editor's pages keep whatever rows they
+        ' held before.
         If PLC_Count = 0 Then  '未设置逻辑
             Return True
         End If
@@ -240,13 +234,9 @@ Module Mod_PLCReadWrite
             tempPLCData(i * 2 + 1) = InData(i) >> 8
         Next
 
-        ' PLC_Count * 16 registers were requested, but only 16 bytes per block are copied,
-        ' PLC_Count * 16 bytes in all.
-        For i = 0 To PLC_Count - 1
-            For j As UInt16 = 0 To 15
-                PLC_Logic_Data(i, j) = tempPLCData(i * 16 + j)
-            Next
-        Next
+        ' PLC_Count * 16 registers were requested, but only 16 bytes per block are used: the
+        ' editor's pages, split at each page's split row.
+        SetPLC_Page_DataList(tempPLCData)
 
         Return True
     End Function

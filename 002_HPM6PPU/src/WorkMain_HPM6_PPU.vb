@@ -692,9 +692,9 @@ Friend Module WorkMain_HPM6_PPU
                         If WriteConfig(BigConfig_9500, 97, 1, 244, False) = False Then Exit Sub
                         If WriteConfig(Bigconfig_2900, 98, 1, 244, False) = False Then Exit Sub
                     End If
-                    ' The PLC program is written only when WritePLC is set, and only after every
-                    ' main-board block.
-                    If NorleNix.Common.ComCmd.WritePLC Then
+                    ' The PLC program is written, after every main-board block, when WritePLC is
+                    ' set or the editor opened or edited a program (OpenNewPlcFlag), as for HPM6.
+                    If NorleNix.Common.ComCmd.WritePLC Or OpenNewPlcFlag Then
                         If WritePLCData() = False Then
                             WorkNum = 0
                             NorleNix.Common.ComCmd.WConfig = False

@@ -1,5 +1,5 @@
 Imports System.Xml
-Module Mod_PLC_Page
+Public Module Mod_PLC_Page
     Public Const PLC_Page_SplitPage_Flag As Byte = &HC8
     Public PLC_Page_LogicData_List As New List(Of Byte(,))
     Public PLC_Page_Current_PageNum As Integer = 0
@@ -75,6 +75,29 @@ Module Mod_PLC_Page
         End If
         Exit Sub
 
+    End Sub
+    ''' <summary>
+    ''' Writes the PLC under root as LoadPLCConfig reads it: //Timer, //Counter and //Fun with one
+    ''' Value a byte, //PLC/Amount (the row count), //PLC/Data (the rows of every page) and
+    ''' //PLC/TabName (the page names).
+    ''' </summary>
+    Public Sub SavePLCConfig(ByVal xd As XmlDocument, ByVal root As XmlElement)
+        Dim put = Sub(parent As XmlElement, name As String, data As IEnumerable)
+                      Dim el As XmlElement = xd.CreateElement(name)
+                      For Each b In data
+                          CType(el.AppendChild(xd.CreateElement("V")), XmlElement).SetAttribute("Value", CStr(b))
+                      Next
+                      parent.AppendChild(el)
+                  End Sub
+        put(root, "Timer", PLC_Timer_Data)
+        put(root, "Counter", PLC_Counter_Data)
+        put(root, "Fun", PLC_Function_Data)
+        Dim rows() As Byte = GetSavePLCLogicData()
+        Dim p As XmlElement = xd.CreateElement("PLC")
+        root.AppendChild(p)
+        CType(p.AppendChild(xd.CreateElement("Amount")), XmlElement).SetAttribute("Value", CStr(If(rows Is Nothing, 0, PLC_Count)))
+        put(p, "Data", If(rows, New Byte() {}))
+        put(p, "TabName", PLC_Page_TabName_List)
     End Sub
     Public Sub LoadPLCConfig(xmlDoc As XmlDocument)
         Dim node As XmlNode
