@@ -167,6 +167,7 @@ Public Class HPM6PPUTests
                 Thread.Sleep(10)
             End While
             NorleNix.Common.TCPClient = Client
+            NorleNix.Common.ComStyle = 3
             NorleNix.Common.MainConn = True
             ' Read configuration: the block takes the device's words (130 words: two frames).
             Assert.True(Common_HPM6_PPU.ReadConfig(block, 10, False))
@@ -233,6 +234,7 @@ Public Class HPM6PPUTests
                 Thread.Sleep(10)
             End While
             NorleNix.Common.TCPClient = Client
+            NorleNix.Common.ComStyle = 3
             NorleNix.Common.MainConn = True
             ' Read configuration (the toolbar sets RConfig): every block takes the device's words.
             NorleNix.Common.ComCmd.RConfig = True
@@ -309,6 +311,7 @@ Public Class HPM6PPUTests
                 Thread.Sleep(10)
             End While
             NorleNix.Common.TCPClient = Client
+            NorleNix.Common.ComStyle = 3
             NorleNix.Common.MainConn = True
             NorleNix.Common.ComCmd.WConfig = True
             Cycle(c2, Function() Not NorleNix.Common.ComCmd.WConfig)

@@ -229,22 +229,7 @@ Public Class HPM6
     ''' Value) and //PLC/TabName (the page names).
     ''' </summary>
     Private Shared Sub SavePLCTo(ByVal xd As XmlDocument, ByVal root As XmlElement)
-        Dim put = Sub(parent As XmlElement, name As String, data As IEnumerable)
-                      Dim el As XmlElement = xd.CreateElement(name)
-                      For Each b In data
-                          CType(el.AppendChild(xd.CreateElement("V")), XmlElement).SetAttribute("Value", CStr(b))
-                      Next
-                      parent.AppendChild(el)
-                  End Sub
-        put(root, "Timer", PLC_Timer_Data)
-        put(root, "Counter", PLC_Counter_Data)
-        put(root, "Fun", PLC_Function_Data)
-        Dim rows() As Byte = Mod_PLC_Page.GetSavePLCLogicData()
-        Dim p As XmlElement = xd.CreateElement("PLC")
-        root.AppendChild(p)
-        CType(p.AppendChild(xd.CreateElement("Amount")), XmlElement).SetAttribute("Value", CStr(If(rows Is Nothing, 0, PLC_Count)))
-        put(p, "Data", If(rows, New Byte() {}))
-        put(p, "TabName", PLC_Page_TabName_List)
+        Mod_PLC_Page.SavePLCConfig(xd, root)
     End Sub
 
     Private Shared Sub LoadPLCFrom(ByVal xd As XmlDocument)
