@@ -212,6 +212,11 @@ Partial Public Class Frm_LoadSize
         End If
     End Sub
 
+    Private Sub Frm_LoadSize_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Call ComboBox1_SelectedIndexChanged(sender, e)
+        Start_chuli = True
+    End Sub
+
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
 
         TrackBar2.Minimum = 0
