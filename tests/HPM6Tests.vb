@@ -139,6 +139,22 @@ Public Class HPM6Tests
         Assert.True(Done())
     End Sub
 
+    ''' <summary>A timer that confirms FrmCompareDialog and closes message boxes and Dialog1 as they show.</summary>
+    Private Shared Function AnswerDialogs() As System.Windows.Forms.Timer
+        Dim Closer As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler Closer.Tick, Sub()
+                                    For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+                                        If TypeOf f Is HPM6.FrmCompareDialog Then
+                                            f.DialogResult = DialogResult.OK
+                                        ElseIf f.GetType().Name.Contains("MessageBox") OrElse TypeOf f Is HPM6.Dialog1 Then
+                                            f.Close()
+                                        End If
+                                    Next
+                                End Sub
+        Closer.Start()
+        Return Closer
+    End Function
+
     ''' <summary>
     ''' Read configuration shows the device's values on the protection page; Write (confirmed in
     ''' FrmCompareDialog) sends the page's edit and every word where the PC and the device differ;
@@ -152,17 +168,7 @@ Public Class HPM6Tests
         Memory.Holding(173) = 7
         Memory.Holding(1151) = 4150
         Dim Stand = StartDevice(Memory)
-        Dim Closer As New System.Windows.Forms.Timer With {.Interval = 50}
-        AddHandler Closer.Tick, Sub()
-                                    For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-                                        If TypeOf f Is HPM6.FrmCompareDialog Then
-                                            f.DialogResult = DialogResult.OK
-                                        ElseIf f.GetType().Name.Contains("MessageBox") OrElse TypeOf f Is HPM6.Dialog1 Then
-                                            f.Close()
-                                        End If
-                                    Next
-                                End Sub
-        Closer.Start()
+        Dim Closer = AnswerDialogs()
         Dim Page = OpenProtectionPage(Contr)
         Try
             NorleNix.Common.ComCmd.RConfig = True
@@ -258,6 +264,43 @@ Public Class HPM6Tests
         Finally
             StopDevice(Stand)
         End Try
-        Assert.Equal(New Byte() {9, 10, 8, 24, 0, 64, 3, 1, 2, 3, 0, 0}, HPM6.Common_HPM6.LongFrame(9, 10, &H8180040UL, 3, New Byte() {1, 2, 3}))
+        Assert.Equal(New Byte() {9, 10, 8, 24, 0, 64, 3, 1, 2, 3, 0, 0}, HPM6.Mod_Frame.LongFrame(9, 10, &H8180040UL, 3, New Byte() {1, 2, 3}))
+    End Sub
+
+    ''' <summary>
+    ''' Port USB: the cycle finds the controller on the USB stand-in (UsbConn 1, the main link), then
+    ''' reads the configuration and writes a changed word in RTU frames over it.
+    ''' </summary>
+    <Fact>
+    Public Sub ReadAndWriteConfigurationOverUsb()
+        Dim Contr = NewController()
+        Dim Memory As New Device.Bank()
+        Memory.Holding(173) = 7
+        Memory.Holding(1151) = 4150
+        Dim Stand As New Device.Links(Memory, False)
+        Dim Port As Integer = USB_HID_4000N.Port
+        Dim Closer = AnswerDialogs()
+        Try
+            USB_HID_4000N.Port = Stand.ListenUsb(0)
+            NorleNix.Common.ComStyle = 2
+            NorleNix.Common.TCPClient = Nothing
+            NorleNix.Common.UsbConn = 0
+            Contr.Main_Cycle()
+            Assert.Equal(1US, NorleNix.Common.UsbConn)
+            Assert.True(Contr.IsConn())
+            NorleNix.Common.ComCmd.RConfig = True
+            Cycle(Contr, Function() Not NorleNix.Common.ComCmd.RConfig)
+            Assert.Equal(CUShort(4150), HPM6.BigConfig_1150.ConfigList(1).IndataValue)
+            HPM6.BigConfig_1150.ConfigList(2).IndataValue = 1234
+            NorleNix.Common.ComCmd.WConfig = True
+            Cycle(Contr, Function() Not NorleNix.Common.ComCmd.WConfig)
+            Assert.Equal(CUShort(1234), Memory.Holding(1152))
+        Finally
+            Closer.Dispose()
+            NorleNix.Common.UsbConn = 0
+            NorleNix.Common.ComStyle = 0
+            USB_HID_4000N.Port = Port
+            Stand.Stop()
+        End Try
     End Sub
 End Class

@@ -2,8 +2,8 @@ Imports System.IO.Ports
 
 ''' <summary>
 ''' Shared helpers of the HPM6 pages: language tables, rights and enable bits, the Modbus link with
-''' the controller (TCP through NorleNix.Common.TCPClient, or RTU on NorleNix.Common.COM), the
-''' block read/write wrappers of the work cycle, the password check and the logs.
+''' the controller (Mod_Frame: TCP through NorleNix.Common.TCPClient, or RTU over USB or on
+''' NorleNix.Common.COM), the block read/write wrappers of the work cycle, the password check and the logs.
 ''' </summary>
 Module Common_HPM6
 
@@ -105,6 +105,7 @@ Module Common_HPM6
                                   Optional ByVal ByteDatas() As Byte = Nothing, Optional ByVal PStart As Integer = -1, Optional ByVal PEnd As Integer = -1) As Boolean
         Dim ok As Boolean = Transfer(NorleNix.Common.TCPClient, Addr, FunNum, StartAddr, DataLeng, ByteDatas, PStart, PEnd)
         NorleNix.Common.ComData_Err = Not ok
+        If Not ok AndAlso NorleNix.Common.ComStyle = 2 Then NorleNix.Common.UsbConn = 0
         Return ok
     End Function
 
@@ -168,98 +169,6 @@ Module Common_HPM6
         End Try
     End Function
 
-    ''' <summary>
-    ''' The request of functions 9 and 10 as an RTU frame with room for the CRC: address, function,
-    ''' the 32-bit memory address high byte first, then for 9 the control word, for 10 the byte
-    ''' count and the bytes. The controller answers with the same header.
-    ''' </summary>
-    Public Function LongFrame(ByVal Addr As Byte, ByVal FunNum As Byte, ByVal StartAddr As ULong, ByVal DataLeng As UShort, ByVal ByteDatas() As Byte) As Byte()
-        Dim l As New List(Of Byte) From {Addr, FunNum, CByte((StartAddr >> 24) And &HFF), CByte((StartAddr >> 16) And &HFF),
-                                         CByte((StartAddr >> 8) And &HFF), CByte(StartAddr And &HFF)}
-        If FunNum = 10 Then
-            l.Add(CByte(ByteDatas.Length))
-            l.AddRange(ByteDatas)
-        Else
-            l.Add(CByte(DataLeng >> 8))
-            l.Add(CByte(DataLeng And &HFF))
-        End If
-        l.Add(0)
-        l.Add(0)
-        Return l.ToArray()
-    End Function
-
-    ''' <summary>One request and its reply data (registers high byte first). Up to three attempts.</summary>
-    Private Function OneFrame(ByVal Client As NorleNix.ModbusTCP, ByVal Addr As Byte, ByVal FunNum As Byte, ByVal StartAddr As ULong, ByVal DataLeng As UShort,
-                              ByVal ByteDatas() As Byte, ByRef Reply() As Byte) As Boolean
-        For attempt As Integer = 1 To 3
-            If Client IsNot Nothing Then
-                If Not Client.Connected Then Return False
-                Dim frame() As Byte = If(FunNum = 9 Or FunNum = 10, LongFrame(Addr, FunNum, StartAddr, DataLeng, ByteDatas), Nothing)
-                Client.WriteAsyncData(StartAddr, DataLeng, FunNum, frame)
-                Dim sw As Stopwatch = Stopwatch.StartNew()
-                While Not Client.ReadSuccess AndAlso sw.ElapsedMilliseconds < 1000
-                    Application.DoEvents()
-                    Threading.Thread.Sleep(1)
-                End While
-                If Client.ReadSuccess Then
-                    Reply = Client.ReadData
-                    Return True
-                End If
-            ElseIf NorleNix.Common.COM IsNot Nothing AndAlso NorleNix.Common.COM.IsOpen Then
-                If SerialFrame(Addr, FunNum, StartAddr, DataLeng, ByteDatas, Reply) Then Return True
-            Else
-                Return False
-            End If
-            Threading.Thread.Sleep(10)
-        Next
-        Return False
-    End Function
-
-    ''' <summary>Modbus RTU on the serial port: request with CRC, reply checked by its CRC.</summary>
-    Private Function SerialFrame(ByVal Addr As Byte, ByVal FunNum As Byte, ByVal StartAddr As ULong, ByVal DataLeng As UShort,
-                                 ByVal ByteDatas() As Byte, ByRef Reply() As Byte) As Boolean
-        Dim tx() As Byte
-        If FunNum = 9 Or FunNum = 10 Then
-            tx = LongFrame(Addr, FunNum, StartAddr, DataLeng, ByteDatas)
-        Else
-            tx = New Byte() {Addr, FunNum, CByte((StartAddr >> 8) And &HFF), CByte(StartAddr And &HFF), CByte(DataLeng >> 8), CByte(DataLeng And &HFF), 0, 0}
-        End If
-        Crc(tx, tx.Length - 2)
-        Dim port As SerialPort = NorleNix.Common.COM
-        port.DiscardInBuffer()
-        port.Write(tx, 0, tx.Length)
-        Dim expect As Integer = If(FunNum = 3 Or FunNum = 4, DataLeng * 2 + 5, tx.Length)
-        Dim rx(expect - 1) As Byte
-        Dim got As Integer = 0
-        Dim sw As Stopwatch = Stopwatch.StartNew()
-        While got < expect AndAlso sw.ElapsedMilliseconds < 1000
-            If port.BytesToRead > 0 Then
-                got += port.Read(rx, got, Math.Min(port.BytesToRead, expect - got))
-            Else
-                Application.DoEvents()
-                Threading.Thread.Sleep(1)
-            End If
-        End While
-        If got < expect Then Return False
-        Dim chk() As Byte = CType(rx.Clone(), Byte())
-        Crc(chk, expect - 2)
-        If chk(expect - 2) <> rx(expect - 2) OrElse chk(expect - 1) <> rx(expect - 1) Then Return False
-        Dim start As Integer = If(FunNum = 3 Or FunNum = 4, 3, 2)
-        Reply = New Byte(expect - 2 - start - 1) {}
-        Array.Copy(rx, start, Reply, 0, Reply.Length)
-        Return True
-    End Function
-
-    ''' <summary>Writes the Modbus CRC-16 of the first Count bytes into the two bytes after them, low byte first.</summary>
-    Public Sub Crc(ByVal Buf() As Byte, ByVal Count As Integer)
-        NorleNix.Common.CRCL = &HFF
-        NorleNix.Common.CRCH = &HFF
-        For i As Integer = 0 To Count - 1
-            NorleNix.Common.Calc_CRC(Buf(i))
-        Next
-        Buf(Count) = NorleNix.Common.CRCL
-        Buf(Count + 1) = NorleNix.Common.CRCH
-    End Sub
 #End Region
 
 #Region "工作循环的配置读写"
@@ -486,4 +395,120 @@ Module Common_HPM6
     End Function
 #End Region
 
+End Module
+
+''' <summary>
+''' One Modbus request and its reply over the link chosen, for HPM6 and HPM6-PPU alike (002 reaches
+''' it through its reference to 003): the TCP client, or RTU frames over USB (ComStyle 2, one frame
+''' a report of USB_HID_4000N) or on the serial port NorleNix.Common.COM.
+''' </summary>
+Public Module Mod_Frame
+
+    ''' <summary>
+    ''' The request of functions 9 and 10 as an RTU frame with room for the CRC: address, function,
+    ''' the 32-bit memory address high byte first, then for 9 the control word, for 10 the byte
+    ''' count and the bytes (ModbusTCP expects a reply of count + 13 bytes).
+    ''' </summary>
+    Public Function LongFrame(ByVal Addr As Byte, ByVal FunNum As Byte, ByVal StartAddr As ULong, ByVal DataLeng As UShort, ByVal ByteDatas() As Byte) As Byte()
+        Dim l As New List(Of Byte) From {Addr, FunNum, CByte((StartAddr >> 24) And &HFF), CByte((StartAddr >> 16) And &HFF),
+                                         CByte((StartAddr >> 8) And &HFF), CByte(StartAddr And &HFF)}
+        If FunNum = 10 Then
+            l.Add(CByte(ByteDatas.Length))
+            l.AddRange(ByteDatas)
+        Else
+            l.Add(CByte(DataLeng >> 8))
+            l.Add(CByte(DataLeng And &HFF))
+        End If
+        l.Add(0)
+        l.Add(0)
+        Return l.ToArray()
+    End Function
+
+    ''' <summary>One request and its reply data (registers high byte first). Up to three attempts.</summary>
+    Public Function OneFrame(ByVal Client As NorleNix.ModbusTCP, ByVal Addr As Byte, ByVal FunNum As Byte, ByVal StartAddr As ULong, ByVal DataLeng As UShort,
+                             ByVal ByteDatas() As Byte, ByRef Reply() As Byte) As Boolean
+        For attempt As Integer = 1 To 3
+            ' USB once chosen (OpenCom drops the TCP client then), unless a TCP client is connected.
+            If NorleNix.Common.ComStyle = 2 AndAlso (Client Is Nothing OrElse Not Client.Connected) Then
+                If RtuFrame(True, Addr, FunNum, StartAddr, DataLeng, ByteDatas, Reply) Then Return True
+            ElseIf Client IsNot Nothing Then
+                If Not Client.Connected Then Return False
+                Dim frame() As Byte = If(FunNum = 9 Or FunNum = 10, LongFrame(Addr, FunNum, StartAddr, DataLeng, ByteDatas), Nothing)
+                Client.WriteAsyncData(StartAddr, DataLeng, FunNum, frame)
+                Dim sw As Stopwatch = Stopwatch.StartNew()
+                While Not Client.ReadSuccess AndAlso sw.ElapsedMilliseconds < 1000
+                    Application.DoEvents()
+                    Threading.Thread.Sleep(1)
+                End While
+                If Client.ReadSuccess Then
+                    Reply = Client.ReadData
+                    Return True
+                End If
+            ElseIf NorleNix.Common.COM IsNot Nothing AndAlso NorleNix.Common.COM.IsOpen Then
+                If RtuFrame(False, Addr, FunNum, StartAddr, DataLeng, ByteDatas, Reply) Then Return True
+            Else
+                Return False
+            End If
+            Threading.Thread.Sleep(10)
+        Next
+        Return False
+    End Function
+
+    ''' <summary>
+    ''' Modbus RTU on the USB link (one frame a report, USB_HID_4000N) or on the serial port: request
+    ''' with CRC, reply checked by its CRC.
+    ''' </summary>
+    Private Function RtuFrame(ByVal Usb As Boolean, ByVal Addr As Byte, ByVal FunNum As Byte, ByVal StartAddr As ULong, ByVal DataLeng As UShort,
+                              ByVal ByteDatas() As Byte, ByRef Reply() As Byte) As Boolean
+        Dim tx() As Byte
+        If FunNum = 9 Or FunNum = 10 Then
+            tx = LongFrame(Addr, FunNum, StartAddr, DataLeng, ByteDatas)
+        Else
+            tx = New Byte() {Addr, FunNum, CByte((StartAddr >> 8) And &HFF), CByte(StartAddr And &HFF), CByte(DataLeng >> 8), CByte(DataLeng And &HFF), 0, 0}
+        End If
+        Crc(tx, tx.Length - 2)
+        ' A read answers with its registers, every other function with 6 bytes of its request.
+        Dim expect As Integer = If(FunNum = 3 Or FunNum = 4, DataLeng * 2 + 5, 8)
+        Dim rx(expect - 1) As Byte
+        Dim sw As Stopwatch = Stopwatch.StartNew()
+        If Usb Then
+            If USB_HID_4000N.WriteReport(tx) = 0 Then Return False
+            While Not USB_HID_4000N.ReadReport(rx)
+                If sw.ElapsedMilliseconds > 1000 Then Return False
+                Application.DoEvents()
+            End While
+        Else
+            Dim port As SerialPort = NorleNix.Common.COM
+            port.DiscardInBuffer()
+            port.Write(tx, 0, tx.Length)
+            Dim got As Integer = 0
+            While got < expect AndAlso sw.ElapsedMilliseconds < 1000
+                If port.BytesToRead > 0 Then
+                    got += port.Read(rx, got, Math.Min(port.BytesToRead, expect - got))
+                Else
+                    Application.DoEvents()
+                    Threading.Thread.Sleep(1)
+                End If
+            End While
+            If got < expect Then Return False
+        End If
+        Dim chk() As Byte = CType(rx.Clone(), Byte())
+        Crc(chk, expect - 2)
+        If chk(expect - 2) <> rx(expect - 2) OrElse chk(expect - 1) <> rx(expect - 1) Then Return False
+        Dim start As Integer = If(FunNum = 3 Or FunNum = 4, 3, 4)
+        Reply = New Byte(expect - 2 - start - 1) {}
+        Array.Copy(rx, start, Reply, 0, Reply.Length)
+        Return True
+    End Function
+
+    ''' <summary>Writes the Modbus CRC-16 of the first Count bytes into the two bytes after them, low byte first.</summary>
+    Private Sub Crc(ByVal Buf() As Byte, ByVal Count As Integer)
+        NorleNix.Common.CRCL = &HFF
+        NorleNix.Common.CRCH = &HFF
+        For i As Integer = 0 To Count - 1
+            NorleNix.Common.Calc_CRC(Buf(i))
+        Next
+        Buf(Count) = NorleNix.Common.CRCL
+        Buf(Count + 1) = NorleNix.Common.CRCH
+    End Sub
 End Module

@@ -98,13 +98,16 @@ Public Class HPM6
 
     ''' <summary>
     ''' One step of WorkMain_HPM6.Main_BigCycle. A step that waits on a dialog keeps the timer's
-    ''' next ticks from starting another step meanwhile.
+    ''' next ticks from starting another step meanwhile. Over USB (ComStyle 2), while no other link is
+    ''' up, the controller counts as the main link (UsbConn 1) once it answers; a failed transfer
+    ''' clears UsbConn again.
     ''' </summary>
     Public Overrides Sub Main_Cycle()
         If InCycle Then Exit Sub
         InCycle = True
         Try
             IsConn()
+            If ComStyle = 2 AndAlso Not MainConn AndAlso UsbConn = 0 AndAlso Common_HPM6.ReadWriteData(ModAddr, PDU_Read, Addr_MainBuildAdd, 1) Then UsbConn = 1
             WorkMain_HPM6.Main_BigCycle()
         Finally
             InCycle = False
@@ -113,7 +116,7 @@ Public Class HPM6
 
     ''' <summary>
     ''' The link state the work cycle tests: the controller is reached over its TCP client or an
-    ''' open serial port (MainConn), the display over TCPClientShow (ShowConn).
+    ''' open serial port (MainConn) or over USB (UsbConn), the display over TCPClientShow (ShowConn).
     ''' </summary>
     Public Overrides Function IsConn() As Boolean
         NorleNix.Common.MainConn = (TCPClient IsNot Nothing AndAlso TCPClient.Connected) OrElse (COM IsNot Nothing AndAlso COM.IsOpen)
