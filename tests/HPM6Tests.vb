@@ -303,4 +303,56 @@ Public Class HPM6Tests
             Stand.Stop()
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Write configuration with nobody logged in: the terms (TOSPS) come first, in the program's
+    ''' language; OK without the tick doesn't pass, Cancel ends the write with nothing written;
+    ''' ticked and confirmed, the password dialog follows.
+    ''' </summary>
+    <Fact>
+    Public Sub WriteShowsTheTermsBeforeThePassword()
+        Dim Contr = NewController()
+        NorleNix.Common.UserQX = 0
+        NorleNix.Common.Language = NorleNix.Common._Language.英文
+        Dim Memory As New Device.Bank()
+        Memory.Holding(173) = 7
+        Dim Stand = StartDevice(Memory)
+        Dim Seen As New List(Of String)
+        Dim Tick As Boolean = False
+        Dim Answer As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler Answer.Tick, Sub()
+                                    For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+                                        If Not f.Modal OrElse Not f.Visible Then Continue For
+                                        Seen.Add(f.Text)
+                                        Dim Terms = TryCast(f, HPM6.TOSPS)
+                                        If Terms Is Nothing Then
+                                            f.DialogResult = DialogResult.Cancel
+                                        ElseIf Tick Then
+                                            Terms.CheckBox1.Checked = True
+                                            Terms.OK.PerformClick()
+                                        Else
+                                            Terms.OK.PerformClick()
+                                            If Terms.DialogResult = DialogResult.None Then Terms.Cancel.PerformClick()
+                                        End If
+                                    Next
+                                End Sub
+        Try
+            Contr.Main_Cycle()
+            Contr.Main_Cycle()
+            Assert.Equal(7, HPM6.MainBuild)
+            HPM6.BigConfig_1150.ConfigList(2).IndataValue = 1234
+            Answer.Start()
+            NorleNix.Common.ComCmd.WConfig = True
+            Cycle(Contr, Function() Not NorleNix.Common.ComCmd.WConfig)
+            Assert.Equal({"System Terms of Use and Privacy Statement"}, Seen)
+            Assert.Equal(CUShort(0), Memory.Holding(1152))
+            Tick = True
+            Assert.Equal(HPM6.Common_HPM6.ReadPWResult.取消, HPM6.Common_HPM6.ReadModulePassword())
+            Assert.Equal({"System Terms of Use and Privacy Statement", "Input Password"}, Seen.Skip(1))
+        Finally
+            Answer.Dispose()
+            NorleNix.Common.Language = NorleNix.Common._Language.简体中文
+            StopDevice(Stand)
+        End Try
+    End Sub
 End Class

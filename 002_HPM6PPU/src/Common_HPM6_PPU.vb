@@ -250,7 +250,8 @@ Friend Module Common_HPM6_PPU
 
     ''' <summary>
     ''' Reads the controller's passwords (engineer at Addr_Config_Module + 3, technician at 5000,
-    ''' operator at 5500) and, while nobody is logged in, asks for one (InPW2).
+    ''' operator at 5500) and, while nobody is logged in, shows the terms of use (003's TOSPS: Cancel
+    ''' ends the action as a cancelled password does) and then asks for one (InPW2).
     ''' </summary>
     Public Function ReadModulePassword() As ReadPWResult
         If Not ReadWriteData(NorleNix.Common.ModAddr, 3, CULng(Addr_Config_Module + 3), 1) Then Return ReadPWResult._False
@@ -260,6 +261,7 @@ Friend Module Common_HPM6_PPU
         If Not ReadWriteData(NorleNix.Common.ModAddr, 3, 5500, 1) Then Return ReadPWResult._False
         OperatorPwd = CStr(InData(0)).PadLeft(5, "0"c)
         If NorleNix.Common.UserQX = 1 Or NorleNix.Common.UserQX = 2 Or NorleNix.Common.UserQX = 9 Then Return ReadPWResult._True
+        If Not TOSPS.Accepted() Then Return ReadPWResult._NewParaSet
         Using dlg As New InPW2
             Select Case dlg.ShowDialog()
                 Case DialogResult.OK

@@ -225,7 +225,8 @@ Module Common_HPM6
 
     ''' <summary>
     ''' Reads the controller's engineer, technician and operator passwords (9500[56..64]) and, while
-    ''' nobody is logged in, asks for one (ReadConfigPW, then the captcha InYZM).
+    ''' nobody is logged in, shows the terms of use (TOSPS: Cancel ends the action as a cancelled
+    ''' password does) and then asks for one (ReadConfigPW, then the captcha InYZM).
     ''' </summary>
     Public Function ReadModulePassword() As ReadPWResult
         If Not ReadWriteData(NorleNix.Common.ModAddr, PDU_Read, CULng(Addr_Config_9500 + 56), 9) Then Return ReadPWResult.通讯失败
@@ -233,6 +234,7 @@ Module Common_HPM6
         TechnicianPwd = PasswordText(InData(3), InData(4), InData(5))
         OperatorPwd = PasswordText(InData(6), InData(7), InData(8))
         If NorleNix.Common.UserQX = Qx.READ_LIMIT Or NorleNix.Common.UserQX = Qx.READ_WRITE_LIMIT Or NorleNix.Common.UserQX = Qx.SUPPER_MANAGER Then Return ReadPWResult.成功
+        If Not TOSPS.Accepted() Then Return ReadPWResult.取消
         Using dlg As New ReadConfigPW
             Select Case dlg.ShowDialog()
                 Case DialogResult.OK

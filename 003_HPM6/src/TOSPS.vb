@@ -2,6 +2,16 @@ Imports NorleNix.Common
 
 Partial Public Class TOSPS
 
+    ''' <summary>
+    ''' Shows the terms before a password is asked for (ReadModulePassword of HPM6 and HPM6-PPU):
+    ''' True once they are ticked and confirmed, False when the dialog is cancelled or closed.
+    ''' </summary>
+    Public Shared Function Accepted() As Boolean
+        Using Terms As New TOSPS
+            Return Terms.ShowDialog() = DialogResult.OK
+        End Using
+    End Function
+
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
         If CheckBox1.Checked Then
             Me.DialogResult = System.Windows.Forms.DialogResult.OK
