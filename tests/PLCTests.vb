@@ -240,4 +240,27 @@ Public Class PLCTests
         Assert.Equal(CByte(1), Row.VarYVarIndex)
         Assert.Equal("X1 = ADD(5,X2)", Row.Label2.Text)
     End Sub
+
+    ''' <summary>
+    ''' A rung built on the page, shown as the main window shows it (an MDI child), is kept when
+    ''' another node is chosen (Mono disposes an MDI child before its FormClosed).
+    ''' </summary>
+    <Fact>
+    Public Sub RungStaysWhenThePageIsLeft()
+        Dim Contr = HPM6Tests.NewController()
+        NorleNix.Common.Frm_MDI = New Form With {.IsMdiContainer = True}
+        NorleNix.Common.Frm_MDI.Show()
+        Try
+            Using tv As New TreeView
+                Contr.LoadTree(tv)
+                Contr.TreeViewEvents(New TreeViewEventArgs(tv.Nodes(0).Nodes(1)))
+                HPM6.Frm_PLC.DefaultInstance.ToolStrip1.Items(0).PerformClick()
+                Contr.TreeViewEvents(New TreeViewEventArgs(tv.Nodes(0).Nodes(0)))
+            End Using
+            Assert.NotNull(HPM6.PLC_Page_LogicData_List(0))
+        Finally
+            NorleNix.Common.Frm_MDI.Close()
+            NorleNix.Common.Frm_MDI = New Form
+        End Try
+    End Sub
 End Class

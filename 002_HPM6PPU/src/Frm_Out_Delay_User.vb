@@ -21,7 +21,7 @@ Public Class Frm_Out_Delay_User
             End If
         End If
     End Sub
-    Private Sub Frm_Out_Delay_Com_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Frm_Out_Delay_Com_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Closing the form always stores the screen values back into ThisConfig.
         WriteValue(Microsoft.VisualBasic.Val(Me.Label16.Text)) '窗体CLOSE，自动读取界面值
     End Sub

@@ -24,7 +24,7 @@ Public Class Frm_Out_Relay_Com
     ''' Closing the page always saves the controls into the table. No confirmation is requested and
     ''' the flag is not checked.
     ''' </summary>
-    Private Sub Frm_Out_Relay_Com_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Frm_Out_Relay_Com_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         WriteValue(baseIndex)
     End Sub
 

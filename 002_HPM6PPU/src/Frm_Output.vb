@@ -72,7 +72,7 @@ Partial Public Class Frm_Output
         End If
     End Sub
 
-    Private Sub Frm_Moudle_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Frm_Moudle_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Stores on close whatever the controls hold, whatever ReadValueFlag says.
         WriteValue()
     End Sub

@@ -23,7 +23,7 @@ Partial Public Class Frm_PLC
         ' FillToRight only matters for multiline tabs; Mono gives each tab the whole row with it.
         TabControl1.SizeMode = TabSizeMode.Normal
         AddHandler Me.Load, AddressOf Frm_PLC_Load
-        AddHandler Me.FormClosed, AddressOf Frm_PLC_FormClosed
+        AddHandler Me.FormClosing, AddressOf Frm_PLC_FormClosing
         AddHandler Me.EnabledChanged, AddressOf Frm_PLC_EnabledChanged
         AddHandler FLPMain.DragEnter, AddressOf FLPMain_DragEnter
         AddHandler TSBCounter.Click, AddressOf ToolStripButton22_Click

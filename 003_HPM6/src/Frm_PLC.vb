@@ -40,7 +40,7 @@ Partial Public Class Frm_PLC
     ''' ComCmd_Loc.EditPLC is cleared before the final write, so that write already runs with
     ''' editing flagged off.
     ''' </summary>
-    Private Sub Frm_PLC_FormClosed(sender As Object, e As FormClosedEventArgs)
+    Private Sub Frm_PLC_FormClosing(sender As Object, e As FormClosingEventArgs)
         ComCmd_Loc.EditPLC = False
         WriteValue()
         Mod_PLC_Page.CheckPLCNodeNum()
