@@ -263,4 +263,35 @@ Public Class PLCTests
             NorleNix.Common.Frm_MDI = New Form
         End Try
     End Sub
+
+    ''' <summary>An HPM6-PPU controller as File → New makes it, with no page shown.</summary>
+    Private Shared Function NewPPU() As HPM6_PPU.HPM6_PPU
+        Fresh()
+        NorleNix.Common.ProgressBar = New ToolStripProgressBar
+        NorleNix.Common.fr = New Form
+        Return New HPM6_PPU.HPM6_PPU("HPM6-PPU", True)
+    End Function
+
+    ''' <summary>HPM6-PPU: a file opened while the PLC page is shown shows its program there.</summary>
+    <Fact>
+    Public Sub OpenedProgramShowsOnThePPUsPLCPage()
+        Dim Contr = NewPPU()
+        Dim File As String = IO.Path.GetTempFileName()
+        Dim P1(0, 15) As Byte
+        P1(0, 2) = 1 : P1(0, 3) = 9
+        Try
+            HPM6.PLC_Page_LogicData_List.Add(P1)
+            Assert.True(Contr.SaveFile(File))
+            HPM6.Mod_PLCReadWrite.InitPLC()
+            Using tv As New TreeView
+                Contr.LoadTree(tv)
+                Contr.TreeViewEvents(New TreeViewEventArgs(tv.Nodes.Find("PLC", True)(0)))
+            End Using
+            Assert.True(Contr.LoadFile(File))
+            Assert.Equal(P1.Cast(Of Byte).ToArray(), HPM6.PLC_Page_LogicData_List(0).Cast(Of Byte).ToArray())
+        Finally
+            NorleNix.Common.fr.Close()
+            IO.File.Delete(File)
+        End Try
+    End Sub
 End Class

@@ -376,7 +376,15 @@ Module Define_HPM6_PPU
     Public SensorNum As Byte = 0
     Public ByteNum As String = ""
     Public Quanxian As Boolean = True
-    Public ReadValueFlag As Boolean = False '再次写入工程密码
+    ''' <summary>The pages' read/write direction: 003's flag (Define_HPM6.ReadValueFlag), which the PLC editor tests.</summary>
+    Public Property ReadValueFlag As Boolean
+        Get
+            Return Define_HPM6.ReadValueFlag
+        End Get
+        Set(ByVal value As Boolean)
+            Define_HPM6.ReadValueFlag = value
+        End Set
+    End Property
     Public NowWriteZK As Boolean = False
 
 
