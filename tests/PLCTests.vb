@@ -294,4 +294,25 @@ Public Class PLCTests
             IO.File.Delete(File)
         End Try
     End Sub
+
+    ''' <summary>Moving a page right moves its name with it.</summary>
+    <Fact>
+    Public Sub PageNameMovesWithItsPage()
+        Fresh()
+        Dim P1(0, 15) As Byte, P2(0, 15) As Byte
+        P1(0, 3) = 9 : P2(0, 3) = 9 : P2(0, 4) = 5
+        HPM6.PLC_Page_LogicData_List.AddRange({P1, P2})
+        HPM6.PLC_Page_TabName_List = New List(Of String) From {"A", "B"}
+        HPM6.PLC_Page_Current_PageNum = 0
+        Dim Editor As HPM6.Frm_PLC = HPM6.Frm_PLC.DefaultInstance
+        Try
+            Editor.Show()
+            Editor.tsmMoveRight.PerformClick()
+            Assert.Equal({"1 B", "2 A"}, Editor.TabControl1.TabPages.Cast(Of TabPage).Select(Function(t) t.Text).ToArray())
+            Assert.Equal({"B", "A"}, HPM6.PLC_Page_TabName_List)
+            Assert.Equal(CByte(5), HPM6.PLC_Page_LogicData_List(0)(0, 4))
+        Finally
+            Editor.Close()
+        End Try
+    End Sub
 End Class

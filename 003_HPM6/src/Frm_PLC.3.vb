@@ -131,6 +131,7 @@ Partial Public Class Frm_PLC
     ''' <summary>The tabs anew, one a page, with the names given (Mono's TabPages.Insert does not show).</summary>
     Private Sub RebuildTabs(ByVal Names As List(Of String))
         is_load = False
+        PLC_Page_TabName_List = Names
         TabControl1.TabPages.Clear()
         For i As Integer = 0 To PLC_Page_LogicData_List.Count - 1
             Dim t As New TabPage(CStr(i + 1))
