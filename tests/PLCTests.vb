@@ -172,7 +172,8 @@ Public Class PLCTests
     End Sub
     ''' <summary>
     ''' The debug view (the PLC debug node) has the cycle read the debug block at 6100 and lights a
-    ''' flag's lamp for each bit set (bit j of word i is flag 16i+j+1); timers show tenths.
+    ''' flag's lamp for each bit set (bit j of word i is flag 16i+j+1); timers show tenths; a counter
+    ''' word of 65535 shows the counter's preset.
     ''' </summary>
     <Fact>
     Public Sub DebugViewShowsTheDevicesFlags()
@@ -181,6 +182,8 @@ Public Class PLCTests
         Memory.Holding(173) = 7
         Memory.Holding(6100) = &H5
         Memory.Holding(6100 + 38) = 125
+        Memory.Holding(6100 + 18) = 65535
+        HPM6.PLC_Counter_Data(0) = 44 : HPM6.PLC_Counter_Data(1) = 1
         Dim Stand = HPM6Tests.StartDevice(Memory)
         Dim View As Form = Nothing
         Try
@@ -199,6 +202,7 @@ Public Class PLCTests
             Dim Flags = Ctl(Of DataGridView)(View, "DGVFlag")
             Assert.Equal({1, 0, 1}, {CInt(Flags.Item(1, 0).Tag), CInt(Flags.Item(1, 1).Tag), CInt(Flags.Item(1, 2).Tag)})
             Assert.Equal("12.5", CStr(Ctl(Of DataGridView)(View, "DGVTimer").Item(2, 0).Value))
+            Assert.Equal("300", Ctl(Of DataGridView)(View, "DGVCounter").Item(2, 0).Value)
         Finally
             If View IsNot Nothing Then View.Close()
             HPM6Tests.StopDevice(Stand)

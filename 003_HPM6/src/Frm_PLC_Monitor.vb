@@ -233,7 +233,7 @@ Public Class Frm_PLC_Monitor
                 ' A counter word of 65535 turns the lamp on. The shown value then comes from
                 ' PLC_Counter_Data, low byte first: bytes 0x34, 0x12 give 4660.
                 If PLC_Debug_Data(18 + i) = 65535 Then
-                    DGVCounter.Item(2, i).Value = PLC_Counter_Data(2 * i) + PLC_Counter_Data(2 * i + 1) * 256
+                    DGVCounter.Item(2, i).Value = CStr(PLC_Counter_Data(2 * i) + PLC_Counter_Data(2 * i + 1) * 256)
                     If DGVCounter.Item(1, i).Tag = 0 Then
                         DGVCounter.Item(1, i).Value = My.Resources.LED亮
                         DGVCounter.Item(1, i).Tag = 1
@@ -301,7 +301,7 @@ Public Class Frm_PLC_Monitor
             Next
             For i = 0 To 19
                 If PLC_Debug_Data(3 + i) = 65535 Then
-                    DGVCounter.Item(2, i).Value = PLC_Counter_Data(2 * i) + PLC_Counter_Data(2 * i + 1) * 256
+                    DGVCounter.Item(2, i).Value = CStr(PLC_Counter_Data(2 * i) + PLC_Counter_Data(2 * i + 1) * 256)
                     If DGVCounter.Item(1, i).Tag = 0 Then
                         DGVCounter.Item(1, i).Value = My.Resources.LED亮
                         DGVCounter.Item(1, i).Tag = 1

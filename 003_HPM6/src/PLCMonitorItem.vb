@@ -14,13 +14,15 @@ Public Class PLCMonitorItem
     End Property
     ''' <summary>
     ''' A new item shows this image until one is assigned.
+    ''' Typed Bitmap: Mono's grid gives a Bitmap property an image column, an Image property a text
+    ''' column (the text "System.Drawing.Bitmap").
     ''' </summary>
-    Private _Image As Image = My.Resources.Red_Ulight
-    Public Property Image() As Image
+    Private _Image As Bitmap = My.Resources.Red_Ulight
+    Public Property Image() As Bitmap
         Get
             Return _Image
         End Get
-        Set(ByVal value As Image)
+        Set(ByVal value As Bitmap)
             _Image = value
         End Set
     End Property
