@@ -319,4 +319,33 @@ Public Class PLCTests
             Editor.Close()
         End Try
     End Sub
+
+    ''' <summary>
+    ''' HPM6-PPU's real-time communication rows go to the device at their address with the PLC,
+    ''' come back with it, and stay in the configuration file.
+    ''' </summary>
+    <Fact>
+    Public Sub CommRTRowsGoToTheDeviceComeBackAndStayInTheFile()
+        Dim Contr = NewPPU()
+        Dim Rows = HPM6.PLC_CommRT_Data
+        Rows(0) = &H34 : Rows(1) = &H12 : Rows(439) = 7
+        Dim Memory As New Device.Bank()
+        Dim Stand = HPM6Tests.StartDevice(Memory)
+        Dim File As String = IO.Path.GetTempFileName()
+        Try
+            Assert.True(HPM6_PPU.Mod_PLCReadWrite.WritePLCData())
+            Assert.Equal(CByte(&H12), Memory.FlashByte(&H81801A7UI))
+            Array.Clear(Rows, 0, Rows.Length)
+            Assert.True(HPM6_PPU.Mod_PLCReadWrite.ReadPLCData())
+            Assert.Equal(New Byte() {&H34, &H12, 7}, {Rows(0), Rows(1), Rows(439)})
+            Assert.True(Contr.SaveFile(File))
+            Contr = NewPPU()
+            Assert.Equal(CByte(0), HPM6.PLC_CommRT_Data(0))
+            Assert.True(Contr.LoadFile(File))
+            Assert.Equal(New Byte() {&H34, &H12, 7}, {HPM6.PLC_CommRT_Data(0), HPM6.PLC_CommRT_Data(1), HPM6.PLC_CommRT_Data(439)})
+        Finally
+            HPM6Tests.StopDevice(Stand)
+            IO.File.Delete(File)
+        End Try
+    End Sub
 End Class

@@ -90,7 +90,8 @@ Partial Public Class Frm_PLC_CommRT
             PLC_CommRT_Data(i * 4 + 280 + 3) = (Convert.ToInt64(RIDs(i).Value) >> 24) And &HFF
         Next
         ' The buffer is written only through this button. Button2 closes without touching it, so
-        ' the previous contents stay.
+        ' the previous contents stay. Write configuration writes the PLC with the rows.
+        OpenNewPlcFlag = True
         Me.Close()
     End Sub
     Private Sub Button2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button2.Click

@@ -32,7 +32,12 @@ Module Mod_PLCReadWrite
     ' PLC_Count, the logic rows and the timer, counter and assignment data are the PLC editor's
     ' (003's Mod_PLCReadWrite and Mod_PLC_Page), so the PLC edited is the one saved and written.
     Public PLC_CycleTimer_Data(79) As Byte
-    Public PLC_CommRT_Data(439) As Byte
+    ''' <summary>The real-time communication rows: the editor's buffer, saved with its PLC.</summary>
+    Public ReadOnly Property PLC_CommRT_Data As Byte()
+        Get
+            Return Global.HPM6.Mod_PLCReadWrite.PLC_CommRT_Data
+        End Get
+    End Property
     Public PLC_CustomDis_Data(1679) As Byte
 
     '调试信息
@@ -62,12 +67,12 @@ Module Mod_PLCReadWrite
         Clear_PLC_Page_TabName_List()
         OpenNewPlcFlag = False
         ReDim PLC_CycleTimer_Data(79)
-        ReDim PLC_CommRT_Data(439)
         ReDim PLC_CustomDis_Data(1679)
     End Sub
 
     ''' <summary>
-    ''' Writes the count, timers, counters and assignments, then the logic blocks. Returns True only
+    ''' Writes the count, timers, counters and assignments, the real-time communication rows, then
+    ''' the logic blocks. Returns True only
     ''' if every transfer succeeds, and each failed transfer sets WorkNum to 0.
     ''' </summary>
     Public Function WritePLCData() As Boolean
@@ -123,6 +128,12 @@ Module Mod_PLCReadWrite
                 Return WritePLCData
             End If
 
+            ' The real-time communication rows at their own address.
+            If ReadWriteData(0, 10, PLC_Addr_CommRT, CUShort(PLC_CommRT_Data.Length), PLC_CommRT_Data) = False Then
+                WorkNum = 0 'Send Data Error
+                Return WritePLCData
+            End If
+
             If PLC_Count > 0 Then   '包含逻辑
                 ' The rows of every page, each page ending in its split row, then the end row.
                 Dim PLC_Logic_Data_Temp() As Byte = GetSavePLCLogicData()
@@ -155,7 +166,8 @@ Module Mod_PLCReadWrite
     End Function
 
     ''' <summary>
-    ''' Reads the block count, the timer, counter and assignment area, then the logic blocks, into
+    ''' Reads the block count, the timer, counter and assignment area, the real-time communication
+    ''' rows, then the logic blocks, into
     ''' the module buffers. Returns False on a failed read or a count above 800, and the buffers may
     ''' already be partly updated by then.
     ''' </summary>
@@ -212,6 +224,15 @@ Module Mod_PLCReadWrite
         '赋值
         For i = 140 To 379
             PLC_Function_Data(i - 140) = tempPLCData(i)
+        Next
+
+        '实时通讯: its registers from (PLC_Addr_CommRT - PLC_Addr_PLCCount) / 2, low byte first
+        If ReadWriteData(ModAddr, 3, tempPLCAddr + (PLC_Addr_CommRT - PLC_Addr_PLCCount) \ 2, CUShort(PLC_CommRT_Data.Length \ 2), Nothing) = False Then
+            WorkNum = 0 '"Read Data Error";
+            Return False
+        End If
+        For i = 0 To PLC_CommRT_Data.Length - 1
+            PLC_CommRT_Data(i) = (InData(i \ 2) >> (8 * (i Mod 2))) And &HFF
         Next
 
         ' With no logic blocks the read ends here and the editor's pages keep whatever rows they

@@ -77,9 +77,9 @@ Public Module Mod_PLC_Page
 
     End Sub
     ''' <summary>
-    ''' Writes the PLC under root as LoadPLCConfig reads it: //Timer, //Counter and //Fun with one
-    ''' Value a byte, //PLC/Amount (the row count), //PLC/Data (the rows of every page) and
-    ''' //PLC/TabName (the page names).
+    ''' Writes the PLC under root as LoadPLCConfig reads it: //Timer, //Counter, //Fun and //CommRT
+    ''' (the real-time communication rows) with one Value a byte, //PLC/Amount (the row count),
+    ''' //PLC/Data (the rows of every page) and //PLC/TabName (the page names).
     ''' </summary>
     Public Sub SavePLCConfig(ByVal xd As XmlDocument, ByVal root As XmlElement)
         Dim put = Sub(parent As XmlElement, name As String, data As IEnumerable)
@@ -92,6 +92,7 @@ Public Module Mod_PLC_Page
         put(root, "Timer", PLC_Timer_Data)
         put(root, "Counter", PLC_Counter_Data)
         put(root, "Fun", PLC_Function_Data)
+        put(root, "CommRT", PLC_CommRT_Data)
         Dim rows() As Byte = GetSavePLCLogicData()
         Dim p As XmlElement = xd.CreateElement("PLC")
         root.AppendChild(p)
@@ -125,6 +126,12 @@ Public Module Mod_PLC_Page
                 strTmp = childnode1.Attributes("Value").Value
                 PLC_Function_Data(count) = Val(strTmp)
                 count += 1
+            Next
+        End If
+        node = xmlDoc.SelectSingleNode("//CommRT")
+        If Not node Is Nothing Then
+            For i As Integer = 0 To Math.Min(node.ChildNodes.Count, PLC_CommRT_Data.Length) - 1
+                PLC_CommRT_Data(i) = Val(node.ChildNodes(i).Attributes("Value").Value)
             Next
         End If
 
