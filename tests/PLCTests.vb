@@ -172,7 +172,8 @@ Public Class PLCTests
     End Sub
     ''' <summary>
     ''' The debug view (the PLC debug node) has the cycle read the debug block at 6100 and lights a
-    ''' flag's lamp for each bit set (bit j of word i is flag 16i+j+1); timers show tenths.
+    ''' flag's lamp for each bit set (bit j of word i is flag 16i+j+1); timers show tenths; a counter
+    ''' word of 65535 shows the counter's preset.
     ''' </summary>
     <Fact>
     Public Sub DebugViewShowsTheDevicesFlags()
@@ -181,6 +182,8 @@ Public Class PLCTests
         Memory.Holding(173) = 7
         Memory.Holding(6100) = &H5
         Memory.Holding(6100 + 38) = 125
+        Memory.Holding(6100 + 18) = 65535
+        HPM6.PLC_Counter_Data(0) = 44 : HPM6.PLC_Counter_Data(1) = 1
         Dim Stand = HPM6Tests.StartDevice(Memory)
         Dim View As Form = Nothing
         Try
@@ -199,6 +202,7 @@ Public Class PLCTests
             Dim Flags = Ctl(Of DataGridView)(View, "DGVFlag")
             Assert.Equal({1, 0, 1}, {CInt(Flags.Item(1, 0).Tag), CInt(Flags.Item(1, 1).Tag), CInt(Flags.Item(1, 2).Tag)})
             Assert.Equal("12.5", CStr(Ctl(Of DataGridView)(View, "DGVTimer").Item(2, 0).Value))
+            Assert.Equal("300", Ctl(Of DataGridView)(View, "DGVCounter").Item(2, 0).Value)
         Finally
             If View IsNot Nothing Then View.Close()
             HPM6Tests.StopDevice(Stand)
@@ -239,5 +243,109 @@ Public Class PLCTests
         Assert.Equal(HPM6.Variable_Type.变量, Row.VarYType)
         Assert.Equal(CByte(1), Row.VarYVarIndex)
         Assert.Equal("X1 = ADD(5,X2)", Row.Label2.Text)
+    End Sub
+
+    ''' <summary>
+    ''' A rung built on the page, shown as the main window shows it (an MDI child), is kept when
+    ''' another node is chosen (Mono disposes an MDI child before its FormClosed).
+    ''' </summary>
+    <Fact>
+    Public Sub RungStaysWhenThePageIsLeft()
+        Dim Contr = HPM6Tests.NewController()
+        NorleNix.Common.Frm_MDI = New Form With {.IsMdiContainer = True}
+        NorleNix.Common.Frm_MDI.Show()
+        Try
+            Using tv As New TreeView
+                Contr.LoadTree(tv)
+                Contr.TreeViewEvents(New TreeViewEventArgs(tv.Nodes(0).Nodes(1)))
+                HPM6.Frm_PLC.DefaultInstance.ToolStrip1.Items(0).PerformClick()
+                Contr.TreeViewEvents(New TreeViewEventArgs(tv.Nodes(0).Nodes(0)))
+            End Using
+            Assert.NotNull(HPM6.PLC_Page_LogicData_List(0))
+        Finally
+            NorleNix.Common.Frm_MDI.Close()
+            NorleNix.Common.Frm_MDI = New Form
+        End Try
+    End Sub
+
+    ''' <summary>An HPM6-PPU controller as File → New makes it, with no page shown.</summary>
+    Private Shared Function NewPPU() As HPM6_PPU.HPM6_PPU
+        Fresh()
+        NorleNix.Common.ProgressBar = New ToolStripProgressBar
+        NorleNix.Common.fr = New Form
+        Return New HPM6_PPU.HPM6_PPU("HPM6-PPU", True)
+    End Function
+
+    ''' <summary>HPM6-PPU: a file opened while the PLC page is shown shows its program there.</summary>
+    <Fact>
+    Public Sub OpenedProgramShowsOnThePPUsPLCPage()
+        Dim Contr = NewPPU()
+        Dim File As String = IO.Path.GetTempFileName()
+        Dim P1(0, 15) As Byte
+        P1(0, 2) = 1 : P1(0, 3) = 9
+        Try
+            HPM6.PLC_Page_LogicData_List.Add(P1)
+            Assert.True(Contr.SaveFile(File))
+            HPM6.Mod_PLCReadWrite.InitPLC()
+            Using tv As New TreeView
+                Contr.LoadTree(tv)
+                Contr.TreeViewEvents(New TreeViewEventArgs(tv.Nodes.Find("PLC", True)(0)))
+            End Using
+            Assert.True(Contr.LoadFile(File))
+            Assert.Equal(P1.Cast(Of Byte).ToArray(), HPM6.PLC_Page_LogicData_List(0).Cast(Of Byte).ToArray())
+        Finally
+            NorleNix.Common.fr.Close()
+            IO.File.Delete(File)
+        End Try
+    End Sub
+
+    ''' <summary>Moving a page right moves its name with it.</summary>
+    <Fact>
+    Public Sub PageNameMovesWithItsPage()
+        Fresh()
+        Dim P1(0, 15) As Byte, P2(0, 15) As Byte
+        P1(0, 3) = 9 : P2(0, 3) = 9 : P2(0, 4) = 5
+        HPM6.PLC_Page_LogicData_List.AddRange({P1, P2})
+        HPM6.PLC_Page_TabName_List = New List(Of String) From {"A", "B"}
+        HPM6.PLC_Page_Current_PageNum = 0
+        Dim Editor As HPM6.Frm_PLC = HPM6.Frm_PLC.DefaultInstance
+        Try
+            Editor.Show()
+            Editor.tsmMoveRight.PerformClick()
+            Assert.Equal({"1 B", "2 A"}, Editor.TabControl1.TabPages.Cast(Of TabPage).Select(Function(t) t.Text).ToArray())
+            Assert.Equal({"B", "A"}, HPM6.PLC_Page_TabName_List)
+            Assert.Equal(CByte(5), HPM6.PLC_Page_LogicData_List(0)(0, 4))
+        Finally
+            Editor.Close()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' HPM6-PPU's real-time communication rows go to the device at their address with the PLC,
+    ''' come back with it, and stay in the configuration file.
+    ''' </summary>
+    <Fact>
+    Public Sub CommRTRowsGoToTheDeviceComeBackAndStayInTheFile()
+        Dim Contr = NewPPU()
+        Dim Rows = HPM6.PLC_CommRT_Data
+        Rows(0) = &H34 : Rows(1) = &H12 : Rows(439) = 7
+        Dim Memory As New Device.Bank()
+        Dim Stand = HPM6Tests.StartDevice(Memory)
+        Dim File As String = IO.Path.GetTempFileName()
+        Try
+            Assert.True(HPM6_PPU.Mod_PLCReadWrite.WritePLCData())
+            Assert.Equal(CByte(&H12), Memory.FlashByte(&H81801A7UI))
+            Array.Clear(Rows, 0, Rows.Length)
+            Assert.True(HPM6_PPU.Mod_PLCReadWrite.ReadPLCData())
+            Assert.Equal(New Byte() {&H34, &H12, 7}, {Rows(0), Rows(1), Rows(439)})
+            Assert.True(Contr.SaveFile(File))
+            Contr = NewPPU()
+            Assert.Equal(CByte(0), HPM6.PLC_CommRT_Data(0))
+            Assert.True(Contr.LoadFile(File))
+            Assert.Equal(New Byte() {&H34, &H12, 7}, {HPM6.PLC_CommRT_Data(0), HPM6.PLC_CommRT_Data(1), HPM6.PLC_CommRT_Data(439)})
+        Finally
+            HPM6Tests.StopDevice(Stand)
+            IO.File.Delete(File)
+        End Try
     End Sub
 End Class
