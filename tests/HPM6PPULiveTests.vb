@@ -316,4 +316,26 @@ Public Class HPM6PPULiveTests
             HPM6Tests.StopDevice(Stand)
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Words 89 and 94 start at 4097 (range 16, action 1): the page shows them, reads on to the
+    ''' last group and stores an edit there with the words kept.
+    ''' </summary>
+    <Fact>
+    Public Sub PowerProtectionPageReadsAndStoresEveryGroup()
+        Setup()
+        Dim b = Define_HPM6_PPU.BigConfig_1350
+        Assert.Equal(CUShort(4097), b.ConfigList(89).IndataValue)
+        b.ConfigList(141).IndataValue = 210
+        Using page As New Frm_PowerProt()
+            page.Show()
+            Assert.Equal(16, page.ComboBox9.SelectedIndex)
+            Assert.Equal(210L, page.EditConfig_36.CValue)
+            page.EditConfig_36.CValue = 250
+            page.Close()
+        End Using
+        Assert.Equal(CUShort(4097), b.ConfigList(89).IndataValue)
+        Assert.Equal(CUShort(4097), b.ConfigList(94).IndataValue)
+        Assert.Equal(CUShort(250), b.ConfigList(141).IndataValue)
+    End Sub
 End Class

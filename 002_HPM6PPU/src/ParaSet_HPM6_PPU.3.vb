@@ -13,12 +13,14 @@ Partial Module ParaSet_HPM6_PPU
         {"無", "警告", "閉鎖", "跳閘", "跳閘停機", "報警停機"}
         ActionAlarm_E = New String() _
         {"None", "Warning", "Block", "Trip", "Trip and Stop", "Shutdown"}
-        ActionAlarmRange_C = New String() _
-        {"从不", "一直", "从起动开始", "从安全运行开始", "从发电正常开始", "从合闸开始", "从并网开始"}
-        ActionAlarmRange_TW = New String() _
-        {"從不", "一直", "從起動開始", "從安全運行開始", "從發電正常開始", "從合閘開始", "從併網開始"}
-        ActionAlarmRange_E = New String() _
-        {"Never", "Always", "From Crank", "From Safety On", "From Gen Normal", "From Breaker Closed", "From Paralleled"}
+        ' Range codes past the named ones show their number: the low power-factor protections
+        ' start with code 16 (words 89 and 94 of Config_1350, 4097).
+        ActionAlarmRange_C = (New String() _
+        {"从不", "一直", "从起动开始", "从安全运行开始", "从发电正常开始", "从合闸开始", "从并网开始"}).Concat(Enumerable.Range(7, 10).Select(Function(i) "范围" & i)).ToArray()
+        ActionAlarmRange_TW = (New String() _
+        {"從不", "一直", "從起動開始", "從安全運行開始", "從發電正常開始", "從合閘開始", "從併網開始"}).Concat(Enumerable.Range(7, 10).Select(Function(i) "範圍" & i)).ToArray()
+        ActionAlarmRange_E = (New String() _
+        {"Never", "Always", "From Crank", "From Safety On", "From Gen Normal", "From Breaker Closed", "From Paralleled"}).Concat(Enumerable.Range(7, 10).Select(Function(i) "Range " & i)).ToArray()
         MainsType_C = New String() _
         {"三相四线", "三相三线", "两相三线", "单相两线"}
         MainsType_TW = New String() _
