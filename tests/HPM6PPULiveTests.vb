@@ -338,4 +338,43 @@ Public Class HPM6PPULiveTests
         Assert.Equal(CUShort(4097), b.ConfigList(94).IndataValue)
         Assert.Equal(CUShort(250), b.ConfigList(141).IndataValue)
     End Sub
+
+    ''' <summary>
+    ''' Over USB (no TCP client) a panel key from main build 11 asks for the password; answered
+    ''' after 10 s, the key's coil is still sent.
+    ''' </summary>
+    <Fact>
+    Public Sub RemoteKeyOverUsbAfterASlowPasswordSendsItsCoil()
+        Setup()
+        Dim Memory As New Device.Bank()
+        Memory.Holding(Mod_Enum_HPM6_PPU.Addr_Config_Module + 3) = 4321
+        Dim Stand As New Device.Links(Memory, False)
+        Dim Port As Integer = USB_HID_4000N.Port
+        Dim Answer As New Timer With {.Interval = 10500}
+        AddHandler Answer.Tick, Sub()
+                                    For Each d In Application.OpenForms.OfType(Of InPW2)().ToList()
+                                        d.PasswordTextBox.Text = "4321"
+                                        ClickOn(d.OK)
+                                    Next
+                                End Sub
+        Try
+            USB_HID_4000N.Port = Stand.ListenUsb(0)
+            NorleNix.Common.ComStyle = 2
+            NorleNix.Common.UsbConn = 1
+            NorleNix.Common.TCPClient = Nothing
+            Define_HPM6_PPU.MainBuild = 11
+            NorleNix.Common.ComCmd.RemoteControl = 7
+            Answer.Start()
+            Define_HPM6_PPU.WorkNum = 2
+            WorkMain_HPM6_PPU.Main_BigCycle()
+            Assert.True(Memory.Coils(6))
+        Finally
+            Answer.Dispose()
+            NorleNix.Common.UsbConn = 0
+            NorleNix.Common.ComStyle = 0
+            NorleNix.Common.UserQX = -1
+            USB_HID_4000N.Port = Port
+            Stand.Stop()
+        End Try
+    End Sub
 End Class
