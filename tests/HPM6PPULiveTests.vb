@@ -377,4 +377,24 @@ Public Class HPM6PPULiveTests
             Stand.Stop()
         End Try
     End Sub
+
+    ''' <summary>
+    ''' The event log page maximised in the main window: its three buttons and its grid (the first
+    ''' column) start inside the page.
+    ''' </summary>
+    <Fact>
+    Public Sub EventLogButtonsAndColumnsAreInsideThePage()
+        Setup()
+        Using main As New Form With {.IsMdiContainer = True, .Size = New Drawing.Size(1100, 760)}
+            main.Show()
+            Dim page As New Frm_EventLog With {.MdiParent = main, .WindowState = FormWindowState.Maximized}
+            page.Show()
+            Application.DoEvents()
+            For Each c As Control In New Control() {page.Button1, page.Button2, page.Button3, page.DataGridView1}
+                Dim r As Drawing.Rectangle = page.RectangleToClient(c.RectangleToScreen(c.ClientRectangle))
+                Assert.True(r.Left >= 0 AndAlso r.Top >= 0 AndAlso r.Left < page.ClientSize.Width AndAlso r.Top < page.ClientSize.Height, c.Name & " at " & r.ToString())
+            Next
+            page.Close()
+        End Using
+    End Sub
 End Class
