@@ -397,4 +397,16 @@ Public Class HPM6PPULiveTests
             page.Close()
         End Using
     End Sub
+
+    ''' <summary>Leaving the calibration page stops its reads (ReadJZData).</summary>
+    <Fact>
+    Public Sub LeavingTheCalibrationPageStopsItsReads()
+        Setup()
+        Using page As New Frm_Calibrate_VoltCurrent()
+            page.Show()
+            Assert.True(NorleNix.Common.ComCmd.ReadJZData)
+            page.Close()
+        End Using
+        Assert.False(NorleNix.Common.ComCmd.ReadJZData)
+    End Sub
 End Class

@@ -112,7 +112,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
 
 
     '================================================================
-    Private Sub Frm_Calibrate_MultiSet_FormClosed(sender As System.Object, e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub Frm_Calibrate_MultiSet_FormClosed(sender As System.Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' Timer1 is stopped before the read flag is cleared, so no further tick runs while the
         ' form is closing.
         Timer1.Enabled = False
