@@ -285,14 +285,28 @@ Public Class HPM6PPULiveTests
         Assert.Equal(New Byte() {&H4E, &H2D}, FontUtil.UshortListToBytes(New List(Of UShort) From {&H4E2D}, False))
     End Sub
 
+    ''' <summary>
+    ''' The display is a unit of its own at the 显示器 address (TCPClientShow): the work cycle joins
+    ''' it, and 写入 on the language page sends the strings there, not to the controller.
+    ''' </summary>
     <Fact>
-    Public Sub LanguageStringsGoToTheDisplayFlashAddressTable()
-        Setup()
+    Public Sub LanguageStringsGoToTheDisplayAtItsOwnAddress()
+        Dim c As HPM6_PPU.HPM6_PPU = Setup()
         Dim Memory As New Device.Bank()
+        Dim Shown As New Device.Bank()
         Dim Stand = HPM6Tests.StartDevice(Memory)
+        Dim Display As New Device.Links(Shown, False)
+        Dim Closer As Timer = AnswerMessages()
         Try
-            NorleNix.Common.TCPClientShow = NorleNix.Common.TCPClient
-            NorleNix.Common.ShowConn = True
+            NorleNix.Common.TCPClientShow = New NorleNix.ModbusTCP("127.0.0.2", CUShort(Display.ListenTcp(0, "127.0.0.2")))
+            NorleNix.Common.TCPClientShow.Connect()
+            Dim Deadline As Date = Now.AddSeconds(3)
+            While Not NorleNix.Common.TCPClientShow.Connected AndAlso Now < Deadline
+                Threading.Thread.Sleep(10)
+            End While
+            Define_HPM6_PPU.WorkNum = 1
+            c.Main_Cycle()
+            Assert.True(NorleNix.Common.ShowConn)
             ' The edited translation column goes to the display: one string a row.
             Using page As New Frm_Translate()
                 page.DataGridView1.RowCount = 2
@@ -300,22 +314,40 @@ Public Class HPM6PPULiveTests
                 page.DataGridView1.Item(2, 1).Value = "C"
                 ClickOn(page.button4)
             End Using
-            Assert.True(NorleNix.Common.ComCmd.WriteLangString)
             Assert.Equal({"AB", "C"}, Mod_WriteFont.ZiKu_StrList.ToArray())
-            Assert.False(Mod_WriteFont.Flag_WriteNewZiKu)
-            ' The work cycle's language step.
-            Assert.True(Mod_WriteFont.WriteZiKu())
+            For i As Integer = 1 To 60
+                c.Main_Cycle()
+                Application.DoEvents()
+                If Not NorleNix.Common.ComCmd.WriteLangString Then Exit For
+            Next
+            Assert.False(NorleNix.Common.ComCmd.WriteLangString)
             ' Two 4-byte addresses, then "AB\0C\0": the strings start at &H8160008 and &H816000B.
-            Dim f = Function(a As UInteger) Memory.FlashByte(a)
+            Dim f = Function(a As UInteger) Shown.FlashByte(a)
             Assert.Equal(&H8160008UI, BitConverter.ToUInt32({f(&H8160000UI), f(&H8160001UI), f(&H8160002UI), f(&H8160003UI)}, 0))
             Assert.Equal(&H816000BUI, BitConverter.ToUInt32({f(&H8160004UI), f(&H8160005UI), f(&H8160006UI), f(&H8160007UI)}, 0))
             Assert.Equal(New Byte() {65, 66, 0, 67, 0}, Enumerable.Range(8, 5).Select(Function(i) f(&H8160000UI + CUInt(i))).ToArray())
+            Assert.Equal(CByte(0), Memory.FlashByte(&H8160008UI))
         Finally
+            Closer.Dispose()
+            NorleNix.Common.TCPClientShow.DisConnect()
             NorleNix.Common.TCPClientShow = Nothing
             NorleNix.Common.ShowConn = False
+            Display.Stop()
             HPM6Tests.StopDevice(Stand)
         End Try
     End Sub
+
+    ''' <summary>Closes the message boxes the work cycle shows.</summary>
+    Private Shared Function AnswerMessages() As Timer
+        Dim Closer As New Timer With {.Interval = 50}
+        AddHandler Closer.Tick, Sub()
+                                    For Each m In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name.Contains("MessageBox")).ToList()
+                                        m.Close()
+                                    Next
+                                End Sub
+        Closer.Start()
+        Return Closer
+    End Function
 
     ''' <summary>
     ''' Words 89 and 94 start at 4097 (range 16, action 1): the page shows them, reads on to the

@@ -191,7 +191,8 @@ Public Class HPM6_PPU
     ''' <summary>
     ''' One step of the work cycle. While no link is up, the link chosen is tried first: the TCP
     ''' client's connection, or an answer over USB (UsbConn 1) or the serial port, since the cycle
-    ''' talks to the controller only once MainConn or UsbConn says so.
+    ''' talks to the controller only once MainConn or UsbConn says so. The display is reached over
+    ''' TCPClientShow (the 显示器 address of the main window), as ShowConn tells the cycle.
     ''' </summary>
     Public Overrides Sub Main_Cycle()
         If Not NorleNix.Common.MainConn AndAlso NorleNix.Common.UsbConn = 0 AndAlso Not NorleNix.Common.Com_Hold Then
@@ -204,6 +205,7 @@ Public Class HPM6_PPU
                     End If
             End Select
         End If
+        NorleNix.Common.ShowConn = NorleNix.Common.TCPClientShow IsNot Nothing AndAlso NorleNix.Common.TCPClientShow.Connected
         WorkMain_HPM6_PPU.Main_BigCycle()
     End Sub
 

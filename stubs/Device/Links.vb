@@ -27,10 +27,11 @@ Public Class Links
     End Sub
 
     ''' <summary>
-    ''' Serves Modbus TCP on 127.0.0.1 at TcpPort (0 picks a free port). Returns the port.
+    ''' Serves Modbus TCP on Address (127.0.0.1, or another loopback address such as 127.0.0.2) at
+    ''' TcpPort (0 picks a free port). Returns the port.
     ''' </summary>
-    Public Function ListenTcp(ByVal TcpPort As Integer) As Integer
-        Return Listen(TcpPort, AddressOf ServeTcp)
+    Public Function ListenTcp(ByVal TcpPort As Integer, Optional ByVal Address As String = "127.0.0.1") As Integer
+        Return Listen(TcpPort, AddressOf ServeTcp, IPAddress.Parse(Address))
     End Function
 
     ''' <summary>
@@ -38,11 +39,11 @@ Public Class Links
     ''' Returns the port.
     ''' </summary>
     Public Function ListenUsb(ByVal UsbPort As Integer) As Integer
-        Return Listen(UsbPort, AddressOf ServeUsb)
+        Return Listen(UsbPort, AddressOf ServeUsb, IPAddress.Loopback)
     End Function
 
-    Private Function Listen(ByVal TcpPort As Integer, ByVal Serve As Action(Of TcpClient)) As Integer
-        Dim Server As New TcpListener(IPAddress.Loopback, TcpPort)
+    Private Function Listen(ByVal TcpPort As Integer, ByVal Serve As Action(Of TcpClient), ByVal Address As IPAddress) As Integer
+        Dim Server As New TcpListener(Address, TcpPort)
         Server.Start()
         SyncLock Listeners
             Listeners.Add(Server)
@@ -102,7 +103,7 @@ Public Class Links
     End Sub
 
     Private Sub ServeTcp(ByVal Client As TcpClient)
-        Dim Link As String = "tcp " & Client.Client.RemoteEndPoint.ToString()
+        Dim Link As String = "tcp " & Client.Client.LocalEndPoint.ToString() & " from " & Client.Client.RemoteEndPoint.ToString()
         Bank.Log(Link, "connected")
         Try
             Dim Stream As NetworkStream = Client.GetStream()
