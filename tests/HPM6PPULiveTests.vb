@@ -285,14 +285,28 @@ Public Class HPM6PPULiveTests
         Assert.Equal(New Byte() {&H4E, &H2D}, FontUtil.UshortListToBytes(New List(Of UShort) From {&H4E2D}, False))
     End Sub
 
+    ''' <summary>
+    ''' The display is a unit of its own at the 显示器 address (TCPClientShow): the work cycle joins
+    ''' it, and 写入 on the language page sends the strings there, not to the controller.
+    ''' </summary>
     <Fact>
-    Public Sub LanguageStringsGoToTheDisplayFlashAddressTable()
-        Setup()
+    Public Sub LanguageStringsGoToTheDisplayAtItsOwnAddress()
+        Dim c As HPM6_PPU.HPM6_PPU = Setup()
         Dim Memory As New Device.Bank()
+        Dim Shown As New Device.Bank()
         Dim Stand = HPM6Tests.StartDevice(Memory)
+        Dim Display As New Device.Links(Shown, False)
+        Dim Closer As Timer = AnswerMessages()
         Try
-            NorleNix.Common.TCPClientShow = NorleNix.Common.TCPClient
-            NorleNix.Common.ShowConn = True
+            NorleNix.Common.TCPClientShow = New NorleNix.ModbusTCP("127.0.0.2", CUShort(Display.ListenTcp(0, "127.0.0.2")))
+            NorleNix.Common.TCPClientShow.Connect()
+            Dim Deadline As Date = Now.AddSeconds(3)
+            While Not NorleNix.Common.TCPClientShow.Connected AndAlso Now < Deadline
+                Threading.Thread.Sleep(10)
+            End While
+            Define_HPM6_PPU.WorkNum = 1
+            c.Main_Cycle()
+            Assert.True(NorleNix.Common.ShowConn)
             ' The edited translation column goes to the display: one string a row.
             Using page As New Frm_Translate()
                 page.DataGridView1.RowCount = 2
@@ -300,20 +314,131 @@ Public Class HPM6PPULiveTests
                 page.DataGridView1.Item(2, 1).Value = "C"
                 ClickOn(page.button4)
             End Using
-            Assert.True(NorleNix.Common.ComCmd.WriteLangString)
             Assert.Equal({"AB", "C"}, Mod_WriteFont.ZiKu_StrList.ToArray())
-            Assert.False(Mod_WriteFont.Flag_WriteNewZiKu)
-            ' The work cycle's language step.
-            Assert.True(Mod_WriteFont.WriteZiKu())
+            For i As Integer = 1 To 60
+                c.Main_Cycle()
+                Application.DoEvents()
+                If Not NorleNix.Common.ComCmd.WriteLangString Then Exit For
+            Next
+            Assert.False(NorleNix.Common.ComCmd.WriteLangString)
             ' Two 4-byte addresses, then "AB\0C\0": the strings start at &H8160008 and &H816000B.
-            Dim f = Function(a As UInteger) Memory.FlashByte(a)
+            Dim f = Function(a As UInteger) Shown.FlashByte(a)
             Assert.Equal(&H8160008UI, BitConverter.ToUInt32({f(&H8160000UI), f(&H8160001UI), f(&H8160002UI), f(&H8160003UI)}, 0))
             Assert.Equal(&H816000BUI, BitConverter.ToUInt32({f(&H8160004UI), f(&H8160005UI), f(&H8160006UI), f(&H8160007UI)}, 0))
             Assert.Equal(New Byte() {65, 66, 0, 67, 0}, Enumerable.Range(8, 5).Select(Function(i) f(&H8160000UI + CUInt(i))).ToArray())
+            Assert.Equal(CByte(0), Memory.FlashByte(&H8160008UI))
         Finally
+            Closer.Dispose()
+            NorleNix.Common.TCPClientShow.DisConnect()
             NorleNix.Common.TCPClientShow = Nothing
             NorleNix.Common.ShowConn = False
+            Display.Stop()
             HPM6Tests.StopDevice(Stand)
         End Try
+    End Sub
+
+    ''' <summary>Closes the message boxes the work cycle shows.</summary>
+    Private Shared Function AnswerMessages() As Timer
+        Dim Closer As New Timer With {.Interval = 50}
+        AddHandler Closer.Tick, Sub()
+                                    For Each m In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name.Contains("MessageBox")).ToList()
+                                        m.Close()
+                                    Next
+                                End Sub
+        Closer.Start()
+        Return Closer
+    End Function
+
+    ''' <summary>
+    ''' Words 89 and 94 start at 4097 (range 16, action 1): the page shows them, reads on to the
+    ''' last group and stores an edit there with the words kept.
+    ''' </summary>
+    <Fact>
+    Public Sub PowerProtectionPageReadsAndStoresEveryGroup()
+        Setup()
+        Dim b = Define_HPM6_PPU.BigConfig_1350
+        Assert.Equal(CUShort(4097), b.ConfigList(89).IndataValue)
+        b.ConfigList(141).IndataValue = 210
+        Using page As New Frm_PowerProt()
+            page.Show()
+            Assert.Equal(16, page.ComboBox9.SelectedIndex)
+            Assert.Equal(210L, page.EditConfig_36.CValue)
+            page.EditConfig_36.CValue = 250
+            page.Close()
+        End Using
+        Assert.Equal(CUShort(4097), b.ConfigList(89).IndataValue)
+        Assert.Equal(CUShort(4097), b.ConfigList(94).IndataValue)
+        Assert.Equal(CUShort(250), b.ConfigList(141).IndataValue)
+    End Sub
+
+    ''' <summary>
+    ''' Over USB (no TCP client) a panel key from main build 11 asks for the password; answered
+    ''' after 10 s, the key's coil is still sent.
+    ''' </summary>
+    <Fact>
+    Public Sub RemoteKeyOverUsbAfterASlowPasswordSendsItsCoil()
+        Setup()
+        Dim Memory As New Device.Bank()
+        Memory.Holding(Mod_Enum_HPM6_PPU.Addr_Config_Module + 3) = 4321
+        Dim Stand As New Device.Links(Memory, False)
+        Dim Port As Integer = USB_HID_4000N.Port
+        Dim Answer As New Timer With {.Interval = 10500}
+        AddHandler Answer.Tick, Sub()
+                                    For Each d In Application.OpenForms.OfType(Of InPW2)().ToList()
+                                        d.PasswordTextBox.Text = "4321"
+                                        ClickOn(d.OK)
+                                    Next
+                                End Sub
+        Try
+            USB_HID_4000N.Port = Stand.ListenUsb(0)
+            NorleNix.Common.ComStyle = 2
+            NorleNix.Common.UsbConn = 1
+            NorleNix.Common.TCPClient = Nothing
+            Define_HPM6_PPU.MainBuild = 11
+            NorleNix.Common.ComCmd.RemoteControl = 7
+            Answer.Start()
+            Define_HPM6_PPU.WorkNum = 2
+            WorkMain_HPM6_PPU.Main_BigCycle()
+            Assert.True(Memory.Coils(6))
+        Finally
+            Answer.Dispose()
+            NorleNix.Common.UsbConn = 0
+            NorleNix.Common.ComStyle = 0
+            NorleNix.Common.UserQX = -1
+            USB_HID_4000N.Port = Port
+            Stand.Stop()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The event log page maximised in the main window: its three buttons and its grid (the first
+    ''' column) start inside the page.
+    ''' </summary>
+    <Fact>
+    Public Sub EventLogButtonsAndColumnsAreInsideThePage()
+        Setup()
+        Using main As New Form With {.IsMdiContainer = True, .Size = New Drawing.Size(1100, 760)}
+            main.Show()
+            Dim page As New Frm_EventLog With {.MdiParent = main, .WindowState = FormWindowState.Maximized}
+            page.Show()
+            Application.DoEvents()
+            For Each c As Control In New Control() {page.Button1, page.Button2, page.Button3, page.DataGridView1}
+                Dim r As Drawing.Rectangle = page.RectangleToClient(c.RectangleToScreen(c.ClientRectangle))
+                Assert.True(r.Left >= 0 AndAlso r.Top >= 0 AndAlso r.Left < page.ClientSize.Width AndAlso r.Top < page.ClientSize.Height, c.Name & " at " & r.ToString())
+            Next
+            page.Close()
+        End Using
+    End Sub
+
+    ''' <summary>Leaving the calibration page stops its reads (ReadJZData).</summary>
+    <Fact>
+    Public Sub LeavingTheCalibrationPageStopsItsReads()
+        Setup()
+        Using page As New Frm_Calibrate_VoltCurrent()
+            page.Show()
+            Assert.True(NorleNix.Common.ComCmd.ReadJZData)
+            page.Close()
+        End Using
+        Assert.False(NorleNix.Common.ComCmd.ReadJZData)
     End Sub
 End Class
