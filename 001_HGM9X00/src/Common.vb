@@ -400,6 +400,9 @@ Module Common
             End If
         End If
 
+        ' The configuration is kept apart from the live words that later reads put into InData.
+        Array.Copy(InData, IndataConfig, IndataConfig.Length)
+
         ' PLC data is fetched only on a read (RConfig), after all parameter blocks.
         If ComCmd.RConfig Then
             If RealTimeData(170) = 9311 Or RealTimeData(170) = 9321 Then
@@ -439,6 +442,8 @@ Module Common
         StartAddr0 = 0
         Dim m As UInt16
 
+        ' Over TCP/IP the Modbus TCP client builds the frames.
+        If NorleNix.Common.ComStyle = 3 Then Return ReadWriteDataTCP(Addr, FunNum, StartAddr, DataLeng, ByteNum)
         On Error GoTo l1
         NorleNix.Common.Com_Hold = True
 
@@ -2468,35 +2473,14 @@ l1:
                 End If
                 Tmr_Rxd.Enabled = False
 
-                If FunNum = 4 Then
-                    ErrorFunNumFlag = False
-                    If InByte(1) = 132 Then
-                        ErrorFunNumFlag = True
-                        NorleNix.Common.Com_Hold = False
-                        Return True
-                    ElseIf InByte(1) = 0 Then
-                        If OtherContr Then
-                            ReFunNum = ReFunNum - 1
-                            If ReFunNum > 0 Then
-                                Continue While
-                            End If
-                            ErrorFunNumFlag = True
-                            NorleNix.Common.Com_Hold = False
-                            Return True
-                        End If
-                        ReFunNum = ReFunNum - 1
-                        If ReFunNum > 0 Then
-                            Thread.Sleep(10)
-                            Continue While
-                        End If
-                        ErrorFunNumFlag = True
-                        NorleNix.Common.Com_Hold = False
-                        Return True
-                    End If
-                End If
+                ' The client hands on the data alone, of a reply to the function sent (an exception
+                ' reply never reads as a success), so there is no function byte to check here.
+                If FunNum = 4 Then ErrorFunNumFlag = False
 
                 PY = 0
-                ReDim Preserve InData(19)
+                ' As in ReadWriteData: the blocks of ReadModConfig at the slots CalcPYAdr gives.
+                ReDim Preserve InData(3268)
+                CalcPYAdr(StartAddr, PY)
                 For I = 0 To ReadByteNum - 1 Step 2
                     ' Unlike a serial reply, register bytes are taken from byte 0 of ReadData,
                     ' high byte first.

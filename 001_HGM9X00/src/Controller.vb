@@ -1,6 +1,7 @@
 ''' <summary>
 ''' One HGM9xxx model: its name and its tables of input, output, ATS state and sensor texts in the
-''' three languages. The base holds no table; the models that have them override the properties.
+''' three languages. The base holds no table; HGM9560 and HGM9580 override the properties, and the
+''' other models take HGM9560's tables (their own were never written).
 ''' </summary>
 Public Class Controller
 
@@ -86,37 +87,37 @@ Public Class Controller
     End Property
 End Class
 
-Public Class HGM94XX : Inherits Controller
+Public Class HGM94XX : Inherits HGM9560
     Public Sub New(ByVal strName As String)
         ConName = strName
     End Sub
 End Class
 
-Public Class HGM95XX : Inherits Controller
+Public Class HGM95XX : Inherits HGM9560
     Public Sub New(ByVal strName As String)
         ConName = strName
     End Sub
 End Class
 
-Public Class HGM96XX : Inherits Controller
+Public Class HGM96XX : Inherits HGM9560
     Public Sub New(ByVal strName As String)
         ConName = strName
     End Sub
 End Class
 
-Public Class HGM93XXMPU : Inherits Controller
+Public Class HGM93XXMPU : Inherits HGM9560
     Public Sub New(ByVal strName As String)
         ConName = strName
     End Sub
 End Class
 
-Public Class HGM91XX : Inherits Controller
+Public Class HGM91XX : Inherits HGM9560
     Public Sub New(ByVal strName As String)
         ConName = strName
     End Sub
 End Class
 
-Public Class HGM9530_40 : Inherits Controller
+Public Class HGM9530_40 : Inherits HGM9560
     Public Sub New(ByVal strName As String)
         ConName = strName
     End Sub

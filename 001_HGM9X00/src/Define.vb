@@ -16,18 +16,12 @@ Module Define
 
     '监控数据，配置数据
     Public RealTimeData(299) As UInt16
-        ''' <summary>
-    ''' The configuration as ReadWriteData stores it: the blocks of ReadModConfig land in
-    ''' NorleNix.Common.InData at the slots CalcPYAdr gives, and are read here by slot.
+    ''' <summary>
+    ''' The configuration as ReadModConfig read it: the blocks land in NorleNix.Common.InData at the
+    ''' slots CalcPYAdr gives and are taken here when the read completes, apart from the live words
+    ''' that later reads put into InData. Read by slot.
     ''' </summary>
-    Public ReadOnly Property IndataConfig() As UInt16()
-        Get
-            If NorleNix.Common.InData Is Nothing OrElse NorleNix.Common.InData.Length < 3269 Then
-                ReDim Preserve NorleNix.Common.InData(3268)
-            End If
-            Return NorleNix.Common.InData
-        End Get
-    End Property
+    Public IndataConfig(3268) As UInt16
     ''' <summary>
     ''' The mode configuration (ComCmd.RModeConfig) is read by ReadModConfig into the same slots.
     ''' </summary>

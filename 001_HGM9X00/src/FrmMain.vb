@@ -835,10 +835,7 @@ Partial Public Class FrmMain
         If Not PageOpen Then Exit Sub
         If NorleNix.Common.Com_Err AndAlso Not Common.OpenCom() Then Exit Sub
         If NorleNix.Common.ComCmd.RemoteControl <> 0 Then
-            ' ReadWriteData keeps the echo of function 5 in slot 0, which holds configuration.
-            Dim Slot0 As UInt16 = IndataConfig(0)
             Common.ReadWriteData(NorleNix.Common.ModAddr, 5, NorleNix.Common.ComCmd.RemoteControl, &HFF00)
-            IndataConfig(0) = Slot0
             NorleNix.Common.ComCmd.RemoteControl = 0
         ElseIf NorleNix.Common.ComCmd.RModeConfig And RealTimeData(170) <> 0 Then
             If Common.ReadModConfig() Then NorleNix.Common.ComCmd.RModeConfig = False
