@@ -808,17 +808,41 @@ Partial Public Class FrmMain
         Dim Ok As Boolean = Common.ReadModConfig()
         NorleNix.Common.ComCmd.RConfig = False
         ToolStripProgressBar1.Visible = False
-        If Not Ok Then
-            MsgBox(IIf(InitValue(1) = 1, "Not connected to the controller!", IIf(InitValue(1) = 2, "未連接控制器！", "未连接控制器！")), MsgBoxStyle.Exclamation, Common.Info(ParaSet.info_Text.提示))
+        If Ok Then
+            PageValues(True)
+        Else
+            NotConnected()
         End If
     End Sub
 
+    Private Sub NotConnected()
+        MsgBox(IIf(InitValue(1) = 1, "Not connected to the controller!", IIf(InitValue(1) = 2, "未連接控制器！", "未連接控制器！")), MsgBoxStyle.Exclamation, Common.Info(ParaSet.info_Text.提示))
+    End Sub
+
     ''' <summary>
-    ''' Writes the HGM model's PLC through Mod_PLCReadWrite.WritePLCData, once confirmed.
+    ''' The page shown (the PLC editor) takes up what was read (Read) or keeps its edits: its
+    ''' EnabledChanged reads or writes its values as HPM6's ReadValueFlag says.
+    ''' </summary>
+    Private Sub PageValues(ByVal Read As Boolean)
+        Dim Page As Form = NorleNix.Common.fr
+        If Page Is Nothing OrElse Page.IsDisposed OrElse Not Page.Visible Then Exit Sub
+        HPM6.Define_HPM6.ReadValueFlag = Read
+        Page.Enabled = False
+        Page.Enabled = True
+        HPM6.Define_HPM6.ReadValueFlag = False
+    End Sub
+
+    ''' <summary>
+    ''' Writes the HGM model's PLC (the editor's) through Mod_PLCReadWrite.WritePLCData, once
+    ''' confirmed, over the link opened first as ReadModConfig does.
     ''' </summary>
     Private Sub WriteHGMPLC()
         If MsgBox(写入配置WToolStripMenuItem.Text.Replace("(&W)", "").Replace("&", "") & "?", MsgBoxStyle.OkCancel + MsgBoxStyle.Question, Common.Info(ParaSet.info_Text.提示)) <> MsgBoxResult.Ok Then Exit Sub
-        Mod_PLCReadWrite.WritePLCData()
+        PageValues(False)
+        ToolStripProgressBar1.Visible = True
+        Dim Ok As Boolean = Common.OpenCom() AndAlso Mod_PLCReadWrite.WritePLCData()
+        ToolStripProgressBar1.Visible = False
+        If Not Ok Then NotConnected()
     End Sub
 
     ''' <summary>

@@ -15,17 +15,11 @@ Module Mod_PLCReadWrite
     Public Const PLC_Addr_Function As UInt32 = &H8008052UI
     Public Const PLC_Addr_Logic As UInt32 = &H80082AAUI
     Public Const PLC_Addr_ReadData As UInt16 = 40000
-    Public PLC_Count As Integer
     Public Const PLC_Addr_DebugData As UInt16 = 50000
     Private tempPLCData() As Byte
 
-    ''' <summary>
-    ''' 800 nodes of 16 bytes each; ReadPLCData refuses larger counts.
-    ''' </summary>
-    Public PLC_Logic_Data(799, 15) As Byte
-    Public PLC_Timer_Data(39) As Byte
-    Public PLC_Counter_Data(39) As Byte
-    Public PLC_Function_Data(599) As Byte
+    ' PLC_Count, the logic rows and the timer, counter and function data are the PLC editor's
+    ' (003's Mod_PLCReadWrite and Mod_PLC_Page), so the PLC edited is the one written and read.
 
     Public PLC_Debug_Data(202) As UInt16
     Public PLC_Debug_Use_Flag(39) As Boolean
@@ -36,62 +30,64 @@ Module Mod_PLCReadWrite
 
     ''' <summary>
     ''' Sends the whole program in a fixed order: two function 9 frames, the node count, timers,
-    ''' counters, functions, the used logic rows, then a final function 9 frame. Any failed step
-    ''' sets WorkNum to 0 and stops; blocks already sent are not undone.
+    ''' counters, functions, the logic rows of the editor's pages, then a final function 9 frame.
+    ''' Any failed step sets WorkNum to 0 and returns False; blocks already sent are not undone.
     ''' </summary>
-    Public Sub WritePLCData()
+    Public Function WritePLCData() As Boolean
         Dim SendBytes() As Byte
         Dim tempByte() As Byte
         FrmMain.ToolStripProgressBar1.Value = 0
         If Not WritePLCData(Addr:=0, FunNum:=9, StartAddr:=PLC_Addr_PLCCount, DataLeng:=0) Then
             Define.WorkNum = 0
-            Exit Sub
+            Return False
         End If
         If Not WritePLCData(Addr:=0, FunNum:=9, StartAddr:=PLC_Addr_PLCCount, DataLeng:=1) Then
             Define.WorkNum = 0
-            Exit Sub
+            Return False
         End If
         Call Common.DelayTime(100)
+        CalePLCCount()  ' the rows of the editor's pages
         ReDim tempByte(1)
         ' The count goes out low byte first: 300 becomes &H2C, &H01.
         tempByte(0) = (PLC_Count And &HFF)
         tempByte(1) = (PLC_Count >> 8)
         If Not WritePLCData(Addr:=0, FunNum:=10, StartAddr:=PLC_Addr_PLCCount, DataLeng:=2, ByteDatas:=tempByte) Then
             Define.WorkNum = 0
-            Exit Sub
+            Return False
         End If
-        '写入定时器数据
-        If Not WritePLCData(Addr:=0, FunNum:=10, StartAddr:=PLC_Addr_Timer, DataLeng:=PLC_Timer_Data.Length, ByteDatas:=PLC_Timer_Data) Then
+        '写入定时器数据 (the first 40 bytes of the editor's timers: the counters follow at +&H2A)
+        If Not WritePLCData(Addr:=0, FunNum:=10, StartAddr:=PLC_Addr_Timer, DataLeng:=40, ByteDatas:=PLC_Timer_Data) Then
             Define.WorkNum = 0
-            Exit Sub
+            Return False
         End If
         '写入计数器数据
         If Not WritePLCData(Addr:=0, FunNum:=10, StartAddr:=PLC_Addr_Counter, DataLeng:=PLC_Counter_Data.Length, ByteDatas:=PLC_Counter_Data) Then
             Define.WorkNum = 0
-            Exit Sub
+            Return False
         End If
         If Not WritePLCData(Addr:=0, FunNum:=10, StartAddr:=PLC_Addr_Function, DataLeng:=PLC_Function_Data.Length, ByteDatas:=PLC_Function_Data) Then
             Define.WorkNum = 0
-            Exit Sub
+            Return False
         End If
-        ' Only the first PLC_Count rows are flattened and sent; with no nodes the logic block is
-        ' skipped.
+        ' The rows of every page, each page ending in its split row, then the end row; with no
+        ' nodes the logic block is skipped.
         If PLC_Count > 0 Then
-            SendBytes = TwoToOneArray(PLC_Logic_Data, PLC_Count)
+            SendBytes = GetSavePLCLogicData()
             If Not WritePLCData(Addr:=0, FunNum:=10, StartAddr:=PLC_Addr_Logic, DataLeng:=SendBytes.Length, ByteDatas:=SendBytes) Then
                 Define.WorkNum = 0
-                Exit Sub
+                Return False
             End If
         End If
         '保存过程数据
         If Not WritePLCData(Addr:=0, FunNum:=9, StartAddr:=PLC_Addr_PLCCount, DataLeng:=2) Then
             Define.WorkNum = 0
-            Exit Sub
+            Return False
         End If
 
         ' Reached only when every write succeeded; WritePLCData itself stops the bar at 97.
         FrmMain.ToolStripProgressBar1.Value = 100
-    End Sub
+        Return True
+    End Function
     ''' <summary>
     ''' Fills the timer, counter, function and logic arrays from the controller.
     ''' </summary>
@@ -110,7 +106,7 @@ Module Mod_PLCReadWrite
         ' The count is stored low byte first. It must be taken now, because the next ReadPLCData
         ' call reallocates tempPLCData.
         PLC_Count = tempPLCData(0) + tempPLCData(1) * 256
-        ' PLC_Logic_Data holds rows 0 to 799, so a larger count is refused before anything is
+        ' The controller holds at most 800 rows, so a larger count is refused before anything is
         ' copied.
         If PLC_Count > 800 Then
             Return False
@@ -137,13 +133,12 @@ Module Mod_PLCReadWrite
             PLC_Function_Data(intTmp - 80) = tempPLCData(intTmp)
         Next
 
-        ' With no nodes, rows already in PLC_Logic_Data are left as they were.
+        ' With no nodes, the editor's pages are left as they were; else the rows become its
+        ' pages, split at each page's split row.
         If PLC_Count = 0 Then Return True
-        For intTmp = 0 To PLC_Count - 1
-            For Point = 0 To 15
-                PLC_Logic_Data(intTmp, Point) = tempPLCData(680 + intTmp * 16 + Point)
-            Next
-        Next
+        Dim Rows(PLC_Count * 16 - 1) As Byte
+        Array.Copy(tempPLCData, 680, Rows, 0, Rows.Length)
+        SetPLC_Page_DataList(Rows)
 
         Return True
     End Function

@@ -7,6 +7,9 @@
 '                                (PLC program &H8180000, fonts &H8140000/&H8160000, pictures ...)
 ' Registers carry byte data low byte first. The PLC program in flash is read back as registers:
 ' from 20000 with function 3 and from 10000 with function 4, as the program's PLC reads expect.
+' The HGM models' PLC (flash &H8008000), once written there, is read back from 40000 with
+' function 3, high byte first (the bytes come back in the order they were written); till then
+' 40000 on are plain registers (the HPM6 models' logs).
 Imports System.IO
 Imports System.Text
 
@@ -18,6 +21,8 @@ Public Class Bank
     Private ReadOnly Flash As New Dictionary(Of UInteger, Byte())
     Public Const PLC_Flash As UInteger = &H8180000UI
     Private Const HoldingPLC As Integer = 20000, InputPLC As Integer = 10000, PLCViewEnd As Integer = 30000
+    Public Const HGM_PLC_Flash As UInteger = &H8008000UI
+    Private Const HoldingHGM As Integer = 40000, HGMViewEnd As Integer = 50000
 
     Public Property FlashByte(ByVal Address As UInteger) As Byte
         Get
@@ -44,7 +49,15 @@ Public Class Bank
             Dim b As UInteger = PLC_Flash + CUInt(Addr - View) * 2UI
             Return CUShort(FlashByte(b) Or (CInt(FlashByte(b + 1UI)) << 8))
         End If
+        If FunNum <> 4 AndAlso HGMView(Addr) Then
+            Dim b As UInteger = HGM_PLC_Flash + CUInt(Addr - HoldingHGM) * 2UI
+            Return CUShort((CInt(FlashByte(b)) << 8) Or FlashByte(b + 1UI))
+        End If
         Return If(FunNum = 4, Input(Addr), Holding(Addr))
+    End Function
+
+    Private Function HGMView(ByVal Addr As Integer) As Boolean
+        Return Addr >= HoldingHGM AndAlso Addr < HGMViewEnd AndAlso Flash.ContainsKey(HGM_PLC_Flash >> 16)
     End Function
 
     Public Sub SetHolding(ByVal Addr As Integer, ByVal Value As UShort)
@@ -52,6 +65,10 @@ Public Class Bank
             Dim b As UInteger = PLC_Flash + CUInt(Addr - HoldingPLC) * 2UI
             FlashByte(b) = CByte(Value And &HFF)
             FlashByte(b + 1UI) = CByte(Value >> 8)
+        ElseIf HGMView(Addr) Then
+            Dim b As UInteger = HGM_PLC_Flash + CUInt(Addr - HoldingHGM) * 2UI
+            FlashByte(b) = CByte(Value >> 8)
+            FlashByte(b + 1UI) = CByte(Value And &HFF)
         Else
             Holding(Addr) = Value
         End If
