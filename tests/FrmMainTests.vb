@@ -272,8 +272,9 @@ Public Class FrmMainTests
     End Sub
 
     ''' <summary>
-    ''' Read configuration sets RConfig with progress and cancel shown; the work cycle (TmrMain)
-    ''' serves it and the controller then holds the device's values.
+    ''' Read configuration sets RConfig with progress shown (cancel only for a write, whose loops
+    ''' read CancelFlag); the work cycle (TmrMain) serves it and the controller then holds the
+    ''' device's values.
     ''' </summary>
     <Fact>
     Public Sub ReadConfigurationIsServedByTheWorkCycle()
@@ -285,10 +286,10 @@ Public Class FrmMainTests
             frm.TLSBtn_ReadConfig.PerformClick()
             Assert.True(NorleNix.Common.ComCmd.RConfig)
             Assert.True(frm.ToolStripProgressBar1.Visible)
-            Assert.True(frm.TLSBtnCancel.Visible)
             Using Ask As New Answerer(DialogResult.OK)
                 Assert.True(PumpUntil(Function() Not NorleNix.Common.ComCmd.RConfig, 60))
             End Using
+            Assert.False(frm.TLSBtnCancel.Visible)
             Assert.Equal(CUShort(4150), HPM6.BigConfig_1150.ConfigList(1).IndataValue)
         Finally
             StopDevice(Stand)

@@ -478,8 +478,9 @@ Partial Public Class FrmMain
 
     ''' <summary>
     ''' Read, write and compare are served by the controller's work cycle (TmrMain) once their
-    ''' ComCmd flag is set; the progress bar and the cancel button show meanwhile. With no link the
-    ''' program says so.
+    ''' ComCmd flag is set; the progress bar shows meanwhile (the cancel button only while a write
+    ''' runs: the write loops show it, read CancelFlag and hide it). With no link the program says
+    ''' so.
     ''' </summary>
     Private Function CanTransfer(Optional ByVal QXLX As Common._QXLX = Common._QXLX.读配置) As Boolean
         If Define.CurrentContr Is Nothing Then Return False
@@ -494,7 +495,6 @@ Partial Public Class FrmMain
         NorleNix.Common.CancelFlag = False
         ToolStripProgressBar1.Value = 0
         ToolStripProgressBar1.Visible = True
-        TLSBtnCancel.Visible = True
         Return True
     End Function
 
