@@ -179,6 +179,23 @@ Public Class FrmMainTests
         End Try
     End Sub
 
+    ''' <summary>New closes the old model's pages and leaves none of its link state.</summary>
+    <Fact>
+    Public Sub NewHpm6AfterHpm6PpuStartsClean()
+        Dim frm = StartMain("HPM6-PPU")
+        Try
+            frm.TreeView1.SelectedNode = frm.TreeView1.Nodes(0).Nodes("Net")
+            Assert.Equal("HPM6_PPU.Frm_Net", Assert.Single(frm.MdiChildren).GetType().FullName)
+            NorleNix.Common.UsbConn = 1
+            frm.HPM6ToolStripMenuItem.PerformClick()
+            Assert.DoesNotContain(frm.MdiChildren, Function(f) f.GetType().Namespace = "HPM6_PPU")
+            Assert.Equal(0US, NorleNix.Common.UsbConn)
+            Assert.Equal("未连接", frm.ToolStripStatusLabel3.Text)
+        Finally
+            EndMain(frm)
+        End Try
+    End Sub
+
     ''' <summary>Save writes the open file through the controller; the file reads back as HPM6.</summary>
     <Fact>
     Public Sub SaveWritesTheFileShownInTheToolbar()

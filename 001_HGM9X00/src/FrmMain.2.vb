@@ -30,15 +30,10 @@ Partial Public Class FrmMain
                 Dim node As System.Xml.XmlNode = xd.SelectSingleNode("//ConName")
                 Dim ControlName As String = node.InnerText
                 Select Case ControlName
-                    Case "HPM6"
+                    Case "HPM6", "HPM6-PPU"
                         ' InitValue(0) keeps the name of the loaded controller model.
                         Define.InitValue(0) = ControlName
-                        Define.CurrentContr = New HPM6.HPM6(ControlName, True)
-                        Define.CurrentContr.LoadTree(TreeView1)
-                    Case "HPM6-PPU"
-                        Define.InitValue(0) = ControlName
-                        Define.CurrentContr = New HPM6_PPU.HPM6_PPU(ControlName, True)
-                        Define.CurrentContr.LoadTree(TreeView1)
+                        LoadModel()
                     Case Else '文件类型错误
                         MsgBox(Common.Info(ParaSet.info_Text.文件类型错误), MsgBoxStyle.Exclamation, Common.Info(ParaSet.info_Text.提示))
                         Exit Sub

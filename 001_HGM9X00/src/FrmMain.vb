@@ -143,7 +143,6 @@ Partial Public Class FrmMain
         End If
         LanguageTicks()
         LoadModel()
-        ShowLink()
 
         TmrMain.Enabled = True
         TmrAlarm.Enabled = True
@@ -170,9 +169,15 @@ Partial Public Class FrmMain
     ''' <summary>
     ''' Creates the controller of the model in InitValue(0) and builds its tree: HPM6 and HPM6-PPU
     ''' through their classes, the HGM9xxx family through Common.SetCurrentControl and the tree
-    ''' builder of the model.
+    ''' builder of the model. The pages and the link state of the model before are gone first.
     ''' </summary>
     Private Sub LoadModel()
+        For Each Page As Form In Me.MdiChildren
+            Page.Close()
+        Next
+        NorleNix.Common.MainConn = False
+        NorleNix.Common.ShowConn = False
+        NorleNix.Common.UsbConn = 0
         Select Case InitValue(0)
             Case "HPM6"
                 Define.CurrentContr = New HPM6.HPM6(InitValue(0), True)
@@ -186,6 +191,7 @@ Partial Public Class FrmMain
                 LoadHGMTree()
         End Select
         Me.Text = InitValue(0) + "  V" & Application.ProductVersion
+        ShowLink()
     End Sub
 
 #End Region
