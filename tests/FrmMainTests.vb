@@ -179,6 +179,23 @@ Public Class FrmMainTests
         End Try
     End Sub
 
+    ''' <summary>New closes the old model's pages and leaves none of its link state.</summary>
+    <Fact>
+    Public Sub NewHpm6AfterHpm6PpuStartsClean()
+        Dim frm = StartMain("HPM6-PPU")
+        Try
+            frm.TreeView1.SelectedNode = frm.TreeView1.Nodes(0).Nodes("Net")
+            Assert.Equal("HPM6_PPU.Frm_Net", Assert.Single(frm.MdiChildren).GetType().FullName)
+            NorleNix.Common.UsbConn = 1
+            frm.HPM6ToolStripMenuItem.PerformClick()
+            Assert.DoesNotContain(frm.MdiChildren, Function(f) f.GetType().Namespace = "HPM6_PPU")
+            Assert.Equal(0US, NorleNix.Common.UsbConn)
+            Assert.Equal("未连接", frm.ToolStripStatusLabel3.Text)
+        Finally
+            EndMain(frm)
+        End Try
+    End Sub
+
     ''' <summary>Save writes the open file through the controller; the file reads back as HPM6.</summary>
     <Fact>
     Public Sub SaveWritesTheFileShownInTheToolbar()
@@ -272,8 +289,9 @@ Public Class FrmMainTests
     End Sub
 
     ''' <summary>
-    ''' Read configuration sets RConfig with progress and cancel shown; the work cycle (TmrMain)
-    ''' serves it and the controller then holds the device's values.
+    ''' Read configuration sets RConfig with progress shown (cancel only for a write, whose loops
+    ''' read CancelFlag); the work cycle (TmrMain) serves it and the controller then holds the
+    ''' device's values.
     ''' </summary>
     <Fact>
     Public Sub ReadConfigurationIsServedByTheWorkCycle()
@@ -285,10 +303,10 @@ Public Class FrmMainTests
             frm.TLSBtn_ReadConfig.PerformClick()
             Assert.True(NorleNix.Common.ComCmd.RConfig)
             Assert.True(frm.ToolStripProgressBar1.Visible)
-            Assert.True(frm.TLSBtnCancel.Visible)
             Using Ask As New Answerer(DialogResult.OK)
                 Assert.True(PumpUntil(Function() Not NorleNix.Common.ComCmd.RConfig, 60))
             End Using
+            Assert.False(frm.TLSBtnCancel.Visible)
             Assert.Equal(CUShort(4150), HPM6.BigConfig_1150.ConfigList(1).IndataValue)
         Finally
             StopDevice(Stand)

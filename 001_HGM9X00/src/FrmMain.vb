@@ -143,7 +143,6 @@ Partial Public Class FrmMain
         End If
         LanguageTicks()
         LoadModel()
-        ShowLink()
 
         TmrMain.Enabled = True
         TmrAlarm.Enabled = True
@@ -170,9 +169,15 @@ Partial Public Class FrmMain
     ''' <summary>
     ''' Creates the controller of the model in InitValue(0) and builds its tree: HPM6 and HPM6-PPU
     ''' through their classes, the HGM9xxx family through Common.SetCurrentControl and the tree
-    ''' builder of the model.
+    ''' builder of the model. The pages and the link state of the model before are gone first.
     ''' </summary>
     Private Sub LoadModel()
+        For Each Page As Form In Me.MdiChildren
+            Page.Close()
+        Next
+        NorleNix.Common.MainConn = False
+        NorleNix.Common.ShowConn = False
+        NorleNix.Common.UsbConn = 0
         Select Case InitValue(0)
             Case "HPM6"
                 Define.CurrentContr = New HPM6.HPM6(InitValue(0), True)
@@ -186,6 +191,7 @@ Partial Public Class FrmMain
                 LoadHGMTree()
         End Select
         Me.Text = InitValue(0) + "  V" & Application.ProductVersion
+        ShowLink()
     End Sub
 
 #End Region
@@ -478,8 +484,9 @@ Partial Public Class FrmMain
 
     ''' <summary>
     ''' Read, write and compare are served by the controller's work cycle (TmrMain) once their
-    ''' ComCmd flag is set; the progress bar and the cancel button show meanwhile. With no link the
-    ''' program says so.
+    ''' ComCmd flag is set; the progress bar shows meanwhile (the cancel button only while a write
+    ''' runs: the write loops show it, read CancelFlag and hide it). With no link the program says
+    ''' so.
     ''' </summary>
     Private Function CanTransfer(Optional ByVal QXLX As Common._QXLX = Common._QXLX.读配置) As Boolean
         If Define.CurrentContr Is Nothing Then Return False
@@ -494,7 +501,6 @@ Partial Public Class FrmMain
         NorleNix.Common.CancelFlag = False
         ToolStripProgressBar1.Value = 0
         ToolStripProgressBar1.Visible = True
-        TLSBtnCancel.Visible = True
         Return True
     End Function
 
@@ -808,17 +814,41 @@ Partial Public Class FrmMain
         Dim Ok As Boolean = Common.ReadModConfig()
         NorleNix.Common.ComCmd.RConfig = False
         ToolStripProgressBar1.Visible = False
-        If Not Ok Then
-            MsgBox(IIf(InitValue(1) = 1, "Not connected to the controller!", IIf(InitValue(1) = 2, "未連接控制器！", "未连接控制器！")), MsgBoxStyle.Exclamation, Common.Info(ParaSet.info_Text.提示))
+        If Ok Then
+            PageValues(True)
+        Else
+            NotConnected()
         End If
     End Sub
 
+    Private Sub NotConnected()
+        MsgBox(IIf(InitValue(1) = 1, "Not connected to the controller!", IIf(InitValue(1) = 2, "未連接控制器！", "未連接控制器！")), MsgBoxStyle.Exclamation, Common.Info(ParaSet.info_Text.提示))
+    End Sub
+
     ''' <summary>
-    ''' Writes the HGM model's PLC through Mod_PLCReadWrite.WritePLCData, once confirmed.
+    ''' The page shown (the PLC editor) takes up what was read (Read) or keeps its edits: its
+    ''' EnabledChanged reads or writes its values as HPM6's ReadValueFlag says.
+    ''' </summary>
+    Private Sub PageValues(ByVal Read As Boolean)
+        Dim Page As Form = NorleNix.Common.fr
+        If Page Is Nothing OrElse Page.IsDisposed OrElse Not Page.Visible Then Exit Sub
+        HPM6.Define_HPM6.ReadValueFlag = Read
+        Page.Enabled = False
+        Page.Enabled = True
+        HPM6.Define_HPM6.ReadValueFlag = False
+    End Sub
+
+    ''' <summary>
+    ''' Writes the HGM model's PLC (the editor's) through Mod_PLCReadWrite.WritePLCData, once
+    ''' confirmed, over the link opened first as ReadModConfig does.
     ''' </summary>
     Private Sub WriteHGMPLC()
         If MsgBox(写入配置WToolStripMenuItem.Text.Replace("(&W)", "").Replace("&", "") & "?", MsgBoxStyle.OkCancel + MsgBoxStyle.Question, Common.Info(ParaSet.info_Text.提示)) <> MsgBoxResult.Ok Then Exit Sub
-        Mod_PLCReadWrite.WritePLCData()
+        PageValues(False)
+        ToolStripProgressBar1.Visible = True
+        Dim Ok As Boolean = Common.OpenCom() AndAlso Mod_PLCReadWrite.WritePLCData()
+        ToolStripProgressBar1.Visible = False
+        If Not Ok Then NotConnected()
     End Sub
 
     ''' <summary>
@@ -835,10 +865,7 @@ Partial Public Class FrmMain
         If Not PageOpen Then Exit Sub
         If NorleNix.Common.Com_Err AndAlso Not Common.OpenCom() Then Exit Sub
         If NorleNix.Common.ComCmd.RemoteControl <> 0 Then
-            ' ReadWriteData keeps the echo of function 5 in slot 0, which holds configuration.
-            Dim Slot0 As UInt16 = IndataConfig(0)
             Common.ReadWriteData(NorleNix.Common.ModAddr, 5, NorleNix.Common.ComCmd.RemoteControl, &HFF00)
-            IndataConfig(0) = Slot0
             NorleNix.Common.ComCmd.RemoteControl = 0
         ElseIf NorleNix.Common.ComCmd.RModeConfig And RealTimeData(170) <> 0 Then
             If Common.ReadModConfig() Then NorleNix.Common.ComCmd.RModeConfig = False
