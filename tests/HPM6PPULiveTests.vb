@@ -382,8 +382,14 @@ Public Class HPM6PPULiveTests
         Memory.Holding(Mod_Enum_HPM6_PPU.Addr_Config_Module + 3) = 4321
         Dim Stand As New Device.Links(Memory, False)
         Dim Port As Integer = USB_HID_4000N.Port
-        Dim Answer As New Timer With {.Interval = 10500}
+        Dim Slow As Stopwatch = Stopwatch.StartNew()
+        Dim Answer As New Timer With {.Interval = 50}
         AddHandler Answer.Tick, Sub()
+                                    For Each t In Application.OpenForms.OfType(Of HPM6.TOSPS)().ToList()
+                                        t.CheckBox1.Checked = True
+                                        t.OK.PerformClick()
+                                    Next
+                                    If Slow.ElapsedMilliseconds < 10500 Then Return
                                     For Each d In Application.OpenForms.OfType(Of InPW2)().ToList()
                                         d.PasswordTextBox.Text = "4321"
                                         ClickOn(d.OK)
@@ -396,6 +402,7 @@ Public Class HPM6PPULiveTests
             NorleNix.Common.TCPClient = Nothing
             Define_HPM6_PPU.MainBuild = 11
             NorleNix.Common.ComCmd.RemoteControl = 7
+            Slow.Restart()
             Answer.Start()
             Define_HPM6_PPU.WorkNum = 2
             WorkMain_HPM6_PPU.Main_BigCycle()
