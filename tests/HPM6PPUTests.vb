@@ -394,4 +394,90 @@ Public Class HPM6PPUTests
             page.Close()
         End Using
     End Sub
+
+    ''' <summary>Raises a control's Click as a user's click does.</summary>
+    Private Shared ReadOnly Click As Action(Of Control) = Sub(c) GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+
+    ''' <summary>
+    ''' Answers the layout's tile dialog (Frm_Selet) while it is shown: Seen gets the type and ID it
+    ''' shows, then it takes Type and ID (unless Type is -1) and OK.
+    ''' </summary>
+    Private Shared Function AnswerTileDialog(ByVal Seen As List(Of Integer), Optional ByVal Type As Integer = -1, Optional ByVal ID As Integer = 0) As System.Windows.Forms.Timer
+        Dim t As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               For Each f In Application.OpenForms.OfType(Of Frm_Selet)().ToList()
+                                   Seen.AddRange({f.ComboBox1.SelectedIndex, f.ComboBox2.SelectedIndex})
+                                   If Type >= 0 Then f.ComboBox1.SelectedIndex = Type : f.ComboBox2.SelectedIndex = ID
+                                   f.Button1.PerformClick()
+                               Next
+                           End Sub
+        t.Start()
+        Return t
+    End Function
+
+    <Fact>
+    Public Sub LayoutTileIsPlacedByClickingThePaletteThenARow()
+        NewController()
+        Dim b = Define_HPM6_PPU.BigConfig_2400
+        ' One group holding main generator 0.
+        b.ConfigList(91).IndataValue = 1 : b.ConfigList(98).IndataValue = 1 : b.ConfigList(99).IndataValue = 0
+        Using page As New Frm_DrawPic(), answer = AnswerTileDialog(New List(Of Integer), 1, 2)
+            page.Show()
+            Dim dm As DragMain = page.Panel6.Controls(0)
+            ' A click on a row alone places nothing; after a click on the palette it places the
+            ' tile chosen in the dialog (shaft generator 2).
+            Click(dm.Panel2)
+            Assert.Empty(dm.DownList)
+            Click(page.PictureBox2)
+            Click(dm.Panel2)
+            Assert.Equal(1, dm.DownList.Count)
+            Assert.Same(dm.DownList(0), dm.Panel2.Controls(0))
+            page.Close()
+        End Using
+        ' Leaving the page stores the tile: shaft generator 2 is bit 2 of the coil mask.
+        Assert.Equal(CUShort(1), b.ConfigList(98).IndataValue)
+        Assert.Equal(CUShort(4), b.ConfigList(99).IndataValue)
+    End Sub
+
+    <Fact>
+    Public Sub LayoutTileDialogShowsTheTileClickedAndOKKeepsIt()
+        NewController()
+        Dim b = Define_HPM6_PPU.BigConfig_2400
+        ' One group holding shore connection 3 (coil bit 4 + 3); the dialog's last choice was 0/0.
+        b.ConfigList(91).IndataValue = 1 : b.ConfigList(98).IndataValue = 0 : b.ConfigList(99).IndataValue = &H80
+        Define_HPM6_PPU.mTypeIndex = 0 : Define_HPM6_PPU.mIDIndex = 0
+        Dim seen As New List(Of Integer)
+        Using page As New Frm_DrawPic(), answer = AnswerTileDialog(seen)
+            page.Show()
+            Dim dm As DragMain = page.Panel6.Controls(0)
+            Click(dm.UpList(0))
+            Assert.Equal({2, 3}, seen.ToArray())
+            Assert.Equal(CUShort(2), dm.UpList(0).mType)
+            Assert.Equal(CUShort(3), dm.UpList(0).mID)
+            page.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LayoutPageShowsOnlyTheGroupsOfTheTableItReads()
+        Dim c As HPM6_PPU.HPM6_PPU = NewController()
+        Dim tv As New TreeView()
+        c.LoadTree(tv)
+        Dim b = Define_HPM6_PPU.BigConfig_2400
+        b.ConfigList(91).IndataValue = 2 : b.ConfigList(100).IndataValue = &H20
+        c.TreeViewEvents(New TreeViewEventArgs(tv.Nodes.Find("DrawPic", True)(0)))
+        Dim page As Frm_DrawPic = Assert.IsType(Of Frm_DrawPic)(NorleNix.Common.fr)
+        Try
+            Assert.Equal(2, page.Panel6.Controls.Count)
+            ' File → New with the page shown: the initial table has one group (masks 15 and 17).
+            NewController()
+            Assert.Equal(1, page.Panel6.Controls.Count)
+        Finally
+            page.Close()
+        End Try
+        b = Define_HPM6_PPU.BigConfig_2400
+        Assert.Equal(CUShort(15), b.ConfigList(98).IndataValue)
+        Assert.Equal(CUShort(17), b.ConfigList(99).IndataValue)
+        Assert.Equal(CUShort(0), b.ConfigList(100).IndataValue)
+    End Sub
 End Class

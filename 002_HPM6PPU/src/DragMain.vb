@@ -68,6 +68,18 @@ Public Class DragMain
         End If
     End Sub
 
+    ''' <summary>
+    ''' Set by a click on a palette item of the layout page (Frm_DrawPic): the next click on a row
+    ''' places a tile there as a drop does, since Mono starts no drag and drop.
+    ''' </summary>
+    Public Shared PlaceOnClick As Boolean
+
+    Private Sub Panel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel1.Click, Panel2.Click
+        If Not PlaceOnClick Then Exit Sub
+        PlaceOnClick = False
+        If sender Is Panel1 Then Panel1_DragDrop(sender, Nothing) Else Panel2_DragDrop(sender, Nothing)
+    End Sub
+
     Private Sub Panel1_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Panel1.DragDrop
         Try
             l = New DargLabel

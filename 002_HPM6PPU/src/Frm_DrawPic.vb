@@ -47,6 +47,8 @@ Public Class Frm_DrawPic
             ' read blocks ComboBox1_SelectedIndexChanged, so setting the count here does not add
             ' empty groups before the groups are built from the table.
             read = True
+            ' Only the groups of the table read are shown: those shown before go first.
+            Panel6.Controls.Clear()
             ComboBox1.SelectedIndex = BigConfig_2400.ConfigList(91).IndataValue
 
             CheckBox1.Checked = readLevel(BigConfig_2400, 91, BigConfig_5000, 95)
@@ -448,6 +450,15 @@ Public Class Frm_DrawPic
         ' the flag, so one press starts at most one drag.
         MouseIsDown = True
 
+    End Sub
+
+    ''' <summary>
+    ''' A click on a palette item (Mono starts no drag and drop) lets the next click on a group's
+    ''' row place a tile there (DragMain.PlaceOnClick).
+    ''' </summary>
+    Private Sub Palette_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label4.Click, PictureBox1.Click, PictureBox2.Click
+        MouseIsDown = False
+        DragMain.PlaceOnClick = True
     End Sub
 
     Private Sub Label3_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)

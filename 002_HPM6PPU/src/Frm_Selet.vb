@@ -36,6 +36,10 @@ Public Class Frm_Selet
         AcceptButton = Button1
         CancelButton = Button3
         Controls.AddRange(New System.Windows.Forms.Control() {Label1, Label2, ComboBox1, ComboBox2, Button1, Button2, Button3})
+    End Sub
+
+    ''' <summary>Shows the choice the caller put in Define_HPM6_PPU after creating the dialog.</summary>
+    Private Sub Frm_Selet_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         ComboBox1.SelectedIndex = If(Define_HPM6_PPU.mTypeIndex >= 0 And Define_HPM6_PPU.mTypeIndex <= 2, Define_HPM6_PPU.mTypeIndex, 0)
         If Define_HPM6_PPU.mIDIndex < ComboBox2.Items.Count Then ComboBox2.SelectedIndex = Define_HPM6_PPU.mIDIndex
     End Sub
