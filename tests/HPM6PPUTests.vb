@@ -480,4 +480,28 @@ Public Class HPM6PPUTests
         Assert.Equal(CUShort(17), b.ConfigList(99).IndataValue)
         Assert.Equal(CUShort(0), b.ConfigList(100).IndataValue)
     End Sub
+
+    <Fact>
+    Public Sub OutputPageShowsEachOutputsControlsOnOneRowInOutputOrder()
+        NewController()
+        Using page As New Frm_Output()
+            page.Show()
+            ' Output k's controls as the code pairs them: number (Load's "11".."20" labels), type
+            ' and source (ReadValue, getContent), alarm/function radios, remarks (combs1/combs2).
+            Dim num = {"Label1", "Label2", "Label3", "Label4", "Label5", "Label6", "Label10", "Label7", "Label9", "Label8"}
+            Dim typ = {1, 3, 5, 7, 9, 11, 111, 114, 117, 120}
+            Dim src = {2, 4, 6, 8, 10, 12, 112, 115, 118, 121}
+            Dim top = Function(n As String) page.PointToClient(page.Controls.Find(n, True)(0).PointToScreen(Point.Empty)).Y
+            Dim last As Integer = -1
+            For k As Integer = 0 To 9
+                Dim y As Integer = top("ComboBox" & src(k))
+                Assert.True(y > last + 10, "output " & (k + 1) & " below output " & k)
+                For Each n In {num(k), "Label" & (31 + k), "ComboBox" & typ(k), "Panel" & (k + 2), "Label" & (11 + 2 * k), "cboStr_" & (k + 1), "Label" & (12 + 2 * k), "ComboBox" & (13 + k)}
+                    Assert.InRange(top(n) - y, -6, 6)
+                Next
+                last = y
+            Next
+            page.Close()
+        End Using
+    End Sub
 End Class
