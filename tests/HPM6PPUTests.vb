@@ -475,10 +475,9 @@ Public Class HPM6PPUTests
         Finally
             page.Close()
         End Try
+        ' Leaving the page stores the one group: no mask of a second group is left behind.
         b = Define_HPM6_PPU.BigConfig_2400
-        Assert.Equal(CUShort(15), b.ConfigList(98).IndataValue)
-        Assert.Equal(CUShort(17), b.ConfigList(99).IndataValue)
-        Assert.Equal(CUShort(0), b.ConfigList(100).IndataValue)
+        Assert.Equal({15US, 17US, 0US}, {b.ConfigList(98).IndataValue, b.ConfigList(99).IndataValue, b.ConfigList(100).IndataValue})
     End Sub
 
     <Fact>
