@@ -99,6 +99,7 @@ Public Class FrmMainTests
         NorleNix.Common.TCPClient = New NorleNix.ModbusTCP("127.0.0.1", CUShort(Port))
         NorleNix.Common.TCPClient.Connect()
         Assert.True(PumpUntil(Function() NorleNix.Common.TCPClient.Connected, 3))
+        NorleNix.Common.ComStyle = 3
         NorleNix.Common.MainConn = True
         Return Stand
     End Function

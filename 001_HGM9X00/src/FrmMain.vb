@@ -330,6 +330,9 @@ Partial Public Class FrmMain
         Next
         ToolStripTextBox3.SelectedItem = PortName
         ShowCom = False
+        ' The link found on the port left behind is not this port's.
+        NorleNix.Common.MainConn = False
+        NorleNix.Common.UsbConn = 0
         Common.OpenCom()
         ShowLink()
     End Sub
@@ -451,7 +454,11 @@ Partial Public Class FrmMain
             NorleNix.Common.TCPClientShow.DisConnect()
             NorleNix.Common.TCPClientShow = Nothing
         End If
-        If InitValue(2) = "TCP/IP" Then Common.OpenTCP(0)
+        ' OpenTCP opens the display only while the main client is not connected.
+        If InitValue(2) = "TCP/IP" Then
+            NorleNix.Common.TCPClientShow = New NorleNix.ModbusTCP(NorleNix.Common.ShowIP, 502)
+            NorleNix.Common.TCPClientShow.Connect()
+        End If
         ShowLink()
     End Sub
 
@@ -649,6 +656,8 @@ Partial Public Class FrmMain
         Finally
             TmrMain.Enabled = True
         End Try
+        ' A language picked in a controller's dialog (the terms of use) is the program's.
+        If NorleNix.Common.Language <> CInt(InitValue(1)) Then SetLanguage(NorleNix.Common.Language)
         count += 1
         If count >= 10 Then
             count = 0

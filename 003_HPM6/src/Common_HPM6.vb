@@ -430,8 +430,8 @@ Public Module Mod_Frame
     Public Function OneFrame(ByVal Client As NorleNix.ModbusTCP, ByVal Addr As Byte, ByVal FunNum As Byte, ByVal StartAddr As ULong, ByVal DataLeng As UShort,
                              ByVal ByteDatas() As Byte, ByRef Reply() As Byte) As Boolean
         For attempt As Integer = 1 To 3
-            ' USB once chosen (OpenCom drops the TCP client then), unless a TCP client is connected.
-            If NorleNix.Common.ComStyle = 2 AndAlso (Client Is Nothing OrElse Not Client.Connected) Then
+            ' USB once chosen (OpenCom drops the TCP client then).
+            If NorleNix.Common.ComStyle = 2 Then
                 If RtuFrame(True, Addr, FunNum, StartAddr, DataLeng, ByteDatas, Reply) Then Return True
             ElseIf Client IsNot Nothing Then
                 If Not Client.Connected Then Return False
