@@ -296,7 +296,7 @@ Public Class HPM6PPULiveTests
         Dim Shown As New Device.Bank()
         Dim Stand = HPM6Tests.StartDevice(Memory)
         Dim Display As New Device.Links(Shown, False)
-        Dim Closer As Timer = AnswerMessages()
+        Dim Closer As Timer = HPM6Tests.AnswerDialogs()
         Try
             NorleNix.Common.TCPClientShow = New NorleNix.ModbusTCP("127.0.0.2", CUShort(Display.ListenTcp(0, "127.0.0.2")))
             NorleNix.Common.TCPClientShow.Connect()
@@ -336,18 +336,6 @@ Public Class HPM6PPULiveTests
             HPM6Tests.StopDevice(Stand)
         End Try
     End Sub
-
-    ''' <summary>Closes the message boxes the work cycle shows.</summary>
-    Private Shared Function AnswerMessages() As Timer
-        Dim Closer As New Timer With {.Interval = 50}
-        AddHandler Closer.Tick, Sub()
-                                    For Each m In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name.Contains("MessageBox")).ToList()
-                                        m.Close()
-                                    Next
-                                End Sub
-        Closer.Start()
-        Return Closer
-    End Function
 
     ''' <summary>
     ''' Words 89 and 94 start at 4097 (range 16, action 1): the page shows them, reads on to the

@@ -140,7 +140,7 @@ Public Class HPM6Tests
     End Sub
 
     ''' <summary>A timer that confirms FrmCompareDialog and closes message boxes and Dialog1 as they show.</summary>
-    Private Shared Function AnswerDialogs() As System.Windows.Forms.Timer
+    Friend Shared Function AnswerDialogs() As System.Windows.Forms.Timer
         Dim Closer As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler Closer.Tick, Sub()
                                     For Each f In Application.OpenForms.Cast(Of Form)().ToList()
