@@ -12,7 +12,7 @@ Public Class HPM6Tests
     Friend Shared Function NewController() As HPM6.HPM6
         NorleNix.Common.ProgressBar = New ToolStripProgressBar
         NorleNix.Common.ProgressBarFont = New ToolStripProgressBar
-        NorleNix.Common.BtnCancel = New ToolStripSplitButton
+        NorleNix.Common.BtnCancel = New ToolStripSplitButton With {.Visible = False}
         NorleNix.Common.Language = NorleNix.Common._Language.简体中文
         NorleNix.Common.UserQX = HPM6.Qx.SUPPER_MANAGER
         NorleNix.Common.CancelFlag = False
@@ -295,6 +295,40 @@ Public Class HPM6Tests
             NorleNix.Common.ComCmd.WConfig = True
             Cycle(Contr, Function() Not NorleNix.Common.ComCmd.WConfig)
             Assert.Equal(CUShort(1234), Memory.Holding(1152))
+        Finally
+            Closer.Dispose()
+            NorleNix.Common.UsbConn = 0
+            NorleNix.Common.ComStyle = 0
+            USB_HID_4000N.Port = Port
+            Stand.Stop()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Over USB the write keeps the window updating: Cancel (FrmMain's button raises CancelFlag),
+    ''' clicked once it shows, stops the write of a new controller's configuration before its last
+    ''' word (10169).
+    ''' </summary>
+    <Fact>
+    Public Sub CancelStopsAWriteOverUsb()
+        Dim Contr = NewController()
+        Dim Memory As New Device.Bank()
+        Memory.Holding(173) = 7
+        Dim Stand As New Device.Links(Memory, False)
+        Dim Port As Integer = USB_HID_4000N.Port
+        Dim Closer = AnswerDialogs()
+        Closer.Interval = 1
+        AddHandler Closer.Tick, Sub() If NorleNix.Common.BtnCancel.Available Then NorleNix.Common.CancelFlag = True
+        Try
+            USB_HID_4000N.Port = Stand.ListenUsb(0)
+            NorleNix.Common.ComStyle = 2
+            NorleNix.Common.TCPClient = Nothing
+            NorleNix.Common.UsbConn = 0
+            Contr.Main_Cycle()
+            NorleNix.Common.ComCmd.WConfig = True
+            Cycle(Contr, Function() Not NorleNix.Common.ComCmd.WConfig)
+            Assert.True(NorleNix.Common.CancelFlag)
+            Assert.Equal(0US, Memory.Holding(10169))
         Finally
             Closer.Dispose()
             NorleNix.Common.UsbConn = 0

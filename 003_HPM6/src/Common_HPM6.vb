@@ -475,6 +475,7 @@ Public Module Mod_Frame
         Dim sw As Stopwatch = Stopwatch.StartNew()
         If Usb Then
             If USB_HID_4000N.WriteReport(tx) = 0 Then Return False
+            Application.DoEvents()
             While Not USB_HID_4000N.ReadReport(rx)
                 If sw.ElapsedMilliseconds > 1000 Then Return False
                 Application.DoEvents()
