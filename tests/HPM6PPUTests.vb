@@ -503,4 +503,28 @@ Public Class HPM6PPUTests
             page.Close()
         End Using
     End Sub
+
+    <Fact>
+    Public Sub OutputsOneAndTwoShowTheListOfTheAlarmOrFunctionTheyWrite()
+        Dim c As HPM6_PPU.HPM6_PPU = NewController()
+        Dim tv As New TreeView()
+        c.LoadTree(tv)
+        Dim b = Define_HPM6_PPU.BigConfig_1950
+        ' Outputs 1 and 2 start on functions 7 and 8 (500 + index).
+        b.ConfigList(1).IndataValue = 507 : b.ConfigList(5).IndataValue = 508
+        c.TreeViewEvents(New TreeViewEventArgs(tv.Nodes.Find("Output0", True)(0)))
+        Dim page As Frm_Output = Assert.IsType(Of Frm_Output)(NorleNix.Common.fr)
+        Try
+            ' 报警 on outputs 1 and 2 loads the alarm list, on the same index.
+            Click(page.RadioButton1)
+            Click(page.RadioButton4)
+            Assert.Equal({"发电欠压", "起动失败报警"}, {page.ComboBox2.Text, page.ComboBox4.Text})
+            ' 功能 on output 1 loads the function list again.
+            Click(page.RadioButton2)
+            Assert.Equal("公共指示报警", page.ComboBox2.Text)
+        Finally
+            page.Close()
+        End Try
+        Assert.Equal({507US, 8US}, {b.ConfigList(1).IndataValue, b.ConfigList(5).IndataValue})
+    End Sub
 End Class

@@ -413,7 +413,7 @@ Partial Public Class Frm_Output
 		End If
 	End Sub
 
-    Private Sub RadioButton1_CheckedChanged(ByVal eventSender As Object, ByVal eventArgs As EventArgs)
+    Private Sub RadioButton1_CheckedChanged(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles RadioButton1.CheckedChanged
         ' ByHand is false while the form sets the controls itself, so the list is not rebuilt
         ' during those updates.
         If Not ByHand Then Exit Sub
@@ -430,7 +430,7 @@ Partial Public Class Frm_Output
         End If
     End Sub
 
-    Private Sub RadioButton2_CheckedChanged(ByVal eventSender As Object, ByVal eventArgs As EventArgs)
+    Private Sub RadioButton2_CheckedChanged(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles RadioButton2.CheckedChanged
         If Not ByHand Then Exit Sub
         Me.ComboBox2.Items.Clear()
         ' This uses the same Selects(0) and the same 500 rule as the alarm handler, so one stored
@@ -444,7 +444,7 @@ Partial Public Class Frm_Output
     End Sub
 
 
-    Private Sub RadioButton4_CheckedChanged(ByVal eventSender As Object, ByVal eventArgs As EventArgs)
+    Private Sub RadioButton4_CheckedChanged(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles RadioButton4.CheckedChanged
         If Not ByHand Then Exit Sub
         Me.ComboBox4.Items.Clear()
         AddComboItem(Me.ComboBox4, OutputAlarm_C, OutputAlarm_TW, OutputAlarm_E)
