@@ -268,15 +268,11 @@ Public Class HPM6Tests
     End Sub
 
     ''' <summary>
-    ''' Port USB: the cycle finds the controller on the USB stand-in (UsbConn 1, the main link), then
-    ''' reads the configuration and writes a changed word in RTU frames over it.
+    ''' Port USB: a new controller on the USB stand-in holding Memory, after its first cycle, handed
+    ''' to Body; the cycle's dialogs are answered.
     ''' </summary>
-    <Fact>
-    Public Sub ReadAndWriteConfigurationOverUsb()
+    Private Shared Sub OverUsb(ByVal Memory As Device.Bank, ByVal Body As Action(Of HPM6.HPM6))
         Dim Contr = NewController()
-        Dim Memory As New Device.Bank()
-        Memory.Holding(173) = 7
-        Memory.Holding(1151) = 4150
         Dim Stand As New Device.Links(Memory, False)
         Dim Port As Integer = USB_HID_4000N.Port
         Dim Closer = AnswerDialogs()
@@ -286,15 +282,7 @@ Public Class HPM6Tests
             NorleNix.Common.TCPClient = Nothing
             NorleNix.Common.UsbConn = 0
             Contr.Main_Cycle()
-            Assert.Equal(1US, NorleNix.Common.UsbConn)
-            Assert.True(Contr.IsConn())
-            NorleNix.Common.ComCmd.RConfig = True
-            Cycle(Contr, Function() Not NorleNix.Common.ComCmd.RConfig)
-            Assert.Equal(CUShort(4150), HPM6.BigConfig_1150.ConfigList(1).IndataValue)
-            HPM6.BigConfig_1150.ConfigList(2).IndataValue = 1234
-            NorleNix.Common.ComCmd.WConfig = True
-            Cycle(Contr, Function() Not NorleNix.Common.ComCmd.WConfig)
-            Assert.Equal(CUShort(1234), Memory.Holding(1152))
+            Body(Contr)
         Finally
             Closer.Dispose()
             NorleNix.Common.UsbConn = 0
@@ -305,37 +293,46 @@ Public Class HPM6Tests
     End Sub
 
     ''' <summary>
+    ''' Port USB: the cycle finds the controller on the USB stand-in (UsbConn 1, the main link), then
+    ''' reads the configuration and writes a changed word in RTU frames over it.
+    ''' </summary>
+    <Fact>
+    Public Sub ReadAndWriteConfigurationOverUsb()
+        Dim Memory As New Device.Bank()
+        Memory.Holding(173) = 7
+        Memory.Holding(1151) = 4150
+        OverUsb(Memory, Sub(Contr)
+                            Assert.Equal(1US, NorleNix.Common.UsbConn)
+                            Assert.True(Contr.IsConn())
+                            NorleNix.Common.ComCmd.RConfig = True
+                            Cycle(Contr, Function() Not NorleNix.Common.ComCmd.RConfig)
+                            Assert.Equal(CUShort(4150), HPM6.BigConfig_1150.ConfigList(1).IndataValue)
+                            HPM6.BigConfig_1150.ConfigList(2).IndataValue = 1234
+                            NorleNix.Common.ComCmd.WConfig = True
+                            Cycle(Contr, Function() Not NorleNix.Common.ComCmd.WConfig)
+                            Assert.Equal(CUShort(1234), Memory.Holding(1152))
+                        End Sub)
+    End Sub
+
+    ''' <summary>
     ''' Over USB the write keeps the window updating: Cancel (FrmMain's button raises CancelFlag),
     ''' clicked once it shows, stops the write of a new controller's configuration before its last
     ''' word (10169).
     ''' </summary>
     <Fact>
     Public Sub CancelStopsAWriteOverUsb()
-        Dim Contr = NewController()
         Dim Memory As New Device.Bank()
         Memory.Holding(173) = 7
-        Dim Stand As New Device.Links(Memory, False)
-        Dim Port As Integer = USB_HID_4000N.Port
-        Dim Closer = AnswerDialogs()
-        Closer.Interval = 1
-        AddHandler Closer.Tick, Sub() If NorleNix.Common.BtnCancel.Available Then NorleNix.Common.CancelFlag = True
-        Try
-            USB_HID_4000N.Port = Stand.ListenUsb(0)
-            NorleNix.Common.ComStyle = 2
-            NorleNix.Common.TCPClient = Nothing
-            NorleNix.Common.UsbConn = 0
-            Contr.Main_Cycle()
-            NorleNix.Common.ComCmd.WConfig = True
-            Cycle(Contr, Function() Not NorleNix.Common.ComCmd.WConfig)
-            Assert.True(NorleNix.Common.CancelFlag)
-            Assert.Equal(0US, Memory.Holding(10169))
-        Finally
-            Closer.Dispose()
-            NorleNix.Common.UsbConn = 0
-            NorleNix.Common.ComStyle = 0
-            USB_HID_4000N.Port = Port
-            Stand.Stop()
-        End Try
+        OverUsb(Memory, Sub(Contr)
+                            Using Clicker As New System.Windows.Forms.Timer With {.Interval = 1}
+                                AddHandler Clicker.Tick, Sub() If NorleNix.Common.BtnCancel.Available Then NorleNix.Common.CancelFlag = True
+                                Clicker.Start()
+                                NorleNix.Common.ComCmd.WConfig = True
+                                Cycle(Contr, Function() Not NorleNix.Common.ComCmd.WConfig)
+                            End Using
+                            Assert.True(NorleNix.Common.CancelFlag)
+                            Assert.Equal(0US, Memory.Holding(10169))
+                        End Sub)
     End Sub
 
     ''' <summary>
