@@ -9,7 +9,7 @@ Partial Public Class FrmMain
 
     Private Sub OpenFile(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click, OpenToolStripButton.Click
 
-        Dim dlg As New OpenFileDialog()
+        Using dlg As New OpenFileDialog()
         Dim s_UTF8 As UShort = 0
         Dim s_ConfigFileVer As UShort = 0
         Dim s_ConfigFileType As String = ""
@@ -56,6 +56,7 @@ Partial Public Class FrmMain
                 MsgBox(Common.Info(ParaSet.info_Text.文件类型错误), MsgBoxStyle.Exclamation, Common.Info(ParaSet.info_Text.提示))
             End Try
         End If
+        End Using
 
     End Sub
 
