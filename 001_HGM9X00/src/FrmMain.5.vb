@@ -702,7 +702,9 @@ Partial Public Class FrmMain
             With Me.TreeView1.Nodes(0).Nodes
 
                 .Add("Module", "Module Settings")
-                .Add("Mains", "Mains")
+                If InitValue(0).EndsWith("20") Then
+                    .Add("Mains", "Mains")
+                End If
                 .Add("Timer", "Timers")
                 .Add("Engine", "Engine")
                 .Add("Gen", "Generator")
@@ -719,13 +721,15 @@ Partial Public Class FrmMain
 
             End With
 
-            ' In this English branch Mains is added above with no model test, so this lookup
-            ' always finds it. The Chinese branches add Mains only for models ending in "20".
-            With TreeView1.Nodes(0).Nodes("Mains").Nodes
-                .Add("Mains Options")
-                .Add("Mains Voltage")
-                .Add("Mains Frequency")
-            End With
+            ' Must match the EndsWith("20") test on the Mains Add above, or this key lookup
+            ' gives Nothing and .Nodes throws.
+            If InitValue(0).EndsWith("20") Then
+                With TreeView1.Nodes(0).Nodes("Mains").Nodes
+                    .Add("Mains Options")
+                    .Add("Mains Voltage")
+                    .Add("Mains Frequency")
+                End With
+            End If
 
             With TreeView1.Nodes(0).Nodes("Engine").Nodes
                 .Add("Engine Options")
