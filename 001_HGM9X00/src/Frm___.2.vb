@@ -475,7 +475,16 @@ Partial Public Class Frm_面板
                 For ATSStateIndex = 0 To UBound(MonitoringControl.ATSState_E)
                     If ATSStateIndex = RealTimeData(146) Then
                         Label136.Text = MonitoringControl.ATSState_E(ATSStateIndex)
-                        If ATSStateIndex = 0 Or ATSStateIndex = 1 Or ATSStateIndex = 2 Or ATSStateIndex = 7 Or ATSStateIndex = 8 Or ATSStateIndex = 9 Or ATSStateIndex = 10 Then
+                        If RealTimeData(170).ToString.StartsWith("95") Then
+                            If ATSStateIndex = 1 Or ATSStateIndex = 5 Then
+                                Label137.Text = RealTimeData(147) & "s"
+                                Label103.Visible = True
+                                Label137.Visible = True
+                            Else
+                                Label103.Visible = False
+                                Label137.Visible = False
+                            End If
+                        ElseIf ATSStateIndex = 0 Or ATSStateIndex = 1 Or ATSStateIndex = 2 Or ATSStateIndex = 7 Or ATSStateIndex = 8 Or ATSStateIndex = 9 Or ATSStateIndex = 10 Then
                             Label103.Visible = False
                             Label137.Visible = False
                         Else
