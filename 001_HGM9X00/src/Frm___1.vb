@@ -108,7 +108,7 @@ Partial Public Class Frm_实时1
         GensACSystem = ModConfig(77)
         ' The group and Label90 show only when ModConfig(267) is exactly 1.
         GroupBox3.Visible = IIf(ModConfig(267) = 1, True, False)
-        Label90.Visible = GroupBox3.Visible
+        Label90.Visible = (ModConfig(267) = 1)
         If NorleNix.Common.ComData_Err Or NorleNix.Common.Com_Err Then
             Select Case InitValue(1)
                 ' InitValue(1) picks the default-name language: 0 simplified Chinese, 2
