@@ -55,7 +55,7 @@ Public Class Frm_面板9120
         If ContorlType = 0 Then
             lab.Cursor = Cursors.Hand
         Else
-            If lab IsNot Label2 Then
+            If lab.Name <> "Label9" Then
                 lab.Cursor = Cursors.Hand
             End If
         End If
@@ -181,8 +181,8 @@ Public Class Frm_面板9120
         Common.LedDisplayN(PictureBox9, 43, 3) '显示3#
         Common.LedDisplayN(PictureBox7, 43, 2) '显示为2#
         Common.LedDisplayN(PictureBox6, 43, 5) '显示为5#
-        Common.LedDisplayN(PictureBox9, 43, 1) '显示1#
-        Common.LedDisplayN(PictureBox8, 43, 3) '显示3#
+        Common.LedDisplayN(PictureBox8, 43, 1) '显示1#
+        Common.LedDisplayN(PictureBox9, 43, 3) '显示3#
         Common.LedDisplayN(PictureBox10, 43, &H0) '显示0#initial LED
 
         ' The three language branches repeat the same hide rules and scaling. A change to one must
