@@ -1162,6 +1162,7 @@ Public Class HGM9560 : Inherits Controller
             ' again for reading.
             FileClose(tmpFileNum)
         Catch ex As Exception
+            If tmpFileNum <> 0 Then FileClose(tmpFileNum)
             MsgBox(Common.Info(ParaSet.info_Text.打印发生错误))
             Return
         End Try
