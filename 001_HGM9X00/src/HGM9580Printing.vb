@@ -404,6 +404,7 @@ Partial Public Class HGM9580
             ' Close all files.
             FileClose(Filecount)
         Catch myException As Exception    ' Trap and display errors.
+            If Filecount > 0 Then FileClose(Filecount)
             MsgBox(Common.Info(ParaSet.info_Text.打印发生错误))
             Exit Sub
         End Try
@@ -434,7 +435,7 @@ Partial Public Class HGM9580
             ' StreamReader has no further effect.
             streamToPrint.Close()
         Catch myException As Exception
-            streamToPrint.Close()
+            If streamToPrint IsNot Nothing Then streamToPrint.Close()
             MsgBox(Common.Info(ParaSet.info_Text.打印发生错误))
         End Try
     End Sub
