@@ -415,14 +415,17 @@ Module Mod_PLCReadWrite
             ' DoEvents keeps the UI running meanwhile, and Com_Hold stays set while waiting.
             Common.Tmr_Rxd.Interval = 300
             Common.Tmr_Rxd.Enabled = True
+            Dim GotReply As Boolean = False
             While NorleNix.Common.Tmr_Rxd_Flag = False
                 If USB_HID_4000N.ReadReport(SendBytes) = True Then
+                    GotReply = True
                     Exit While
                 End If
                 If NorleNix.Common.Tmr_Rxd_Flag = True Then Exit While
                 Application.DoEvents()
             End While
             Common.Tmr_Rxd.Enabled = False
+            If Not GotReply OrElse SendBytes(1) <> FunNum Then GoTo ErrHandle
             If DataLeng > Pnum Then
                 LenNow2 = LenNow2 + Pnum
                 DataLeng = DataLeng - Pnum
@@ -648,6 +651,7 @@ ErrHandle:
                     If RequestError > 0 Then
                         Continue While
                     End If
+                    GoTo ErrHandle
                 End If
                 Exit While
             End While
