@@ -137,6 +137,7 @@ e As System.Windows.Forms.DragEventArgs) Handles Panel2.DragEnter, FlowLayoutPan
                     ' renumber so each selfCount equals its index again.
                     If m_Myitem.mType = Define_HPM6_PPU.mTypeIndex And m_Myitem.mId = Define_HPM6_PPU.mIDIndex Then
                         FlowLayoutPanel1.Controls.RemoveAt(Define_HPM6_PPU.mMoveIndex)
+                        m_Myitem.Dispose()
                         For index As Integer = 0 To FlowLayoutPanel1.Controls.Count - 1
                             Dim Myitem As ItemDXU = CType(FlowLayoutPanel1.Controls.Item(index), ItemDXU)
                             Myitem.selfCount = CUShort(index)
@@ -163,6 +164,7 @@ e As System.Windows.Forms.DragEventArgs) Handles Panel2.DragEnter, FlowLayoutPan
             Dim tmpINputf = New Frm_Selet()
             ' Type and id are read from Define_HPM6_PPU after OK, not from the drag data.
             Dim res = tmpINputf.ShowDialog()
+            tmpINputf.Dispose()
             If (res = DialogResult.OK) Then
                 Frm.setContent(CUShort(Define_HPM6_PPU.mTypeIndex), CUShort(Define_HPM6_PPU.mIDIndex))
                 Frm.selfCount = CUShort(Me.FlowLayoutPanel1.Controls.Count)
@@ -232,6 +234,7 @@ e As System.Windows.Forms.DragEventArgs) Handles Panel2.DragEnter, FlowLayoutPan
         End If
 
         Dim res = tmpINputf.ShowDialog()
+        tmpINputf.Dispose()
         If (res = DialogResult.OK) Then
 
             My_ItemDXU.setContent(CUShort(Define_HPM6_PPU.mTypeIndex), CUShort(Define_HPM6_PPU.mIDIndex))
@@ -240,6 +243,7 @@ e As System.Windows.Forms.DragEventArgs) Handles Panel2.DragEnter, FlowLayoutPan
             ' selfCount must equal the item's index here; renumbering keeps that true for later
             ' drags and removals.
             Me.FlowLayoutPanel1.Controls.RemoveAt(CInt(My_ItemDXU.selfCount))
+            My_ItemDXU.Dispose()
             For index As Integer = 0 To FlowLayoutPanel1.Controls.Count - 1
                 Dim Myitem As ItemDXU = CType(FlowLayoutPanel1.Controls.Item(index), ItemDXU)
                 Myitem.selfCount = CUShort(index)
