@@ -126,6 +126,7 @@ Public Class DragMain
             ' which are read only after OK.
             Dim ddl As New Frm_Selet
             Dim dr As DialogResult = ddl.ShowDialog
+            ddl.Dispose()
 
             If dr = DialogResult.OK Then
                 If Define_HPM6_PPU.mTypeIndex = 0 Then
@@ -192,14 +193,22 @@ Public Class DragMain
         Define_HPM6_PPU.mTypeIndex = UpList(Index).mType
         Define_HPM6_PPU.mIDIndex = UpList(Index).mID
         Dim dr As DialogResult = ss.ShowDialog
+        ss.Dispose()
 
         If dr = DialogResult.OK Then
+            If PairUsedElsewhere(UpList(Index)) Then
+                MsgBox("already has")
+                Exit Sub
+            End If
             UpList(Index).mType = Define_HPM6_PPU.mTypeIndex
             UpList(Index).mID = Define_HPM6_PPU.mIDIndex
         ElseIf dr = DialogResult.No Then
             ' No removes the label from the row. Any other result leaves the list unchanged, but
             ' the row is still redrawn.
+            Dim gone As DargLabel = UpList(Index)
+            RemoveHandler gone.myButton1_Click, AddressOf btClick
             UpList.RemoveAt(Index)
+            Me.BeginInvoke(New MethodInvoker(AddressOf gone.Dispose))
         End If
 
         ' Redraw in list order, renumbering mIndex so that later clicks and drops find the right
@@ -213,6 +222,17 @@ Public Class DragMain
         Next
     End Sub
 
+
+    Private Function PairUsedElsewhere(ByVal self As DargLabel) As Boolean
+        If Define_HPM6_PPU.mTypeIndex <> 0 AndAlso Define_HPM6_PPU.mTypeIndex <> 1 AndAlso Define_HPM6_PPU.mTypeIndex <> 2 Then Return False
+        For Each dl As DargLabel In UpList
+            If dl IsNot self AndAlso dl.mType = Define_HPM6_PPU.mTypeIndex AndAlso dl.mID = Define_HPM6_PPU.mIDIndex Then Return True
+        Next
+        For Each dl As DargLabel In DownList
+            If dl IsNot self AndAlso dl.mType = Define_HPM6_PPU.mTypeIndex AndAlso dl.mID = Define_HPM6_PPU.mIDIndex Then Return True
+        Next
+        Return False
+    End Function
 
     Private Sub Panel2_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Panel2.DragDrop
         Try
@@ -254,6 +274,7 @@ Public Class DragMain
 
             Dim ddl As New Frm_Selet
             Dim dr As DialogResult = ddl.ShowDialog
+            ddl.Dispose()
 
             If dr = DialogResult.OK Then
                 If Define_HPM6_PPU.mTypeIndex = 0 Then
@@ -315,12 +336,20 @@ Public Class DragMain
         Define_HPM6_PPU.mTypeIndex = DownList(Index).mType
         Define_HPM6_PPU.mIDIndex = DownList(Index).mID
         Dim dr As DialogResult = ss.ShowDialog
+        ss.Dispose()
 
         If dr = DialogResult.OK Then
+            If PairUsedElsewhere(DownList(Index)) Then
+                MsgBox("already has")
+                Exit Sub
+            End If
             DownList(Index).mType = Define_HPM6_PPU.mTypeIndex
             DownList(Index).mID = Define_HPM6_PPU.mIDIndex
         ElseIf dr = DialogResult.No Then
+            Dim gone As DargLabel = DownList(Index)
+            RemoveHandler gone.myButton1_Click, AddressOf btClickDown
             DownList.RemoveAt(Index)
+            Me.BeginInvoke(New MethodInvoker(AddressOf gone.Dispose))
         End If
 
         ' Renumbering keeps mIndex equal to the position in DownList.
