@@ -54,8 +54,11 @@ Public Class FirstCtrl
                 l.Text = str & "ID :" & "0"
                 l.Tag = "0" & "-" & "0"
             End If
-            ' These flags follow the panel count before the add. They are set even when the label
-            ' is not added below.
+            ' These flags follow the panel count before the add. They are set only when the label
+            ' is added below.
+            If Not str = "主发" Then
+                Exit Sub
+            End If
             If FlowLayoutPanel1.Controls.Count = 0 Then
                 FirstUse = True
             ElseIf FlowLayoutPanel1.Controls.Count = 1 Then
@@ -84,6 +87,7 @@ Public Class FirstCtrl
         Define_HPM6_PPU.LID = l1.Tag
         Define_HPM6_PPU.UporDown = False
         Dim dr As DialogResult = frm_1.ShowDialog
+        frm_1.Dispose()
         If dr = Windows.Forms.DialogResult.OK Then
             l1.Tag = Define_HPM6_PPU.LID
             ' The position part of the returned tag selects the DownList entry to update.
@@ -189,6 +193,7 @@ Public Class FirstCtrl
         Define_HPM6_PPU.LID = l1.Tag
         Define_HPM6_PPU.UporDown = True
         Dim dr As DialogResult = lxmb.ShowDialog
+        lxmb.Dispose()
         If dr = Windows.Forms.DialogResult.OK Then
             l1.Tag = Define_HPM6_PPU.LID
             Dim index1, index2 As Double
