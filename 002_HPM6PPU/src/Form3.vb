@@ -55,6 +55,8 @@ Public Class Form3
         ' The stored index has to equal the unit's place in the panel; the loop below renumbers
         ' the units that remain so this holds on the next delete.
         FlowLayoutPanel1.Controls.RemoveAt(tempcmp.getIndexNum)
+        RemoveHandler tempcmp.myButton1_Click, AddressOf delete_Click
+        tempcmp.Dispose()
 
         Dim tempCtrl1 As FirstCtrl
         For i As Integer = 0 To FlowLayoutPanel1.Controls.Count - 1
