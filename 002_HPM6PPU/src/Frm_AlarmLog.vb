@@ -30,6 +30,8 @@ Partial Public Class Frm_AlarmLog
     End Sub
     Private Sub Frm_AlarmLog_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Common.ComCmd.ReadMonitorData = False
+        RemoveHandler Common_HPM6_PPU.ReadOverEvent, AddressOf ReadLog
+        RemoveHandler Common_HPM6_PPU.Clear_Event, AddressOf ClearDatagridView
     End Sub
 
     Dim strName As String
@@ -202,7 +204,7 @@ Partial Public Class Frm_AlarmLog
                 Label14.Text = "V " + Format((RealTimeData(127) / 10), "0.0") + " Build:" + CStr(MainBuild)
 
             Else
-                Label14.Text = "V " + Format((RealTimeData(127) / 10), "0.0") + " Build:" + CStr(MainBuild) + "(S0" + CStr((RealTimeData(254) And &HFF)) + ")"
+                Label14.Text = "V " + Format((RealTimeData(127) / 10), "0.0") + " Build:" + CStr(MainBuild) + "(S0" + CStr((RealTimeData(255) And &HFF)) + ")"
             End If
             Label16.Text = "V " + CStr((RealTimeData(126) >> 8)) + "." + CStr((RealTimeData(126) And &HFF)) + "." + CStr((RealTimeData(125) >> 8)) + "." + CStr((RealTimeData(125) And &HFF)) + " Build:" + CStr(MainBuild2PC)
 
