@@ -79,7 +79,7 @@ Public Class Frm_Along1
             LoadCurve(AxTChart1.Series(3), 3)
             LoadCurve(AxTChart1.Series(4), 4)
             LoadCurve(AxTChart1.Series(5), 5)
-            count += 1
+            If count < DisplayData.GetUpperBound(1) Then count += 1
         End If
 
     End Sub
@@ -161,7 +161,7 @@ Public Class Frm_Along1
                 AxTChart1.Series(index).Title = " h "
             Case 50, 51, 52, 53  'Offset 98
                 '   A、B、C、D路有功功率需量
-                DisplayData(index, count) = Format(CU16toInt32(RealTimeData(153 + (selectNum - 50) * 2 + 1), RealTimeData(152 + (selectNum - 50) * 2), False) / 10, "0.0")
+                DisplayData(index, count) = Format(CU16toInt32(RealTimeData(152 + (selectNum - 50) * 2 + 1), RealTimeData(152 + (selectNum - 50) * 2), False) / 10, "0.0")
                 AxTChart1.Series(index).Title = " kW "
             Case 54, 55 'Offset 98
                 '   A、B路电流
@@ -413,10 +413,10 @@ Public Class Frm_Along1
                 If ComBox1.SelectedIndex > 0 Then
                     MsgBox(Info(ParaSet_HPM6_PPU.info_Text.错误), MsgBoxStyle.Exclamation, Info(ParaSet_HPM6_PPU.info_Text.警告))
                     ' This re-raises SelectedIndexChanged, which reactivates the series and
-                    ' repeats the check with the old index before the next line hides the series
-                    ' again.
+                    ' repeats the check with the old index; the next line keeps the series shown
+                    ' for the restored choice.
                     ComBox1.SelectedIndex = ComBox1.Tag
-                    AxTChart1.Series(index).Active = False
+                    AxTChart1.Series(index).Active = (ComBox1.SelectedIndex > 0)
                     Exit Sub
 
                 End If
