@@ -72,8 +72,8 @@ Public Class Frm_AnalogOut
             ' Each output's two level boxes read the same base entry, one against BigConfig_5000
             ' and one against BigConfig_5500. WriteValue must use exactly the same box-to-table
             ' pairing.
-            CheckBox1.Checked = readLevel(BigConfig_2050, 0, BigConfig_5000, 71)
-            CheckBox2.Checked = readLevel(BigConfig_2050, 0, BigConfig_5500, 71)
+            CheckBox2.Checked = readLevel(BigConfig_2050, 0, BigConfig_5000, 71)
+            CheckBox1.Checked = readLevel(BigConfig_2050, 0, BigConfig_5500, 71)
             CheckBox4.Checked = readLevel(BigConfig_2050, 7, BigConfig_5000, 71)
             CheckBox3.Checked = readLevel(BigConfig_2050, 7, BigConfig_5500, 71)
             CheckBox6.Checked = readLevel(BigConfig_2050, 14, BigConfig_5000, 71)
@@ -138,8 +138,8 @@ Public Class Frm_AnalogOut
             ' Level bits are written only when UserQX is 9. For any other user, ticking the boxes
             ' leaves the stored levels unchanged.
             If UserQX = 9 Then
-                Call writeLevel(BigConfig_2050, 0, BigConfig_5000, 71, CheckBox1.Checked, 7)
-                Call writeLevel(BigConfig_2050, 0, BigConfig_5500, 71, CheckBox2.Checked, 7)
+                Call writeLevel(BigConfig_2050, 0, BigConfig_5000, 71, CheckBox2.Checked, 7)
+                Call writeLevel(BigConfig_2050, 0, BigConfig_5500, 71, CheckBox1.Checked, 7)
                 Call writeLevel(BigConfig_2050, 7, BigConfig_5000, 71, CheckBox4.Checked, 7)
                 Call writeLevel(BigConfig_2050, 7, BigConfig_5500, 71, CheckBox3.Checked, 7)
                 Call writeLevel(BigConfig_2050, 14, BigConfig_5000, 71, CheckBox6.Checked, 7)
@@ -647,8 +647,8 @@ Public Class Frm_AnalogOut
                 temp6.CUnit = "A"
                 temp5.CValue = tempValue5
                 temp6.CValue = tempValue6
-                temp5.CView = tempValue5 / 10 & "A" & "(" & GetDoubleNum(temp5.CValue / BigConfig_1350.ConfigList(1).IndataValue * 100, 1, Add_Cut.Cut) & "%" & ")"
-                temp6.CView = tempValue6 / 10 & "A" & "(" & GetDoubleNum(temp6.CValue / BigConfig_1350.ConfigList(1).IndataValue * 100, 1, Add_Cut.Cut) & "%" & ")"
+                temp5.CView = tempValue5 / 10 & "A" & "(" & GetDoubleNum(temp5.CValue / 10 / BigConfig_1350.ConfigList(1).IndataValue * 100, 1, Add_Cut.Cut) & "%" & ")"
+                temp6.CView = tempValue6 / 10 & "A" & "(" & GetDoubleNum(temp6.CValue / 10 / BigConfig_1350.ConfigList(1).IndataValue * 100, 1, Add_Cut.Cut) & "%" & ")"
             ' Indices 17 and 18 show kW at one decimal with no percentage.
             Case 17, 18
                 temp5.CNTScale = 10
