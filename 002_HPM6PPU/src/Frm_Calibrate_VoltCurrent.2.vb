@@ -516,7 +516,7 @@ Partial Class Frm_Calibrate_VoltCurrent
                 End If
             End If
         Else
-            Panel1.Enabled = True
+            Panel1.Enabled = ShowConn Or UsbConn = 2 Or UsbConn = 4
             isLoad = False
             Exit Sub
         End If
