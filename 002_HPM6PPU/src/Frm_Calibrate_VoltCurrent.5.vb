@@ -101,7 +101,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
             If ComCmd.WriteJZData > 0 Then Exit Sub
             ReDim JZDataBuf(0)
             If RadioButton12.Checked = True Then
-                JZDataBuf(0) = Cuint16(RealTimeData(199)) / (NumericUpDown34.Value * 1000) * JZSJData(41)
+                JZDataBuf(0) = Cint16(RealTimeData(199)) / (NumericUpDown34.Value * 1000) * JZSJData(41)
                 If JZDataBuf(0) < 7000 Or JZDataBuf(0) > 13000 Then MsgBox(Info(info_Text.误差太大_不能写入), MsgBoxStyle.Information, Info(info_Text.提示)) : Exit Sub
                 JZDataBuf(0) = Cuint16(JZDataBuf(0))
                 ComCmd.WriteJZData = 41 + Addr_Config_Adjust
@@ -156,7 +156,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
             If ComCmd.WriteJZData > 0 Then Exit Sub
             ReDim JZDataBuf(0)
             If RadioButton14.Checked = True Then
-                JZDataBuf(0) = Cuint16(RealTimeData(200)) / (NumericUpDown35.Value * 1000) * JZSJData(42)
+                JZDataBuf(0) = Cint16(RealTimeData(200)) / (NumericUpDown35.Value * 1000) * JZSJData(42)
                 If JZDataBuf(0) < 7000 Or JZDataBuf(0) > 13000 Then MsgBox(Info(info_Text.误差太大_不能写入), MsgBoxStyle.Information, Info(info_Text.提示)) : Exit Sub
                 JZDataBuf(0) = Cuint16(JZDataBuf(0))
                 ComCmd.WriteJZData = 42 + Addr_Config_Adjust
@@ -290,6 +290,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
     Private Sub Button36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button36.Click
         If ComCmd.WriteJZData > 0 Then Exit Sub
         ReDim JZDataBuf(0)
+        If RealTimeData(202) = 0 Then MsgBox(Info(info_Text.误差太大_不能写入), MsgBoxStyle.Information, Info(info_Text.提示)) : Exit Sub
         If RadioButton1.Checked = True Then
             ' Offset = entry × 10 × (3000 + old offset) ÷ reading − 3000. The × 10 turns the
             ' one-decimal entry into whole units, so 300.0 becomes 3000. Example: old offset 0,
