@@ -33,6 +33,9 @@ Public Class Frm_DrawPic
             ' On re-enable, ReadValueFlag decides the direction: reload from the table, or store
             ' the screen into it.
             If ReadValueFlag Then
+                For i As Integer = 0 To 23
+                    BoolList(i) = False
+                Next
                 ReadValue()
             Else
                 WriteValue()
@@ -217,10 +220,11 @@ Public Class Frm_DrawPic
                     DM1.setSwitchCount((BigConfig_2400.ConfigList(112).IndataValue >> 8))
 
             End Select
-            ' If an exception occurs before this line, read stays True and ComboBox1 changes stop
-            ' rebuilding Panel6.
+            ' If an exception occurs before this line, the Catch block clears read as well, so
+            ' ComboBox1 changes keep rebuilding Panel6.
             read = False
         Catch ex As Exception
+            read = False
 
         End Try
     End Sub
@@ -294,7 +298,7 @@ Public Class Frm_DrawPic
                     End If
                 Next
                 ' This block is recomputed on every pass of the group loop. With no groups the
-                ' loop never runs, so entries 110–112 keep their previous values.
+                ' loop never runs; entry 110 is then written after the loop.
                 BigConfig_2400.ConfigList(110).IndataValue = 0
                 BigConfig_2400.ConfigList(111).IndataValue = 0
                 BigConfig_2400.ConfigList(112).IndataValue = 0
@@ -343,6 +347,9 @@ Public Class Frm_DrawPic
                 End Select
 
             Next
+            If Panel6.Controls.Count = 0 Then
+                BigConfig_2400.ConfigList(110).IndataValue = ComboBox2.SelectedIndex
+            End If
             ' The group count is taken from ComboBox1, whose index equals the count (items
             ' "0"–"6").
             BigConfig_2400.ConfigList(91).IndataValue = ComboBox1.SelectedIndex
