@@ -26,6 +26,11 @@ Public Class Frm_EventLog
         End If
     End Sub
 
+    Private Sub Frm_EventLog_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        RemoveHandler Common_HPM6_PPU.ReadOverEventLog, AddressOf ReadLog
+        RemoveHandler Common_HPM6_PPU.Clear_EventLog, AddressOf ClearDatagridView
+    End Sub
+
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles Button1.Click
 
         If DataGridView1.RowCount > 2 Or DataGridView1.RowCount >= 2 Then
