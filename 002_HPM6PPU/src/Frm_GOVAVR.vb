@@ -57,16 +57,18 @@ Public Class Frm_GOVAVR
             User1_CB4.Checked = readLevel(BigConfig_2400, 40, BigConfig_5000, 95)
             User2_CB4.Checked = readLevel(BigConfig_2400, 40, BigConfig_5500, 95)
 
-            ' If a stored value is outside a slider's range, the assignment throws. The exception
-            ' is swallowed and the sliders after it keep their old values.
-            TrackBar1.Value = BigConfig_2400.ConfigList(12).IndataValue
-            TrackBar2.Value = BigConfig_2400.ConfigList(13).IndataValue
-            TrackBar3.Value = BigConfig_2400.ConfigList(39).IndataValue
-            TrackBar4.Value = BigConfig_2400.ConfigList(40).IndataValue
+            ' A stored value outside a slider's range is held to that slider's nearest limit.
+            TrackBar1.Value = InTrackRange(TrackBar1, BigConfig_2400.ConfigList(12).IndataValue)
+            TrackBar2.Value = InTrackRange(TrackBar2, BigConfig_2400.ConfigList(13).IndataValue)
+            TrackBar3.Value = InTrackRange(TrackBar3, BigConfig_2400.ConfigList(39).IndataValue)
+            TrackBar4.Value = InTrackRange(TrackBar4, BigConfig_2400.ConfigList(40).IndataValue)
 
         Catch ex As Exception
         End Try
     End Sub
+    Private Function InTrackRange(ByVal tb As System.Windows.Forms.TrackBar, ByVal v As Long) As Integer
+        Return CInt(Math.Max(CLng(tb.Minimum), Math.Min(CLng(tb.Maximum), v)))
+    End Function
     Private Sub WriteValue()
 
         Try
