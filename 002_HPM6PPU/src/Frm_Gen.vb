@@ -8,6 +8,7 @@ Partial Public Class Frm_Gen
     Friend WithEvents CheckBox65 As System.Windows.Forms.CheckBox
     Friend WithEvents CheckBox63 As System.Windows.Forms.CheckBox
     Friend WithEvents CheckBox4 As System.Windows.Forms.CheckBox
+    Private readValueFailed As Boolean
 
     Private Sub Frm_Gen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         AddComboItem(ComboBox3, MainsType_C, MainsType_TW, MainsType_E)
@@ -36,9 +37,9 @@ Partial Public Class Frm_Gen
         ReadValue()
     End Sub
     Private Sub Frm_Gen_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' Closing always writes the current control values back, whether or not anything was
-        ' edited.
-        WriteValue()
+        ' Closing writes the current control values back, whether or not anything was
+        ' edited, unless the last ReadValue failed.
+        If Not readValueFailed Then WriteValue()
     End Sub
     Private Sub Frm_Gen_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
         If Me.Enabled Then
@@ -47,18 +48,19 @@ Partial Public Class Frm_Gen
             QXShow(Panel2, Panel10, Panel11)
             ' This runs only when the form is re-enabled. ReadValueFlag picks the direction: when
             ' set, the controls are reloaded from BigConfig_1150; otherwise the controls are
-            ' pushed back through WriteValue.
+            ' pushed back through WriteValue, unless the last ReadValue failed.
             If ReadValueFlag Then
                 ReadValue()
-            Else
+            ElseIf Not readValueFailed Then
                 WriteValue()
             End If
         End If
     End Sub
     Private Sub ReadValue()
         ' Any exception, such as a list index outside a combo's items, jumps to the empty Catch.
-        ' Every control after the failing line then keeps its previous value, and nothing is
-        ' reported.
+        ' Every control after the failing line then keeps its previous value, so the failure is
+        ' reported and WriteValue is skipped until a later ReadValue succeeds.
+        readValueFailed = False
         Try
             ' Each BigConfig_1150 setting index is paired with two level checkboxes, one against
             ' BigConfig_5000 and one against BigConfig_5500. The indices used here (0 to 9, 92,
@@ -202,7 +204,8 @@ Partial Public Class Frm_Gen
             Me.ComboBox17.SelectedIndex = CInt(CUShort(BigConfig_1150.ConfigList(130).IndataValue >> 8))
 
         Catch ex As Exception
-
+            readValueFailed = True
+            MsgBox(Me.Text & " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
         End Try
     End Sub
 
