@@ -8,7 +8,7 @@ Partial Class Frm_Input
     Private Sub ReadValue()
         ' Fills every input-channel control from the stored configuration. Any exception skips the
         ' rest of the method and shows an Information box (style 64), so controls after the
-        ' failing line keep their previous values and read is not reset to False.
+        ' failing line keep their previous values; read is still reset to False.
         Try
             ' Input-type combos in channel order; the loop at the end copies their indices into
             ' selectindex.
@@ -223,6 +223,7 @@ Partial Class Frm_Input
             read = False
 
         Catch ex As Exception
+            read = False
             ' The error is shown, not rethrown, so the caller cannot tell that the load stopped
             ' partway.
             MsgBox(Me.Text & " - ReadValue() Error!", 64, "提示")
