@@ -70,12 +70,12 @@ Partial Public Class Frm_LoadSize
                     ' Stored in per-mille of rated kvar. Example: 45 kvar of 60 rated gives 750.
                     kvarPer = KVarNow / nowK * 1000
                 ElseIf KVarNow / nowK * 100 > 100 Then
-                    If nowKV <> 0 And TrackBar3.Value <> 100 Then
+                    If nowKV <> 0 And TrackBar3.Value <> 1000 Then
                         ' Lowers active power so that rated kvar is reached exactly at this power
                         ' factor, using P = Qmax·pf/√(1−pf²) in per-mille. Example: 100 kW and 60
                         ' kvar rated with TrackBar3 at 800 gives 60·800·1000/(100·600) = 800,
                         ' which is 80%.
-                        TrackBar2.Value = nowK * TrackBar3.Value * 1000 / (nowKV * Math.Sqrt(1000000 - TrackBar3.Value * TrackBar3.Value))
+                        TrackBar2.Value = CDbl(nowK) * TrackBar3.Value * 1000 / (nowKV * Math.Sqrt(1000000 - TrackBar3.Value * TrackBar3.Value))
                     End If
 
                     ' Above rated kvar, both branches report 100% and store 1000.
@@ -139,8 +139,8 @@ Partial Public Class Frm_LoadSize
                     Label22.Text = Format(TrackBar3.Value / 1000, "0.00") + " lag(" + Format(KVarNow, "0.0") + " kvar:" + Format(KVarNow / BigConfig_1350.ConfigList(3).ModValue * 100, "0.0") + "%)"
                     kvarPer = KVarNow / BigConfig_1350.ConfigList(3).ModValue * 1000
                 ElseIf KVarNow / BigConfig_1350.ConfigList(3).ModValue * 100 > 100 Then
-                    If BigConfig_1350.ConfigList(2).ModValue <> 0 And TrackBar3.Value <> 100 Then
-                        TrackBar2.Value = BigConfig_1350.ConfigList(3).ModValue * TrackBar3.Value * 1000 / (BigConfig_1350.ConfigList(2).ModValue * Math.Sqrt(1000000 - TrackBar3.Value * TrackBar3.Value))
+                    If BigConfig_1350.ConfigList(2).ModValue <> 0 And TrackBar3.Value <> 1000 Then
+                        TrackBar2.Value = CDbl(BigConfig_1350.ConfigList(3).ModValue) * TrackBar3.Value * 1000 / (BigConfig_1350.ConfigList(2).ModValue * Math.Sqrt(1000000 - TrackBar3.Value * TrackBar3.Value))
                     End If
 
                     If KVarNow > BigConfig_1350.ConfigList(3).ModValue Then
@@ -191,9 +191,9 @@ Partial Public Class Frm_LoadSize
                         ' The sign of the active-power setting is kept, and a zero setting is left
                         ' unchanged.
                         If TrackBar2.Value > 0 Then
-                            TrackBar2.Value = WuGong * TrackBar3.Value * 1000 / (YouGong * Math.Sqrt(1000000 - TrackBar3.Value * TrackBar3.Value))
+                            TrackBar2.Value = CDbl(WuGong) * TrackBar3.Value * 1000 / (YouGong * Math.Sqrt(1000000 - TrackBar3.Value * TrackBar3.Value))
                         ElseIf TrackBar2.Value < 0 Then
-                            TrackBar2.Value = -1 * CInt(WuGong * TrackBar3.Value * 1000 / (YouGong * Math.Sqrt(1000000 - TrackBar3.Value * TrackBar3.Value)))
+                            TrackBar2.Value = -1 * CInt(CDbl(WuGong) * TrackBar3.Value * 1000 / (YouGong * Math.Sqrt(1000000 - TrackBar3.Value * TrackBar3.Value)))
                         End If
                     End If
 
