@@ -14,7 +14,7 @@ Partial Public Class Frm_Net
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub ReadValue()
-        ' Any exception, such as an index past the end of a ConfigList, is swallowed by the empty
+        ' Any exception, such as an index past the end of a ConfigList, is reported by the
         ' Catch. Filling then stops at the failing line, and every control assigned after it keeps
         ' what it showed before. The order of these assignments therefore decides which controls
         ' are left unchanged.
@@ -222,6 +222,7 @@ Partial Public Class Frm_Net
             TextBox248.Text = Strings.Right("00" & Hex(BigConfig_9500.ConfigList(55).IndataValue Mod 256), 2)
             TextBox247.Text = Strings.Right("00" & Hex(CUShort(BigConfig_9500.ConfigList(55).IndataValue >> 8)), 2)
         Catch ex As Exception
+            MsgBox(Me.Text & " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
         End Try
     End Sub
 
