@@ -10,7 +10,7 @@ Partial Public Class Frm_Net
     ''' </summary>
     Private Sub WriteValue()
         ' Any failed conversion ends the method at that line. Values already assigned stay, later
-        ' ones keep their old contents, and the empty Catch shows no message.
+        ' ones keep their old contents, and a message names the page.
         Try
             ' Role rights are written only when UserQX is 9; for any other value this block is
             ' skipped. Each guarded item has a pair of boxes: the Technician box goes with
@@ -146,6 +146,7 @@ Partial Public Class Frm_Net
             BigConfig_9500.ConfigList(55).IndataValue = CUShort((CLng("&H0" + TextBox247.Text) << 8) + CLng("&H0" + TextBox248.Text))
 
         Catch ex As Exception
+            MsgBox(Me.Text & " - WriteValue() Error!", MsgBoxStyle.Information, "提示")
         End Try
     End Sub
 
