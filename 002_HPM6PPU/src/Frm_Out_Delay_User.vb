@@ -14,8 +14,8 @@ Public Class Frm_Out_Delay_User
             QXShow(Me.Panel2, Me.Panel3, Me.Panel4)
             If ReadValueFlag = True Then
                 ReadValue(Microsoft.VisualBasic.Val(Me.Label16.Text))
-                Me.Label77.Text = Me.TrackBar1.Value & "s"
-                Me.Label95.Text = Me.TrackBar2.Value & "s"
+                Me.Label77.Text = DisTime(CUInt(Me.TrackBar1.Value / 10), 1D)
+                Me.Label95.Text = DisTime(CUInt(Me.TrackBar2.Value / 10), 1D)
             Else
                 WriteValue(Microsoft.VisualBasic.Val(Me.Label16.Text))
             End If
@@ -113,6 +113,7 @@ Public Class Frm_Out_Delay_User
             Me.Label95.Text = DisTime(CUInt(Me.TrackBar2.Value / 10), 1D)
             ByHand = True
         Catch ex As System.Exception
+            ByHand = True
             MsgBox(Me.Text & " - ReadValue() Error!" & "", MsgBoxStyle.Information, "提示")
         End Try
     End Sub
