@@ -126,6 +126,8 @@ Public Class Frm_Out_Relay_Com
             ByHand = True
         Catch ex As Exception
             MsgBox(Me.Text & " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
+        Finally
+            ByHand = True
         End Try
     End Sub
     Sub getSelect(ByVal cb As ComboBox, ByVal index As Integer, ByVal RBL As RadioButton, ByVal RBR As RadioButton)
