@@ -399,7 +399,7 @@ Public Class Frm_PLC_OUT
     End Sub
 
     Private Sub cboAlarm_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cboAlarm.KeyPress
-        e.Handled = False
+        e.Handled = True
     End Sub
 
     Private Sub cboAlarm_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cboAlarm.MouseClick
