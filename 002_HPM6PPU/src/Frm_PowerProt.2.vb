@@ -58,7 +58,7 @@ Partial Public Class Frm_PowerProt
     ''' EditConfig_ fields, and base+4 packs two choices, one per byte.
     ''' </summary>
     Private Sub ReadValue()
-        ' The first exception ends the load at that step and is not reported. Controls after it
+        ' The first exception ends the load at that step and its message is shown. Controls after it
         ' keep whatever they showed before, so a bad entry early in the list hides every value
         ' below it.
         Try
@@ -231,6 +231,7 @@ Partial Public Class Frm_PowerProt
 #End Region
 
         Catch ex As Exception
+            MsgBox(Me.Text & " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
 
         End Try
     End Sub
