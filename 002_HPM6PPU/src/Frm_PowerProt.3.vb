@@ -6,9 +6,9 @@ Partial Public Class Frm_PowerProt
     ''' 写入配置值
     ''' </summary>
     Private Sub WriteValue()
-        ' Any exception, such as a CUShort overflow, goes to the empty Catch and ends the method
-        ' silently. Items assigned before the failure keep their new values, later ones keep their
-        ' old ones, and the caller gets no signal.
+        ' Any exception, such as a CUShort overflow, goes to the Catch, which shows a message naming
+        ' the page. Items assigned before the failure keep their new values and later ones keep their
+        ' old ones.
         Try
 
             ' Access levels are written only when UserQX is exactly 9. For any other value the
@@ -174,6 +174,7 @@ Partial Public Class Frm_PowerProt
             Define_HPM6_PPU.BigConfig_1350.ConfigList.Item(144).IndataValue = CUShort((ComboBox23.SelectedIndex << 8) + ComboBox24.SelectedIndex)
 
         Catch ex As Exception
+            MsgBox(Me.Text & " - WriteValue() Error!", MsgBoxStyle.Information, "提示")
         End Try
     End Sub
 
