@@ -105,32 +105,31 @@ Public Class Frm_ReLoad
                 EditConfig_14.CUnit = "kW"
                 EditConfig_19.CUnit = "kW"
             End If
-            ' Setting SelectedIndex to a stored value outside the combo's item list throws. The
-            ' empty Catch then swallows it, so every control after that point keeps its previous
-            ' value.
-            ComboBox3.SelectedIndex = BigConfig_1350.ConfigList(145).IndataValue
-            ComboBox1.SelectedIndex = BigConfig_1350.ConfigList(146).IndataValue
+            ' A stored value outside the combo's item list leaves that combo with nothing
+            ' selected, so the controls after it still load; WriteValue keeps that stored value.
+            SetComboIndex(ComboBox3, BigConfig_1350.ConfigList(145).IndataValue)
+            SetComboIndex(ComboBox1, BigConfig_1350.ConfigList(146).IndataValue)
             EditConfig_1.CValue = BigConfig_1350.ConfigList(147).IndataValue
             EditConfig_2.CValue = BigConfig_1350.ConfigList(148).IndataValue
             EditConfig_3.CValue = BigConfig_1350.ConfigList(149).IndataValue
             EditConfig_4.CValue = BigConfig_1350.ConfigList(150).IndataValue
             EditConfig_5.CValue = BigConfig_1350.ConfigList(151).IndataValue
-            ComboBox4.SelectedIndex = BigConfig_1350.ConfigList(156).IndataValue
-            ComboBox2.SelectedIndex = BigConfig_1350.ConfigList(157).IndataValue
+            SetComboIndex(ComboBox4, BigConfig_1350.ConfigList(156).IndataValue)
+            SetComboIndex(ComboBox2, BigConfig_1350.ConfigList(157).IndataValue)
             EditConfig_10.CValue = BigConfig_1350.ConfigList(158).IndataValue
             EditConfig_9.CValue = BigConfig_1350.ConfigList(159).IndataValue
             EditConfig_8.CValue = BigConfig_1350.ConfigList(160).IndataValue
             EditConfig_7.CValue = BigConfig_1350.ConfigList(161).IndataValue
             EditConfig_6.CValue = BigConfig_1350.ConfigList(162).IndataValue
-            ComboBox6.SelectedIndex = BigConfig_1350.ConfigList(167).IndataValue
-            ComboBox5.SelectedIndex = BigConfig_1350.ConfigList(168).IndataValue
+            SetComboIndex(ComboBox6, BigConfig_1350.ConfigList(167).IndataValue)
+            SetComboIndex(ComboBox5, BigConfig_1350.ConfigList(168).IndataValue)
             EditConfig_15.CValue = BigConfig_1350.ConfigList(169).IndataValue
             EditConfig_14.CValue = BigConfig_1350.ConfigList(170).IndataValue
             EditConfig_13.CValue = BigConfig_1350.ConfigList(171).IndataValue
             EditConfig_12.CValue = BigConfig_1350.ConfigList(172).IndataValue
             EditConfig_11.CValue = BigConfig_1350.ConfigList(173).IndataValue
-            ComboBox8.SelectedIndex = BigConfig_1350.ConfigList(178).IndataValue
-            ComboBox7.SelectedIndex = BigConfig_1350.ConfigList(179).IndataValue
+            SetComboIndex(ComboBox8, BigConfig_1350.ConfigList(178).IndataValue)
+            SetComboIndex(ComboBox7, BigConfig_1350.ConfigList(179).IndataValue)
             EditConfig_20.CValue = BigConfig_1350.ConfigList(180).IndataValue
             EditConfig_19.CValue = BigConfig_1350.ConfigList(181).IndataValue
             EditConfig_18.CValue = BigConfig_1350.ConfigList(182).IndataValue
@@ -142,10 +141,10 @@ Public Class Frm_ReLoad
             EditConfig_22.CValue = BigConfig_1350.ConfigList(163).IndataValue
             EditConfig_23.CValue = BigConfig_1350.ConfigList(174).IndataValue
             EditConfig_24.CValue = BigConfig_1350.ConfigList(185).IndataValue
-            ComboBox9.SelectedIndex = BigConfig_1350.ConfigList(153).IndataValue
-            ComboBox10.SelectedIndex = BigConfig_1350.ConfigList(164).IndataValue
-            ComboBox11.SelectedIndex = BigConfig_1350.ConfigList(175).IndataValue
-            ComboBox12.SelectedIndex = BigConfig_1350.ConfigList(186).IndataValue
+            SetComboIndex(ComboBox9, BigConfig_1350.ConfigList(153).IndataValue)
+            SetComboIndex(ComboBox10, BigConfig_1350.ConfigList(164).IndataValue)
+            SetComboIndex(ComboBox11, BigConfig_1350.ConfigList(175).IndataValue)
+            SetComboIndex(ComboBox12, BigConfig_1350.ConfigList(186).IndataValue)
             EditConfig_25.CValue = BigConfig_1350.ConfigList(154).IndataValue
             EditConfig_26.CValue = BigConfig_1350.ConfigList(155).IndataValue
             EditConfig_28.CValue = BigConfig_1350.ConfigList(165).IndataValue
@@ -198,7 +197,7 @@ Public Class Frm_ReLoad
 
     ''' <summary>
     ''' Mirrors ReadValue entry for entry, and any change must be made in both. A combo with nothing
-    ''' selected writes -1. Any exception stops the write where it occurs and is swallowed, so later
+    ''' selected keeps the stored value. Any exception stops the write where it occurs and is swallowed, so later
     ''' entries keep their old values.
     ''' </summary>
     Private Sub WriteValue()
@@ -234,29 +233,29 @@ Public Class Frm_ReLoad
                 writeLevel(BigConfig_20000, 70, BigConfig_5500, 228, Me.CheckBox5.Checked, 1)
             End If
             ' Same block layout as in ReadValue: 11 entries per channel starting at 145.
-            BigConfig_1350.ConfigList(145).IndataValue = ComboBox3.SelectedIndex
-            BigConfig_1350.ConfigList(146).IndataValue = ComboBox1.SelectedIndex
+            BigConfig_1350.ConfigList(145).IndataValue = ComboValue(ComboBox3, BigConfig_1350.ConfigList(145).IndataValue)
+            BigConfig_1350.ConfigList(146).IndataValue = ComboValue(ComboBox1, BigConfig_1350.ConfigList(146).IndataValue)
             BigConfig_1350.ConfigList(147).IndataValue = EditConfig_1.CValue
             BigConfig_1350.ConfigList(148).IndataValue = EditConfig_2.CValue
             BigConfig_1350.ConfigList(149).IndataValue = EditConfig_3.CValue
             BigConfig_1350.ConfigList(150).IndataValue = EditConfig_4.CValue
             BigConfig_1350.ConfigList(151).IndataValue = EditConfig_5.CValue
-            BigConfig_1350.ConfigList(156).IndataValue = ComboBox4.SelectedIndex
-            BigConfig_1350.ConfigList(157).IndataValue = ComboBox2.SelectedIndex
+            BigConfig_1350.ConfigList(156).IndataValue = ComboValue(ComboBox4, BigConfig_1350.ConfigList(156).IndataValue)
+            BigConfig_1350.ConfigList(157).IndataValue = ComboValue(ComboBox2, BigConfig_1350.ConfigList(157).IndataValue)
             BigConfig_1350.ConfigList(158).IndataValue = EditConfig_10.CValue
             BigConfig_1350.ConfigList(159).IndataValue = EditConfig_9.CValue
             BigConfig_1350.ConfigList(160).IndataValue = EditConfig_8.CValue
             BigConfig_1350.ConfigList(161).IndataValue = EditConfig_7.CValue
             BigConfig_1350.ConfigList(162).IndataValue = EditConfig_6.CValue
-            BigConfig_1350.ConfigList(167).IndataValue = ComboBox6.SelectedIndex
-            BigConfig_1350.ConfigList(168).IndataValue = ComboBox5.SelectedIndex
+            BigConfig_1350.ConfigList(167).IndataValue = ComboValue(ComboBox6, BigConfig_1350.ConfigList(167).IndataValue)
+            BigConfig_1350.ConfigList(168).IndataValue = ComboValue(ComboBox5, BigConfig_1350.ConfigList(168).IndataValue)
             BigConfig_1350.ConfigList(169).IndataValue = EditConfig_15.CValue
             BigConfig_1350.ConfigList(170).IndataValue = EditConfig_14.CValue
             BigConfig_1350.ConfigList(171).IndataValue = EditConfig_13.CValue
             BigConfig_1350.ConfigList(172).IndataValue = EditConfig_12.CValue
             BigConfig_1350.ConfigList(173).IndataValue = EditConfig_11.CValue
-            BigConfig_1350.ConfigList(178).IndataValue = ComboBox8.SelectedIndex
-            BigConfig_1350.ConfigList(179).IndataValue = ComboBox7.SelectedIndex
+            BigConfig_1350.ConfigList(178).IndataValue = ComboValue(ComboBox8, BigConfig_1350.ConfigList(178).IndataValue)
+            BigConfig_1350.ConfigList(179).IndataValue = ComboValue(ComboBox7, BigConfig_1350.ConfigList(179).IndataValue)
             BigConfig_1350.ConfigList(180).IndataValue = EditConfig_20.CValue
             BigConfig_1350.ConfigList(181).IndataValue = EditConfig_19.CValue
             BigConfig_1350.ConfigList(182).IndataValue = EditConfig_18.CValue
@@ -266,10 +265,10 @@ Public Class Frm_ReLoad
             BigConfig_1350.ConfigList(163).IndataValue = EditConfig_22.CValue
             BigConfig_1350.ConfigList(174).IndataValue = EditConfig_23.CValue
             BigConfig_1350.ConfigList(185).IndataValue = EditConfig_24.CValue
-            BigConfig_1350.ConfigList(153).IndataValue = ComboBox9.SelectedIndex
-            BigConfig_1350.ConfigList(164).IndataValue = ComboBox10.SelectedIndex
-            BigConfig_1350.ConfigList(175).IndataValue = ComboBox11.SelectedIndex
-            BigConfig_1350.ConfigList(186).IndataValue = ComboBox12.SelectedIndex
+            BigConfig_1350.ConfigList(153).IndataValue = ComboValue(ComboBox9, BigConfig_1350.ConfigList(153).IndataValue)
+            BigConfig_1350.ConfigList(164).IndataValue = ComboValue(ComboBox10, BigConfig_1350.ConfigList(164).IndataValue)
+            BigConfig_1350.ConfigList(175).IndataValue = ComboValue(ComboBox11, BigConfig_1350.ConfigList(175).IndataValue)
+            BigConfig_1350.ConfigList(186).IndataValue = ComboValue(ComboBox12, BigConfig_1350.ConfigList(186).IndataValue)
             BigConfig_1350.ConfigList(154).IndataValue = EditConfig_25.CValue
             BigConfig_1350.ConfigList(155).IndataValue = EditConfig_26.CValue
             BigConfig_1350.ConfigList(165).IndataValue = EditConfig_28.CValue
@@ -303,6 +302,19 @@ Public Class Frm_ReLoad
             Return tempStr
         End If
 
+    End Function
+
+    Private Sub SetComboIndex(ByVal comb As ComboBox, ByVal index As Integer)
+        If index >= 0 AndAlso index < comb.Items.Count Then
+            comb.SelectedIndex = index
+        Else
+            comb.SelectedIndex = -1
+        End If
+    End Sub
+
+    Private Function ComboValue(ByVal comb As ComboBox, ByVal stored As UInt16) As UInt16
+        If comb.SelectedIndex < 0 Then Return stored
+        Return comb.SelectedIndex
     End Function
 
     ''' <summary>
