@@ -259,10 +259,10 @@ Public Class Frm_Sensor
             Define_HPM6_PPU.BigConfig_1650.ConfigList(24 + Define_HPM6_PPU.SensorNum * 43).IndataValue = NorleNix.SharedFun.Cuint16(CShort(EditConfig_13.CValue))
             Define_HPM6_PPU.BigConfig_1650.ConfigList(25 + Define_HPM6_PPU.SensorNum * 43).IndataValue = CUShort(EditConfig_14.CValue)
             Define_HPM6_PPU.BigConfig_1650.ConfigList(26 + Define_HPM6_PPU.SensorNum * 43).IndataValue = CUShort((ComboBox11.SelectedIndex << 8) + ComboBox12.SelectedIndex)
-            Define_HPM6_PPU.BigConfig_1650.ConfigList(86).IndataValue = CUShort(EditConfig_16.CValue)
-            Define_HPM6_PPU.BigConfig_1650.ConfigList(87).IndataValue = CUShort(EditConfig_17.CValue)
-            Define_HPM6_PPU.BigConfig_1650.ConfigList(88).IndataValue = CUShort(EditConfig_19.CValue)
-            Define_HPM6_PPU.BigConfig_1650.ConfigList(89).IndataValue = CUShort(EditConfig_18.CValue)
+            Define_HPM6_PPU.BigConfig_1650.ConfigList(86).IndataValue = NorleNix.SharedFun.Cuint16(CShort(EditConfig_16.CValue))
+            Define_HPM6_PPU.BigConfig_1650.ConfigList(87).IndataValue = NorleNix.SharedFun.Cuint16(CShort(EditConfig_17.CValue))
+            Define_HPM6_PPU.BigConfig_1650.ConfigList(88).IndataValue = NorleNix.SharedFun.Cuint16(CShort(EditConfig_19.CValue))
+            Define_HPM6_PPU.BigConfig_1650.ConfigList(89).IndataValue = NorleNix.SharedFun.Cuint16(CShort(EditConfig_18.CValue))
             ' The offsets must match ReadValue: 975 for input 0 and 990 for input 1, 15 entries
             ' each.
             If Define_HPM6_PPU.SensorNum = 0 Then
