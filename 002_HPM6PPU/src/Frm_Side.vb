@@ -1,4 +1,5 @@
 Public Class Frm_Side
+    Private valuesRead As Boolean = False
     Private Sub Frm_Side_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Items must be added before ReadValue sets SelectedIndex, or the assignment throws.
         Common_HPM6_PPU.AddComboItem(ComboBox1, ParaSet_HPM6_PPU.Side_C, ParaSet_HPM6_PPU.Side_TW, ParaSet_HPM6_PPU.Side_E)
@@ -35,10 +36,14 @@ Public Class Frm_Side
             EditConfig_23.CValue = Define_HPM6_PPU.BigConfig_2600.ConfigList(2).IndataValue
             ComboBox10.SelectedIndex = (Define_HPM6_PPU.BigConfig_2600.ConfigList(3).IndataValue Mod 256)
             ComboBox9.SelectedIndex = CUShort(Define_HPM6_PPU.BigConfig_2600.ConfigList(3).IndataValue >> 8)
+            valuesRead = True
         Catch ex As Exception
+            valuesRead = False
         End Try
     End Sub
     Private Sub WriteValue()
+        ' Controls that were not fully loaded from the configuration must not overwrite it.
+        If Not valuesRead Then Exit Sub
         Try
             ' Access levels are written only at user level 9. At any other level the stored levels
             ' stay as loaded.
