@@ -13,8 +13,8 @@ Public Class Frm_Test
 
     Private Sub Panel1_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Panel1.DragDrop
         Dim m As New DragMain
-        ' Cards dropped here sit 340 apart, e.g. the third card (count 2) lands at x = 680.
-        m.Location = New System.Drawing.Point(Panel1.Controls.Count * 340, 0)
+        ' Cards dropped here sit 390 apart, e.g. the third card (count 2) lands at x = 780.
+        m.Location = New System.Drawing.Point(Panel1.Controls.Count * 390, 0)
         ' The count before Add is the index the card gets once added.
         m.setDeleCount(Panel1.Controls.Count)
         If Panel1.Controls.Count = 0 Then
@@ -26,7 +26,7 @@ Public Class Frm_Test
         AddHandler m.myButton1_Click, AddressOf delete_Click
 
         Panel1.Controls.Add(m)
-        Panel1.Width += 340
+        Panel1.Width += 395
     End Sub
 
     Private Sub delete_Click(sender As Object, e As System.EventArgs)
@@ -34,12 +34,14 @@ Public Class Frm_Test
         ' deleCount must equal the card's current index in Panel1.Controls, so the loop below
         ' renumbers every card after each removal.
         Panel1.Controls.RemoveAt(d.deleCount)
+        RemoveHandler d.myButton1_Click, AddressOf delete_Click
+        d.Dispose()
 
         ' Every control in Panel1 is cast to DragMain, so Panel1 must only hold DragMain cards.
         For i = 0 To Panel1.Controls.Count - 1 Step 1
             Dim m As DragMain = CType(Panel1.Controls(i), DragMain)
             m.setDeleCount(i)
-            m.Location = New System.Drawing.Point(i * 340, 0)
+            m.Location = New System.Drawing.Point(i * 390, 0)
             ' Only the new first card is switched to KaiGuanShow(False); the others keep their
             ' earlier setting.
             If i = 0 Then
@@ -47,7 +49,7 @@ Public Class Frm_Test
             End If
         Next
 
-        Panel1.Width -= 340
+        Panel1.Width -= 395
 
     End Sub
 
@@ -114,7 +116,7 @@ Public Class Frm_Test
         ReadValue()
     End Sub
     Public Sub ReadValue()
-        Dim CardCount As UShort = BigConfig_2400.ConfigList(91).IndataValue - 1
+        Dim CardCount As Integer = BigConfig_2400.ConfigList(91).IndataValue - 1
         For tgIndex = 0 To CardCount Step 1
             Dim tgLabelList As New List(Of DargLabel)
             Dim tgDinLabelList As New List(Of DargLabel)
