@@ -106,13 +106,14 @@ Partial Public Class Frm_TimeAdjust
 
         If ComCmd.WriteJZData > 0 Then Exit Sub
         ReDim JZDataBuf(6)
-        JZDataBuf(0) = Val((DateTime.Now.Year.ToString.Substring(2))) '年份后两位
-        JZDataBuf(1) = DateTime.Now.Month
-        JZDataBuf(2) = DateTime.Now.Day
-        JZDataBuf(3) = DateTime.Now.DayOfWeek
-        JZDataBuf(4) = DateTime.Now.Hour
-        JZDataBuf(5) = DateTime.Now.Minute
-        JZDataBuf(6) = DateTime.Now.Second
+        Dim pcNow As DateTime = DateTime.Now
+        JZDataBuf(0) = Val((pcNow.Year.ToString.Substring(2))) '年份后两位
+        JZDataBuf(1) = pcNow.Month
+        JZDataBuf(2) = pcNow.Day
+        JZDataBuf(3) = pcNow.DayOfWeek
+        JZDataBuf(4) = pcNow.Hour
+        JZDataBuf(5) = pcNow.Minute
+        JZDataBuf(6) = pcNow.Second
         ComCmd.WriteJZData = (ModAddr << 16) + Addr_Monitor + 134
         ' Only the PC-clock path sets WriteJZTime. A manual set through TimeSet_Command leaves it
         ' unchanged.
@@ -145,6 +146,7 @@ Partial Public Class Frm_TimeAdjust
 
     '5.Run Energy
     Private Sub RunEnergySet_Command_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RunEnergySet_Command.Click
+        If ComCmd.WriteJZData > 0 Then Exit Sub
         ReDim JZDataBuf(1)
         JZDataBuf(0) = CLng(NumericUpDown2.Value * 10&) And &HFFFF&
         JZDataBuf(1) = CLng(NumericUpDown2.Value * 10&) >> 16
@@ -153,6 +155,7 @@ Partial Public Class Frm_TimeAdjust
 
     '6.6-7.Supply_Energy,Demand_Energy
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        If ComCmd.WriteJZData > 0 Then Exit Sub
         ReDim JZDataBuf(1)
         JZDataBuf(0) = CLng(NumericUpDown7.Value * 10&) And &HFFFF&
         JZDataBuf(1) = CLng(NumericUpDown7.Value * 10&) >> 16
@@ -160,6 +163,7 @@ Partial Public Class Frm_TimeAdjust
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        If ComCmd.WriteJZData > 0 Then Exit Sub
         ReDim JZDataBuf(1)
         JZDataBuf(0) = CLng(NumericUpDown4.Value * 10&) And &HFFFF&
         JZDataBuf(1) = CLng(NumericUpDown4.Value * 10&) >> 16
@@ -187,6 +191,7 @@ Partial Public Class Frm_TimeAdjust
 
     '10.Supply_PowerFactor
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
+        If ComCmd.WriteJZData > 0 Then Exit Sub
         ReDim JZDataBuf(1)
         JZDataBuf(0) = CLng(NumericUpDown10.Value * 10&) And &HFFFF&
         JZDataBuf(1) = CLng(NumericUpDown10.Value * 10&) >> 16
@@ -213,6 +218,7 @@ Partial Public Class Frm_TimeAdjust
 
     '13.Reactive_PowerFactor
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        If ComCmd.WriteJZData > 0 Then Exit Sub
         ReDim JZDataBuf(1)
         JZDataBuf(0) = CLng(NumericUpDown11.Value * 10&) And &HFFFF&
         JZDataBuf(1) = CLng(NumericUpDown11.Value * 10&) >> 16
@@ -238,6 +244,7 @@ Partial Public Class Frm_TimeAdjust
 
     '16.Apparent_KVAR
     Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
+        If ComCmd.WriteJZData > 0 Then Exit Sub
         ReDim JZDataBuf(1)
         JZDataBuf(0) = CLng(NumericUpDown15.Value * 10&) And &HFFFF&
         JZDataBuf(1) = CLng(NumericUpDown15.Value * 10&) >> 16
@@ -246,6 +253,7 @@ Partial Public Class Frm_TimeAdjust
 
     '17.Total_KVS
     Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
+        If ComCmd.WriteJZData > 0 Then Exit Sub
         ReDim JZDataBuf(1)
         JZDataBuf(0) = CLng(NumericUpDown16.Value * 10&) And &HFFFF&
         JZDataBuf(1) = CLng(NumericUpDown16.Value * 10&) >> 16
@@ -263,6 +271,7 @@ Partial Public Class Frm_TimeAdjust
 
     '19.Engine_PumpPressure
     Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
+        If ComCmd.WriteJZData > 0 Then Exit Sub
         ReDim JZDataBuf(1)
         JZDataBuf(0) = CLng(NumericUpDown21.Value * 10&) And &HFFFF&
         JZDataBuf(1) = CLng(NumericUpDown21.Value * 10&) >> 16
@@ -271,6 +280,7 @@ Partial Public Class Frm_TimeAdjust
 
     '20, 'Engine_TurboPressure enum_G
     Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
+        If ComCmd.WriteJZData > 0 Then Exit Sub
         ReDim JZDataBuf(1)
         JZDataBuf(0) = CLng(NumericUpDown20.Value * 10&) And &HFFFF&
         JZDataBuf(1) = CLng(NumericUpDown20.Value * 10&) >> 16
