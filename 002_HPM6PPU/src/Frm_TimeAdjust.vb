@@ -128,6 +128,8 @@ Partial Public Class Frm_TimeAdjust
             Button10.Text = "设置"
             Label25.Text = "开机次数"
             Button5.Text = "设置"
+            Label44.Text = "合闸次数"
+            Button16.Text = "设置"
             Label24.Text = "有功电能"
             Button4.Text = "设置"
             Label28.Text = "累计运行时间"
