@@ -84,8 +84,8 @@ Public Class Frm_Translate
 
     ''' <summary>
     ''' Overwrites the file with column 2 as UTF-16, one line per row. Convert.ToString turns an
-    ''' empty cell into an empty line, so the line count always equals the row count. On failure no
-    ''' message is shown.
+    ''' empty cell into an empty line, so the line count always equals the row count. On failure the
+    ''' error message is shown.
     ''' </summary>
     Private Sub SaveOtherChange(ByVal filename As String)
         Dim buffer As String = ""
@@ -103,7 +103,8 @@ Public Class Frm_Translate
             _writer.Close()
             MsgBox(Common_HPM6_PPU.Info(ParaSet_HPM6_PPU.info_Text.文件保存成功), MsgBoxStyle.Exclamation, Common_HPM6_PPU.Info(ParaSet_HPM6_PPU.info_Text.提示))
         Catch ex As Exception
-
+            If _writer IsNot Nothing Then _writer.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, Common_HPM6_PPU.Info(ParaSet_HPM6_PPU.info_Text.提示))
         End Try
     End Sub
 
