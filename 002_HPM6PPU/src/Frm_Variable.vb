@@ -205,6 +205,10 @@ Public Class Frm_Variable
         Dim TmpX As String = ""
         Dim TmpY As String = ""
 
+        If CurrentVar Is Nothing Then
+            Me.Close()
+            Exit Sub
+        End If
         ' Relies on names "X1".."X40" being at indexes 0..39.
         CurrentVar.VarIndex = CByte(Me.CboName.SelectedIndex)
         CurrentVar.VarName = Me.CboName.Text
