@@ -54,12 +54,12 @@ Public Class InPW2
         Me.PasswordTextBox.Focus()
 
         ' A lock lasts 20 seconds from LockOperateTime. Reopening within that window closes the
-        ' dialog at once. Any other opening clears the failure count, so failures from earlier
-        ' sessions do not add up.
+        ' dialog at once. Opening after a lock has run out clears the failure count; failures
+        ' that have not yet reached a lock carry over to the next opening.
         If ((NorleNix.Common.RemainingTimesLocked >= 5) And (DateTime.Now.Subtract(NorleNix.Common.LockOperateTime).TotalSeconds < 20)) Then
             MsgBox(Info(ParaSet_HPM6_PPU.info_Text.密码锁定), 64, Info(ParaSet_HPM6_PPU.info_Text.提示)) '密码锁定，按确定后退出！
             Me.Close()
-        Else
+        ElseIf (NorleNix.Common.RemainingTimesLocked >= 6) Then
             NorleNix.Common.RemainingTimesLocked = 0  '解锁
         End If
 
