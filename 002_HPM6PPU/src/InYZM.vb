@@ -13,7 +13,9 @@ Public Class InYZM
             Label1.Visible = True
             ' A wrong answer replaces the code, so each picture allows only one attempt.
             yzmText = Generate.GenerateRandomCode(4)
+            Dim oldImage As System.Drawing.Image = PictureBox1.Image
             PictureBox1.Image = Generate.GenerateCaptchaImage(yzmText)
+            If oldImage IsNot Nothing Then oldImage.Dispose()
         End If
     End Sub
 
@@ -56,7 +58,9 @@ Public Class InYZM
     ''' </summary>
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
         yzmText = Generate.GenerateRandomCode(4)
+        Dim oldImage As System.Drawing.Image = PictureBox1.Image
         PictureBox1.Image = Generate.GenerateCaptchaImage(yzmText)
+        If oldImage IsNot Nothing Then oldImage.Dispose()
     End Sub
 
     Private Sub PasswordTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasswordTextBox.TextChanged
