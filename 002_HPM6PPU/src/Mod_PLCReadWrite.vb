@@ -161,6 +161,7 @@ Module Mod_PLCReadWrite
 
             Common.ProgressBar.Value = 100
         Catch ex As Exception
+            WorkNum = 0 'Send Data Error
             Debug.Print(ex.ToString)
         End Try
     End Function
