@@ -266,6 +266,7 @@ Module Mod_WriteFont
         Dim myblock As String = ""
 
         StrWord = ""
+        StrWordUcode = ""
 
         For k As Integer = 0 To Unicode_Contr_Normal.Count - 1
             ' Adding &H10000 forces five hex digits, and dropping the leading 1 leaves four
@@ -283,6 +284,7 @@ Module Mod_WriteFont
         myblock = ""
 
         MenuString = ""
+        OtherStrWordUcode = ""
 
         For k As Integer = 0 To Unicode_Contr_New.Count - 1
             myblock = Mid(Hex(Unicode_Contr_New(k) + &H10000), 2, 4)
