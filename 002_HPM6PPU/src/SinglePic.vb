@@ -41,7 +41,9 @@ Public Class SinglePic
                 ' This counts down to index 0 and stops one short of the end, which removes every
                 ' segment but keeps Panel2, always the last child.
                 For I = Panel1.Controls.Count - 2 To 0 Step -1
+                    Dim Old As Control = Panel1.Controls(I)
                     Panel1.Controls.RemoveAt(I)
+                    Old.Dispose()
                 Next
                 Panel2.Location = New System.Drawing.Size(10, 0)
                 Panel2.Visible = False
@@ -177,7 +179,7 @@ Public Class SinglePic
                 End If
             Next
 
-            Panel1.Controls.RemoveAt(a.selfCount)
+            Panel1.Controls.Remove(a)
 
             Dim D As New DXU
             D.Location = New System.Drawing.Point(0, 0)
@@ -214,7 +216,7 @@ Public Class SinglePic
                 End If
             Next
 
-            Panel1.Controls.RemoveAt(a.selfCount)
+            Panel1.Controls.Remove(a)
 
             ' The remaining segments are renumbered from 1, and the first one regains its
             ' first-segment state.
@@ -323,7 +325,7 @@ Public Class SinglePic
                 End If
 
             Next
-            If BigConfig_2400.ConfigList(97).IndataValue = 1 Then
+            If CheckBox3.Checked Then
                 Dim c As DXU = New DXU
                 c = Panel1.Controls(Panel1.Controls.Count - 1)
                 c.setLast(True)
@@ -337,7 +339,7 @@ Public Class SinglePic
             Panel2.Location = New System.Drawing.Size(3, Temp1.Location.Y + Dxu1.Height)
 
 
-            For I As Integer = 0 To 19
+            For I As Integer = 0 To 23
                 BoolList(I) = False
             Next
 
@@ -373,7 +375,7 @@ Public Class SinglePic
                         Temp2.setContent(Temp2.mType, Temp2.mId)
                         Temp6 = Panel1.Controls(I)
                         Temp6.addItem(Temp2)
-                        BoolList(Temp2.mId + 15) = True
+                        BoolList(Temp2.mId + 16) = True
 
                     End If
                 Next
@@ -389,7 +391,7 @@ Public Class SinglePic
                         Temp2.setContent(Temp2.mType, Temp2.mId)
                         Temp6 = Panel1.Controls(I)
                         Temp6.addItem(Temp2)
-                        BoolList(Temp2.mId + 15 + 4) = True
+                        BoolList(Temp2.mId + 16 + 4) = True
 
                     End If
                 Next
