@@ -339,7 +339,7 @@ Partial Public Class Frm_PLC
 
                     ' Same ownership rule as condition nodes. Only a refused or cancelled drop
                     ' disposes the new node and clears the shared drag state.
-                    Dim dropEffect As DragDropEffects = PLC_FlagTest.DoDragDrop(obj, DragDropEffects.Copy)
+                    Dim dropEffect As DragDropEffects = CType(sender, ToolStripButton).DoDragDrop(obj, DragDropEffects.Copy)
                     If (dropEffect = DragDropEffects.None) Then
                         PLC_Condition_Node.EnterOtherMove = False
                         PLC_Condition_Node.DragNode = Nothing
