@@ -1243,7 +1243,7 @@ Module Mod_Def_XY
 "219 Bus Min Volt",
 "220 Bus ROCOF",
 "221 Bus Phase Change",
-"222 Bus ROCOF",
+"222 Gen ROCOF",
 "223 Gen Phase Change",
 "224 Max Current",
 "225 Min Current",
