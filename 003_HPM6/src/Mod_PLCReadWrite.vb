@@ -319,8 +319,8 @@ Public Module Mod_PLCReadWrite
             Return True
         End If
 
-        ' Asks for 16 registers per node. At the 800-node limit that is 12800 registers.
-        If ReadWriteData(ModAddr, 3, DataCount + 480US, PLC_Count * 16, Nothing, 90, 100) = False Then
+        ' Asks for 8 registers (16 bytes) per node. At the 800-node limit that is 6400 registers.
+        If ReadWriteData(ModAddr, 3, DataCount + 480US, PLC_Count * 8, Nothing, 90, 100) = False Then
             WorkNum = 0
             Return ReadPLCData
         End If
