@@ -249,7 +249,7 @@ Public Class PLC_User_Head
     End Sub
 
     Private Sub tsmCopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmCopy.Click
-        Dim PLC_SaveData(600 - 1, 16 - 1) As Byte
+        Dim PLC_SaveData(1600 - 1, 16 - 1) As Byte
         Dim InfoClass As PLC_Information
         Dim tempIndex As Integer
         InfoClass = PLC_Information.FindInfoClass(Me.Parent)
