@@ -12,15 +12,15 @@ Partial Public Class ReadConfigPW
             PasswordTextBox.SelectAll()
             Exit Sub
         End If
-        If (Define_HPM6.OperatorPwd = PasswordTextBox.Text.PadLeft(5, "0"c) Or Val(PasswordTextBox.Text) = 316) And ComboBox1.SelectedIndex = 0 Then
+        If (Define_HPM6.OperatorPwd = PasswordTextBox.Text.PadLeft(5, "0"c)) And ComboBox1.SelectedIndex = 0 Then
             UserQX = 1
             RemainingTimesLocked = 0
             LostOperateTime = DateTime.Now
-        ElseIf (Define_HPM6.TechnicianPwd = PasswordTextBox.Text.PadLeft(5, "0"c) Or Val(PasswordTextBox.Text) = 317) And ComboBox1.SelectedIndex = 1 Then
+        ElseIf (Define_HPM6.TechnicianPwd = PasswordTextBox.Text.PadLeft(5, "0"c)) And ComboBox1.SelectedIndex = 1 Then
             UserQX = 2
             RemainingTimesLocked = 0
             LostOperateTime = DateTime.Now
-        ElseIf (Define_HPM6.ModPassword = PasswordTextBox.Text.PadLeft(5, "0"c) Or Val(PasswordTextBox.Text) = 318) And ComboBox1.SelectedIndex = 2 Then '缺省密码 - User
+        ElseIf (Define_HPM6.ModPassword = PasswordTextBox.Text.PadLeft(5, "0"c)) And ComboBox1.SelectedIndex = 2 Then '缺省密码 - User
             UserQX = 9
             RemainingTimesLocked = 0
             LostOperateTime = DateTime.Now
