@@ -14,7 +14,7 @@ Public Class ModbusTCP
     Private write_data() As Byte
     Private tcpSyncClBuffer(256) As Byte
     Private ReadByteLen As UInt16 = 2, StartByte As UInt16 = 9, DataByteLen As UInt16 = 2, dcNum As UInt16 = 2
-    Private Shared _timeout As UInt16 = 1000
+    Private _timeout As UInt16 = 1000
     Private Shared connectDone As New ManualResetEvent(False)
 #End Region
 #Region "自定义事件"
@@ -87,6 +87,9 @@ Public Class ModbusTCP
             End If
 
 
+            If tcpAsyCl IsNot Nothing Then
+                tcpAsyCl.Close()
+            End If
             tcpAsyCl = New Socket(AddressFamily.InterNetwork, SocketType.Stream, ProtocolType.Tcp)
 
             tcpAsyCl.SetSocketOption(SocketOptionLevel.Socket, SocketOptionName.SendTimeout, _timeout)
@@ -95,6 +98,7 @@ Public Class ModbusTCP
             Dim ipe As New IPEndPoint(targetIPAddress, _port)
             AsynConnecting = True
             tcpAsyCl.BeginConnect(ipe, AddressOf ConnectCallback, tcpAsyCl)
+            Return True
         Catch ex As Exception
             _connected = False
             Return False
@@ -227,7 +231,14 @@ Public Class ModbusTCP
         If Not (tcpAsyCl Is Nothing) AndAlso tcpAsyCl.Connected Then
             Try
                 ReDim tcpSyncClBuffer(ReadByteLen - 1)
-                tcpAsyCl.Receive(tcpSyncClBuffer, tcpSyncClBuffer.Length, SocketFlags.None)
+                Dim got As Integer = 0
+                While got < tcpSyncClBuffer.Length
+                    Dim n As Integer = tcpAsyCl.Receive(tcpSyncClBuffer, got, tcpSyncClBuffer.Length - got, SocketFlags.None)
+                    If n = 0 Then
+                        Throw New SocketException(CInt(SocketError.ConnectionReset))
+                    End If
+                    got += n
+                End While
                 ReDim inData(DataByteLen - 1)
                 Array.Copy(tcpSyncClBuffer, StartByte, inData, 0, inData.Length)
                 Return True
@@ -243,6 +254,7 @@ Public Class ModbusTCP
     End Function
 
     Private SendFunNum As UInt16
+    Private recOffset As Integer = 0
     ''' <summary>
     ''' 写异步操作
     ''' </summary>
@@ -264,7 +276,7 @@ Public Class ModbusTCP
                 If Common.isEncrypted Then
                     encodeData = NativeMethods.encode(encodeData)
                 End If
-                tcpAsyCl.BeginSend(encodeData, 0, encodeData.Length, SocketFlags.None, New AsyncCallback(AddressOf OnSend), Nothing)
+                tcpAsyCl.BeginSend(encodeData, 0, encodeData.Length, SocketFlags.None, New AsyncCallback(AddressOf OnSend), tcpAsyCl)
                 Select Case write_data(7)
                     Case &H3, &H4
                         ReadByteLen = write_data(11) * 2 + 9
@@ -296,6 +308,7 @@ Public Class ModbusTCP
                     tcpSyncClBuffer(j) = 0
                 Next
                 RecTimes = 0
+                recOffset = 0
                 tcpAsyCl.BeginReceive(tcpSyncClBuffer, 0, tcpSyncClBuffer.Length, SocketFlags.Partial,
                                       AddressOf OnReceive, tcpAsyCl)
 
@@ -303,6 +316,8 @@ Public Class ModbusTCP
                 If Not tcpAsyCl.Connected Then
                     Debug.Print(Format(Now, "yyyy-MM-dd HH:mm:ss.fff").ToString + "重新链接TCP")
                     Connect()
+                Else
+                    CallReturnInfo(&HFF, &HFF, 4)
                 End If
             End Try
         End If
@@ -324,7 +339,7 @@ Public Class ModbusTCP
                 End While
                 ReDim ReadData(dataBuf.Length - 1)
                 ReDim tcpSyncClBuffer(dataBuf.Length - 1)
-                tcpAsyCl.BeginSend(dataBuf, 0, dataBuf.Length, SocketFlags.None, New AsyncCallback(AddressOf OnSend), Nothing)
+                tcpAsyCl.BeginSend(dataBuf, 0, dataBuf.Length, SocketFlags.None, New AsyncCallback(AddressOf OnSend), tcpAsyCl)
                 tcpAsyCl.BeginReceive(tcpSyncClBuffer, 0, tcpSyncClBuffer.Length, SocketFlags.None, AddressOf OnReceiveRaw, tcpAsyCl)
             Catch ex As Exception
                 CallReturnInfo(&HFF, &HFF, 4)
@@ -349,13 +364,30 @@ Public Class ModbusTCP
     End Sub
 
     Private Sub OnSend(result As IAsyncResult)
-        If Not result.IsCompleted Then
+        Try
+            DirectCast(result.AsyncState, Socket).EndSend(result)
+        Catch ex As Exception
             CallReturnInfo(&HFF, &HFF, 4)
-        End If
+        End Try
     End Sub
 
     Private Sub OnReceive(result As IAsyncResult)
-        If Not result.IsCompleted Then
+        Dim client As Socket = DirectCast(result.AsyncState, Socket)
+        Dim n As Integer = 0
+        Try
+            n = client.EndReceive(result)
+            If n > 0 Then recOffset += n
+            ' A reply shorter than expected (an exception reply) ends at the length in its header.
+            If n > 0 AndAlso recOffset < tcpSyncClBuffer.Length AndAlso (Common.isEncrypted OrElse recOffset < 6 OrElse
+                                                                         recOffset < 6 + tcpSyncClBuffer(4) * 256 + tcpSyncClBuffer(5)) Then
+                client.BeginReceive(tcpSyncClBuffer, recOffset, tcpSyncClBuffer.Length - recOffset, SocketFlags.None,
+                                    AddressOf OnReceive, client)
+                Return
+            End If
+        Catch ex As Exception
+            n = 0
+        End Try
+        If n <= 0 Then
             ReadSuccess = False
             CallReturnInfo(&HFF, &HFF, 5)
         Else
