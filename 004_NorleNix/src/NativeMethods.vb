@@ -35,8 +35,9 @@ Public Module NativeMethods
     Public Function decode(ByVal dataBuf As Byte(), Optional ByVal code_len As UInt16 = 1) As Byte()
         Dim listKey() As Byte = key
         Dim decodeOut() As Byte
-        ReDim decodeOut(code_len - 1)
+        ReDim decodeOut(Math.Max(CInt(code_len), dataBuf.Length) - 1)
         decode_fun(dataBuf.Length, listKey, dataBuf, decodeOut)
+        ReDim Preserve decodeOut(code_len - 1)
 
         Return decodeOut
     End Function
