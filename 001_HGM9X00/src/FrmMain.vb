@@ -234,11 +234,12 @@ Partial Public Class FrmMain
 
     Private Sub 另存为ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 另存为ToolStripMenuItem.Click
         If Not HasController() Then Exit Sub
-        Dim dlg As New SaveFileDialog()
+        Using dlg As New SaveFileDialog()
         dlg.Filter = "config.hgm|*.hgm"
         If dlg.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             SaveConfigFile(dlg.FileName)
         End If
+        End Using
     End Sub
 
     ''' <summary>
@@ -273,24 +274,26 @@ Partial Public Class FrmMain
 
     Private Sub 打开PLCToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 打开PLCToolStripMenuItem.Click
         If Not HasController() Then Exit Sub
-        Dim dlg As New OpenFileDialog()
+        Using dlg As New OpenFileDialog()
         dlg.Filter = "PLC(*.plc)|*.plc"
         If dlg.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             If Not Define.CurrentContr.LoadPLC(dlg.FileName) Then
                 MsgBox(Common.Info(ParaSet.info_Text.文件类型错误), MsgBoxStyle.Exclamation, Common.Info(ParaSet.info_Text.提示))
             End If
         End If
+        End Using
     End Sub
 
     Private Sub 仅保存PLCToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 仅保存PLCToolStripMenuItem.Click
         If Not HasController() Then Exit Sub
-        Dim dlg As New SaveFileDialog()
+        Using dlg As New SaveFileDialog()
         dlg.Filter = "PLC(*.plc)|*.plc"
         If dlg.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             If Not Define.CurrentContr.SavePLC(dlg.FileName) Then
                 MsgBox(IIf(InitValue(1) = 1, "Saving failed!", IIf(InitValue(1) = 2, "保存失敗！", "保存失败！")), MsgBoxStyle.Exclamation, Common.Info(ParaSet.info_Text.提示))
             End If
         End If
+        End Using
     End Sub
 
 #End Region
