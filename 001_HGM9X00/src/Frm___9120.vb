@@ -332,8 +332,7 @@ Public Class Frm_面板9120
                 End If
             Next
         ElseIf InitValue(1) = 1 Then
-            ' The English copy. In this branch the ATS rule has no RealTimeData(170) check, and
-            ' the 0/1/2/7/8/9/10 list always applies.
+            ' The English copy.
             For i As Integer = 0 To UBound(EngState_E)
                 If i = RealTimeData(142) Then
                     Label132.Text = EngState_E(i)
@@ -364,7 +363,14 @@ Public Class Frm_面板9120
             For i As Integer = 0 To UBound(MonitoringControl.ATSState_E)
                 If i = RealTimeData(146) Then
                     Label136.Text = MonitoringControl.ATSState_E(i)
-                    If (i = 0 Or i = 1 Or i = 2 Or i = 7 Or i = 8 Or i = 9 Or i = 10) Then
+                    If RealTimeData(170).ToString.StartsWith("95") Then
+                        If (i = 1 Or i = 5) Then
+                            Label137.Text = RealTimeData(147) & "s"
+                            Label103.Visible = True : Label137.Visible = True
+                        Else
+                            Label103.Visible = False : Label137.Visible = False
+                        End If
+                    ElseIf (i = 0 Or i = 1 Or i = 2 Or i = 7 Or i = 8 Or i = 9 Or i = 10) Then
                         Label103.Visible = False : Label137.Visible = False
                     Else
                         Label137.Text = RealTimeData(147) & "s"
