@@ -247,10 +247,8 @@ Partial Public Class Frm_面板
                 PictureBox10.Visible = False
             ElseIf ContorlType = 0 Then
                 PictureBox1.Image = My.Resources.xx20
-                ' For ContorlType 0 this overwrites PictureBox9, which was drawn from bit 3 a few
-                ' lines above. The later call decides what the LED shows.
-                Common.LedDisplayN(PictureBox9, 43, 1)
-                Common.LedDisplayN(PictureBox8, 43, 3)
+                Common.LedDisplayN(PictureBox8, 43, 1)
+                Common.LedDisplayN(PictureBox9, 43, 3)
                 Common.LedDisplayN(PictureBox10, 43, 0)
                 PictureBox8.Visible = True
                 PictureBox10.Visible = True
