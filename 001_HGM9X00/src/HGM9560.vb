@@ -1193,7 +1193,7 @@ Public Class HGM9560 : Inherits Controller
             streamToPrint.Close()
         Catch ex As Exception
             '关闭文件
-            streamToPrint.Close()
+            If streamToPrint IsNot Nothing Then streamToPrint.Close()
             MsgBox(Common.Info(ParaSet.info_Text.打印发生错误))
         End Try
 
