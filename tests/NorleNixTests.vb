@@ -89,6 +89,60 @@ Public Class NorleNixTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' ModbusTCP over 127.0.0.1: Connect says the connect started, a reply that comes in two
+    ''' pieces is read whole, and after an exception reply the next request still gets its own reply.
+    ''' </summary>
+    <Fact>
+    Public Sub ModbusTcpConnectsAndReadsAReplyInPieces()
+        Dim server As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        server.Start()
+        Dim port As Integer = CType(server.LocalEndpoint, Net.IPEndPoint).Port
+        Dim serve As New Threading.Thread(
+            Sub()
+                Try
+                    Using peer = server.AcceptTcpClient()
+                        Dim s = peer.GetStream()
+                        Dim request(11) As Byte
+                        For Each reply As Byte()() In {
+                                New Byte()() {New Byte() {0, 3, 0, 0, 0, 7, 0, 3, 4}, New Byte() {&H12, &H34, &H56, &H78}},
+                                New Byte()() {New Byte() {0, 3, 0, 0, 0, 3, 0, &H83, 2}},
+                                New Byte()() {New Byte() {0, 3, 0, 0, 0, 7, 0, 3, 4, 1, 2, 3, 4}}}
+                            Dim got As Integer = 0
+                            While got < request.Length
+                                got += s.Read(request, got, request.Length - got)
+                            End While
+                            For Each piece As Byte() In reply
+                                s.Write(piece, 0, piece.Length)
+                                Threading.Thread.Sleep(200)
+                            Next
+                        Next
+                        Threading.Thread.Sleep(3000)
+                    End Using
+                Catch ex As Exception
+                End Try
+            End Sub) With {.IsBackground = True}
+        serve.Start()
+        Dim client As New ModbusTCP("127.0.0.1", CUShort(port))
+        Try
+            Assert.True(client.Connect())
+            Assert.True(WaitFor(Function() client.Connected))
+            client.WriteAsyncData(0, 2, 3)
+            Assert.True(WaitFor(Function() client.ReadSuccess))
+            Assert.Equal(New Byte() {&H12, &H34, &H56, &H78}, client.ReadData)
+            client.WriteAsyncData(0, 2, 3)
+            Threading.Thread.Sleep(500)
+            Application.DoEvents()
+            Assert.False(client.ReadSuccess)
+            client.WriteAsyncData(0, 2, 3)
+            Assert.True(WaitFor(Function() client.ReadSuccess))
+            Assert.Equal(New Byte() {1, 2, 3, 4}, client.ReadData)
+        Finally
+            client.DisConnect()
+            server.Stop()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub WarningShowsTheAlarmAndHidesWhenItClears()
         Dim saved As Common._Language = Common.Language
