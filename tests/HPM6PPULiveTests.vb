@@ -185,6 +185,57 @@ Public Class HPM6PPULiveTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Each log page opened again after one was closed: a read or a clear reaches the open page,
+    ''' and the closed one is no longer called.
+    ''' </summary>
+    <Fact>
+    Public Sub LogPagesOpenedAgainAfterACloseShowTheRecordsRead()
+        Setup()
+        Dim Memory As New Device.Bank()
+        Dim a As Integer = CInt(Define_HPM6_PPU.AlarmLogAddr)
+        Memory.Holding(a) = 1 : Memory.Holding(a + 1) = &H1805 : Memory.Holding(a + 2) = &H607 : Memory.Holding(a + 3) = &H809
+        Dim ev As Integer = CInt(Define_HPM6_PPU.EventLogAddr)
+        Memory.Holding(ev) = 1 : Memory.Holding(ev + 1) = &H1805 : Memory.Holding(ev + 2) = &H607 : Memory.Holding(ev + 3) = &H809
+        ' The pages' handlers on the module's shared events (VB keeps an event E in the field EEvent).
+        Dim Handlers = Function(Name As String) As Integer
+                           Dim d = TryCast(GetType(Common_HPM6_PPU).GetField(Name & "Event", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), [Delegate])
+                           Return If(d Is Nothing, 0, d.GetInvocationList().Length)
+                       End Function
+        Dim Before = {Handlers("ReadOverEvent"), Handlers("Clear_Event"), Handlers("ReadOverEventLog"), Handlers("Clear_EventLog")}
+        Dim Stand = HPM6Tests.StartDevice(Memory)
+        Try
+            Using first As New Frm_AlarmLog()
+                first.Show()
+                first.Close()
+            End Using
+            Using page As New Frm_AlarmLog()
+                page.Show()
+                Assert.True(Common_HPM6_PPU.ReadAlarmlog())
+                Application.DoEvents()
+                Assert.Equal(1, page.DataGridView1.RowCount)
+                Assert.True(Common_HPM6_PPU.ClearEvent())
+                Application.DoEvents()
+                Assert.Equal(0, page.DataGridView1.RowCount)
+                page.Close()
+            End Using
+            Using first As New Frm_EventLog()
+                first.Show()
+                first.Close()
+            End Using
+            Assert.Equal(Before, {Handlers("ReadOverEvent"), Handlers("Clear_Event"), Handlers("ReadOverEventLog"), Handlers("Clear_EventLog")})
+            Using page As New Frm_EventLog()
+                page.Show()
+                Assert.True(Common_HPM6_PPU.ReadEventlog())
+                Application.DoEvents()
+                Assert.Equal(1, page.DataGridView1.RowCount)
+                page.Close()
+            End Using
+        Finally
+            HPM6Tests.StopDevice(Stand)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub SettingTheTimeWritesTheClockRegisters()
         Setup()
@@ -423,6 +474,31 @@ Public Class HPM6PPULiveTests
             Next
             page.Close()
         End Using
+    End Sub
+
+    ''' <summary>
+    ''' The calibration page's panel is greyed out with no link and stays usable with the display's
+    ''' link alone (its USB host setting).
+    ''' </summary>
+    <Fact>
+    Public Sub CalibrationPanelFollowsTheLinks()
+        Setup()
+        Dim Tick As MethodInfo = GetType(Frm_Calibrate_VoltCurrent).GetMethod("Timer1_Tick", BindingFlags.NonPublic Or BindingFlags.Instance)
+        NorleNix.Common.MainConn = False : NorleNix.Common.UsbConn = 0 : NorleNix.Common.ShowConn = False
+        Try
+            Using page As New Frm_Calibrate_VoltCurrent()
+                page.Show()
+                Tick.Invoke(page, {page, EventArgs.Empty})
+                Assert.False(page.Panel1.Enabled)
+                NorleNix.Common.ShowConn = True
+                Tick.Invoke(page, {page, EventArgs.Empty})
+                Assert.True(page.Panel1.Enabled)
+                Assert.True(page.Button57.Enabled)
+                page.Close()
+            End Using
+        Finally
+            NorleNix.Common.ShowConn = False
+        End Try
     End Sub
 
     ''' <summary>Leaving the calibration page stops its reads (ReadJZData).</summary>

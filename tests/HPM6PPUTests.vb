@@ -131,6 +131,30 @@ Public Class HPM6PPUTests
         Assert.False(Common_HPM6_PPU.getEnableInfo(5, 1))
     End Sub
 
+    ''' <summary>
+    ''' The analog output page's rights boxes: on every output the technician box (技术员) writes
+    ''' the technician block (BigConfig_5000) and the operator box the operator block (BigConfig_5500).
+    ''' </summary>
+    <Fact>
+    Public Sub AnalogOutputRightsBoxesWriteTheBlockOfTheirRole()
+        NewController()
+        NorleNix.Common.UserQX = 9
+        Try
+            Using page As New Frm_AnalogOut()
+                page.Show()
+                page.CheckBox1.Checked = False : page.CheckBox2.Checked = True
+                page.CheckBox3.Checked = False : page.CheckBox4.Checked = True
+                page.Close()
+            End Using
+            For Each first As Integer In {0, 7}
+                Assert.True(Common_HPM6_PPU.readLevel(Define_HPM6_PPU.BigConfig_2050, first, Define_HPM6_PPU.BigConfig_5000, 71), "technician, output from " & first)
+                Assert.False(Common_HPM6_PPU.readLevel(Define_HPM6_PPU.BigConfig_2050, first, Define_HPM6_PPU.BigConfig_5500, 71), "operator, output from " & first)
+            Next
+        Finally
+            NorleNix.Common.UserQX = -1
+        End Try
+    End Sub
+
     <Fact>
     Public Sub TableCodesGiveTheirTextInTheLanguageChosen()
         NewController()
@@ -456,6 +480,21 @@ Public Class HPM6PPUTests
             Assert.Equal(CUShort(3), dm.UpList(0).mID)
             page.Close()
         End Using
+    End Sub
+
+    ''' <summary>The layout page with no group keeps the ComboBox2 choice (low byte of entry 110).</summary>
+    <Fact>
+    Public Sub LayoutPageWithNoGroupKeepsItsComboBox2Choice()
+        NewController()
+        Dim b = Define_HPM6_PPU.BigConfig_2400
+        b.ConfigList(91).IndataValue = 0 : b.ConfigList(110).IndataValue = 0
+        Using page As New Frm_DrawPic()
+            page.Show()
+            Assert.Equal(0, page.Panel6.Controls.Count)
+            page.ComboBox2.SelectedIndex = 2
+            page.Close()
+        End Using
+        Assert.Equal(CUShort(2), b.ConfigList(110).IndataValue)
     End Sub
 
     <Fact>
