@@ -419,6 +419,41 @@ Public Class HPM6PPUTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub LoadSizeLowersActivePowerToRatedKvarInKvarMode()
+        NewController()
+        Dim b = Define_HPM6_PPU.BigConfig_1350
+        Using page As New Frm_LoadSize()
+            page.Show()
+            page.RadioButton4.Checked = True
+            ' 5000 kW, 3000 kvar rated, power factor 0.80: 5000 kW would need 3750 kvar.
+            b.ConfigList(2).ModValue = 5000 : b.ConfigList(3).ModValue = 3000
+            page.TrackBar2.Value = 0
+            page.TrackBar3.Value = 800
+            page.TrackBar2.Value = 1000
+            Assert.Equal(800, page.TrackBar2.Value)
+            page.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SidePageWithAStoredValueItCannotShowLeavesTheConfigurationAsItWas()
+        NewController()
+        Dim b = Define_HPM6_PPU.BigConfig_2600
+        b.ConfigList(0).IndataValue = 99
+        b.ConfigList(3).IndataValue = (1 << 8) + 1
+        Dim Closer = HPM6Tests.AnswerDialogs()
+        Try
+            Using page As New Frm_Side()
+                page.Show()
+                page.Close()
+            End Using
+        Finally
+            Closer.Stop()
+        End Try
+        Assert.Equal({99US, 257US}, {b.ConfigList(0).IndataValue, b.ConfigList(3).IndataValue})
+    End Sub
+
     ''' <summary>Raises a control's Click as a user's click does.</summary>
     Private Shared ReadOnly Click As Action(Of Control) = Sub(c) GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
 
