@@ -440,12 +440,19 @@ Public Class HPM6PPUTests
     Public Sub SidePageWithAStoredValueItCannotShowLeavesTheConfigurationAsItWas()
         NewController()
         Dim b = Define_HPM6_PPU.BigConfig_2600
-        b.ConfigList(0).IndataValue = 99
-        b.ConfigList(3).IndataValue = (1 << 8) + 1
+        b.ConfigList(0).IndataValue = 0
+        b.ConfigList(3).IndataValue = 0
         Dim Closer = HPM6Tests.AnswerDialogs()
         Try
             Using page As New Frm_Side()
                 page.Show()
+                ' Read configuration brings a value the page cannot show.
+                b.ConfigList(0).IndataValue = 99
+                b.ConfigList(3).IndataValue = 257
+                Define_HPM6_PPU.ReadValueFlag = True
+                page.Enabled = False
+                page.Enabled = True
+                Define_HPM6_PPU.ReadValueFlag = False
                 page.Close()
             End Using
         Finally
