@@ -256,6 +256,33 @@ Public Class HPM6PPULiveTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' 与电脑时间同步, then an energy 设置 before the cycle has taken the clock: the clock still
+    ''' goes to the device, and the energy counter is left as it was.
+    ''' </summary>
+    <Fact>
+    Public Sub ASecondSetWhileTheClockWriteIsPendingLeavesItWhole()
+        Setup()
+        Dim Memory As New Device.Bank()
+        Dim Stand = HPM6Tests.StartDevice(Memory)
+        Try
+            Using page As New Frm_TimeAdjust()
+                ClickOn(page.PCTime_Command)
+                page.NumericUpDown2.Value = 123.4D
+                ClickOn(page.RunEnergySet_Command)
+                Define_HPM6_PPU.WorkNum = 2
+                Cycle(Function() NorleNix.Common.ComCmd.WriteJZData = 0)
+            End Using
+            Dim r As Integer = Mod_Enum_HPM6_PPU.Addr_Monitor
+            Assert.Equal(CUShort(Now.Year Mod 100), Memory.Holding(r + 134))
+            Assert.Equal(CUShort(Now.Month), Memory.Holding(r + 135))
+            Assert.Equal(0US, Memory.Holding(r + 112))
+            Assert.Equal(0US, Memory.Holding(r + 113))
+        Finally
+            HPM6Tests.StopDevice(Stand)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub CalibrationFactorFromTheTargetAndTheReadingGoesToTheDevice()
         Setup()
