@@ -415,6 +415,34 @@ Public Class HPM6PPULiveTests
         End Try
     End Sub
 
+    ''' <summary>保存 to a file that can't be written says so.</summary>
+    <Fact>
+    Public Sub SavingATranslationThatCannotBeWrittenSaysSo()
+        Setup()
+        Dim Shown As Integer = 0
+        Dim Closer As New Timer With {.Interval = 50}
+        AddHandler Closer.Tick, Sub()
+                                    For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+                                        If f.GetType().Name.Contains("MessageBox") Then
+                                            Shown += 1
+                                            f.Close()
+                                        End If
+                                    Next
+                                End Sub
+        Try
+            Closer.Start()
+            Define_HPM6_PPU.LanguagePath = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"), "German.lang")
+            Using page As New Frm_Translate()
+                page.DataGridView1.RowCount = 1
+                page.DataGridView1.Item(2, 0).Value = "AB"
+                ClickOn(page.button2)
+            End Using
+            Assert.Equal(1, Shown)
+        Finally
+            Closer.Dispose()
+        End Try
+    End Sub
+
     ''' <summary>
     ''' Words 89 and 94 start at 4097 (range 16, action 1): the page shows them, reads on to the
     ''' last group and stores an edit there with the words kept.
