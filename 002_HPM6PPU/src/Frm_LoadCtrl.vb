@@ -331,6 +331,7 @@ Public Class Frm_LoadCtrl
         str = CType(sender, UserControl.MyConAdjust)
         ' JZDataBuf is cut to a single element holding the control's edit value, and it is filled
         ' before WriteJZData is given the address.
+        If NorleNix.Common.ComCmd.WriteJZData > 0 Then Exit Sub
         ReDim JZDataBuf(0)
         JZDataBuf(0) = str.CTrackValue
         Select Case CType(str, Control).Name
