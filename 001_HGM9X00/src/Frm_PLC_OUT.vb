@@ -339,7 +339,7 @@ Public Class Frm_PLC_OUT
 
 
     Private Sub cboAlarm_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cboAlarm.KeyPress
-        e.Handled = False
+        e.Handled = True
     End Sub
 
     Private Sub cboAlarm_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cboAlarm.MouseClick
