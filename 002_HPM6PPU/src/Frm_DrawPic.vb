@@ -421,6 +421,8 @@ Public Class Frm_DrawPic
             ' the count already matching and does nothing.
             ComboBox1.SelectedIndex = ComboBox1.SelectedIndex - 1
         End If
+        RemoveHandler DM.myButton1_Click, AddressOf Me.delete_Click
+        Me.BeginInvoke(New MethodInvoker(AddressOf DM.Dispose))
     End Sub
     ''' <summary>
     ''' Frees the BoolList slots of every label in the group, using the same index layout as
