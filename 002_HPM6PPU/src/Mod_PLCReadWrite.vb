@@ -243,7 +243,7 @@ Module Mod_PLCReadWrite
         End If
 
         '读取所有逻辑块
-        If ReadWriteData(ModAddr, 3, tempPLCAddr + 480, CUShort(PLC_Count * 16), Nothing, 90, 100) = False Then
+        If ReadWriteData(ModAddr, 3, tempPLCAddr + 480, CUShort(PLC_Count * 8), Nothing, 90, 100) = False Then
             WorkNum = 0 '"Read Data Error";
             Return False
         End If
@@ -256,8 +256,7 @@ Module Mod_PLCReadWrite
             tempPLCData(i * 2 + 1) = InData(i) >> 8
         Next
 
-        ' PLC_Count * 16 registers were requested, but only 16 bytes per block are used: the
-        ' editor's pages, split at each page's split row.
+        ' 8 registers (16 bytes) a block: the editor's pages, split at each page's split row.
         SetPLC_Page_DataList(tempPLCData)
 
         Return True
