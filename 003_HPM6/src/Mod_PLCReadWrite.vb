@@ -173,6 +173,7 @@ Public Module Mod_PLCReadWrite
             WritePLCData = True
             ProgressBar.Value = 100
         Catch ex As Exception
+            WorkNum = 0 'Send Data Error
             Debug.Print(ex.ToString)
         End Try
     End Function
@@ -247,6 +248,7 @@ Public Module Mod_PLCReadWrite
             End If
             Return True
         Catch ex As Exception
+            WorkNum = 0 'Send Data Error
             Debug.Print(ex.ToString)
             Return False
         End Try
