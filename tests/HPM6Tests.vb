@@ -214,6 +214,71 @@ Public Class HPM6Tests
         Assert.Equal("00318", HPM6.Common_HPM6.PasswordText(12600, 12339, 12336))
     End Sub
 
+    ''' <summary>
+    ''' The password dialog grants a level only for the device's password of that level: a
+    ''' device whose engineer password is 02024 refuses 318 for 工程师 (the dialog stays, with
+    ''' no rights, until cancelled) and takes 2024 on to the captcha.
+    ''' </summary>
+    <Fact>
+    Public Sub PasswordDialogTakesOnlyTheDevicesPassword()
+        NewController()
+        NorleNix.Common.UserQX = 0
+        NorleNix.Common.RemainingTimesLocked = 0
+        Dim Memory As New Device.Bank()
+        Dim Words() As UShort = {&H3234, &H3230, &H3030, &H3137, &H3033, &H3030, &H3538, &H3130, &H3030}
+        For i As Integer = 0 To 8
+            Memory.Holding(9556 + i) = Words(i)
+        Next
+        Dim Stand = StartDevice(Memory)
+        Dim Typed As String = "318"
+        Dim Refused As Boolean = False, Clicked As Boolean = False
+        Dim Rights As Integer = -1
+        Dim Answer As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler Answer.Tick, Sub()
+                                    For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+                                        If Not f.Visible Then Continue For
+                                        If TypeOf f Is HPM6.TOSPS Then
+                                            CType(f, HPM6.TOSPS).CheckBox1.Checked = True
+                                            CType(f, HPM6.TOSPS).OK.PerformClick()
+                                        ElseIf f.GetType().Name.Contains("MessageBox") Then
+                                            Refused = True
+                                            f.Close()
+                                        ElseIf TypeOf f Is HPM6.InYZM Then
+                                            Rights = NorleNix.Common.UserQX
+                                            f.DialogResult = DialogResult.Cancel
+                                        ElseIf TypeOf f Is HPM6.ReadConfigPW Then
+                                            Dim Dlg = CType(f, HPM6.ReadConfigPW)
+                                            If Refused Then
+                                                Rights = NorleNix.Common.UserQX
+                                                Dlg.Cancel.PerformClick()
+                                            ElseIf Not Clicked Then
+                                                Clicked = True
+                                                Dlg.ComboBox1.SelectedIndex = 2
+                                                Dlg.PasswordTextBox.Text = Typed
+                                                Dlg.BeginInvoke(New Action(AddressOf Dlg.OK.PerformClick))
+                                            End If
+                                        End If
+                                    Next
+                                End Sub
+        Try
+            Answer.Start()
+            Assert.Equal(HPM6.Common_HPM6.ReadPWResult.取消, HPM6.Common_HPM6.ReadModulePassword())
+            Assert.True(Refused)
+            Assert.Equal(0, Rights)
+            Typed = "2024"
+            Refused = False
+            Clicked = False
+            Assert.Equal(HPM6.Common_HPM6.ReadPWResult.没有权限, HPM6.Common_HPM6.ReadModulePassword())
+            Assert.False(Refused)
+            Assert.Equal(9, Rights)
+        Finally
+            Answer.Dispose()
+            NorleNix.Common.UserQX = HPM6.Qx.SUPPER_MANAGER
+            NorleNix.Common.RemainingTimesLocked = 0
+            StopDevice(Stand)
+        End Try
+    End Sub
+
     ''' <summary>Alarm records: code (label address + 1), year/month, day/hour, minute/second; 0 ends.</summary>
     <Fact>
     Public Sub AlarmLogShowsTheDevicesRecords()
