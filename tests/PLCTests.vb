@@ -71,6 +71,44 @@ Public Class PLCTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Copy on a rung's head takes the whole rung, as export does: a rung with 620 outputs copies
+    ''' its 622 rows (condition, outputs, end).
+    ''' </summary>
+    <Fact>
+    Public Sub CopyTakesARungOfMoreThan600Rows()
+        Fresh()
+        Dim Rows As New List(Of Byte()) From {Row(1, 0, 0, 3)}
+        For k As Integer = 0 To 619
+            Rows.Add(Row(1, 8, 0, CByte(k Mod 200)))
+        Next
+        Rows.Add(Row(1, 9))
+        Dim Page(Rows.Count - 1, 15) As Byte
+        For i As Integer = 0 To Rows.Count - 1
+            Rows(i)(0) = CByte((i + 1) And &HFF)
+            Rows(i)(1) = CByte((i + 1) >> 8)
+            For j As Integer = 0 To 15
+                Page(i, j) = Rows(i)(j)
+            Next
+        Next
+        Dim Editor As HPM6.Frm_PLC = HPM6.Frm_PLC.DefaultInstance
+        Try
+            HPM6.PLC_Page_CopyPLC_Data = Nothing
+            HPM6.PLC_Page_LogicData_List.Clear()
+            HPM6.PLC_Page_LogicData_List.Add(Page)
+            HPM6.PLC_Page_Current_PageNum = 0
+            Editor.Show()
+            Dim Rung As Panel = Editor.FLPMain.Controls(0)
+            Dim Head = Rung.Controls.OfType(Of HPM6.PLC_User_Head)().Single()
+            Head.tsmCopy.PerformClick()
+            Assert.Equal(622, HPM6.PLC_Page_CopyPLC_Data.GetLength(0))
+            Assert.Equal(Page.Cast(Of Byte).ToArray(), HPM6.PLC_Page_CopyPLC_Data.Cast(Of Byte).ToArray())
+        Finally
+            HPM6.PLC_Page_CopyPLC_Data = Nothing
+            Editor.Close()
+        End Try
+    End Sub
+
     ''' <summary>Pages go out as one block, each page's last row marked C8 C8, and come back apart.</summary>
     <Fact>
     Public Sub PagesSplitAgainAtTheirMarks()
