@@ -10,11 +10,11 @@ Public Class DXU
     ''' </summary>
     Dim LX As Object
     Public Sub setLabel1(ByVal num As UInt16)
-        If (Common.Language = 0) Then
+        If (Common.Language = Common._Language.简体中文) Then
             Label1.Text = "母排" & num
             ' The bus-tie number is one less than the bus number, e.g. num 2 shows "BTB1".
             Label4.Text = "母联开关" & num - 1
-        ElseIf (Common.Language = 2) Then
+        ElseIf (Common.Language = Common._Language.繁体中文) Then
             Label1.Text = "母排" & num
             Label4.Text = "母聯開關" & num - 1
         Else
@@ -32,10 +32,10 @@ Public Class DXU
         ' Items exist only after Load, so setComboBox before Load, or with an index above 2,
         ' throws.
         Me.ComboBox1.SelectedIndex = 0
-        If (Common.Language = 0) Then
+        If (Common.Language = Common._Language.简体中文) Then
             Label2.Text = "串联开关个数"
             CheckBox1.Text = "BTB外部控制"
-        ElseIf (Common.Language = 2) Then
+        ElseIf (Common.Language = Common._Language.繁体中文) Then
             Label2.Text = "串聯開關個數"
             CheckBox1.Text = "BTB外部控制"
         Else

@@ -9,7 +9,7 @@ Partial Class Frm_Calibrate_VoltCurrent
     ''' falls back to English. A control added to the form needs its text in all three branches.
     ''' </summary>
     Public Sub Linguister()
-        If Language = 0 Then
+        If Language = _Language.简体中文 Then
             GroupBox2.Text = "母排"
             GroupBox4.Text = "电压"
             Button17.Text = "设置"
@@ -106,7 +106,7 @@ Partial Class Frm_Calibrate_VoltCurrent
 
             GroupBox16.Text = "模块信息"
             Button58.Text = "设置"
-        ElseIf Language = 2 Then
+        ElseIf Language = _Language.繁体中文 Then
             GroupBox2.Text = "母排"
             GroupBox4.Text = "電壓"
             Button17.Text = "設置"
