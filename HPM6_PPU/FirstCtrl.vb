@@ -97,7 +97,7 @@ Public Class FirstCtrl
                 Dim l As Label = DownList.Item(i)
                 ' The text is kept up to its first colon and the tag's ID is appended, so "主发ID
                 ' :3" with tag "1-7" becomes "主发ID :7".
-                l.Text = l.Text.ToString().Split(":")(0) & ":" & DownList.Item(i).Tag.ToString().Split("-")(1)
+                l.Text = l.Text.Split(":")(0) & ":" & DownList.Item(i).Tag.ToString().Split("-")(1)
                 FlowLayoutPanel1.Controls.Add(l)
             Next
 
@@ -137,7 +137,7 @@ Public Class FirstCtrl
             FlowLayoutPanel1.Controls.Clear()
             For i As Integer = 0 To DownList.Count - 1
                 Dim l As Label = DownList.Item(i)
-                l.Text = l.Text.ToString().Split(":")(0) & ":" & DownList.Item(i).Tag.ToString().Split("-")(1)
+                l.Text = l.Text.Split(":")(0) & ":" & DownList.Item(i).Tag.ToString().Split("-")(1)
                 FlowLayoutPanel1.Controls.Add(l)
             Next
         End If
@@ -203,7 +203,7 @@ Public Class FirstCtrl
             FlowLayoutPanel2.Controls.Clear()
             For i As Integer = 0 To UpList.Count - 1
                 Dim l As Label = UpList.Item(i)
-                l.Text = l.Text.ToString().Split(":")(0) & ":" & UpList.Item(i).Tag.ToString().Split("-")(1)
+                l.Text = l.Text.Split(":")(0) & ":" & UpList.Item(i).Tag.ToString().Split("-")(1)
                 FlowLayoutPanel2.Controls.Add(l)
             Next
         End If

@@ -23,7 +23,7 @@ Public Class Frm_ID
         Label1.Text = Define_HPM6_PPU.LStr
         NumericUpDown1.SetBounds(125, 10, 90, 21)
         NumericUpDown1.Maximum = 15
-        Dim parts() As String = CStr(Define_HPM6_PPU.LID & "").Split("-"c)
+        Dim parts() As String = (Define_HPM6_PPU.LID & "").Split("-"c)
         If parts.Length > 1 Then NumericUpDown1.Value = Math.Min(15, Math.Max(0, Val(parts(1))))
         Button1.SetBounds(10, 45, 95, 26) : Button1.Text = If(zh, "确定", "OK")
         Button2.SetBounds(120, 45, 95, 26) : Button2.Text = If(zh, "删除", "Delete")
@@ -35,6 +35,6 @@ Public Class Frm_ID
     End Sub
 
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
-        Define_HPM6_PPU.LID = CStr(Define_HPM6_PPU.LID & "").Split("-"c)(0) & "-" & CInt(NumericUpDown1.Value)
+        Define_HPM6_PPU.LID = (Define_HPM6_PPU.LID & "").Split("-"c)(0) & "-" & CInt(NumericUpDown1.Value)
     End Sub
 End Class

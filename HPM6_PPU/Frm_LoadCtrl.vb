@@ -334,7 +334,7 @@ Public Class Frm_LoadCtrl
         If NorleNix.Common.ComCmd.WriteJZData > 0 Then Exit Sub
         ReDim JZDataBuf(0)
         JZDataBuf(0) = str.CTrackValue
-        Select Case CType(str, Control).Name
+        Select Case str.Name
 
             Case MyConAdjust2.Name
                 ' The device address is Addr_Config_Sync plus the ConfigList index. For example,
