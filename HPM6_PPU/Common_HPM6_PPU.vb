@@ -1,7 +1,7 @@
 Imports System.Text
 ''' <summary>
 ''' Shared helpers of the HPM6-PPU pages: language tables, rights bits, enable bits, the Modbus link
-''' (003's Mod_Frame: TCP through NorleNix.Common.TCPClient, RTU over USB or on NorleNix.Common.COM)
+''' (HPM6's Mod_Frame: TCP through NorleNix.Common.TCPClient, RTU over USB or on NorleNix.Common.COM)
 ''' and the log reads.
 ''' </summary>
 Friend Module Common_HPM6_PPU
@@ -133,7 +133,7 @@ Friend Module Common_HPM6_PPU
 
     ''' <summary>
     ''' Formats Sec * multiple as days, hours, minutes and seconds, leaving out zero minutes or
-    ''' seconds below one day (as 001's Common.DisTime).
+    ''' seconds below one day (as HGM9X00's Common.DisTime).
     ''' </summary>
     Public Function DisTime(ByVal Sec As UInt32, Optional ByVal multiple As Decimal = 1) As String
         Dim tmp As Decimal = multiple * Sec
@@ -250,7 +250,7 @@ Friend Module Common_HPM6_PPU
 
     ''' <summary>
     ''' Reads the controller's passwords (engineer at Addr_Config_Module + 3, technician at 5000,
-    ''' operator at 5500) and, while nobody is logged in, shows the terms of use (003's TOSPS: Cancel
+    ''' operator at 5500) and, while nobody is logged in, shows the terms of use (HPM6's TOSPS: Cancel
     ''' ends the action as a cancelled password does) and then asks for one (InPW2).
     ''' </summary>
     Public Function ReadModulePassword() As ReadPWResult

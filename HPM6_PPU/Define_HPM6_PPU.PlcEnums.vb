@@ -44,7 +44,7 @@ Public Enum Enum_NodeConditionType As Byte '叶子节点的类型
     Parameter
     CycleTimer
     CommRT
-    ' The same codes under the names 003's files use.
+    ' The same codes under the names HPM6's files use.
     输出标签 = Flag
     计数器 = Counter
     定时器 = Timer
@@ -60,7 +60,7 @@ Public Enum Enum_NodeConditionType As Byte '叶子节点的类型
     参数设置 = Parameter
     周期定时器 = CycleTimer
     实时通讯 = CommRT
-    ' ... and those of 001's Mod_PLCReadWrite.
+    ' ... and those of HGM9X00's Mod_PLCReadWrite.
     DIN = Flag
     MiddleVariable = Variable
     Week = DayOfWeek

@@ -376,7 +376,7 @@ Module Define_HPM6_PPU
     Public SensorNum As Byte = 0
     Public ByteNum As String = ""
     Public Quanxian As Boolean = True
-    ''' <summary>The pages' read/write direction: 003's flag (Define_HPM6.ReadValueFlag), which the PLC editor tests.</summary>
+    ''' <summary>The pages' read/write direction: HPM6's flag (Define_HPM6.ReadValueFlag), which the PLC editor tests.</summary>
     Public Property ReadValueFlag As Boolean
         Get
             Return Define_HPM6.ReadValueFlag
