@@ -107,13 +107,11 @@ Partial Public Class Frm_PowerProt
             EditConfig_3.CValue = BigConfig_1350.ConfigList(38).IndataValue
             ' The low byte selects this combo's item, e.g. 515 (0x0203) gives index 3.
             ' SelectedIndex must be -1 or inside the item list, or the assignment throws and the
-            ' Catch ends the load. The DirectCast sets ComboBox.SelectedIndex itself, bypassing
-            ' any Shadows member on MyCombobox. It requires MyCombobox to derive from ComboBox.
-            DirectCast(ComboBox1, ComboBox).SelectedIndex = BigConfig_1350.ConfigList(39).IndataValue Mod 256
-            ' The high byte selects the other combo, e.g. 515 (0x0203) gives index 2. Converting
-            ' to UInt16 first makes the shift logical and keeps the result in 0 to 255. A value
-            ' outside 0 to 65535 fails the conversion, which also ends the load.
-            DirectCast(ComboBox2, ComboBox).SelectedIndex = CType(CType(BigConfig_1350.ConfigList(39).IndataValue, UInt16) >> 8, Int32)
+            ' Catch ends the load.
+            ComboBox1.SelectedIndex = BigConfig_1350.ConfigList(39).IndataValue Mod 256
+            ' The high byte selects the other combo, e.g. 515 (0x0203) gives index 2. IndataValue
+            ' is a UInt16, so the shift is logical and keeps the result in 0 to 255.
+            ComboBox2.SelectedIndex = BigConfig_1350.ConfigList(39).IndataValue >> 8
 
             ' From this block on, the names are out of position order. CheckBox6 takes position 1
             ' and CheckBox5 position 2. EditConfig_6 shows base+1, then EditConfig_4 and
@@ -127,8 +125,8 @@ Partial Public Class Frm_PowerProt
             EditConfig_5.CValue = BigConfig_1350.ConfigList(43).IndataValue
             ' The order is the same as in the first block: the low byte is set before the high
             ' byte, and both come from entry 44.
-            DirectCast(ComboBox4, ComboBox).SelectedIndex = BigConfig_1350.ConfigList(44).IndataValue Mod 256
-            DirectCast(ComboBox3, ComboBox).SelectedIndex = CType(CType(BigConfig_1350.ConfigList(44).IndataValue, UInt16) >> 8, Int32)
+            ComboBox4.SelectedIndex = BigConfig_1350.ConfigList(44).IndataValue Mod 256
+            ComboBox3.SelectedIndex = BigConfig_1350.ConfigList(44).IndataValue >> 8
 
             CheckBox7.Checked = getEnableInfo(BigConfig_1350.ConfigList(45).IndataValue, 0)
             CheckBox9.Checked = getEnableInfo(BigConfig_1350.ConfigList(45).IndataValue, 1)
@@ -136,8 +134,8 @@ Partial Public Class Frm_PowerProt
             EditConfig_9.CValue = BigConfig_1350.ConfigList(46).IndataValue
             EditConfig_7.CValue = BigConfig_1350.ConfigList(47).IndataValue
             EditConfig_8.CValue = BigConfig_1350.ConfigList(48).IndataValue
-            DirectCast(ComboBox6, ComboBox).SelectedIndex = BigConfig_1350.ConfigList(49).IndataValue Mod 256
-            DirectCast(ComboBox5, ComboBox).SelectedIndex = CType(CType(BigConfig_1350.ConfigList(49).IndataValue, UInt16) >> 8, Int32)
+            ComboBox6.SelectedIndex = BigConfig_1350.ConfigList(49).IndataValue Mod 256
+            ComboBox5.SelectedIndex = BigConfig_1350.ConfigList(49).IndataValue >> 8
 
             CheckBox10.Checked = getEnableInfo(BigConfig_1350.ConfigList(50).IndataValue, 0)
             CheckBox12.Checked = getEnableInfo(BigConfig_1350.ConfigList(50).IndataValue, 1)
@@ -145,8 +143,8 @@ Partial Public Class Frm_PowerProt
             EditConfig_12.CValue = BigConfig_1350.ConfigList(51).IndataValue
             EditConfig_10.CValue = BigConfig_1350.ConfigList(52).IndataValue
             EditConfig_11.CValue = BigConfig_1350.ConfigList(53).IndataValue
-            DirectCast(ComboBox8, ComboBox).SelectedIndex = BigConfig_1350.ConfigList(54).IndataValue Mod 256
-            DirectCast(ComboBox7, ComboBox).SelectedIndex = CType(CType(BigConfig_1350.ConfigList(54).IndataValue, UInt16) >> 8, Int32)
+            ComboBox8.SelectedIndex = BigConfig_1350.ConfigList(54).IndataValue Mod 256
+            ComboBox7.SelectedIndex = BigConfig_1350.ConfigList(54).IndataValue >> 8
 
             ' Bases 85 and 90 come before 65 and 70 here, just as on panel 1. Changing the order
             ' changes only which controls are still unset when an earlier step throws.
@@ -156,8 +154,8 @@ Partial Public Class Frm_PowerProt
             EditConfig_15.CValue = BigConfig_1350.ConfigList(86).IndataValue
             EditConfig_13.CValue = BigConfig_1350.ConfigList(87).IndataValue
             EditConfig_14.CValue = BigConfig_1350.ConfigList(88).IndataValue
-            DirectCast(ComboBox10, ComboBox).SelectedIndex = BigConfig_1350.ConfigList(89).IndataValue Mod 256
-            DirectCast(ComboBox9, ComboBox).SelectedIndex = CType(CType(BigConfig_1350.ConfigList(89).IndataValue, UInt16) >> 8, Int32)
+            ComboBox10.SelectedIndex = BigConfig_1350.ConfigList(89).IndataValue Mod 256
+            ComboBox9.SelectedIndex = BigConfig_1350.ConfigList(89).IndataValue >> 8
 
             CheckBox16.Checked = getEnableInfo(BigConfig_1350.ConfigList(90).IndataValue, 0)
             CheckBox18.Checked = getEnableInfo(BigConfig_1350.ConfigList(90).IndataValue, 1)
@@ -165,8 +163,8 @@ Partial Public Class Frm_PowerProt
             EditConfig_18.CValue = BigConfig_1350.ConfigList(91).IndataValue
             EditConfig_16.CValue = BigConfig_1350.ConfigList(92).IndataValue
             EditConfig_17.CValue = BigConfig_1350.ConfigList(93).IndataValue
-            DirectCast(ComboBox12, ComboBox).SelectedIndex = BigConfig_1350.ConfigList(94).IndataValue Mod 256
-            DirectCast(ComboBox11, ComboBox).SelectedIndex = CType(CType(BigConfig_1350.ConfigList(94).IndataValue, UInt16) >> 8, Int32)
+            ComboBox12.SelectedIndex = BigConfig_1350.ConfigList(94).IndataValue Mod 256
+            ComboBox11.SelectedIndex = BigConfig_1350.ConfigList(94).IndataValue >> 8
 
             ' Base 65 fills CheckBox31, CheckBox33, CheckBox32 for positions 0, 1, 2, and
             ' EditConfig_21, _19, _20 for entries 66 to 68.
@@ -176,8 +174,8 @@ Partial Public Class Frm_PowerProt
             EditConfig_21.CValue = BigConfig_1350.ConfigList(66).IndataValue
             EditConfig_19.CValue = BigConfig_1350.ConfigList(67).IndataValue
             EditConfig_20.CValue = BigConfig_1350.ConfigList(68).IndataValue
-            DirectCast(ComboBox14, ComboBox).SelectedIndex = BigConfig_1350.ConfigList(69).IndataValue Mod 256
-            DirectCast(ComboBox13, ComboBox).SelectedIndex = CType(CType(BigConfig_1350.ConfigList(69).IndataValue, UInt16) >> 8, Int32)
+            ComboBox14.SelectedIndex = BigConfig_1350.ConfigList(69).IndataValue Mod 256
+            ComboBox13.SelectedIndex = BigConfig_1350.ConfigList(69).IndataValue >> 8
 
             CheckBox34.Checked = getEnableInfo(BigConfig_1350.ConfigList(70).IndataValue, 0)
             CheckBox36.Checked = getEnableInfo(BigConfig_1350.ConfigList(70).IndataValue, 1)
@@ -185,8 +183,8 @@ Partial Public Class Frm_PowerProt
             EditConfig_24.CValue = BigConfig_1350.ConfigList(71).IndataValue
             EditConfig_22.CValue = BigConfig_1350.ConfigList(72).IndataValue
             EditConfig_23.CValue = BigConfig_1350.ConfigList(73).IndataValue
-            DirectCast(ComboBox16, ComboBox).SelectedIndex = BigConfig_1350.ConfigList(74).IndataValue Mod 256
-            DirectCast(ComboBox15, ComboBox).SelectedIndex = CType(CType(BigConfig_1350.ConfigList(74).IndataValue, UInt16) >> 8, Int32)
+            ComboBox16.SelectedIndex = BigConfig_1350.ConfigList(74).IndataValue Mod 256
+            ComboBox15.SelectedIndex = BigConfig_1350.ConfigList(74).IndataValue >> 8
 
             ' Bases 125 to 140 follow the same five-entry layout, ending at entry 144. ConfigList
             ' must have at least 145 entries, or the lookup throws and the remaining controls stay
@@ -197,8 +195,8 @@ Partial Public Class Frm_PowerProt
             EditConfig_27.CValue = BigConfig_1350.ConfigList(126).IndataValue
             EditConfig_25.CValue = BigConfig_1350.ConfigList(127).IndataValue
             EditConfig_26.CValue = BigConfig_1350.ConfigList(128).IndataValue
-            DirectCast(ComboBox18, ComboBox).SelectedIndex = BigConfig_1350.ConfigList(129).IndataValue Mod 256
-            DirectCast(ComboBox17, ComboBox).SelectedIndex = CType(CType(BigConfig_1350.ConfigList(129).IndataValue, UInt16) >> 8, Int32)
+            ComboBox18.SelectedIndex = BigConfig_1350.ConfigList(129).IndataValue Mod 256
+            ComboBox17.SelectedIndex = BigConfig_1350.ConfigList(129).IndataValue >> 8
 
             CheckBox44.Checked = getEnableInfo(BigConfig_1350.ConfigList(130).IndataValue, 0)
             CheckBox46.Checked = getEnableInfo(BigConfig_1350.ConfigList(130).IndataValue, 1)
@@ -206,8 +204,8 @@ Partial Public Class Frm_PowerProt
             EditConfig_30.CValue = BigConfig_1350.ConfigList(131).IndataValue
             EditConfig_28.CValue = BigConfig_1350.ConfigList(132).IndataValue
             EditConfig_29.CValue = BigConfig_1350.ConfigList(133).IndataValue
-            DirectCast(ComboBox20, ComboBox).SelectedIndex = BigConfig_1350.ConfigList(134).IndataValue Mod 256
-            DirectCast(ComboBox19, ComboBox).SelectedIndex = CType(CType(BigConfig_1350.ConfigList(134).IndataValue, UInt16) >> 8, Int32)
+            ComboBox20.SelectedIndex = BigConfig_1350.ConfigList(134).IndataValue Mod 256
+            ComboBox19.SelectedIndex = BigConfig_1350.ConfigList(134).IndataValue >> 8
 
             CheckBox47.Checked = getEnableInfo(BigConfig_1350.ConfigList(135).IndataValue, 0)
             CheckBox49.Checked = getEnableInfo(BigConfig_1350.ConfigList(135).IndataValue, 1)
@@ -215,8 +213,8 @@ Partial Public Class Frm_PowerProt
             EditConfig_33.CValue = BigConfig_1350.ConfigList(136).IndataValue
             EditConfig_31.CValue = BigConfig_1350.ConfigList(137).IndataValue
             EditConfig_32.CValue = BigConfig_1350.ConfigList(138).IndataValue
-            DirectCast(ComboBox22, ComboBox).SelectedIndex = BigConfig_1350.ConfigList(139).IndataValue Mod 256
-            DirectCast(ComboBox21, ComboBox).SelectedIndex = CType(CType(BigConfig_1350.ConfigList(139).IndataValue, UInt16) >> 8, Int32)
+            ComboBox22.SelectedIndex = BigConfig_1350.ConfigList(139).IndataValue Mod 256
+            ComboBox21.SelectedIndex = BigConfig_1350.ConfigList(139).IndataValue >> 8
 
             CheckBox50.Checked = getEnableInfo(BigConfig_1350.ConfigList(140).IndataValue, 0)
             CheckBox52.Checked = getEnableInfo(BigConfig_1350.ConfigList(140).IndataValue, 1)
@@ -226,8 +224,8 @@ Partial Public Class Frm_PowerProt
             EditConfig_36.CValue = BigConfig_1350.ConfigList(141).IndataValue
             EditConfig_34.CValue = BigConfig_1350.ConfigList(142).IndataValue
             EditConfig_35.CValue = BigConfig_1350.ConfigList(143).IndataValue
-            DirectCast(ComboBox24, ComboBox).SelectedIndex = BigConfig_1350.ConfigList(144).IndataValue Mod 256
-            DirectCast(ComboBox23, ComboBox).SelectedIndex = CType(CType(BigConfig_1350.ConfigList(144).IndataValue, UInt16) >> 8, Int32)
+            ComboBox24.SelectedIndex = BigConfig_1350.ConfigList(144).IndataValue Mod 256
+            ComboBox23.SelectedIndex = BigConfig_1350.ConfigList(144).IndataValue >> 8
 #End Region
 
         Catch ex As Exception
