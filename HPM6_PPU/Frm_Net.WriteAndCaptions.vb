@@ -81,7 +81,7 @@ Partial Public Class Frm_Net
 
             ' With nothing selected, SelectedIndex is -1 and CUShort(-1) throws OverflowException.
             ' The whitelist values below are then not written.
-            BigConfig_2200.ConfigList(75).IndataValue = CUShort(CType(MyCombobox1, ComboBox).SelectedIndex)
+            BigConfig_2200.ConfigList(75).IndataValue = CUShort(MyCombobox1.SelectedIndex)
 
             ' Each MAC takes three words here, 77–79 for the first one. In each pair the
             ' lower-numbered text box goes to the high byte, which is the reverse of MAC1–MAC6
