@@ -35,7 +35,7 @@ Public Class Frm_Side
             CheckBox15.Checked = Common_HPM6_PPU.getEnableInfo(Define_HPM6_PPU.BigConfig_2600.ConfigList(1).IndataValue, 2)
             EditConfig_23.CValue = Define_HPM6_PPU.BigConfig_2600.ConfigList(2).IndataValue
             ComboBox10.SelectedIndex = (Define_HPM6_PPU.BigConfig_2600.ConfigList(3).IndataValue Mod 256)
-            ComboBox9.SelectedIndex = CUShort(Define_HPM6_PPU.BigConfig_2600.ConfigList(3).IndataValue >> 8)
+            ComboBox9.SelectedIndex = Define_HPM6_PPU.BigConfig_2600.ConfigList(3).IndataValue >> 8
             valuesRead = True
         Catch ex As Exception
             valuesRead = False
