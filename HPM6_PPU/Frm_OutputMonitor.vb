@@ -131,7 +131,6 @@ Public Class Frm_OutputMonitor
                 myString = OutputAlarm_E(index)
             End If
         End If
-        myString = myString
         Return myString
     End Function
     ''' <summary>
