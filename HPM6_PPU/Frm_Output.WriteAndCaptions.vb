@@ -158,7 +158,7 @@ Partial Public Class Frm_Output
 	''' </summary>
 	Public Sub Linguister() '多国语言
 
-		If NorleNix.Common.Language = 0 Then '中文
+		If NorleNix.Common.Language = NorleNix.Common._Language.简体中文 Then '中文
 			CheckBox1.Text = "技术员"
 			CheckBox4.Text = "技术员"
 			CheckBox6.Text = "技术员"
@@ -225,7 +225,7 @@ Partial Public Class Frm_Output
 			Label29.Text = "中文"
 			Label30.Text = "English"
 
-		ElseIf NorleNix.Common.Language = 2 Then
+		ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
 			CheckBox1.Text = "技術員"
 			CheckBox4.Text = "技術員"
 			CheckBox6.Text = "技術員"
