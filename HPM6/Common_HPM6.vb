@@ -400,8 +400,8 @@ Module Common_HPM6
 End Module
 
 ''' <summary>
-''' One Modbus request and its reply over the link chosen, for HPM6 and HPM6-PPU alike (002 reaches
-''' it through its reference to 003): the TCP client, or RTU frames over USB (ComStyle 2, one frame
+''' One Modbus request and its reply over the link chosen, for HPM6 and HPM6-PPU alike (HPM6_PPU reaches
+''' it through its reference to HPM6): the TCP client, or RTU frames over USB (ComStyle 2, one frame
 ''' a report of USB_HID_4000N) or on the serial port NorleNix.Common.COM.
 ''' </summary>
 Public Module Mod_Frame

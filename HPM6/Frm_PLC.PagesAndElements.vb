@@ -10,7 +10,7 @@ Partial Public Class Frm_PLC
     Private WillInsertOBJ As Control
     Private tempStr As String = ""
 
-    ''' <summary>The editor's default instance, for the other parts (002's Mod_PLCReadWrite uses ListBox2).</summary>
+    ''' <summary>The editor's default instance, for the other parts (HPM6_PPU's Mod_PLCReadWrite uses ListBox2).</summary>
     Public Shared ReadOnly Property DefaultInstance() As Frm_PLC
         Get
             Return My.Forms.Frm_PLC

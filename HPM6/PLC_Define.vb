@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Tables of the PLC editor (condition and output types, operators, calendar and key names, the
 ''' measured values) in the three languages, the alarm lists an output can raise, and the insertion
-''' marker of the ladder. Used by 003's editor and by the other parts through HPM6.PLC_Define.
+''' marker of the ladder. Used by HPM6's editor and by the other parts through HPM6.PLC_Define.
 ''' </summary>
 Public Module PLC_Define
 

@@ -5,7 +5,7 @@ Imports NorleNix
 ''' <summary>
 ''' The program's link code against the stand-in controller (stubs/Device), which each test starts
 ''' on free loopback ports and stops at the end: Modbus TCP through NorleNix.ModbusTCP, plain and
-''' SM4-encoded, and RTU frames through 001's ReadWriteData/ReadWriteDataUSB and USB_HID_4000N.
+''' SM4-encoded, and RTU frames through HGM9X00's ReadWriteData/ReadWriteDataUSB and USB_HID_4000N.
 ''' </summary>
 Public Class DeviceTests
 
@@ -81,7 +81,7 @@ Public Class DeviceTests
         End Try
     End Sub
 
-    ' 001's link code lives in its Friend module Common; the test reaches it by name.
+    ' HGM9X00's link code lives in its Friend module Common; the test reaches it by name.
     Private Shared Function Hgm(ByVal Member As String, ByVal ParamArray Args() As Object) As Object
         Return Type.GetType("HGM9X00.Common, HGM9X00", True).GetMethod(Member).Invoke(Nothing, Args)
     End Function

@@ -3,8 +3,8 @@ Imports System.Reflection
 Imports System.Threading
 
 ''' <summary>
-''' The program's main window (001 FrmMain) as a user drives it: its start, its menus and toolbar,
-''' its timers and the tree pane. The window is the program's own default instance, which 001's
+''' The program's main window (HGM9X00's FrmMain) as a user drives it: its start, its menus and toolbar,
+''' its timers and the tree pane. The window is the program's own default instance, which HGM9X00's
 ''' Common module also uses; it is hidden and disposed at the end of each test, never closed
 ''' (closing ends the process, as the program does).
 ''' </summary>

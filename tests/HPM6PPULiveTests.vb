@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 Imports HPM6_PPU
 
 ''' <summary>
-''' 002 (HPM6-PPU) live pages: remote control, electrical readings, multi-set bus, alarm log, time
+''' HPM6-PPU live pages: remote control, electrical readings, multi-set bus, alarm log, time
 ''' setting, system layout and the display's font memory, through the pages' own code and the work
 ''' cycle, against the stand-in controller (stubs/Device) on loopback.
 ''' </summary>

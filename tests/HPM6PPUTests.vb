@@ -4,7 +4,7 @@ Imports System.Windows.Forms
 Imports HPM6_PPU
 
 ''' <summary>
-''' 002 (HPM6-PPU): the controller's tree and pages as FrmMain drives them, the configuration file,
+''' HPM6-PPU: the controller's tree and pages as FrmMain drives them, the configuration file,
 ''' the rights bits and option tables the pages rest on, and read/write/compare of a block with the
 ''' stand-in controller (stubs/Device) over Modbus TCP on loopback.
 ''' </summary>
@@ -292,7 +292,7 @@ Public Class HPM6PPUTests
     End Sub
 
     ''' <summary>
-    ''' The PLC of 003's editor is the controller's: a rung in the editor's page is in the file, is
+    ''' The PLC of HPM6's editor is the controller's: a rung in the editor's page is in the file, is
     ''' drawn again by the editor after LoadFile in a new controller, is what Write configuration
     ''' sends to the device, and comes back with Read configuration.
     ''' </summary>

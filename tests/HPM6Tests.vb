@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Threading
 
 ''' <summary>
-''' The HPM6 controller (003) as FrmMain drives it: its tree and protection page, its .hgm file,
+''' The HPM6 controller as FrmMain drives it: its tree and protection page, its .hgm file,
 ''' and its configuration jobs against the stand-in controller (stubs/Device, on a free loopback
 ''' port, stopped at the end of each test).
 ''' </summary>

@@ -24,10 +24,10 @@ Public Class NorleNixTests
 
     <Fact>
     Public Sub CU16toInt32JoinsHighAndLowWords()
-        ' Two arguments (001's callers): signed.
+        ' Two arguments (HGM9X00's callers): signed.
         Assert.Equal(-2, SharedFun.CU16toInt32(&HFFFF, &HFFFE))
         Assert.Equal(65538, SharedFun.CU16toInt32(1, 2))
-        ' Three arguments (002/003): False is the signed reading, True the unsigned one (voltages).
+        ' Three arguments (HPM6_PPU, HPM6): False is the signed reading, True the unsigned one (voltages).
         Assert.Equal(-2, SharedFun.CU16toInt32(&HFFFF, &HFFFE, False))
         Assert.Equal(65538, SharedFun.CU16toInt32(1, 2, True))
         Assert.Equal(2147483647, SharedFun.CU16toInt32(&H7FFF, &HFFFF, True))

@@ -1,5 +1,5 @@
 ''' <summary>
-''' The PLC ladder editor of 003: the 16-byte rows of a page drawn as rungs and encoded back, the
+''' The PLC ladder editor of HPM6: the 16-byte rows of a page drawn as rungs and encoded back, the
 ''' pages of a program in one block, and the rule each editing dialog stores its values by.
 ''' </summary>
 <Collection("HPM6 shared state")>

@@ -6,7 +6,7 @@ Imports UserControl
 ''' </summary>
 Public Class UserControlTests
 
-    ''' <summary>A row set up as 002's Frm_Check sets its dead bus voltage: tenths of a percent, 1.0 to 20.0.</summary>
+    ''' <summary>A row set up as HPM6_PPU's Frm_Check sets its dead bus voltage: tenths of a percent, 1.0 to 20.0.</summary>
     Private Shared Function CheckRow() As EditConfig_
         Dim ec As New EditConfig_
         ec.CNTScale = 10

@@ -1,5 +1,5 @@
 ' Stand-in for Microsoft.VisualBasic.PowerPacks: shapes drawn on a ShapeContainer.
-' The Visual Basic Power Packs library can't be had here. This file gives the members 002's forms
+' The Visual Basic Power Packs library can't be had here. This file gives the members HPM6_PPU's forms
 ' call (CustBus, DXU, ItemDXU, Frm_DisPlayElect, PLC_Test2): line, oval and rectangle shapes that a
 ' ShapeContainer control paints, in the order they were added, and hides while Visible is False.
 Imports System.ComponentModel

@@ -1,5 +1,5 @@
 ' Stand-in for the TeeChart ActiveX chart (AxTeeChart.AxTChart, TeeChart.ISeries).
-' The ActiveX chart can't be had here. This file gives the members 002's Frm_Along1 calls, and hands
+' The ActiveX chart can't be had here. This file gives the members HPM6_PPU's Frm_Along1 calls, and hands
 ' the drawing on to ZedGraph (NuGet): each series is a line curve of one ZedGraphControl.
 Imports System.ComponentModel
 Imports ZedGraph
