@@ -86,17 +86,17 @@ Public Class PLC_Variable
 
 
     Private Sub PLC_Variable_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Language 0 and 2 get Chinese captions. Any other language keeps the designer's English
+        ' Simplified and traditional Chinese get Chinese captions. Any other language keeps the designer's English
         ' "Edit" on the button and falls back to English menu texts.
-        If NorleNix.Common.Language = 0 Then
+        If NorleNix.Common.Language = NorleNix.Common._Language.简体中文 Then
             Button1.Text = "编辑"
-        ElseIf NorleNix.Common.Language = 2 Then
+        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
             Button1.Text = "編輯"
         End If
-        If NorleNix.Common.Language = 0 Then
+        If NorleNix.Common.Language = NorleNix.Common._Language.简体中文 Then
             tsmCopy.Text = "复制"
             tsmInsert.Text = "插入"
-        ElseIf NorleNix.Common.Language = 2 Then
+        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
             tsmCopy.Text = "複製"
             tsmInsert.Text = "插入"
         Else
