@@ -63,7 +63,7 @@ Public Class BigConfig
         End If
 
         If isShow Then
-            If ReadWriteDataShow(ModAddr, 3, Addr, ReadNum) Then
+            If ReadWriteDataShow(ModAddr, PDU_Read, Addr, ReadNum) Then
                 For i As Integer = 0 To ReadNum - 1
                     ConfigList(i).IndataValue = InData(i)
                     ConfigList(i).ModValue = InData(i)
@@ -94,7 +94,7 @@ Public Class BigConfig
             End If
         End If
 
-        If ReadWriteData(ModAddr, 3, Addr, ReadNum) Then
+        If ReadWriteData(ModAddr, PDU_Read, Addr, ReadNum) Then
             For i As Integer = 0 To ReadNum - 1
                 ConfigList(i).IndataValue = InData(i)
                 ConfigList(i).ModValue = InData(i)
@@ -128,7 +128,7 @@ Public Class BigConfig
         End If
 
         If iShow Then
-            If ReadWriteDataShow(ModAddr, 3, Addr, ReadNum) Then
+            If ReadWriteDataShow(ModAddr, PDU_Read, Addr, ReadNum) Then
                 For i As Integer = 0 To ReadNum - 1
                     ConfigList(i).ModValue = InData(i)
                 Next
@@ -155,7 +155,7 @@ Public Class BigConfig
             End If
         End If
 
-        If ReadWriteData(ModAddr, 3, Addr, ReadNum) Then
+        If ReadWriteData(ModAddr, PDU_Read, Addr, ReadNum) Then
             For i As Integer = 0 To ReadNum - 1
                 ConfigList(i).ModValue = InData(i)
             Next
@@ -236,7 +236,7 @@ Public Class BigConfig
                         If (i = 16 Or i = 17 Or i = 18) And Not ComCmd.WriteMAC Then
                             Continue For
                         End If
-                        If Not ReadWriteDataShow(0, 6, ConfigList(i).Address, ConfigList(i).IndataValue) Then
+                        If Not ReadWriteDataShow(0, PDU_Write_Register, ConfigList(i).Address, ConfigList(i).IndataValue) Then
                             If MsgBox(Info(ParaSet_HPM6.info_Text.写入数据失败), MsgBoxStyle.Exclamation + MsgBoxStyle.RetryCancel) = MsgBoxResult.Retry Then
                                 ' Decrementing i makes Next land on the same entry again, so Retry
                                 ' rewrites it instead of moving on.
@@ -341,7 +341,7 @@ Public Class BigConfig
                             End If
                         End If
 
-                        If Not ReadWriteData(0, &H6, ConfigList(i).Address, ConfigList(i).IndataValue) Then
+                        If Not ReadWriteData(0, PDU_Write_Register, ConfigList(i).Address, ConfigList(i).IndataValue) Then
                             If MsgBox(Info(ParaSet_HPM6.info_Text.写入数据失败), MsgBoxStyle.Exclamation + MsgBoxStyle.RetryCancel) = MsgBoxResult.Retry Then
                                 i -= 1
                             Else

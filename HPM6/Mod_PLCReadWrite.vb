@@ -268,7 +268,7 @@ Public Module Mod_PLCReadWrite
 
 
         DataCount = &H4E20US '读逻辑数量
-        If ReadWriteData(ModAddr, 3, DataCount, 1, Nothing, , ) = False Then
+        If ReadWriteData(ModAddr, PDU_Read, DataCount, 1, Nothing, , ) = False Then
             WorkNum = 0
             ' The function value is never assigned before this point, so every early return here
             ' gives False.
@@ -293,7 +293,7 @@ Public Module Mod_PLCReadWrite
         End If
         ' 190 registers are 380 bytes: 100 timer, 40 counter and 240 function bytes, in the order
         ' WritePLCData packs them after the count.
-        If ReadWriteData(ModAddr, 3, DataCount + 1US, 190, Nothing, DataLen, MaxLen) = False Then
+        If ReadWriteData(ModAddr, PDU_Read, DataCount + 1US, 190, Nothing, DataLen, MaxLen) = False Then
             WorkNum = 0
             Return ReadPLCData
         End If
@@ -322,7 +322,7 @@ Public Module Mod_PLCReadWrite
         End If
 
         ' Asks for 8 registers (16 bytes) per node. At the 800-node limit that is 6400 registers.
-        If ReadWriteData(ModAddr, 3, DataCount + 480US, PLC_Count * 8, Nothing, 90, 100) = False Then
+        If ReadWriteData(ModAddr, PDU_Read, DataCount + 480US, PLC_Count * 8, Nothing, 90, 100) = False Then
             WorkNum = 0
             Return ReadPLCData
         End If

@@ -919,7 +919,7 @@ Module WorkMain_HPM6
                             If JZDataBuf(i) <> &HFFFF Then '全F
                                 ' Function 6 is Modbus Write Single Register. Entry i goes to the
                                 ' low 16 bits of WriteJZData plus i.
-                                If Not ReadWriteDataShow(0, 6, (Common.ComCmd.WriteJZData And &HFFFF) + i, CInt(JZDataBuf(i)), Nothing, -1, -1) Then
+                                If Not ReadWriteDataShow(0, PDU_Write_Register, (Common.ComCmd.WriteJZData And &HFFFF) + i, CInt(JZDataBuf(i)), Nothing, -1, -1) Then
                                     WorkNum = 0
                                     Common.ComCmd.WriteJZData = 0
                                     Exit Sub
@@ -971,13 +971,13 @@ Module WorkMain_HPM6
                                 ' JZAddrBuf instead of base + i. JZAddrBuf must then be at least
                                 ' as long as JZDataBuf.
                                 If Common.ComCmd.WriteJZData = Addr_Config_Adjust + 51 Then
-                                    If Not ReadWriteData(0, 6, JZAddrBuf(i), CUShort(JZDataBuf(i)), Nothing, -1, -1) Then
+                                    If Not ReadWriteData(0, PDU_Write_Register, JZAddrBuf(i), CUShort(JZDataBuf(i)), Nothing, -1, -1) Then
                                         WorkNum = 0
                                         Common.ComCmd.WriteJZData = 0
                                         Exit Sub
                                     End If
                                 Else
-                                    If Not ReadWriteData(0, 6, (Common.ComCmd.WriteJZData And &HFFFF) + i, CUShort(JZDataBuf(i)), Nothing, -1, -1) Then
+                                    If Not ReadWriteData(0, PDU_Write_Register, (Common.ComCmd.WriteJZData And &HFFFF) + i, CUShort(JZDataBuf(i)), Nothing, -1, -1) Then
                                         WorkNum = 0
                                         Common.ComCmd.WriteJZData = 0
                                         Exit Sub
