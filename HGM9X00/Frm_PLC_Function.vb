@@ -23,7 +23,7 @@ Public Class Frm_PLC_Function
             ' NorleNix.Common.Language picks the language: 0 gives Simplified Chinese, 2 gives Traditional
             ' Chinese, and any other value gives English. The same test is repeated below for the
             ' form captions, so both places must change together.
-            If (NorleNix.Common.Language = 0) Then
+            If (NorleNix.Common.Language = NorleNix.Common._Language.简体中文) Then
                 'Chinese
                 uc.ComboBox1.Items.Clear()
                 uc.ComboBox1.Items.AddRange(ParaSet_HPM6.Input_C)
@@ -40,7 +40,7 @@ Public Class Frm_PLC_Function
                 uc.Label4.Text = "报警"
                 uc.Label5.Text = "显示内容"
                 uc.Label6.Text = "延时"
-            ElseIf (NorleNix.Common.Language = 2) Then
+            ElseIf (NorleNix.Common.Language = NorleNix.Common._Language.繁体中文) Then
                 'Chinese
                 uc.ComboBox1.Items.Clear()
                 uc.ComboBox1.Items.AddRange(ParaSet_HPM6.Input_TW)
@@ -80,7 +80,7 @@ Public Class Frm_PLC_Function
 
 
 
-        If (NorleNix.Common.Language = 0) Then
+        If (NorleNix.Common.Language = NorleNix.Common._Language.简体中文) Then
             'Chinese
 
             Me.Text = "功能函数"
@@ -94,7 +94,7 @@ Public Class Frm_PLC_Function
             Me.Button1.Text = "确定"
             Me.Button2.Text = "取消"
 
-        ElseIf (NorleNix.Common.Language = 2) Then
+        ElseIf (NorleNix.Common.Language = NorleNix.Common._Language.繁体中文) Then
             'Chinese
 
             Me.Text = "功能函數"

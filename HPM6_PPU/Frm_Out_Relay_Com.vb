@@ -138,9 +138,9 @@ Public Class Frm_Out_Relay_Com
             RBL.Checked = False
             RBR.Checked = True
             cb.Items.Clear()
-            If Language = 0 Then
+            If Language = _Language.简体中文 Then
                 cb.Items.AddRange(Output_C)
-            ElseIf Language = 2 Then
+            ElseIf Language = _Language.繁体中文 Then
                 cb.Items.AddRange(Output_TW)
             Else
                 cb.Items.AddRange(Output_E)
@@ -153,9 +153,9 @@ Public Class Frm_Out_Relay_Com
             RBL.Checked = True
             RBR.Checked = False
             cb.Items.Clear()
-            If Language = 0 Then
+            If Language = _Language.简体中文 Then
                 cb.Items.AddRange(OutputAlarm_C)
-            ElseIf Language = 2 Then
+            ElseIf Language = _Language.繁体中文 Then
                 cb.Items.AddRange(OutputAlarm_TW)
             Else
                 cb.Items.AddRange(OutputAlarm_E)
@@ -227,7 +227,7 @@ Public Class Frm_Out_Relay_Com
     Sub Linguister()
         ' Language 0 selects simplified Chinese text, 2 selects traditional Chinese, and any other
         ' value selects English. getSelect branches on Language the same way.
-        If Language = 0 Then
+        If Language = _Language.简体中文 Then
             Me.CheckBox1.Text = "技术员"
             Me.CheckBox3.Text = "技术员"
             Me.CheckBox2.Text = "操作员"
@@ -260,7 +260,7 @@ Public Class Frm_Out_Relay_Com
             Me.RadioButton17.Text = "功能"
             Me.RadioButton19.Text = "功能"
 
-        ElseIf Language = 2 Then
+        ElseIf Language = _Language.繁体中文 Then
             Me.CheckBox1.Text = "技術員"
             Me.CheckBox3.Text = "技術員"
             Me.CheckBox2.Text = "操作員"

@@ -6,7 +6,7 @@ Public Class Frm_PLC_Condition
     Private Sub Frm_PLC_Condition_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
-        If Common.Language = 0 Then
+        If Common.Language = Common._Language.简体中文 Then
             '条件类型
             Lbl_ConditionType.Left = 48
             ' The combo index is the condition type code stored in NodeConditionType. The Select
@@ -14,7 +14,7 @@ Public Class Frm_PLC_Condition
             Cbo_ConditionType.Items.AddRange(PLC_Define.Str_ConditionType_C)
             '极性
             Cbo_Polarity.Items.AddRange(PLC_Define.Str_Polarity_C)
-        ElseIf Common.Language = 2 Then
+        ElseIf Common.Language = Common._Language.繁体中文 Then
 
             Lbl_ConditionType.Left = 48
             Cbo_ConditionType.Items.AddRange(PLC_Define.Str_ConditionType_TW)
@@ -71,10 +71,10 @@ Public Class Frm_PLC_Condition
                 ' outputs, offset by 500, and lower values are alarm outputs. Btn_OK_Click writes
                 ' the same encoding.
                 If EditNode.Source >= 500 Then
-                    If Common.Language = 0 Then
+                    If Common.Language = Common._Language.简体中文 Then
                         Lbl_Source.Text = "输出口"
                         Cbo_Source.Items.AddRange(ParaSet_HPM6.Output_C)
-                    ElseIf Common.Language = 2 Then
+                    ElseIf Common.Language = Common._Language.繁体中文 Then
                         Lbl_Source.Text = "輸出口"
                         Cbo_Source.Items.AddRange(ParaSet_HPM6.Output_TW)
                     Else
@@ -95,10 +95,10 @@ Public Class Frm_PLC_Condition
                     Cbo_Source.SelectedIndex = EditNode.Source - 500
 
                 Else
-                    If Common.Language = 0 Then
+                    If Common.Language = Common._Language.简体中文 Then
                         Lbl_Source.Text = "输出口"
                         Cbo_Source.Items.AddRange(ParaSet_HPM6.OutputAlarm_C)
-                    ElseIf Common.Language = 2 Then
+                    ElseIf Common.Language = Common._Language.繁体中文 Then
                         Lbl_Source.Text = "輸出口"
                         Cbo_Source.Items.AddRange(ParaSet_HPM6.OutputAlarm_TW)
                     Else
@@ -126,9 +126,9 @@ Public Class Frm_PLC_Condition
                 ' appears as 1, and the box's range of 1 to 20 covers stored values 0 to 19.
                 Nud_Counter.Value = EditNode.Counter + 1
 
-                If Common.Language = 0 Then
+                If Common.Language = Common._Language.简体中文 Then
                     Lbl_Counter.Text = "计数器"
-                ElseIf Common.Language = 2 Then
+                ElseIf Common.Language = Common._Language.繁体中文 Then
                     Lbl_Counter.Text = "計數器"
                 Else
                     Lbl_Counter.Text = "Counter#"
@@ -143,9 +143,9 @@ Public Class Frm_PLC_Condition
                 Nud_Counter.Maximum = 20
                 Nud_Counter.Value = EditNode.Timer + 1
 
-                If Common.Language = 0 Then
+                If Common.Language = Common._Language.简体中文 Then
                     Lbl_Counter.Text = "定时器"
-                ElseIf Common.Language = 2 Then
+                ElseIf Common.Language = Common._Language.繁体中文 Then
                     Lbl_Counter.Text = "定時器"
                 Else
                     Lbl_Counter.Text = "Timer#"
@@ -277,13 +277,13 @@ Public Class Frm_PLC_Condition
                 Cbo_Test.Items.Clear()
                 Cbo_Test.Items.AddRange(PLC_Define.Str_Operator_C)
 
-                If Common.Language = 0 Then
+                If Common.Language = Common._Language.简体中文 Then
 
                     Lbl_Source.Text = "变量"
                     Lbl_Test.Text = "比较符"
                     Lbl_Value1.Text = "值1"
                     Lbl_Value2.Text = "值2"
-                ElseIf Common.Language = 2 Then
+                ElseIf Common.Language = Common._Language.繁体中文 Then
 
                     Lbl_Source.Text = "變量"
                     Lbl_Test.Text = "比較符"
@@ -334,10 +334,10 @@ Public Class Frm_PLC_Condition
                 DTP_Start.Value = New Date(2000, 1, 1, CUShort(EditNode.StartTime >> 8), (EditNode.StartTime And &HFF), 0)
                 DPT_Duration.Value = New Date(2000, 1, 1, CUShort(EditNode.EndTime >> 8), (EditNode.EndTime And &HFF), 0)
 
-                If Common.Language = 0 Then
+                If Common.Language = Common._Language.简体中文 Then
                     Lbl_Start.Text = "开始"
                     Lbl_End.Text = "截止"
-                ElseIf Common.Language = 2 Then
+                ElseIf Common.Language = Common._Language.繁体中文 Then
                     Lbl_Start.Text = "開始"
                     Lbl_End.Text = "截止"
                 Else
@@ -353,10 +353,10 @@ Public Class Frm_PLC_Condition
                 Pnl_Day.Visible = True
 
                 CboChkList1.ClearItems()
-                If Common.Language = 0 Then
+                If Common.Language = Common._Language.简体中文 Then
                     CboChkList1.AddRangeItem(PLC_Define.Str_Week_C)
                     Lbl_Day.Text = "星期"
-                ElseIf Common.Language = 2 Then
+                ElseIf Common.Language = Common._Language.繁体中文 Then
                     CboChkList1.AddRangeItem(PLC_Define.Str_Week_TW)
                     Lbl_Day.Text = "星期"
                 Else
@@ -373,10 +373,10 @@ Public Class Frm_PLC_Condition
                 Pic1.Image = My.Resources.Resources.DayOfMonth
                 Pnl_Day.Visible = True
                 CboChkList1.ClearItems()
-                If Common.Language = 0 Then
+                If Common.Language = Common._Language.简体中文 Then
                     CboChkList1.AddRangeItem(PLC_Define.Str_Day_C)
                     Lbl_Day.Text = "日期"
-                ElseIf Common.Language = 2 Then
+                ElseIf Common.Language = Common._Language.繁体中文 Then
                     CboChkList1.AddRangeItem(PLC_Define.Str_Day_TW)
                     Lbl_Day.Text = "日期"
                 Else
@@ -391,10 +391,10 @@ Public Class Frm_PLC_Condition
                 Pic1.Image = My.Resources.Resources.WeekInMonth
                 Pnl_Day.Visible = True
                 CboChkList1.ClearItems()
-                If Common.Language = 0 Then
+                If Common.Language = Common._Language.简体中文 Then
                     CboChkList1.AddRangeItem(PLC_Define.Str_WeekInMonth_C)
                     Lbl_Day.Text = "第几周"
-                ElseIf Common.Language = 2 Then
+                ElseIf Common.Language = Common._Language.繁体中文 Then
                     CboChkList1.AddRangeItem(PLC_Define.Str_WeekInMonth_TW)
                     Lbl_Day.Text = "第幾周"
                 Else
@@ -409,10 +409,10 @@ Public Class Frm_PLC_Condition
                 Pic1.Image = My.Resources.Resources.Month
                 Pnl_Day.Visible = True
                 CboChkList1.ClearItems()
-                If Common.Language = 0 Then
+                If Common.Language = Common._Language.简体中文 Then
                     CboChkList1.AddRangeItem(PLC_Define.Str_Month_C)
                     Lbl_Day.Text = "月份"
-                ElseIf Common.Language = 2 Then
+                ElseIf Common.Language = Common._Language.繁体中文 Then
                     CboChkList1.AddRangeItem(PLC_Define.Str_Month_TW)
                     Lbl_Day.Text = "月份"
                 Else
@@ -443,9 +443,9 @@ Public Class Frm_PLC_Condition
                     Nud_Counter.Value = Val("20" & Format(EditNode.Year, "00"))
                 End If
 
-                If Common.Language = 0 Then
+                If Common.Language = Common._Language.简体中文 Then
                     Lbl_Counter.Text = "年"
-                ElseIf Common.Language = 2 Then
+                ElseIf Common.Language = Common._Language.繁体中文 Then
                     Lbl_Counter.Text = "年"
                 Else
                     Lbl_Counter.Text = "Year"
@@ -458,10 +458,10 @@ Public Class Frm_PLC_Condition
                 Pic1.Image = My.Resources.Resources.Button
                 Pnl_Day.Visible = True
                 CboChkList1.ClearItems()
-                If Common.Language = 0 Then
+                If Common.Language = Common._Language.简体中文 Then
                     CboChkList1.AddRangeItem(PLC_Define.Str_Button_20_C)
                     Lbl_Day.Text = "按钮"
-                ElseIf Common.Language = 2 Then
+                ElseIf Common.Language = Common._Language.繁体中文 Then
                     CboChkList1.AddRangeItem(PLC_Define.Str_Button_20_TW)
                     Lbl_Day.Text = "按鈕"
                 Else
@@ -472,12 +472,12 @@ Public Class Frm_PLC_Condition
 
 
             Case 12 'PLC--变量，自己定义
-                If Common.Language = 0 Then
+                If Common.Language = Common._Language.简体中文 Then
                     Lbl_Counter.Text = "地址"
                     Lbl_Test.Text = "比较符"
                     Lbl_Value1.Text = "值1"
                     Lbl_Value2.Text = "值2"
-                ElseIf Common.Language = 2 Then
+                ElseIf Common.Language = Common._Language.繁体中文 Then
                     Lbl_Counter.Text = "地址"
                     Lbl_Test.Text = "比較符"
                     Lbl_Value1.Text = "值1"
@@ -534,9 +534,9 @@ Public Class Frm_PLC_Condition
                 ' same zero-based storage.
                 Nud_Counter.Value = EditNode.Timer + 1
 
-                If Common.Language = 0 Then
+                If Common.Language = Common._Language.简体中文 Then
                     Lbl_Counter.Text = "周期定时器"
-                ElseIf Common.Language = 2 Then
+                ElseIf Common.Language = Common._Language.繁体中文 Then
                     Lbl_Counter.Text = "周期定時器"
                 Else
                     Lbl_Counter.Text = "Cycle Timer#"
@@ -549,13 +549,13 @@ Public Class Frm_PLC_Condition
                 Cbo_Test.Items.Clear()
                 Cbo_Test.Items.AddRange(PLC_Define.Str_Operator_C)
 
-                If Common.Language = 0 Then
+                If Common.Language = Common._Language.简体中文 Then
 
                     Lbl_Source.Text = "通信量"
                     Lbl_Test.Text = "比较符"
                     Lbl_Value1.Text = "值1"
                     Lbl_Value2.Text = "值2"
-                ElseIf Common.Language = 2 Then
+                ElseIf Common.Language = Common._Language.繁体中文 Then
 
                     Lbl_Source.Text = "通信量"
                     Lbl_Test.Text = "比較符"
@@ -629,11 +629,11 @@ Public Class Frm_PLC_Condition
             Case 0
                 If RadioButton1.Checked Then
                     EditNode.Source = Cbo_Source.SelectedIndex
-                    If Common.Language = 0 Then
+                    If Common.Language = Common._Language.简体中文 Then
                         ' The label is looked up before any offset is added, so the index here is
                         ' a direct position in the alarm list.
                         EditNode.LblTop.Text = ParaSet_HPM6.OutputAlarm_C(EditNode.Source)
-                    ElseIf Common.Language = 2 Then
+                    ElseIf Common.Language = Common._Language.繁体中文 Then
                         EditNode.LblTop.Text = ParaSet_HPM6.OutputAlarm_TW(EditNode.Source)
                     Else
                         EditNode.LblTop.Text = ParaSet_HPM6.OutputAlarm_E(EditNode.Source)
@@ -641,9 +641,9 @@ Public Class Frm_PLC_Condition
                     EditNode.LblBottom.Visible = False
                 ElseIf RadioButton2.Checked Then
                     EditNode.Source = Cbo_Source.SelectedIndex
-                    If Common.Language = 0 Then
+                    If Common.Language = Common._Language.简体中文 Then
                         EditNode.LblTop.Text = ParaSet_HPM6.Output_C(EditNode.Source)
-                    ElseIf Common.Language = 2 Then
+                    ElseIf Common.Language = Common._Language.繁体中文 Then
                         EditNode.LblTop.Text = ParaSet_HPM6.Output_TW(EditNode.Source)
                     Else
                         EditNode.LblTop.Text = ParaSet_HPM6.Output_E(EditNode.Source)
@@ -717,9 +717,9 @@ Public Class Frm_PLC_Condition
                     End Select
 
                 End If
-                If Common.Language = 0 Then
+                If Common.Language = Common._Language.简体中文 Then
                     EditNode.LblTop.Text = PLC_Define.Str_Instrument_HGM9420N_C(EditNode.Instrument)
-                ElseIf Common.Language = 2 Then
+                ElseIf Common.Language = Common._Language.繁体中文 Then
                     EditNode.LblTop.Text = PLC_Define.Str_Instrument_HGM9420N_TW(EditNode.Instrument)
                 Else
                     EditNode.LblTop.Text = PLC_Define.Str_Instrument_HGM9420N_E(EditNode.Instrument)
@@ -1562,7 +1562,7 @@ Public Class Frm_PLC_Condition
     ''' selected, because the type handler overwrites several of these texts.
     ''' </summary>
     Private Sub Linguister()
-        If Common.Language = 0 Then
+        If Common.Language = Common._Language.简体中文 Then
             Text = "条件"
             Lbl_ConditionType.Text = "条件类型"
             Lbl_Polarity.Text = "极性"
@@ -1578,7 +1578,7 @@ Public Class Frm_PLC_Condition
             Btn_Cancel.Text = "取消"
             RadioButton1.Text = "报警"
             RadioButton2.Text = "功能"
-        ElseIf Common.Language = 2 Then
+        ElseIf Common.Language = Common._Language.繁体中文 Then
             Text = "條件"
             Lbl_ConditionType.Text = "條件類型"
             Lbl_Polarity.Text = "極性"
@@ -1621,10 +1621,10 @@ Public Class Frm_PLC_Condition
     ''' </summary>
     Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
         Cbo_Source.Items.Clear()
-        If Common.Language = 0 Then
+        If Common.Language = Common._Language.简体中文 Then
             Lbl_Source.Text = "输出口"
             Cbo_Source.Items.AddRange(ParaSet_HPM6.OutputAlarm_C)
-        ElseIf Common.Language = 2 Then
+        ElseIf Common.Language = Common._Language.繁体中文 Then
             Lbl_Source.Text = "輸出口"
             Cbo_Source.Items.AddRange(ParaSet_HPM6.OutputAlarm_TW)
         Else
@@ -1641,10 +1641,10 @@ Public Class Frm_PLC_Condition
     ''' </summary>
     Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
         Cbo_Source.Items.Clear()
-        If Common.Language = 0 Then
+        If Common.Language = Common._Language.简体中文 Then
             Lbl_Source.Text = "输出口"
             Cbo_Source.Items.AddRange(ParaSet_HPM6.Output_C)
-        ElseIf Common.Language = 2 Then
+        ElseIf Common.Language = Common._Language.繁体中文 Then
             Lbl_Source.Text = "輸出口"
             Cbo_Source.Items.AddRange(ParaSet_HPM6.Output_TW)
         Else
