@@ -7,7 +7,7 @@ Partial Module FontDic
     ''' <summary>
     ''' Declared without New, so it must be created before use.
     ''' </summary>
-    Public b As Dictionary(Of UShort, FontEntity)  '存储已有DrawingImageFP格式字库
+    Public Glyphs As Dictionary(Of UShort, FontEntity)  '存储已有DrawingImageFP格式字库
     '====================================================================
 
     Public FontUsage() As FontEntity   '检查该用户程序使用到的所有字库

@@ -14,7 +14,7 @@ End Class
 ''' <summary>
 ''' Glyph bitmaps for the characters the display lacks (Mod_WriteFont.WriteFont/WriteZiKu) and the
 ''' byte image they are written as. Glyphs are drawn from a font of this machine, 16 by 16 pixels,
-''' and kept in FontDic.b so each character is drawn once.
+''' and kept in FontDic.Glyphs so each character is drawn once.
 ''' </summary>
 Public Class FontUtil
     Public Const GlyphSize As Integer = 16
@@ -23,10 +23,10 @@ Public Class FontUtil
     ''' <summary>The glyphs of the given characters, in their order.</summary>
     Public Shared Function findFontChar(ByVal Chars As List(Of UInt16)) As List(Of FontEntity)
         Dim ret As New List(Of FontEntity)
-        If FontDic.b Is Nothing Then FontDic.b = New Dictionary(Of UInt16, FontEntity)
+        If FontDic.Glyphs Is Nothing Then FontDic.Glyphs = New Dictionary(Of UInt16, FontEntity)
         For Each c As UInt16 In Chars
-            If Not FontDic.b.ContainsKey(c) Then FontDic.b(c) = DrawGlyph(c)
-            ret.Add(FontDic.b(c))
+            If Not FontDic.Glyphs.ContainsKey(c) Then FontDic.Glyphs(c) = DrawGlyph(c)
+            ret.Add(FontDic.Glyphs(c))
         Next
         Return ret
     End Function
