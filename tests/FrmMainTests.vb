@@ -153,6 +153,7 @@ Public Class FrmMainTests
         Dim frm = StartMain("HPM6")
         Try
             HGM9X00.Define.InitValue(1) = "2"
+            NorleNix.Common.Language = NorleNix.Common._Language.繁体中文
             Using Ask As New Answerer(DialogResult.Cancel)
                 frm.Close()
                 Assert.Equal(1, Ask.Count)
