@@ -98,7 +98,7 @@ Module Mod_PLCReadWrite
         Frm_PLC.DefaultInstance.ListBox2.Items.Clear()
         ' Register &H9C40 is 40000, the same as PLC_Addr_ReadData. The count is read alone first
         ' because the length of the second read depends on it.
-        If Not ReadPLCData(NorleNix.Common.ModAddr, FunNum:=3, StartAddr:=&H9C40, ByteSum:=2) Then
+        If Not ReadPLCData(NorleNix.Common.ModAddr, FunNum:=3, StartAddr:=PLC_Addr_ReadData, ByteSum:=2) Then
             Define.WorkNum = 0
             Return False
         End If
