@@ -19,7 +19,7 @@ Module Mod_PLCReadWrite
     Private tempPLCData() As Byte
 
     ' PLC_Count, the logic rows and the timer, counter and function data are the PLC editor's
-    ' (003's Mod_PLCReadWrite and Mod_PLC_Page), so the PLC edited is the one written and read.
+    ' (HPM6's Mod_PLCReadWrite and Mod_PLC_Page), so the PLC edited is the one written and read.
 
     Public PLC_Debug_Data(202) As UInt16
     Public PLC_Debug_Use_Flag(39) As Boolean
