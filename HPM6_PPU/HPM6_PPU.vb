@@ -149,7 +149,7 @@ Public Class HPM6_PPU
         Else
             DIN16Num = p.Num
         End If
-        ' The PLC editor is 003's default instance, the one DrawLadder draws the rungs into.
+        ' The PLC editor is HPM6's default instance, the one DrawLadder draws the rungs into.
         ShowPage(If(t Is GetType(Global.HPM6.Frm_PLC), Global.HPM6.Frm_PLC.DefaultInstance, CType(Activator.CreateInstance(t), Form)))
     End Sub
 
@@ -296,7 +296,7 @@ Public Class HPM6_PPU
     End Function
 
     ''' <summary>
-    ''' The PLC of the editor (003's Frm_PLC and its buffers), in the form the HPM6 file keeps it:
+    ''' The PLC of the editor (HPM6's Frm_PLC and its buffers), in the form the HPM6 file keeps it:
     ''' Mod_PLC_Page writes it and reads it back.
     ''' </summary>
     Private Shared Sub SavePLCTo(ByVal xd As XmlDocument, ByVal root As XmlElement)

@@ -30,7 +30,7 @@ Module Mod_PLCReadWrite
 
     '控制软件数据
     ' PLC_Count, the logic rows and the timer, counter and assignment data are the PLC editor's
-    ' (003's Mod_PLCReadWrite and Mod_PLC_Page), so the PLC edited is the one saved and written.
+    ' (HPM6's Mod_PLCReadWrite and Mod_PLC_Page), so the PLC edited is the one saved and written.
     Public PLC_CycleTimer_Data(79) As Byte
     ''' <summary>The real-time communication rows: the editor's buffer, saved with its PLC.</summary>
     Public ReadOnly Property PLC_CommRT_Data As Byte()
@@ -59,7 +59,7 @@ Module Mod_PLCReadWrite
     Private tempPLCData() As Byte
 
     ''' <summary>
-    ''' Empties the editor's PLC (003's InitPLC, page names, no program opened); ReDim without
+    ''' Empties the editor's PLC (HPM6's InitPLC, page names, no program opened); ReDim without
     ''' Preserve reallocates the other buffers filled with zeros. The debug arrays are not reset.
     ''' </summary>
     Public Sub InitPLC()
