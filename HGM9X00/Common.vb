@@ -2170,7 +2170,7 @@ l1:
             Call SetMonitoringControl()
         Else
             If RealTimeData(170) = 9311 Then
-                If MonitoringControl.ConName = "HGM9310" Then
+                If MonitoringControl.ConName = "HGM9310MPU(CAN)" Then
                 Else
                     Call SetMonitoringControl()
                 End If
