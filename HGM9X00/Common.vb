@@ -2618,7 +2618,7 @@ l1:
                 End If
 
                 PY = 0
-                ReDim Preserve InData(19)
+                ReDim Preserve InData(3268)
                 CalcPYAdr(StartAddr, PY)
                 For I = 0 To ReadByteNum - 1 Step 2
                     InData(PY + I \ 2 + j) = InByte(I)
