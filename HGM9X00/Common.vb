@@ -1297,8 +1297,9 @@ l0:
             Tmr_Rxd.Enabled = False
             If NowWriteZK Then
                 ' Progress runs from 30 to 100 by whole frames already done. With DataLeng1 =
-                ' 1040 (10 frames), the third frame shows 30 + 2 * 70 / 10 = 44.
-                frmMain.ToolStripProgressBar1.Value = 30 + ((DataLeng1 \ PerTimesDatalen - DataLeng \ PerTimesDatalen) * 70 / (DataLeng1 \ PerTimesDatalen))
+                ' 1040 (10 frames), the third frame shows 30 + 2 * 70 / 10 = 44. Under one whole
+                ' frame (fewer than 104 characters) it stays at 30.
+                frmMain.ToolStripProgressBar1.Value = 30 + ((DataLeng1 \ PerTimesDatalen - DataLeng \ PerTimesDatalen) * 70 / Math.Max(1, DataLeng1 \ PerTimesDatalen))
             End If
             If DataLeng > PerTimesDatalen Then
                 j1 = j1 + PerTimesDatalen
