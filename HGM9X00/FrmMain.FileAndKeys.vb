@@ -39,9 +39,11 @@ Partial Public Class FrmMain
                         Exit Sub
                 End Select
                 Me.Text = ControlName + "  V" & Application.ProductVersion
-                ' The tree, controller and title already show the new model even when this load
-                ' fails.
+                ' LoadModel has already built the new model (its controller resets the shared
+                ' configuration), so a failed load leaves it as New makes it, with no file shown
+                ' for Save to write over.
                 If Not Define.CurrentContr.LoadFile(dlg.FileName) Then
+                    NewConfig(ControlName)
                     MsgBox(Common.Info(ParaSet.info_Text.文件类型错误), MsgBoxStyle.Exclamation, Common.Info(ParaSet.info_Text.提示))
                     Exit Sub
                 End If

@@ -234,6 +234,36 @@ Public Class FrmMainTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' A file that names HPM6 but whose values fail to load (5 loads, 70000 is no 16-bit value) leaves
+    ''' the model as New makes it, with no file in the toolbar, so Save cannot write it over the file
+    ''' open before.
+    ''' </summary>
+    <Fact>
+    Public Sub OpenThatFailsToLoadLeavesNoFileForSaveToOverwrite()
+        Dim frm = StartMain("HPM6")
+        Dim Bad As String = Path.GetTempFileName()
+        Try
+            File.WriteAllText(Bad, "<Config><ConName>HPM6</ConName><Config_1000>5,70000</Config_1000></Config>")
+            frm.ToolStripTextBox4.Text = "old.hgm"
+            ' The dialog's file name box, then its Open button, as a user types and clicks them.
+            Using Ask As New Answerer(DialogResult.OK, Sub(f)
+                                                           Dim Open = f.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text = "Open")
+                                                           If Open Is Nothing Then Exit Sub
+                                                           f.Controls.OfType(Of ComboBox).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = Bad
+                                                           Open.PerformClick()
+                                                       End Sub)
+                frm.OpenToolStripButton.PerformClick()
+                Assert.Equal(2, Ask.Count)
+            End Using
+            Assert.Equal("", frm.ToolStripTextBox4.Text)
+            Assert.Equal(HPM6.InitValue_Config_1000(0), HPM6.BigConfig_1000.ConfigList(0).IndataValue)
+        Finally
+            File.Delete(Bad)
+            EndMain(frm)
+        End Try
+    End Sub
+
     ''' <summary>The link: port list, baud rate, stop bits, encryption, TCP/IP addresses, status bar.</summary>
     <Fact>
     Public Sub LinkSettingsFromTheMenusAndToolbar()
