@@ -48,8 +48,10 @@ Partial Public Class Frm_实时1_9120
             Label32.Text = "- - -"             '缸体温度
             Label33.Text = "- - -"      '主轴承温度
             Label34.Text = "- - -"        '连杆轴承温度
-            Label36.Text = "- - -"              '空气温度
-            Label35.Text = "- - -"               '机油压力
+            Label36.Text = "- - -"              '可编程传感器2
+            Label35.Text = "- - -"               '可编程传感器1
+            Label57.Text = "- - -"              '空气温度
+            Label58.Text = "- - -"              '机油压力
             Label38.Text = "- - -"              '燃油位
             Label40.Text = "- - -"              '油湿温度
             Label90.Text = "- - -"                      '发电启动延时
@@ -92,6 +94,12 @@ Partial Public Class Frm_实时1_9120
                 CType(Panel3.Controls(InputNum), PictureBox).Image = My.Resources.ULight
             Next
             '""""""""""""""""""""""""""""""""""""""""""""""""""""""""""""""""'
+            PictureBox14.Image = My.Resources.ULight '闭合
+            PictureBox15.Image = My.Resources.ULight '跳闸
+            PictureBox16.Image = My.Resources.ULight '报警
+            PictureBox17.Image = My.Resources.ULight '警告
+            PictureBox18.Image = My.Resources.ULight '停机
+            PictureBox19.Image = My.Resources.ULight '记录
             PictureBox24.Image = My.Resources.ULight '自/半自动时的预升压状态
             PictureBox25.Image = My.Resources.ULight '自/半自动时的油泵低压状态
             '""""""""""""""""""""""""""""""""""""""""""""""""""""""""""""""""'

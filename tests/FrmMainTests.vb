@@ -524,6 +524,45 @@ Public Class FrmMainTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' HGM9120's live view: when the link fails, the air temperature and oil pressure readings and
+    ''' the breaker and alarm lamps (PictureBox14 to 19) are blanked like the rest.
+    ''' </summary>
+    <Fact>
+    Public Sub Live9120BlanksReadingsAndLampsWhenTheLinkFails()
+        Dim frm = StartMain("HGM9120")
+        Try
+            frm.TreeView1.SelectedNode = frm.TreeView1.Nodes(1).Nodes(1)
+            Application.DoEvents()
+            Dim Live = CType(NorleNix.Common.fr, HGM9X00.Frm_实时1_9120)
+            Live.TmrDisplay.Enabled = False
+            Dim Lamps = {Live.PictureBox14, Live.PictureBox15, Live.PictureBox16, Live.PictureBox17, Live.PictureBox18, Live.PictureBox19}
+            Dim Centre = Function(b As Bitmap) b.GetPixel(b.Width \ 2, b.Height \ 2)
+            Dim Lit = Function(p As PictureBox) Centre(CType(p.Image, Bitmap)) = Centre(HGM9X00.My.Resources.LED亮)
+            HGM9X00.Define.ModConfig(1069) = 1
+            HGM9X00.Define.ModConfig(1112) = 1
+            HGM9X00.Define.RealTimeData(108) = 25
+            HGM9X00.Define.RealTimeData(110) = 30
+            HGM9X00.Define.RealTimeData(37) = &HFC
+            NorleNix.Common.Com_Err = False
+            NorleNix.Common.ComData_Err = False
+            GetType(HGM9X00.Frm_实时1_9120).GetMethod("TmrDisplay_Tick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Live, {Live, EventArgs.Empty})
+            Assert.Equal("25°C,77°F", Live.Label57.Text)
+            Assert.All(Lamps, Sub(p) Assert.True(Lit(p)))
+            NorleNix.Common.Com_Err = True
+            GetType(HGM9X00.Frm_实时1_9120).GetMethod("TmrDisplay_Tick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Live, {Live, EventArgs.Empty})
+            Assert.Equal({"- - -", "- - -"}, {Live.Label57.Text, Live.Label58.Text})
+            Assert.All(Lamps, Sub(p) Assert.False(Lit(p)))
+        Finally
+            HGM9X00.Define.ModConfig(1069) = 0
+            HGM9X00.Define.ModConfig(1112) = 0
+            Array.Clear(HGM9X00.Define.RealTimeData, 0, HGM9X00.Define.RealTimeData.Length)
+            NorleNix.Common.Com_Err = True
+            NorleNix.Common.ComData_Err = True
+            EndMain(frm)
+        End Try
+    End Sub
+
     ''' <summary>Timer1 opens the TCP links again while TCP/IP is the link.</summary>
     <Fact>
     Public Sub Timer1KeepsTheTcpLinkUp()
