@@ -156,9 +156,9 @@ Partial Public Class Frm_LA
         ' The three language branches share the same index test and the same offset of 500.
         If NorleNix.Common.Language = NorleNix.Common._Language.简体中文 Then
 
-            ' Values above 500 select the right-hand radio and the output list. Exactly 500 falls
-            ' to the left-hand alarm branch.
-            If (index > 500) Then
+            ' Values of 500 and up select the right-hand radio and the output list (500 is its
+            ' first entry); lower values select the alarm list.
+            If (index >= 500) Then
                 RadioButtonL.Checked = False
                 RadioButtonR.Checked = True
 
@@ -166,8 +166,8 @@ Partial Public Class Frm_LA
                 com.Items.Clear()
                 AddComboItem(com, ParaSet_HPM6_PPU.Output_C, ParaSet_HPM6_PPU.Output_TW, ParaSet_HPM6_PPU.Output_E)
                 ' Each item takes four ConfigList entries, and the value sits at offset 1. Item 2
-                ' reads entry 9; a stored 503 selects list entry 3. A result below -1 or past the
-                ' list end makes SelectedIndex throw.
+                ' reads entry 9; a stored 503 selects list entry 3. A result past the list end
+                ' makes SelectedIndex throw.
                 com.SelectedIndex = ThisConfig.ConfigList(1 + 4 * Item).IndataValue - 500
             Else
                 ' Exactly one of the pair is checked, so the radios always match the list that was
@@ -182,7 +182,7 @@ Partial Public Class Frm_LA
             End If
 
         ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
-            If (index > 500) Then
+            If (index >= 500) Then
                 RadioButtonL.Checked = False
                 RadioButtonR.Checked = True
 
@@ -198,7 +198,7 @@ Partial Public Class Frm_LA
                 com.SelectedIndex = ThisConfig.ConfigList(1 + 4 * Item).IndataValue
             End If
         Else
-            If (index > 500) Then
+            If (index >= 500) Then
                 RadioButtonL.Checked = False
                 RadioButtonR.Checked = True
 
