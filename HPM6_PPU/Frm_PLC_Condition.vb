@@ -1368,8 +1368,8 @@ Public Class Frm_PLC_Condition
 
                 ' States are shown as the number followed by a name looked up by that number in
                 ' the language's state list. The Maximum of 10 limits that lookup index.
-                Lbl_Value1_View.Text = Format(Nud_Value1.Value, "0") & " " & Common_HPM6.GetLanString(CInt(Nud_Value1.Value), ParaSet_HPM6.GB1State_C, ParaSet_HPM6.GB1State_TW, ParaSet_HPM6.GB1State_E)
-                Lbl_Value2_View.Text = Format(Nud_Value2.Value, "0") & " " & Common_HPM6.GetLanString(CInt(Nud_Value2.Value), ParaSet_HPM6.GB1State_C, ParaSet_HPM6.GB1State_TW, ParaSet_HPM6.GB1State_E)
+                Lbl_Value1_View.Text = Format(Nud_Value1.Value, "0") & " " & Common_HPM6.GetLanString(CInt(Nud_Value1.Value), ParaSet_HPM6.SystemState_C, ParaSet_HPM6.SystemState_TW, ParaSet_HPM6.SystemState_E)
+                Lbl_Value2_View.Text = Format(Nud_Value2.Value, "0") & " " & Common_HPM6.GetLanString(CInt(Nud_Value2.Value), ParaSet_HPM6.SystemState_C, ParaSet_HPM6.SystemState_TW, ParaSet_HPM6.SystemState_E)
 
             Case 39 '断路器状态
 
@@ -1387,8 +1387,8 @@ Public Class Frm_PLC_Condition
                 Nud_Value2.Maximum = Nud_Value1.Maximum
 
 
-                Lbl_Value1_View.Text = Format(Nud_Value1.Value, "0") & " " & Common_HPM6.GetLanString(CInt(Nud_Value1.Value), ParaSet_HPM6.SystemState_C, ParaSet_HPM6.SystemState_TW, ParaSet_HPM6.SystemState_E)
-                Lbl_Value2_View.Text = Format(Nud_Value2.Value, "0") & " " & Common_HPM6.GetLanString(CInt(Nud_Value2.Value), ParaSet_HPM6.SystemState_C, ParaSet_HPM6.SystemState_TW, ParaSet_HPM6.SystemState_E)
+                Lbl_Value1_View.Text = Format(Nud_Value1.Value, "0") & " " & Common_HPM6.GetLanString(CInt(Nud_Value1.Value), ParaSet_HPM6.GB1State_C, ParaSet_HPM6.GB1State_TW, ParaSet_HPM6.GB1State_E)
+                Lbl_Value2_View.Text = Format(Nud_Value2.Value, "0") & " " & Common_HPM6.GetLanString(CInt(Nud_Value2.Value), ParaSet_HPM6.GB1State_C, ParaSet_HPM6.GB1State_TW, ParaSet_HPM6.GB1State_E)
         End Select
     End Sub
 
@@ -1414,12 +1414,12 @@ Public Class Frm_PLC_Condition
         ' overwritten with the state name.
         If Cbo_Instrumentation.SelectedIndex = 38 Then
             '系统状态
-            Lbl_Value1_View.Text = Format(Nud_Value1.Value, "0") & " " & Common_HPM6.GetLanString(CInt(Nud_Value1.Value), ParaSet_HPM6.GB1State_C, ParaSet_HPM6.GB1State_TW, ParaSet_HPM6.GB1State_E)
-            Lbl_Value2_View.Text = Format(Nud_Value2.Value, "0") & " " & Common_HPM6.GetLanString(CInt(Nud_Value2.Value), ParaSet_HPM6.GB1State_C, ParaSet_HPM6.GB1State_TW, ParaSet_HPM6.GB1State_E)
-        ElseIf Cbo_Instrumentation.SelectedIndex = 39 Then
-            '断路器状态
             Lbl_Value1_View.Text = Format(Nud_Value1.Value, "0") & " " & Common_HPM6.GetLanString(CInt(Nud_Value1.Value), ParaSet_HPM6.SystemState_C, ParaSet_HPM6.SystemState_TW, ParaSet_HPM6.SystemState_E)
             Lbl_Value2_View.Text = Format(Nud_Value2.Value, "0") & " " & Common_HPM6.GetLanString(CInt(Nud_Value2.Value), ParaSet_HPM6.SystemState_C, ParaSet_HPM6.SystemState_TW, ParaSet_HPM6.SystemState_E)
+        ElseIf Cbo_Instrumentation.SelectedIndex = 39 Then
+            '断路器状态
+            Lbl_Value1_View.Text = Format(Nud_Value1.Value, "0") & " " & Common_HPM6.GetLanString(CInt(Nud_Value1.Value), ParaSet_HPM6.GB1State_C, ParaSet_HPM6.GB1State_TW, ParaSet_HPM6.GB1State_E)
+            Lbl_Value2_View.Text = Format(Nud_Value2.Value, "0") & " " & Common_HPM6.GetLanString(CInt(Nud_Value2.Value), ParaSet_HPM6.GB1State_C, ParaSet_HPM6.GB1State_TW, ParaSet_HPM6.GB1State_E)
         End If
 
     End Sub
@@ -1442,12 +1442,12 @@ Public Class Frm_PLC_Condition
 
         If Cbo_Instrumentation.SelectedIndex = 38 Then
             '系统状态
-            Lbl_Value1_View.Text = Format(Nud_Value1.Value, "0") & " " & Common_HPM6.GetLanString(CInt(Nud_Value1.Value), ParaSet_HPM6.GB1State_C, ParaSet_HPM6.GB1State_TW, ParaSet_HPM6.GB1State_E)
-            Lbl_Value2_View.Text = Format(Nud_Value2.Value, "0") & " " & Common_HPM6.GetLanString(CInt(Nud_Value2.Value), ParaSet_HPM6.GB1State_C, ParaSet_HPM6.GB1State_TW, ParaSet_HPM6.GB1State_E)
-        ElseIf Cbo_Instrumentation.SelectedIndex = 39 Then
-            '断路器状态
             Lbl_Value1_View.Text = Format(Nud_Value1.Value, "0") & " " & Common_HPM6.GetLanString(CInt(Nud_Value1.Value), ParaSet_HPM6.SystemState_C, ParaSet_HPM6.SystemState_TW, ParaSet_HPM6.SystemState_E)
             Lbl_Value2_View.Text = Format(Nud_Value2.Value, "0") & " " & Common_HPM6.GetLanString(CInt(Nud_Value2.Value), ParaSet_HPM6.SystemState_C, ParaSet_HPM6.SystemState_TW, ParaSet_HPM6.SystemState_E)
+        ElseIf Cbo_Instrumentation.SelectedIndex = 39 Then
+            '断路器状态
+            Lbl_Value1_View.Text = Format(Nud_Value1.Value, "0") & " " & Common_HPM6.GetLanString(CInt(Nud_Value1.Value), ParaSet_HPM6.GB1State_C, ParaSet_HPM6.GB1State_TW, ParaSet_HPM6.GB1State_E)
+            Lbl_Value2_View.Text = Format(Nud_Value2.Value, "0") & " " & Common_HPM6.GetLanString(CInt(Nud_Value2.Value), ParaSet_HPM6.GB1State_C, ParaSet_HPM6.GB1State_TW, ParaSet_HPM6.GB1State_E)
         End If
  
  
