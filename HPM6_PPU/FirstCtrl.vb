@@ -273,8 +273,8 @@ Public Class FirstCtrl
     End Sub
 
     Public Function getComboBoxSelect() As UInt16
-        ' With no selection, SelectedIndex is -1, which does not fit UInt16 and throws.
-        Return ComboBox1.SelectedIndex
+        ' With no selection (SelectedIndex -1) the count reads 0, as DragMain's SwitchCount starts.
+        Return Math.Max(ComboBox1.SelectedIndex, 0)
     End Function
     Public Sub reMoveList()
         UpList.Clear()
