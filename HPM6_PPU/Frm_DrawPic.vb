@@ -82,7 +82,7 @@ Public Class Frm_DrawPic
                         dar.mIndex = zh2.Count
                         zh2.Add(dar)
                         ' Marks the item as used. BoolList layout: switches at 0–15, type-1 coils
-                        ' at 15–18 (mID+15), type-2 coils at 19–22 (mID+19). setBoolList clears
+                        ' at 16–19 (mID+16), type-2 coils at 20–23 (mID+20). setBoolList clears
                         ' the same slots.
                         BoolList _
                             (j) = True
@@ -100,7 +100,7 @@ Public Class Frm_DrawPic
                         dar.mIndex = zh2.Count
                         zh2.Add(dar)
                         BoolList _
-                            (j + 15) = True
+                            (j + 16) = True
                     End If
                 Next
                 For j = 4 To 7
@@ -113,7 +113,7 @@ Public Class Frm_DrawPic
                         dar.mIndex = zh2.Count
                         zh2.Add(dar)
                         BoolList _
-                            (j + 15) = True
+                            (j + 16) = True
                     End If
                 Next
                 ' A group shows at most six labels: the first three go to the upper list, the next
@@ -436,9 +436,9 @@ Public Class Frm_DrawPic
             If a.mType = 0 Then
                 BoolList(a.mID) = False
             ElseIf a.mType = 1 Then
-                BoolList(a.mID + 15) = False
+                BoolList(a.mID + 16) = False
             ElseIf a.mType = 2 Then
-                BoolList(a.mID + 15 + 4) = False
+                BoolList(a.mID + 16 + 4) = False
             End If
         Next
         For i As Integer = 0 To DM.DownList.Count - 1
@@ -447,9 +447,9 @@ Public Class Frm_DrawPic
             If a.mType = 0 Then
                 BoolList(a.mID) = False
             ElseIf a.mType = 1 Then
-                BoolList(a.mID + 15) = False
+                BoolList(a.mID + 16) = False
             ElseIf a.mType = 2 Then
-                BoolList(a.mID + 15 + 4) = False
+                BoolList(a.mID + 16 + 4) = False
             End If
         Next
     End Sub
