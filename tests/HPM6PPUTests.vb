@@ -608,4 +608,66 @@ Public Class HPM6PPUTests
         End Try
         Assert.Equal({507US, 8US}, {b.ConfigList(1).IndataValue, b.ConfigList(5).IndataValue})
     End Sub
+
+    <Fact>
+    Public Sub LampOutputStoredAs500ShowsTheFirstFunction()
+        NewController()
+        Define_HPM6_PPU.DIN16Num = 0
+        Dim b = Define_HPM6_PPU.BigConfig_4400
+        ' Output 1 on the first function (500 + 0).
+        b.ConfigList(1).IndataValue = 500
+        Dim Closer = HPM6Tests.AnswerDialogs()
+        Try
+            Using page As New Frm_LA()
+                page.Show()
+                Assert.True(page.RadioButton2.Checked)
+                Assert.Equal(0, page.ComboBox2.SelectedIndex)
+                page.Close()
+            End Using
+        Finally
+            Closer.Stop()
+        End Try
+        Assert.Equal(CUShort(500), b.ConfigList(1).IndataValue)
+    End Sub
+
+    ''' <summary>Instrument 38 is the system state, 39 the breaker state: each value shows its own list's name.</summary>
+    <Fact>
+    Public Sub InstrumentConditionShowsTheStateNamesOfItsQuantity()
+        NorleNix.Common.Language = NorleNix.Common._Language.简体中文
+        HPM6.Initvalue_HPM6.SetInitvalue()
+        For Each c In {New With {.Inst = 38, .Name = "=1 运行"}, New With {.Inst = 39, .Name = "=1 合闸"}}
+            Dim Node As New HPM6.PLC_Condition_Node With {.NodeConditionType = 3, .InstrumentOperator_ID = 2}
+            Using Dlg As New HPM6.Frm_PLC_Condition
+                Dlg.EditNode = Node
+                Dlg.Show()
+                CType(Dlg.Controls.Find("Cbo_Instrumentation", True)(0), ComboBox).SelectedIndex = c.Inst
+                CType(Dlg.Controls.Find("Nud_Value1", True)(0), NumericUpDown).Value = 1
+                CType(Dlg.Controls.Find("Btn_OK", True)(0), Button).PerformClick()
+            End Using
+            Assert.Equal(c.Name, Node.LblBottom.Text)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub LayoutUnitWithNoSwitchChoiceReadsZero()
+        Using unit As New FirstCtrl()
+            Assert.Equal(0US, unit.getComboBoxSelect())
+        End Using
+    End Sub
+
+    ''' <summary>The layout page marks switch 15, type-1 coil 0 and type-2 coil 3 in their own used flags (0-15, 16-19, 20-23).</summary>
+    <Fact>
+    Public Sub LayoutPageMarksEachItemInItsOwnUsedFlag()
+        NewController()
+        Dim b = Define_HPM6_PPU.BigConfig_2400
+        b.ConfigList(91).IndataValue = 1 : b.ConfigList(98).IndataValue = 0 : b.ConfigList(99).IndataValue = &H81
+        Using page As New Frm_DrawPic()
+            page.Show()
+            Assert.Equal({False, True, True}, {Define_HPM6_PPU.BoolList(15), Define_HPM6_PPU.BoolList(16), Define_HPM6_PPU.BoolList(23)})
+            ' Deleting the group frees its flags.
+            page.setBoolList(page.Panel6.Controls(0))
+            Assert.Equal({False, False}, {Define_HPM6_PPU.BoolList(16), Define_HPM6_PPU.BoolList(23)})
+            page.Close()
+        End Using
+    End Sub
 End Class
