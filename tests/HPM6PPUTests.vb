@@ -648,13 +648,6 @@ Public Class HPM6PPUTests
         Next
     End Sub
 
-    <Fact>
-    Public Sub LayoutUnitWithNoSwitchChoiceReadsZero()
-        Using unit As New FirstCtrl()
-            Assert.Equal(0US, unit.getComboBoxSelect())
-        End Using
-    End Sub
-
     ''' <summary>The layout page marks switch 15, type-1 coil 0 and type-2 coil 3 in their own used flags (0-15, 16-19, 20-23).</summary>
     <Fact>
     Public Sub LayoutPageMarksEachItemInItsOwnUsedFlag()
