@@ -407,7 +407,7 @@ Friend Module WorkMain_HPM6_PPU
                         End Select
                         Dim timenow2 As DateTime = Now()
                         Dim time As TimeSpan = timenow2.Subtract(timenow1)
-                        If time.Seconds >= 10 AndAlso TCPClient IsNot Nothing Then
+                        If time.TotalSeconds >= 10 AndAlso TCPClient IsNot Nothing Then
                             TCPClient.DisConnect()
                             TCPClient.Connect()
                             Thread.Sleep(100)
@@ -595,7 +595,7 @@ Friend Module WorkMain_HPM6_PPU
                         If Not TCPClient Is Nothing Then
                             Dim timenow2 As DateTime = Now()
                             Dim time As TimeSpan = timenow2.Subtract(timenow1)
-                            If time.Seconds >= 10 Then
+                            If time.TotalSeconds >= 10 Then
                                 TCPClient.DisConnect()
                                 TCPClient.Connect()
                                 Thread.Sleep(100)
@@ -820,7 +820,7 @@ Friend Module WorkMain_HPM6_PPU
                     End Select
                     Dim timenow2 As DateTime = Now()
                     Dim time As TimeSpan = timenow2.Subtract(timenow1)
-                    If time.Seconds >= 10 AndAlso TCPClient IsNot Nothing Then
+                    If time.TotalSeconds >= 10 AndAlso TCPClient IsNot Nothing Then
                         TCPClient.DisConnect()
                         TCPClient.Connect()
                         Thread.Sleep(100)
