@@ -3,6 +3,7 @@ Imports NorleNix.SharedFun
 Imports UserControl
 
 Public Class Frm_AnalogOut
+    Private readValueFailed As Boolean
     ''' <summary>
     ''' The combo lists must be filled before ReadValue, because ReadValue sets SelectedIndex
     ''' straight from stored numbers.
@@ -39,24 +40,24 @@ Public Class Frm_AnalogOut
     ''' <summary>
     ''' Acts only when the form becomes enabled, and disabling does nothing. ReadValueFlag picks the
     ''' direction: reload the controls from the parameters, or push the current control state into
-    ''' them.
+    ''' them unless the last ReadValue failed.
     ''' </summary>
     Private Sub Frm_AnalogOut_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.EnabledChanged
         If Me.Enabled Then
             Call QXShow(Panel2, Panel11, Panel12)
             If ReadValueFlag Then
                 ReadValue()
-            Else
+            ElseIf Not readValueFailed Then
                 Call WriteValue()
             End If
         End If
     End Sub
 
     ''' <summary>
-    ''' Closing always writes back, whatever ReadValueFlag holds.
+    ''' Closing writes back, whatever ReadValueFlag holds, unless the last ReadValue failed.
     ''' </summary>
     Private Sub Frm_AnalogOut_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        WriteValue()
+        If Not readValueFailed Then WriteValue()
     End Sub
 
     ''' <summary>
@@ -65,9 +66,10 @@ Public Class Frm_AnalogOut
     ''' +6 the four min/max values.
     ''' </summary>
     Private Sub ReadValue()
-        ' With the empty Catch, an exception on one line leaves every later control at its
-        ' previous value, with no message. A stored index past a combo's item count is one such
-        ' case.
+        ' An exception on one line, such as a stored index past a combo's item count, leaves every
+        ' later control at its previous value, so the failure is reported and WriteValue is
+        ' skipped until a later ReadValue succeeds.
+        readValueFailed = False
         Try
             ' Each output's two level boxes read the same base entry, one against BigConfig_5000
             ' and one against BigConfig_5500. WriteValue must use exactly the same box-to-table
@@ -125,7 +127,8 @@ Public Class Frm_AnalogOut
             EditConfig_14.CValue = Cint16(BigConfig_2050.ConfigList(26).IndataValue)
             EditConfig_13.CValue = Cint16(BigConfig_2050.ConfigList(27).IndataValue)
         Catch ex As Exception
-
+            readValueFailed = True
+            MsgBox(Me.Text & " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
         End Try
     End Sub
 

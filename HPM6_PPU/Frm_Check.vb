@@ -2,6 +2,7 @@ Imports NorleNix
 Imports NorleNix.SharedFun
 
 Public Class Frm_Check
+    Private readValueFailed As Boolean
     ''' <summary>
     ''' The failure-action items must be in the combo box before ReadValue sets SelectedIndex from
     ''' the stored value.
@@ -16,24 +17,25 @@ Public Class Frm_Check
 
     ''' <summary>
     ''' Runs whenever the page is re-enabled; ReadValueFlag decides whether it reloads stored values
-    ''' or pushes its current values back.
+    ''' or pushes its current values back, unless the last ReadValue failed.
     ''' </summary>
     Private Sub Frm_Check_EnabledChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
         If Me.Enabled Then
             Call QXShow(Panel2, Panel3, Panel4)
             If ReadValueFlag Then
                 ReadValue()
-            Else
+            ElseIf Not readValueFailed Then
                 WriteValue()
             End If
         End If
     End Sub
 
     ''' <summary>
-    ''' Closing always commits the current values, whatever ReadValueFlag holds.
+    ''' Closing commits the current values, whatever ReadValueFlag holds, unless the last
+    ''' ReadValue failed.
     ''' </summary>
     Private Sub Frm_Check_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        WriteValue()
+        If Not readValueFailed Then WriteValue()
     End Sub
 
     ''' <summary>
@@ -41,7 +43,9 @@ Public Class Frm_Check
     ''' operator access in BigConfig_5500, both at slot 95 for the given parameter index.
     ''' </summary>
     Private Sub ReadValue()
-        ' Any exception ends the read, and controls after that point keep what they showed.
+        ' Any exception ends the read, and controls after that point keep what they showed, so
+        ' the failure is reported and WriteValue is skipped until a later ReadValue succeeds.
+        readValueFailed = False
         Try
             CheckBox2.Checked = readLevel(BigConfig_2400, 0, BigConfig_5000, 95)
             CheckBox1.Checked = readLevel(BigConfig_2400, 0, BigConfig_5500, 95)
@@ -79,12 +83,13 @@ Public Class Frm_Check
             EditConfig_4.CValue = BigConfig_2400.ConfigList(3).IndataValue
             EditConfig_5.CValue = BigConfig_2400.ConfigList(4).IndataValue
             EditConfig_6.CValue = BigConfig_2400.ConfigList(6).IndataValue
-            ' A stored value outside the combo box items raises an exception here, so EditConfig_7
-            ' below is not loaded.
+            ' A stored value outside the combo box items raises an exception here. EditConfig_7
+            ' below is then not loaded, so the Catch reports it and nothing is written back.
             ComboBox1.SelectedIndex = BigConfig_2400.ConfigList(7).IndataValue
             EditConfig_7.CValue = BigConfig_2400.ConfigList(5).IndataValue
         Catch ex As Exception
-
+            readValueFailed = True
+            MsgBox(Me.Text & " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
         End Try
     End Sub
 

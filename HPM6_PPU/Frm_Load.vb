@@ -1,11 +1,12 @@
 Partial Public Class Frm_Load
     Inherits System.Windows.Forms.Form
+    Private readValueFailed As Boolean
 
 #Region "界面函数"
     ''' <summary>
     ''' Dropdown items must be added before ReadValue runs, because SelectedIndex can only point at
     ''' an existing item. An index past the list throws, and the catch in ReadValue then skips every
-    ''' assignment after it. The action lists take the low byte of each packed word and the range
+    ''' assignment after it and reports the failure. The action lists take the low byte of each packed word and the range
     ''' lists take the high byte.
     ''' </summary>
     Private Sub Frm_Load_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -32,22 +33,23 @@ Partial Public Class Frm_Load
 
     ''' <summary>
     ''' Values are saved on every close, whatever the close reason, since the handler checks neither
-    ''' CloseReason nor Cancel.
+    ''' CloseReason nor Cancel, unless the last ReadValue failed.
     ''' </summary>
     Private Sub Frm_Load_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        WriteValue()
+        If Not readValueFailed Then WriteValue()
     End Sub
 
     ''' <summary>
     ''' Only a change to enabled does anything. ReadValueFlag picks the direction: True reloads the
-    ''' controls from the stored config, and False writes the current control values back into it.
+    ''' controls from the stored config, and False writes the current control values back into it,
+    ''' unless the last ReadValue failed.
     ''' </summary>
     Private Sub Frm_Load_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
         If Me.Enabled = True Then
             QXShow(Panel2, Panel10, Panel11)
             If ReadValueFlag = True Then
                 ReadValue()
-            Else
+            ElseIf Not readValueFailed Then
                 WriteValue()
             End If
         End If
@@ -58,9 +60,11 @@ Partial Public Class Frm_Load
 
     ''' <summary>
     ''' All assignments run top to bottom inside one Try. If any line fails, that control and every
-    ''' later one keep their previous values, and no message is shown.
+    ''' later one keep their previous values, so the failure is reported and WriteValue is skipped
+    ''' until a later ReadValue succeeds.
     ''' </summary>
     Private Sub ReadValue()
+        readValueFailed = False
         Try
 
             ' Each index is read twice, against BigConfig_5000 and BigConfig_5500, giving one
@@ -224,7 +228,8 @@ Partial Public Class Frm_Load
             EditConfig_35.CValue = BigConfig_2400.ConfigList(144).IndataValue
             EditConfig_36.CValue = BigConfig_2400.ConfigList(145).IndataValue
         Catch ex As Exception
-
+            readValueFailed = True
+            MsgBox(Me.Text & " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
         End Try
 
     End Sub

@@ -567,4 +567,51 @@ Public Class HPM6PPULiveTests
         End Using
         Assert.False(NorleNix.Common.ComCmd.ReadJZData)
     End Sub
+
+    ''' <summary>
+    ''' Read configuration brings a list index past a page's items: the check, load and analog
+    ''' output pages leave that word and the later ones as they were when closed.
+    ''' </summary>
+    <Fact>
+    Public Sub PagesWithAStoredIndexTheyCannotShowLeaveTheConfigurationAsItWas()
+        Setup()
+        ' Each page says so once. Under Mono the page is enabled again when the message closes,
+        ' so the flag is cleared first, as the caller does once the read is over.
+        Dim Shown As Integer = 0
+        Dim Closer As New Timer With {.Interval = 50}
+        AddHandler Closer.Tick, Sub()
+                                    For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+                                        If f.GetType().Name.Contains("MessageBox") Then
+                                            Shown += 1
+                                            Define_HPM6_PPU.ReadValueFlag = False
+                                            f.Close()
+                                        End If
+                                    Next
+                                End Sub
+        Closer.Start()
+        ' The page, its block, the word given an index past its list, and a later word edited too.
+        Dim Check = Sub(page As Form, b As BigConfig, bad As Integer, index As UShort, later As Integer)
+                        Using page
+                            page.Show()
+                            b.ConfigList(bad).IndataValue = index
+                            Dim value As UShort = CUShort(b.ConfigList(later).IndataValue + 1)
+                            b.ConfigList(later).IndataValue = value
+                            Define_HPM6_PPU.ReadValueFlag = True
+                            page.Enabled = False
+                            page.Enabled = True
+                            Define_HPM6_PPU.ReadValueFlag = False
+                            page.Close()
+                            Assert.Equal({index, value}, {b.ConfigList(bad).IndataValue, b.ConfigList(later).IndataValue})
+                        End Using
+                    End Sub
+        Try
+            Check(New Frm_Check(), Define_HPM6_PPU.BigConfig_2400, 7, 99US, 5)
+            Check(New Frm_Load(), Define_HPM6_PPU.BigConfig_1350, 79, 99US * 256US, 81)
+            Check(New Frm_AnalogOut(), Define_HPM6_PPU.BigConfig_2050, 0, 99US, 3)
+            Assert.Equal(3, Shown)
+        Finally
+            Closer.Dispose()
+            Define_HPM6_PPU.ReadValueFlag = False
+        End Try
+    End Sub
 End Class
