@@ -177,8 +177,8 @@ Public Class Frm_Test
     End Sub
 
     Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
-        ' CInt throws if TextBox5 is not a number.
-        NorleNix.Common.UserQX = CInt(TextBox5.Text)
+        ' Val reads an empty or non-numeric TextBox5 as 0, a level without rights.
+        NorleNix.Common.UserQX = Val(TextBox5.Text)
     End Sub
 
 End Class
