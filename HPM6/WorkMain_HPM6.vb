@@ -441,10 +441,9 @@ Module WorkMain_HPM6
                         End Select
                         Dim endTime = Now
                         ' The password check can block. When it took 10 s or more, the TCP link (if
-                        ' one is used) is reopened before the write. TimeSpan.Seconds is the 0 to 59 seconds
-                        ' component, not the total: 12 s gives 12, but 65 s gives 5.
+                        ' one is used) is reopened before the write.
                         Dim dtime = endTime.Subtract(dbtime)
-                        If dtime.Seconds >= 10 AndAlso Common.TCPClient IsNot Nothing Then
+                        If dtime.TotalSeconds >= 10 AndAlso Common.TCPClient IsNot Nothing Then
                             Common.TCPClient.DisConnect()
                             Common.TCPClient.Connect()
                             Threading.Thread.Sleep(100)
@@ -630,7 +629,7 @@ Module WorkMain_HPM6
                         If Not Common.TCPClient Is Nothing Then
                             Dim endTime = Now
                             Dim dtime = endTime.Subtract(startTime)
-                            If dtime.Seconds >= 10 Then
+                            If dtime.TotalSeconds >= 10 Then
                                 Common.TCPClient.DisConnect()
                                 Common.TCPClient.Connect()
                                 Threading.Thread.Sleep(100)
@@ -901,7 +900,7 @@ Module WorkMain_HPM6
                     End Select
                     Dim endTime = Now
                     Dim dtime = endTime.Subtract(dbtime)
-                    If dtime.Seconds >= 10 AndAlso Common.TCPClient IsNot Nothing Then
+                    If dtime.TotalSeconds >= 10 AndAlso Common.TCPClient IsNot Nothing Then
                         Common.TCPClient.DisConnect()
                         Common.TCPClient.Connect()
                         Threading.Thread.Sleep(100)
