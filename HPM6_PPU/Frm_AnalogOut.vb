@@ -128,6 +128,9 @@ Public Class Frm_AnalogOut
             EditConfig_13.CValue = Cint16(BigConfig_2050.ConfigList(27).IndataValue)
         Catch ex As Exception
             readValueFailed = True
+            ' The reload ends here: under Mono, closing the box enables the page again,
+            ' which would read and fail again without end.
+            ReadValueFlag = False
             MsgBox(Me.Text & " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
         End Try
     End Sub

@@ -89,6 +89,9 @@ Public Class Frm_Check
             EditConfig_7.CValue = BigConfig_2400.ConfigList(5).IndataValue
         Catch ex As Exception
             readValueFailed = True
+            ' The reload ends here: under Mono, closing the box enables the page again,
+            ' which would read and fail again without end.
+            ReadValueFlag = False
             MsgBox(Me.Text & " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
         End Try
     End Sub

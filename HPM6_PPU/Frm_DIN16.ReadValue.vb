@@ -231,6 +231,9 @@ Partial Public Class Frm_DIN16
 
         Catch ex As Exception
             ' The message shows only the form title. The exception text is not displayed.
+            ' The reload ends here: under Mono, closing the box enables the page again,
+            ' which would read and fail again without end.
+            ReadValueFlag = False
             MsgBox(Me.Text & " - ReadValue() Error!", vbInformation, "提示")
         End Try
     End Sub

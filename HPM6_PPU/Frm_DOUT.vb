@@ -224,6 +224,9 @@ Partial Public Class Frm_DOUT
             ' Any failure above ends the read. Controls that come after the failing line keep
             ' whatever they showed before.
             ByHand = True
+            ' The reload ends here: under Mono, closing the box enables the page again,
+            ' which would read and fail again without end.
+            ReadValueFlag = False
             MsgBox(Me.Text & " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
         End Try
     End Sub

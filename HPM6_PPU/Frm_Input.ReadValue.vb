@@ -226,6 +226,9 @@ Partial Class Frm_Input
             read = False
             ' The error is shown, not rethrown, so the caller cannot tell that the load stopped
             ' partway.
+            ' The reload ends here: under Mono, closing the box enables the page again,
+            ' which would read and fail again without end.
+            ReadValueFlag = False
             MsgBox(Me.Text & " - ReadValue() Error!", 64, "提示")
         End Try
     End Sub

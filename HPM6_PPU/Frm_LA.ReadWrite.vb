@@ -83,6 +83,9 @@ Partial Public Class Frm_LA
                 End If
             Next
         Catch ex As Exception
+            ' The reload ends here: under Mono, closing the box enables the page again,
+            ' which would read and fail again without end.
+            ReadValueFlag = False
             MsgBox(Me.Text & " - ReadValue() Error!", MsgBoxStyle.Information, Info(info_Text.提示))
         Finally
             ByHand = True

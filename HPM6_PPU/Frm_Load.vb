@@ -229,6 +229,9 @@ Partial Public Class Frm_Load
             EditConfig_36.CValue = BigConfig_2400.ConfigList(145).IndataValue
         Catch ex As Exception
             readValueFailed = True
+            ' The reload ends here: under Mono, closing the box enables the page again,
+            ' which would read and fail again without end.
+            ReadValueFlag = False
             MsgBox(Me.Text & " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
         End Try
 

@@ -222,6 +222,9 @@ Partial Public Class Frm_Net
             TextBox248.Text = Strings.Right("00" & Hex(BigConfig_9500.ConfigList(55).IndataValue Mod 256), 2)
             TextBox247.Text = Strings.Right("00" & Hex(BigConfig_9500.ConfigList(55).IndataValue >> 8), 2)
         Catch ex As Exception
+            ' The reload ends here: under Mono, closing the box enables the page again,
+            ' which would read and fail again without end.
+            ReadValueFlag = False
             MsgBox(Me.Text & " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
         End Try
     End Sub

@@ -114,6 +114,9 @@ Public Class Frm_Out_Delay_User
             ByHand = True
         Catch ex As System.Exception
             ByHand = True
+            ' The reload ends here: under Mono, closing the box enables the page again,
+            ' which would read and fail again without end.
+            ReadValueFlag = False
             MsgBox(Me.Text & " - ReadValue() Error!" & "", MsgBoxStyle.Information, "提示")
         End Try
     End Sub

@@ -125,6 +125,9 @@ Public Class Frm_Out_Relay_Com
             getSelect(Me.ComboBox7, 22 + (outputIndex - 1) * 26, Me.RadioButton20, Me.RadioButton19)
             ByHand = True
         Catch ex As Exception
+            ' The reload ends here: under Mono, closing the box enables the page again,
+            ' which would read and fail again without end.
+            ReadValueFlag = False
             MsgBox(Me.Text & " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
         Finally
             ByHand = True

@@ -257,6 +257,9 @@ Partial Public Class Frm_Output
             ByHand = True
         Catch ex As Exception
             ByHand = True
+            ' The reload ends here: under Mono, closing the box enables the page again,
+            ' which would read and fail again without end.
+            ReadValueFlag = False
             MsgBox(Me.Text + " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
         End Try
     End Sub

@@ -229,6 +229,9 @@ Partial Public Class Frm_PowerProt
 #End Region
 
         Catch ex As Exception
+            ' The reload ends here: under Mono, closing the box enables the page again,
+            ' which would read and fail again without end.
+            ReadValueFlag = False
             MsgBox(Me.Text & " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
 
         End Try

@@ -575,16 +575,15 @@ Public Class HPM6PPULiveTests
     <Fact>
     Public Sub PagesWithAStoredIndexTheyCannotShowLeaveTheConfigurationAsItWas()
         Setup()
-        ' Each page says so once. Under Mono the page is enabled again when the message closes,
-        ' so the flag is cleared first, as the caller does once the read is over.
-        Dim Shown As Integer = 0
+        ' Each page says so once. Under Mono the page is enabled again when the message closes;
+        ' a fourth message means a page read again, and clearing the flag ends that loop.
+        Dim Shown As New HashSet(Of Form)
         Dim Closer As New Timer With {.Interval = 50}
         AddHandler Closer.Tick, Sub()
                                     For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-                                        If f.GetType().Name.Contains("MessageBox") Then
-                                            Shown += 1
-                                            Define_HPM6_PPU.ReadValueFlag = False
-                                            f.Close()
+                                        If f.GetType().Name.Contains("MessageBox") AndAlso Shown.Add(f) Then
+                                            If Shown.Count > 3 Then Define_HPM6_PPU.ReadValueFlag = False
+                                            f.BeginInvoke(New Action(AddressOf f.Close))
                                         End If
                                     Next
                                 End Sub
@@ -608,7 +607,7 @@ Public Class HPM6PPULiveTests
             Check(New Frm_Check(), Define_HPM6_PPU.BigConfig_2400, 7, 99US, 5)
             Check(New Frm_Load(), Define_HPM6_PPU.BigConfig_1350, 79, 99US * 256US, 81)
             Check(New Frm_AnalogOut(), Define_HPM6_PPU.BigConfig_2050, 0, 99US, 3)
-            Assert.Equal(3, Shown)
+            Assert.Equal(3, Shown.Count)
         Finally
             Closer.Dispose()
             Define_HPM6_PPU.ReadValueFlag = False
