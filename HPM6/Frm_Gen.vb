@@ -6,6 +6,7 @@ Partial Public Class Frm_Gen
     Friend WithEvents CheckBox65 As System.Windows.Forms.CheckBox
     Friend WithEvents CheckBox63 As System.Windows.Forms.CheckBox
     Friend WithEvents CheckBox4 As System.Windows.Forms.CheckBox
+    Private readValueFailed As Boolean
 
     ''' <summary>
     ''' The dropdowns must be filled before ReadValue runs, because setting SelectedIndex beyond the
@@ -46,24 +47,25 @@ Partial Public Class Frm_Gen
     End Sub
 
     ''' <summary>
-    ''' Values are written back on every close, whatever the close reason. They are written even if
-    ''' another handler later cancels the close.
+    ''' Values are written back on every close, whatever the close reason, unless the last
+    ''' ReadValue failed. They are written even if another handler later cancels the close.
     ''' </summary>
     Private Sub Frm_Gen_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        WriteValue()
+        If Not readValueFailed Then WriteValue()
     End Sub
 
     ''' <summary>
     ''' This runs only when the form becomes enabled; disabling it does nothing. Permissions are
     ''' applied to the panels first. Then ReadValueFlag picks the direction: True reloads the
-    ''' controls from the configuration, False writes the controls back.
+    ''' controls from the configuration, False writes the controls back unless the last ReadValue
+    ''' failed.
     ''' </summary>
     Private Sub Frm_Gen_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.EnabledChanged
         If (Me.Enabled = True) Then
             QXShow(Me.Panel2, Me.Panel10, Me.Panel11)
             If ReadValueFlag Then
                 ReadValue()
-            Else
+            ElseIf Not readValueFailed Then
                 WriteValue()
             End If
         End If
@@ -75,8 +77,10 @@ Partial Public Class Frm_Gen
     ''' suppression time, then the packed action and range word.
     ''' </summary>
     Private Sub ReadValue()
-        ' An exception on any line ends the method with nothing reported, and every later control
-        ' keeps what it showed before. Line order decides which controls still get filled.
+        ' An exception on any line ends the method, and every later control keeps what it showed
+        ' before, so the failure is reported and WriteValue is skipped until a later ReadValue
+        ' succeeds. Line order decides which controls still get filled.
+        readValueFailed = False
         Try
             '告警使能复选框
             CheckBox20.Checked = readLevel(BigConfig_1150, 0, BigConfig_5000, 11) '过压保护
@@ -260,7 +264,8 @@ Partial Public Class Frm_Gen
             ComboBox17.SelectedIndex = BigConfig_1150.ConfigList(130).IndataValue >> 8 '范围数
 
         Catch ex As Exception
-
+            readValueFailed = True
+            MsgBox(Me.Text & " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
         End Try
     End Sub
 
