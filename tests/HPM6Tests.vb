@@ -74,6 +74,33 @@ Public Class HPM6Tests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Read configuration brings a packed word whose action byte the protection page cannot show
+    ''' (99): the page's reload stops there, and closing it (its message answered) leaves that
+    ''' word and the later ones as read, not the values the page showed before.
+    ''' </summary>
+    <Fact>
+    Public Sub ProtectionPageThatCannotShowAStoredValueLeavesTheConfigurationAsItWas()
+        Dim Contr = NewController()
+        HPM6.BigConfig_1150.ConfigList(104).IndataValue = 0
+        HPM6.BigConfig_1150.ConfigList(106).IndataValue = 50
+        Dim Page = OpenProtectionPage(Contr)
+        Dim Closer = AnswerDialogs()
+        Try
+            HPM6.BigConfig_1150.ConfigList(104).IndataValue = 99
+            HPM6.BigConfig_1150.ConfigList(106).IndataValue = 123
+            HPM6.ReadValueFlag = True
+            Page.Enabled = False
+            Page.Enabled = True
+            HPM6.ReadValueFlag = False
+            Page.Close()
+        Finally
+            HPM6.ReadValueFlag = False
+            Closer.Dispose()
+        End Try
+        Assert.Equal({99US, 123US}, {HPM6.BigConfig_1150.ConfigList(104).IndataValue, HPM6.BigConfig_1150.ConfigList(106).IndataValue})
+    End Sub
+
     <Fact>
     Public Sub LoadFileRefusesAnotherControllersFile()
         Dim Contr = NewController()
