@@ -265,8 +265,8 @@ Partial Public Class Frm_Gen
 
         Catch ex As Exception
             readValueFailed = True
-            ' Under Mono the message box disables and re-enables the form; with the flag still set
-            ' that would reload, fail and show the message again without end.
+            ' The reload ends here: under Mono, closing the box enables the page again,
+            ' which would read and fail again without end.
             ReadValueFlag = False
             MsgBox(Me.Text & " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
         End Try

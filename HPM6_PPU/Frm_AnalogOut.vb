@@ -136,8 +136,8 @@ Public Class Frm_AnalogOut
     End Sub
 
     ''' <summary>
-    ''' Copies the controls back into BigConfig_2050 using the same layout as ReadValue, with the
-    ''' same empty Catch stopping at the first failure.
+    ''' Copies the controls back into BigConfig_2050 using the same layout as ReadValue, with
+    ''' an empty Catch that stops at the first failure.
     ''' </summary>
     Private Sub WriteValue()
         Try

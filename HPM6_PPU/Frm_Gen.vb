@@ -57,7 +57,7 @@ Partial Public Class Frm_Gen
         End If
     End Sub
     Private Sub ReadValue()
-        ' Any exception, such as a list index outside a combo's items, jumps to the empty Catch.
+        ' Any exception, such as a list index outside a combo's items, jumps to the Catch.
         ' Every control after the failing line then keeps its previous value, so the failure is
         ' reported and WriteValue is skipped until a later ReadValue succeeds.
         readValueFailed = False
